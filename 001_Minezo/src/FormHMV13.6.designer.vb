@@ -1,0 +1,60 @@
+Partial Class FormHMV13
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents TextBoxBeschrHausbesuch2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxLeistungHausbesuch2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxZuzahlgVerwaltung As DevComponents.Editors.DoubleInput
+    Friend WithEvents TextBoxGPreisVerwaltung As DevComponents.Editors.DoubleInput
+    Friend WithEvents TextBoxEPreisVerwaltung As DevComponents.Editors.DoubleInput
+    Friend WithEvents TextBoxMengeVerwaltung As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxBeschrVerwaltung As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxLeistungVerwaltung As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents SuperValidatorVerwAufwand As DevComponents.DotNetBar.Validator.SuperValidator
+    Friend WithEvents ErrorProvider7 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Highlighter7 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents SuperValidatorCheckMengeHausbesuch2 As DevComponents.DotNetBar.Validator.SuperValidator
+    Friend WithEvents ErrorProvider8 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Highlighter8 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents RequiredFieldValidator22 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator8 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator9 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator21 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFahrtkostenMenge As System.Windows.Forms.TextBox
+
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents TextBoxFahrtkostenSchluessel As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents TextBoxRezeptDatum As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents PictureBoxHMDelete5 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxHMDelete4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxHMDelete3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxHMDelete2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBoxBehandlungsbegin As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonNeueVerordnung1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSpeichern1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBearbeiten1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBearbeitenAbbrechen1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonLoeschen1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonErster As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonVorheriger As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNaechster As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonLetzter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBoxCount As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabelGesamt As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TextbstTableAdapter1 As TX_Text_Control_Words_Express.DataSet1TableAdapters.textbstTableAdapter
+    Friend WithEvents TextBoxEPreis1 As DevComponents.Editors.DoubleInput
+    Friend WithEvents GridColumn31 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents RequiredFieldValidator15 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents PictureBoxBarCode As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBoxExEigentuemer As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DataSet1 As Minezo.DataSet1
+    Friend WithEvents BenutzerBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents BenutzerTableAdapter1 As Minezo.DataSet1TableAdapters.BenutzerTableAdapter
+    Friend WithEvents GridColumn32 As DevComponents.DotNetBar.SuperGrid.GridColumn
+End Class

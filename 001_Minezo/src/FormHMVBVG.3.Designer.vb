@@ -1,0 +1,61 @@
+Partial Class FormHMVBVG
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents TextBoxBeschrHausbesuch2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxLeistungHausbesuch2 As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents SuperValidatorVerwAufwand As DevComponents.DotNetBar.Validator.SuperValidator
+    Friend WithEvents ErrorProvider7 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Highlighter7 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents SuperValidatorCheckMengeHausbesuch2 As DevComponents.DotNetBar.Validator.SuperValidator
+    Friend WithEvents ErrorProvider8 As System.Windows.Forms.ErrorProvider
+    Friend WithEvents Highlighter8 As DevComponents.DotNetBar.Validator.Highlighter
+    Friend WithEvents RequiredFieldValidator22 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator8 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator9 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents RequiredFieldValidator21 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents TextBoxRezeptDatum As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents PictureBoxHMDelete4 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxHMDelete3 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBoxHMDelete2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBoxBehandlungsbegin As DevComponents.Editors.DateTimeAdv.DateTimeInput
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonNeueVerordnung1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSpeichern1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBearbeiten1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBearbeitenAbbrechen1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonLoeschen1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonErster As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonVorheriger As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonNaechster As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonLetzter As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBoxCount As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripLabelGesamt As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TextbstTableAdapter1 As TX_Text_Control_Words_Express.DataSet1TableAdapters.textbstTableAdapter
+    Friend WithEvents TextBoxEPreis1 As DevComponents.Editors.DoubleInput
+    Friend WithEvents GridColumn31 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents RequiredFieldValidator15 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents PictureBoxBarCode As System.Windows.Forms.PictureBox
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxExEigentuemer As DevComponents.DotNetBar.Controls.ComboBoxEx
+    Friend WithEvents DataSet1 As DataSet1
+    Friend WithEvents BenutzerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents BenutzerTableAdapter As Minezo.DataSet1TableAdapters.BenutzerTableAdapter
+    Friend WithEvents GridColumn32 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents RequiredFieldValidator16 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
+    Friend WithEvents ToolStripButtonReload As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonBedrucken As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents BarcodeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GridColumn33 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents ToolStripButtonHMVCheck As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SuperGridControlTermine As DevComponents.DotNetBar.SuperGrid.SuperGridControl
+    Friend WithEvents IDX As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Termin As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Mittarbeiter As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Status As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Zuzahlung As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents Button As DevComponents.DotNetBar.SuperGrid.GridColumn
+
+End Class

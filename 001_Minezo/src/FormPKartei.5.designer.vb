@@ -1,0 +1,67 @@
+Partial Class FormPKartei
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents GridColumn177 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn178 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn179 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn180 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn181 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn182 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn183 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn184 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn185 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn186 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn187 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn188 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn189 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn190 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn191 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn192 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn193 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn194 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn195 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn196 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn197 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn198 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn199 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn200 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn201 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents CollapsibleSplitContainer1 As DevComponents.DotNetBar.Controls.CollapsibleSplitContainer
+    Friend WithEvents PKarteiBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButtonNeu As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PKarteiBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonLoeschen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonReload As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SuperGridControl1 As DevComponents.DotNetBar.SuperGrid.SuperGridControl
+    Friend WithEvents GridColumn202 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn203 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn204 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn205 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn206 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn207 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn208 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn209 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn210 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn211 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn212 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents LabelName As System.Windows.Forms.Label
+    Friend WithEvents LabelGebDatum As System.Windows.Forms.Label
+    Friend WithEvents GridColumnBLOBImage As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents LabelTelefon As System.Windows.Forms.Label
+    Friend WithEvents LabelMail As System.Windows.Forms.Label
+    Friend WithEvents LabelHandy As System.Windows.Forms.Label
+    Friend WithEvents LabelPLZOrt As System.Windows.Forms.Label
+    Friend WithEvents LabelStrasse As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+
+End Class

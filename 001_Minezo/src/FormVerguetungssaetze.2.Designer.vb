@@ -1,0 +1,57 @@
+Partial Class FormVerguetungssaetze
+    Inherits DevComponents.DotNetBar.Office2007Form
+
+    Friend WithEvents ERGO32_2014DataSet As Minezo.ERGO32_2014DataSet
+    Friend WithEvents Verguetungssaetze_NeuBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Verguetungssaetze_NeuTableAdapter As Minezo.ERGO32_2014DataSetTableAdapters.Verguetungssaetze_NeuTableAdapter
+    Friend WithEvents TableAdapterManager As Minezo.ERGO32_2014DataSetTableAdapters.TableAdapterManager
+    Friend WithEvents Verguetungssaetze_NeuBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Verguetungssaetze_NeuBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PositionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg5 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBoxVerg1 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents MinezoDataSet As Minezo.MinezoDataSet
+    Friend WithEvents VerguetungssaetzeFuerBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Verguetungssaetze_FuerTableAdapter As Minezo.MinezoDataSetTableAdapters.Verguetungssaetze_FuerTableAdapter
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox6 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox5 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents SuperGridControl1 As DevComponents.DotNetBar.SuperGrid.SuperGridControl
+    Friend WithEvents CollapsibleSplitContainer1 As DevComponents.DotNetBar.Controls.CollapsibleSplitContainer
+    Friend WithEvents GridRow1 As DevComponents.DotNetBar.SuperGrid.GridRow
+    Friend WithEvents GridRow2 As DevComponents.DotNetBar.SuperGrid.GridRow
+    Friend WithEvents GridColumn1 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn2 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn3 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn4 As DevComponents.DotNetBar.SuperGrid.GridColumn
+    Friend WithEvents GridColumn5 As DevComponents.DotNetBar.SuperGrid.GridColumn
+End Class

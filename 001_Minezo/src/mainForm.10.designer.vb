@@ -1,0 +1,52 @@
+Partial Class mainForm
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents ButtonBar1 As TXTextControl.ButtonBar
+    Friend WithEvents ToolStrip4 As System.Windows.Forms.ToolStrip
+    Friend WithEvents DockContainerItem12 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents StatusStrip2 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabelBerichtePatient As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelBerichteSaveAs As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelBerichtVerordnungID As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents ToolStripButtonBerichteSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ButtonItemPBericht As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ToolStripDropDownButtonBerichtAnsicht As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents NormalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeitenlayoutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FließtextToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButtonBerichtDrucken As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ButtonItem35 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem36 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem37 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonTabItemGroup1 As DevComponents.DotNetBar.RibbonTabItemGroup
+    Friend WithEvents ToolStripProgressBarLoad As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ButtonItemBarverkauf As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem38 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ContextMenuStripTab As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AlleFormulareSchliessenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DiesesFormularSchließenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItem39 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ToolStripStatusLabelBarcodeScanner As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelScann As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ButtonItemICD10 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem40 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ElementStyle2 As DevComponents.DotNetBar.ElementStyle
+    Friend WithEvents VerordngAnzeigenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabGroupVerordnungen As DevComponents.DotNetBar.RibbonTabItemGroup
+    Friend WithEvents LabelItemLizenzHeader As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ApplicationButton6 As DevComponents.DotNetBar.ApplicationButton
+    Friend WithEvents ItemContainer17 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer18 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents GalleryContainer11 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem11 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ButtonItemDefaultTemplates As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemCheckUpdate As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemUpdateVersion As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents TextBoxItemVersionUpdate As DevComponents.DotNetBar.TextBoxItem
+    Friend WithEvents ButtonItemMessenger As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMVBVG As DevComponents.DotNetBar.ButtonItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class mainForm
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents RibbonBar7 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItemPrivatrechnung As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar6 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItemEinzel302 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem302Sammel As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonTabItemDTA As DevComponents.DotNetBar.RibbonTabItem
+    Friend WithEvents ButtonItemStartseite As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ButtonItemLizenzen As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemEdit As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemResourcen As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ContextMenuStripMeldungen As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AlleMeldungenLöschenToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ButtonItemHMV13 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemADatVisualisieren As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBar8 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItemHMVPr As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents RibbonBarScannen As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItemEinzelscann As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemBarcode As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SwitchButtonItemMenu As DevComponents.DotNetBar.SwitchButtonItem
+    Friend WithEvents ItemContainer2 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer3 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem11 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem12 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem14 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem15 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem16 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer1 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents labelItem8 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ButtonItem17 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem18 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem19 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem20 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ItemContainer4 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem21 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem22 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer2 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem1 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents RibbonStateCommand As DevComponents.DotNetBar.Command
+    Friend WithEvents StyleChangedCommand As DevComponents.DotNetBar.Command
+    Friend WithEvents buttonFile As DevComponents.DotNetBar.ApplicationButton
+    Friend WithEvents buttonStyle As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem28 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem29 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem30 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem31 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem32 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer3 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem2 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents RibbonBar9 As DevComponents.DotNetBar.RibbonBar
+    Friend WithEvents ButtonItemKodatImport As DevComponents.DotNetBar.ButtonItem
+End Class

@@ -1,0 +1,57 @@
+Partial Class mainForm
+    Inherits DevComponents.DotNetBar.Office2007RibbonForm
+
+    Friend WithEvents ButtonItemKodatVisualize As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemStandorte As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemMDIAnordnen As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemVertikal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHorizontal As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemCascade As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer4 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem3 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ItemContainer7 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer8 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents GalleryContainer5 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem4 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents StyleManager1 As DevComponents.DotNetBar.StyleManager
+    Friend WithEvents DockContainerItem11 As DevComponents.DotNetBar.DockContainerItem
+    Friend WithEvents ElementStyleInfo As DevComponents.DotNetBar.ElementStyle
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonAusgabeRefresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonAusgabeToggleExpand As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonAusgabeLoeschen As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ColumnHeader1 As DevComponents.AdvTree.ColumnHeader
+    Friend WithEvents ButtonItem2RSAKeys As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemAbrechnungszentrum As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemReloadStartseite As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMKTabelle As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMK As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMKListe As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMKHeilm As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemHMKHeilmittel As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemSMTP As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItemDocken As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ApplicationButton1 As DevComponents.DotNetBar.ApplicationButton
+    Friend WithEvents ItemContainer1 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ItemContainer5 As DevComponents.DotNetBar.ItemContainer
+    Friend WithEvents ButtonItem1 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem23 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem24 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents GalleryContainer6 As DevComponents.DotNetBar.GalleryContainer
+    Friend WithEvents LabelItem5 As DevComponents.DotNetBar.LabelItem
+    Friend WithEvents ButtonItemDBCheck As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents SuperTabControl1 As DevComponents.DotNetBar.SuperTabControl
+    Friend WithEvents SuperTabControlPanel4 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem4 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel3 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem3 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel2 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem2 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents SuperTabControlPanel1 As DevComponents.DotNetBar.SuperTabControlPanel
+    Friend WithEvents SuperTabItem1 As DevComponents.DotNetBar.SuperTabItem
+    Friend WithEvents ButtonItem33 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ButtonItem34 As DevComponents.DotNetBar.ButtonItem
+    Friend WithEvents ListBoxDTAFiles As System.Windows.Forms.ListBox
+    Friend WithEvents ListViewExAusfallrechnungen As DevComponents.DotNetBar.Controls.ListViewEx
+    Friend WithEvents ImageListLarge As System.Windows.Forms.ImageList
+End Class
