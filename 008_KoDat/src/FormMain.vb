@@ -83,6 +83,12 @@ Public Class FormMain
             xmlFile = kodat
         End If
     End Sub
+    ''' <summary>
+    ''' Creates the Kodat folder beside the program, where the default KoDat.xml is looked for.
+    ''' </summary>
+    Public Shared Sub createDirectorySystem()
+        IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetDirectoryName(Reflection.Assembly.GetEntryAssembly.Location), "Kodat"))
+    End Sub
     Public Sub SetStyleManager(ByVal s As eStyle)
 
     End Sub

@@ -28,7 +28,7 @@ Public Structure hmv18Data
     Public Code39 As String
 End Structure
 
-Public Class PrescriptionForm18
+Public Class hmv18
     ''' <summary>
     ''' Layout in millimetres, read from XML by XmlSerializer, which maps each public field by its
     ''' name. If a field is renamed, older layout files leave it at 0.

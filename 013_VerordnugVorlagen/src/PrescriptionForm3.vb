@@ -11,7 +11,7 @@ Public Structure hmv3Data
     Public Code39 As String
 End Structure
 
-Public Class PrescriptionForm3
+Public Class hmv3
     ''' <summary>
     ''' Serialized by field name like the larger form's layout, so renaming a field leaves it at 0
     ''' when older files load.
@@ -48,7 +48,7 @@ Public Class PrescriptionForm3
     End Sub
 
     ''' <summary>
-    ''' Same gross-total and barcode coordinates as the default layout of PrescriptionForm18.
+    ''' Same gross-total and barcode coordinates as the default layout of hmv18.
     ''' </summary>
     Private Function loadDefault() As positions
         Dim pos18 As positions

@@ -2,27 +2,27 @@ Imports System.Data.SqlClient
 Imports System.Data.OleDb
 Imports System.Globalization
 
-Public Class SQL
-    Public Shared ReadOnly sql_dll_Version As String = "3.4" ' 11.04.2019 - Eigenen log defekt
+Public Module SQL
+    Public ReadOnly sql_dll_Version As String = "3.4" ' 11.04.2019 - Eigenen log defekt
     Public Const DefaultConnection As String = "Minezo"
-    Public Shared sqlConnectionString As String = Nothing
+    Public sqlConnectionString As String = Nothing
 
-    Public Shared Event logEvent(ByVal sender As Object, ByVal e As EventArgs)
-    Public Shared Event DBError(ByVal sender As Object, ByVal e As ErrorEventArgs)
-    Public Shared zuzahlungTermingenau As Boolean = False
-    Public Shared ErweitertesDebugging As Boolean = False
+    Public Event logEvent(ByVal sender As Object, ByVal e As EventArgs)
+    Public Event DBError(ByVal sender As Object, ByVal e As ErrorEventArgs)
+    Public zuzahlungTermingenau As Boolean = False
+    Public ErweitertesDebugging As Boolean = False
 
-    Public Shared Sub DebgMsg(ByVal msg As String, ByVal msg1 As String)
+    Public Sub DebgMsg(ByVal msg As String, ByVal msg1 As String)
     End Sub
 
-    Public Shared Sub log(msg As String, msg1 As String)
+    Public Sub log(msg As String, msg1 As String)
 
         Dim args As New LogEventArgs
         args.msg = msg
         args.msg1 = msg1
         RaiseEvent logEvent(Nothing, args)
     End Sub
-    Public Shared Sub DBErrorMessage(ex As Exception, sql As String, fName As String)
+    Public Sub DBErrorMessage(ex As Exception, sql As String, fName As String)
 
         Dim oleDbEx As OleDb.OleDbException
         oleDbEx = TryCast(ex, OleDb.OleDbException)
@@ -42,7 +42,7 @@ Public Class SQL
         RaiseEvent DBError(Nothing, args)
     End Sub
 
-    Private Shared Function sqlText(ByVal value As String) As String
+    Private Function sqlText(ByVal value As String) As String
         If value Is Nothing Then Return value
         Return value.Replace("'", "''")
     End Function
@@ -72,33 +72,33 @@ Public Class SQL
         Public DTAPath As String
     End Structure
 
-    Public Shared Sub Init(ByVal connectionString As String, zuzahlung As Boolean)
+    Public Sub Init(ByVal connectionString As String, zuzahlung As Boolean)
         sqlConnectionString = connectionString
         zuzahlungTermingenau = zuzahlung
     End Sub
-    Public Shared Sub Init(ByVal connectionString As String)
+    Public Sub Init(ByVal connectionString As String)
         sqlConnectionString = connectionString
     End Sub
-    Public Shared Sub ReInitZuzahlung(ByVal zuzahlung As Boolean)
+    Public Sub ReInitZuzahlung(ByVal zuzahlung As Boolean)
         zuzahlungTermingenau = zuzahlung
     End Sub
 
-    Public Shared Sub MyOnChanged(ByVal caller As Object, ByVal e As SqlNotificationEventArgs)
+    Public Sub MyOnChanged(ByVal caller As Object, ByVal e As SqlNotificationEventArgs)
     End Sub
-    Public Shared Function sqlReadBDVersion() As String
+    Public Function sqlReadBDVersion() As String
         Dim sql As String
         sql = "SELECT DB_Version FROM DB_Version"
         Return runSelectAtomicSql("BEHANDLUNG_64", sql)
 
     End Function
 
-    Public Shared Function sqlReadBDBuildscript() As String
+    Public Function sqlReadBDBuildscript() As String
         Dim sql As String
         sql = "SELECT DB_Buildscript FROM DB_Version"
         Return runSelectAtomicSql("BEHANDLUNG_64", sql)
 
     End Function
-    Public Shared Function getConnectionString(dbName As String) As String
+    Public Function getConnectionString(dbName As String) As String
         Dim con As String = "NOTHING"
         If (sqlConnectionString Is Nothing) Then
             Throw New Exception("SQL:ConnectionStringNotSet")
@@ -123,7 +123,7 @@ Public Class SQL
 
         Return con
     End Function
-    Public Shared Function runSelectAtomicSql(ByVal dbname As String, ByVal Sqlcmd As String) As String
+    Public Function runSelectAtomicSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal ParamArray values() As Object) As String
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -139,6 +139,7 @@ Public Class SQL
 
             conn.Open()
             cmd.CommandText = Sqlcmd
+            For Each v In values : cmd.Parameters.AddWithValue("?", v) : Next
 
             Dim reader As OleDb.OleDbDataReader
 
@@ -159,7 +160,7 @@ Public Class SQL
         runSelectAtomicSql = res
 
     End Function
-    Public Shared Function runTestSql(ByVal dbname As String, ByVal Sqlcmd As String) As Boolean
+    Public Function runTestSql(ByVal dbname As String, ByVal Sqlcmd As String) As Boolean
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -186,7 +187,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function runSelectSql(ByVal dbname As String, ByVal Sqlcmd As String) As String()
+    Public Function runSelectSql(ByVal dbname As String, ByVal Sqlcmd As String) As String()
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -225,7 +226,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub runUpdateAtomicSql(ByVal dbname As String, ByVal Sqlcmd As String)
+    Public Function runUpdateAtomicSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal ParamArray values() As Object) As Boolean
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -240,6 +241,7 @@ Public Class SQL
 
             conn.Open()
             cmd.CommandText = Sqlcmd
+            For Each v In values : cmd.Parameters.AddWithValue("?", v) : Next
 
             Dim reader As OleDb.OleDbDataReader
             reader = cmd.ExecuteReader
@@ -248,13 +250,13 @@ Public Class SQL
             log("sql", ex.ToString)
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runUpdateAtomicSql")
-
+            Return False
         End Try
+        Return True
 
+    End Function
 
-    End Sub
-
-    Public Shared Function runUpdateAtomicSqlGetIDentity(ByVal dbname As String, ByVal Sqlcmd As String) As Integer
+    Public Function runUpdateAtomicSqlGetIDentity(ByVal dbname As String, ByVal Sqlcmd As String) As Integer
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -286,10 +288,10 @@ Public Class SQL
 
     End Function
 
-    Public Shared Event LoadEvent(ByVal sender As Object, ByVal e As EventArgs, ByVal n As Integer)
+    Public Event LoadEvent(ByVal sender As Object, ByVal e As EventArgs, ByVal n As Integer)
 
 
-    Public Shared Function runSelectMultiColSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal r As Integer) As String(,)
+    Public Function runSelectMultiColSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal r As Integer) As String(,)
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -332,7 +334,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function runSelectMultiColSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal r As Integer, ByVal size As Integer) As String(,)
+    Public Function runSelectMultiColSql(ByVal dbname As String, ByVal Sqlcmd As String, ByVal r As Integer, ByVal size As Integer) As String(,)
 
         Dim conn As New OleDb.OleDbConnection
         Dim cmd As New OleDb.OleDbCommand
@@ -375,7 +377,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function arrayMerge(ByRef array1() As String, ByRef array2() As String) As String()
+    Public Function arrayMerge(ByRef array1() As String, ByRef array2() As String) As String()
         Dim i = 0
         Dim res(), str As String
         If array1 Is Nothing Or array2 Is Nothing Then
@@ -398,7 +400,7 @@ Public Class SQL
         Return res
     End Function
 
-    Public Shared Function getAnzahlDatensaetze(ByVal s As String(,))
+    Public Function getAnzahlDatensaetze(ByVal s As String(,))
 
         If s Is Nothing Then
             Return 0
@@ -413,7 +415,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function checkSingleDataset(ByVal s As String(,)) As Integer
+    Public Function checkSingleDataset(ByVal s As String(,)) As Integer
         Dim i As Integer
         Dim Anzahl As Integer = 0
         For i = 0 To s.GetUpperBound(0) - 1
@@ -424,7 +426,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function getDatensatz(ByVal s(,) As String, ByVal ds As Integer) As String()
+    Public Function getDatensatz(ByVal s(,) As String, ByVal ds As Integer) As String()
 
         If s Is Nothing Then
             Return Nothing
@@ -440,7 +442,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function insertIntoSql(ByVal dbName As String, table As String, ByVal colls As String(), ByVal values As String()) As Integer
+    Public Function insertIntoSql(ByVal dbName As String, table As String, ByVal colls As String(), ByVal values As String()) As Integer
         Dim i As Integer = 0
         If colls.Length <> values.Length Then
             MsgBox("Assertion bei insertIntoSQL, Längen sind unterschiedlich", MsgBoxStyle.OkOnly, "Assertion")
@@ -471,7 +473,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function LoadPatientNameForTerminBehaIDX(ByVal BehaIDX As Integer) As String
+    Public Function LoadPatientNameForTerminBehaIDX(ByVal BehaIDX As Integer) As String
 
         Dim sqlcmd As String
 
@@ -488,7 +490,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForUser(ByVal user As String) As String(,)
+    Public Function LoadTermineForUser(ByVal user As String) As String(,)
         Dim sqlcmd As String
 
         Dim s As String(,)
@@ -504,7 +506,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForUser(ByVal user As String, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
+    Public Function LoadTermineForUser(ByVal user As String, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
         Dim sqlcmd As String
 
         Dim s As String(,)
@@ -520,7 +522,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForUser(ByVal user As String, ByVal von As DateTime, ByVal bis As DateTime, ByVal standort As Integer) As String(,)
+    Public Function LoadTermineForUser(ByVal user As String, ByVal von As DateTime, ByVal bis As DateTime, ByVal standort As Integer) As String(,)
         Dim sqlcmd As String
 
         Dim s As String(,)
@@ -536,7 +538,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForUser(ByVal userId As Integer, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
+    Public Function LoadTermineForUser(ByVal userId As Integer, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
         Dim sqlcmd As String
         Dim s As String(,)
         sqlcmd = "SELECT  [IDX], [Therapeut], [Datum], [Uhrzeit], [Behandlung_IDX], [Behandlung_2], [Bemerkung], [Zugeordnet], [Patient], [Subject], [Text], [Kategorie]" & _
@@ -547,7 +549,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForUserTime(ByVal userId As Integer, ByVal von As String, ByVal bis As String) As String(,)
+    Public Function LoadTermineForUserTime(ByVal userId As Integer, ByVal von As String, ByVal bis As String) As String(,)
         Dim sqlcmd As String
         Dim s As String(,)
 
@@ -559,7 +561,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineToday(ByVal von As String, ByVal bis As String) As String(,)
+    Public Function LoadTermineToday(ByVal von As String, ByVal bis As String) As String(,)
         Dim sqlcmd As String
         Dim s As String(,)
 
@@ -571,7 +573,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineForPatient(ByVal userId As Integer, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
+    Public Function LoadTermineForPatient(ByVal userId As Integer, ByVal von As DateTime, ByVal bis As DateTime) As String(,)
         Dim sqlcmd As String
         Dim s As String(,)
         sqlcmd = "SELECT  [IDX], [Therapeut], [Datum], [Uhrzeit], [Behandlung_IDX], [Behandlung_2], [Bemerkung], [Zugeordnet], [Patient], [Subject], [Text], [Kategorie] FROM Termin WHERE Patient = " & Convert.ToString(userId) & " and Datum >= CONVERT(DATETIME,'" & von.ToString("dd.MM.yyyy") & "', 104) and Uhrzeit <= CONVERT(DATETIME,'" & bis.ToString("dd.MM.yyyy") & "', 104)"
@@ -581,7 +583,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function isTerminZugeordnet(ByVal IDX As Integer) As Boolean
+    Public Function isTerminZugeordnet(ByVal IDX As Integer) As Boolean
         Dim sqlcmd As String
         Dim item As String
 
@@ -596,7 +598,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadUserFromIDX(ByVal idx As Integer) As String
+    Public Function LoadUserFromIDX(ByVal idx As Integer) As String
 
         Dim sqlcmd As String
         sqlcmd = "SELECT Vorname FROM Benutzer WHERE lfdnr = " & Convert.ToString(idx)
@@ -605,7 +607,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadUserDataFullRowFromIDX(ByVal idx As Integer) As String()
+    Public Function LoadUserDataFullRowFromIDX(ByVal idx As Integer) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT * FROM Benutzer WHERE lfdnr = " & Convert.ToString(idx)
@@ -614,7 +616,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadAbrechnungssatz(ByVal Leistung As String) As String()
+    Public Function LoadAbrechnungssatz(ByVal Leistung As String) As String()
 
         Dim s As String(,)
         Dim num As Integer
@@ -626,7 +628,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadSelbstbeteiligung(ByVal Leistung As String) As String
+    Public Function LoadSelbstbeteiligung(ByVal Leistung As String) As String
 
         Dim sqlcmd As String
 
@@ -635,7 +637,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadAbrechnungssatzLeitungsbeschreibung(ByVal Leistung As String) As String
+    Public Function LoadAbrechnungssatzLeitungsbeschreibung(ByVal Leistung As String) As String
         Dim sqlcmd As String
         sqlcmd = "SELECT [Leistung] FROM [ALGE].[dbo].[Verguetungssaetze_Neu] Where Position = '" & sqlText(Leistung) & "'"
         Return runSelectAtomicSql("Jalnevan32", sqlcmd)
@@ -643,7 +645,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function LoadVSatzForPatientNo(ByVal patient As Integer) As Integer
+    Public Function LoadVSatzForPatientNo(ByVal patient As Integer) As Integer
 
         Dim VSid As Integer
         Dim vsnr As String
@@ -665,7 +667,7 @@ Public Class SQL
         Return VSid
 
     End Function
-    Public Shared Function GetDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String) As String
+    Public Function GetDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String) As String
 
         Dim refNr As Integer
         Dim sqlcmd As String
@@ -687,7 +689,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub SetDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String, ByVal Ref As Integer)
+    Public Sub SetDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String, ByVal Ref As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Datenaustausch] SET [Datenaustauschreferenz] = " & Ref.ToString & " where Absender = '" & sqlText(Sender) & "' and Empfaenger = '" & sqlText(Empfaenger) & "'"
@@ -695,7 +697,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub DeleteDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String)
+    Public Sub DeleteDatenaustauschreferenz(ByVal Sender As String, ByVal Empfaenger As String)
 
         Dim sqlcmd As String
         sqlcmd = "DELETE FROM [ALGE].[dbo].[Datenaustausch]  where Absender = '" & sqlText(Sender) & "' and Empfaenger = '" & sqlText(Empfaenger) & "'"
@@ -703,7 +705,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Function GetFileID() As Integer
+    Public Function GetFileID() As Integer
 
         Dim iid As Integer = 0
         Dim sqlcmd As String
@@ -720,7 +722,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub SetFileID(ByVal id As Integer)
+    Public Sub SetFileID(ByVal id As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = " & id.ToString & "WHERE Parameter_Name = 'File_ID'"
@@ -728,7 +730,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub ResetFileID()
+    Public Sub ResetFileID()
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = 0 WHERE Parameter_Name = 'File_ID'"
@@ -736,7 +738,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Function GetBelegID() As Integer
+    Public Function GetBelegID() As Integer
 
         Dim iid As Integer = 0
         Dim sqlcmd As String
@@ -753,7 +755,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub SetBelegID(ByVal id As Integer)
+    Public Sub SetBelegID(ByVal id As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = " & id.ToString & "WHERE Parameter_Name = 'Beleg_ID'"
@@ -761,7 +763,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub ResetBelegID()
+    Public Sub ResetBelegID()
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = 0 WHERE Parameter_Name = 'Beleg_ID'"
@@ -770,7 +772,7 @@ Public Class SQL
     End Sub
 
 
-    Public Shared Sub InsertDTAFile(ByVal Verordnung As String, ByVal FileURL As String)
+    Public Sub InsertDTAFile(ByVal Verordnung As String, ByVal FileURL As String)
 
         Dim sqlcmd As String
         sqlcmd = "INSERT INTO  [ALGE].[dbo].[DTAFile] (Verordnung,PathFile) VALUES ( '" & sqlText(Verordnung) & "','" & sqlText(FileURL) & "')"
@@ -778,7 +780,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub InsertDTAFile(ByVal Verordnung As String, ByVal FileURL As String, ByVal RechngsNr As String)
+    Public Sub InsertDTAFile(ByVal Verordnung As String, ByVal FileURL As String, ByVal RechngsNr As String)
 
         Dim sqlcmd As String
         sqlcmd = "INSERT INTO  [ALGE].[dbo].[DTAFile] (Verordnung,PathFile,RechngsNr) VALUES ( '" & sqlText(Verordnung) & "','" & sqlText(FileURL) & "','" & sqlText(RechngsNr.ToString) & "')"
@@ -786,7 +788,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Function ReadDTAFile(ByVal Verordnung As String) As String
+    Public Function ReadDTAFile(ByVal Verordnung As String) As String
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [PathFile] FROM [ALGE].[dbo].[DTAFile] WHERE [Verordnung] = '" & sqlText(Verordnung) & "'"
@@ -794,7 +796,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub DeleteDTAFile(ByVal Verordnung As String)
+    Public Sub DeleteDTAFile(ByVal Verordnung As String)
 
         Dim sqlcmd As String
         sqlcmd = "DELETE FROM  [ALGE].[dbo].[DTAFile] WHERE [Verordnung] = '" & sqlText(Verordnung) & "'"
@@ -803,7 +805,7 @@ Public Class SQL
     End Sub
 
 
-    Public Shared Sub InsertBegleitschein(bs As sBegleitschein)
+    Public Sub InsertBegleitschein(bs As sBegleitschein)
 
         Dim colls(21) As String
         Dim values(21) As String
@@ -858,7 +860,7 @@ Public Class SQL
     End Sub
 
 
-    Public Shared Function LoadUserDataFromIK(ByVal ik As String) As String()
+    Public Function LoadUserDataFromIK(ByVal ik As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT Vorname,Strasse,PLZ,Ort  FROM [ALGE].[dbo].[Benutzer] WHERE BerIK = '" & sqlText(ik) & "'"
@@ -866,7 +868,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadKasseDataFromIK(ByVal ik As String) As String()
+    Public Function LoadKasseDataFromIK(ByVal ik As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT Anrede,Kassenname,Strasse,Plz,Ort FROM [ALGE].[dbo].[Krankenkassen] where Kassennr = '" & sqlText(ik) & "'"
@@ -874,7 +876,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadKasseDataFromKurzbez(ByVal kk As String) As String
+    Public Function LoadKasseDataFromKurzbez(ByVal kk As String) As String
 
         Dim sqlcmd As String
         sqlcmd = "SELECT Kassennr FROM [ALGE].[dbo].[Krankenkassen] where Kurzbez = '" & sqlText(kk) & "'"
@@ -882,7 +884,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadDatenstelleDataFromIK(ByVal ik As String) As String()
+    Public Function LoadDatenstelleDataFromIK(ByVal ik As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT * FROM [ALGE].[dbo].[Datenannahmestellen] where IKDatenstelle =  '" & sqlText(ik) & "'"
@@ -890,7 +892,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientFromID(ByVal id As Integer) As String()
+    Public Function LoadPatientFromID(ByVal id As Integer) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT  [Anrede],[Nachname],[Vorname],[geboren] FROM [ALGE].[dbo].[Patienten] where Satz_Nr = " & id.ToString
@@ -898,7 +900,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientFromVersNummer(ByVal id As String) As String()
+    Public Function LoadPatientFromVersNummer(ByVal id As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT  [Anrede],[Nachname],[Vorname],[geboren],[Satz_Nr] FROM [ALGE].[dbo].[Patienten] where Mitgliedsnr = '" & sqlText(id) & "'"
@@ -906,7 +908,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientFromID(ByVal id As String) As String()
+    Public Function LoadPatientFromID(ByVal id As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT  [Anrede],[Nachname],[Vorname],[geboren] FROM [ALGE].[dbo].[Patienten] where Satz_Nr = '" & sqlText(id) & "'"
@@ -914,7 +916,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientVornameNachnameFromID(ByVal id As String) As String
+    Public Function LoadPatientVornameNachnameFromID(ByVal id As String) As String
 
         Dim sqlcmd As String
         Dim Name As String()
@@ -924,7 +926,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientFullRowFromID(ByVal id As Integer) As String()
+    Public Function LoadPatientFullRowFromID(ByVal id As Integer) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT * FROM [ALGE].[dbo].[Patienten] where Satz_Nr = " & id.ToString
@@ -932,7 +934,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadPatientEverythingFromID(ByVal id As Integer) As String()
+    Public Function LoadPatientEverythingFromID(ByVal id As Integer) As String()
 
         Dim sqlcmd As String
 
@@ -941,7 +943,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadArztFromID(ByVal id As Integer) As String()
+    Public Function LoadArztFromID(ByVal id As Integer) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT *  FROM [ALGE].[dbo].[Aerzteverzeichnis] where satzzaehler = " & id.ToString
@@ -949,7 +951,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadArztFromID(ByVal id As String) As String()
+    Public Function LoadArztFromID(ByVal id As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT *  FROM [ALGE].[dbo].[Aerzteverzeichnis] where satzzaehler = '" & sqlText(id) & "'"
@@ -957,7 +959,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadArztFromLANR(ByVal LANR As String) As String()
+    Public Function LoadArztFromLANR(ByVal LANR As String) As String()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT *  FROM [ALGE].[dbo].[Aerzteverzeichnis] where IKArzt = '" & sqlText(LANR) & "'"
@@ -965,7 +967,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function GetBLOBPath()
+    Public Function GetBLOBPath()
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [BLOBPath]  FROM [ALGE].[dbo].[DB_Version]"
@@ -973,7 +975,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function InsertTermin(ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal BehaIDX As Integer, bemerkung As String, ByVal subject As String, ByVal text As String, ByVal cat As Integer, ByVal standort As Integer, ByVal resource As Integer) As Integer
+    Public Function InsertTermin(ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal BehaIDX As Integer, bemerkung As String, ByVal subject As String, ByVal text As String, ByVal cat As Integer, ByVal standort As Integer, ByVal resource As Integer) As Integer
 
         Dim sqlcmd As String
         Dim Sqldata As String = "'"
@@ -997,7 +999,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function InsertPatientenTermin(ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal BehaIDX As Integer, bemerkung As String,
+    Public Function InsertPatientenTermin(ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal BehaIDX As Integer, bemerkung As String,
                                                  ByVal subject As String, ByVal text As String, ByVal cat As Integer, ByVal standort As Integer, ByVal resource As Integer, ByVal PatientIDX As Integer, ByVal faktor As Double) As Integer
 
         Dim sqlcmd As String
@@ -1024,7 +1026,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub RemoveTermin(ByVal id As Integer)
+    Public Sub RemoveTermin(ByVal id As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "DELETE FROM  [ALGE].[dbo].[Termin] WHERE IDX = " & id.ToString
@@ -1032,28 +1034,28 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal standort As Integer, ByVal resource As Integer)
+    Public Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal standort As Integer, ByVal resource As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Therapeut = " & therapeut.ToString & ", Datum = CONVERT(DATETIME,'" & datum.ToString("yyyy-MM-dd HH:mm:ss") & "', 120), Uhrzeit =CONVERT(DATETIME,'" & datumEnde.ToString("yyyy-MM-dd HH:mm:ss") & "', 120) ,Standort = " & standort.ToString & " ,Resource = " & resource.ToString & " Where IDX = " & id.ToString
         runUpdateAtomicSql(DefaultConnection, sqlcmd)
 
     End Sub
-    Public Shared Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime)
+    Public Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Therapeut = " & therapeut.ToString & ", Datum = CONVERT(DATETIME,'" & datum.ToString("yyyy-MM-dd HH:mm:ss") & "', 120), Uhrzeit =CONVERT(DATETIME,'" & datumEnde.ToString("yyyy-MM-dd HH:mm:ss") & "', 120) Where IDX = " & id.ToString
         runUpdateAtomicSql(DefaultConnection, sqlcmd)
 
     End Sub
-    Public Shared Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal Klasse As Integer)
+    Public Sub UpdateTermin(ByVal id As Integer, ByVal therapeut As Integer, ByVal datum As DateTime, ByVal datumEnde As DateTime, ByVal Klasse As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Therapeut = " & therapeut.ToString & ", Datum = CONVERT(DATETIME,'" & datum.ToString("yyyy-MM-dd HH:mm:ss") & "', 120), Uhrzeit =CONVERT(DATETIME,'" & datumEnde.ToString("yyyy-MM-dd HH:mm:ss") & "', 120)  , Kategorie = " & Klasse.ToString & " Where IDX = " & id.ToString
         runUpdateAtomicSql(DefaultConnection, sqlcmd)
 
     End Sub
-    Public Shared Sub UpdateTermin(ByVal id As Integer, ByVal datum As DateTime, ByVal ende As DateTime)
+    Public Sub UpdateTermin(ByVal id As Integer, ByVal datum As DateTime, ByVal ende As DateTime)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Datum = CONVERT(DATETIME,'" & datum.ToString("yyyy-MM-dd HH:mm:ss") & "', 120), Uhrzeit =CONVERT(DATETIME,'" & ende.ToString("yyyy-MM-dd HH:mm:ss") & "', 120) Where IDX = " & id.ToString
@@ -1061,7 +1063,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub ClearTermin(ByVal id As Integer)
+    Public Sub ClearTermin(ByVal id As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Datum = NULL, Uhrzeit = NULL Where IDX = " & id.ToString
@@ -1069,7 +1071,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTerminKategorie(ByVal id As Integer, ByVal cat As Integer)
+    Public Sub UpdateTerminKategorie(ByVal id As Integer, ByVal cat As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Kategorie = " & cat.ToString & " Where IDX = " & id.ToString
@@ -1077,7 +1079,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Function GetTerminKategorie(ByVal id As Integer) As Integer
+    Public Function GetTerminKategorie(ByVal id As Integer) As Integer
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [Kategorie] FROM [ALGE].[dbo].[Termin] Where IDX = " & id.ToString
@@ -1089,7 +1091,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Sub UpdateTerminFaktor(ByVal id As Integer, ByVal faktor As Double)
+    Public Sub UpdateTerminFaktor(ByVal id As Integer, ByVal faktor As Double)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET faktor = " & faktor.ToString("G", CultureInfo.InvariantCulture) & " Where IDX = " & id.ToString
@@ -1097,7 +1099,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTerminDescription(ByVal id As Integer, subject As String, text As String)
+    Public Sub UpdateTerminDescription(ByVal id As Integer, subject As String, text As String)
 
         Dim sqlcmd As String
         sqlcmd = "UPDATE [ALGE].[dbo].[Termin] SET Subject = '" & sqlText(subject) & "', text = '" & sqlText(text) & "' Where IDX = " & id.ToString
@@ -1105,7 +1107,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTerminStandort(ByVal id As Integer, standort As String)
+    Public Sub UpdateTerminStandort(ByVal id As Integer, standort As String)
 
         Dim sqlcmd As String
 
@@ -1115,7 +1117,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTerminPatientID(ByVal id As Integer, patientID As Integer)
+    Public Sub UpdateTerminPatientID(ByVal id As Integer, patientID As Integer)
 
         Dim sqlcmd As String
 
@@ -1125,7 +1127,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Sub UpdateTerminResource(ByVal id As Integer, resource As String)
+    Public Sub UpdateTerminResource(ByVal id As Integer, resource As String)
 
         Dim sqlcmd As String
 
@@ -1136,7 +1138,7 @@ Public Class SQL
 
     End Sub
 
-    Public Shared Function GetTerminFromIDX(ByVal id As Integer) As String()
+    Public Function GetTerminFromIDX(ByVal id As Integer) As String()
 
         Dim sqlcmd As String
 
@@ -1145,7 +1147,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function insertBehandlungsTermin(ByVal Heilmittel_IDX As Integer, ByVal therapeut_1 As Integer,
+    Public Function insertBehandlungsTermin(ByVal Heilmittel_IDX As Integer, ByVal therapeut_1 As Integer,
                                                    ByVal _datum As DateTime, ByVal _enddate As DateTime, ByVal standort As Integer, ByVal resource As Integer)
         Dim TerminIDX As Integer
         Dim found As Boolean = False
@@ -1175,7 +1177,7 @@ Public Class SQL
         Return TerminIDX
     End Function
 
-    Public Shared Function LoadTermine(ByVal IbehandlIdx As Integer) As String()
+    Public Function LoadTermine(ByVal IbehandlIdx As Integer) As String()
 
         Dim sqlcmd As String
         Dim HMIDX() As String = New String() {}
@@ -1217,7 +1219,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineWahrgenommen(ByVal IbehandlIdx As Integer) As String()
+    Public Function LoadTermineWahrgenommen(ByVal IbehandlIdx As Integer) As String()
 
         Dim sqlcmd As String
         Dim HMIDX() As String = New String() {}
@@ -1259,7 +1261,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadTermineFuerPrimaeresHM(ByVal IbehandlIdx As Integer) As String(,)
+    Public Function LoadTermineFuerPrimaeresHM(ByVal IbehandlIdx As Integer) As String(,)
 
         Dim sqlcmd As String
         Dim HMIDX As String = ""
@@ -1285,7 +1287,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadWTermineFuerPrimaeresHM(ByVal IbehandlIdx As Integer) As String(,)
+    Public Function LoadWTermineFuerPrimaeresHM(ByVal IbehandlIdx As Integer) As String(,)
 
         Dim sqlcmd As String
         Dim HMIDX As String = ""
@@ -1311,7 +1313,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function GetTermineFromHeilmittelIDX(ByVal Heilmittel_IDX As Integer)
+    Public Function GetTermineFromHeilmittelIDX(ByVal Heilmittel_IDX As Integer)
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [IDX],[Therapeut],[Datum],[Uhrzeit],[Behandlung_IDX],[Behandlung_2],[Bemerkung],[Zugeordnet],[Patient],[Subject],[Text],[Kategorie]  FROM [ALGE].[dbo].[Termin] where Behandlung_IDX = " & Heilmittel_IDX.ToString
@@ -1320,7 +1322,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function GetHeilmittelIDX(ByVal Behandlung_IDX As Integer) As Integer
+    Public Function GetHeilmittelIDX(ByVal Behandlung_IDX As Integer) As Integer
 
         If Behandlung_IDX = 0 Then Return 0
         Dim sqlcmd As String
@@ -1330,7 +1332,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function GetHeilmittelData(ByVal Behandlung_IDX As Integer) As String(,)
+    Public Function GetHeilmittelData(ByVal Behandlung_IDX As Integer) As String(,)
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [IDX],[Behandlung_IDX],[Anzahl],[Leistung],[Beschreibung],[EPreis],[GPreis],[Zuzahlg],[HMType] FROM [ALGE].[dbo].[Heilmittel] Where Behandlung_IDX = " & Behandlung_IDX.ToString
@@ -1338,19 +1340,19 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function getStandortTable() As String(,)
+    Public Function getStandortTable() As String(,)
         Dim sqlcmd As String
         sqlcmd = "SELECT  [IDX],[Beschreibung] FROM [ALGE].[dbo].[Standorte]"
         Return runSelectMultiColSql("ERGO_32", sqlcmd, 2)
     End Function
 
-    Public Shared Function getResourceTable() As String(,)
+    Public Function getResourceTable() As String(,)
         Dim sqlcmd As String
         sqlcmd = "SELECT [IDX],[ResourceNr],[RaumNr],[Standort],[Beschreibung],[Reserve1],[Reserve2] FROM [ALGE].[dbo].[Resource]"
         Return runSelectMultiColSql("ERGO_32", sqlcmd, 7)
     End Function
 
-    Public Shared Function getStandortDescrFromIDX(ByVal IDX As Integer) As String
+    Public Function getStandortDescrFromIDX(ByVal IDX As Integer) As String
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [Beschreibung] FROM [ALGE].[dbo].[Standorte] Where IDX = " & IDX.ToString
@@ -1358,7 +1360,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function getResourceDescrFromIDX(ByVal IDX As Integer) As String
+    Public Function getResourceDescrFromIDX(ByVal IDX As Integer) As String
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [Beschreibung] FROM [ALGE].[dbo].[Resource] Where IDX = " & IDX.ToString
@@ -1367,7 +1369,7 @@ Public Class SQL
     End Function
 
 
-    Public Shared Function getNextRechnungsnummer(ByRef iResult As Integer) As Boolean
+    Public Function getNextRechnungsnummer(ByRef iResult As Integer) As Boolean
 
         Dim sqlcmd As String
         sqlcmd = "SELECT [Parameter_Value] FROM [ALGE].[dbo].[Startparameter] where Parameter_Name = 'PrivRechnungNummer'"
@@ -1387,7 +1389,7 @@ Public Class SQL
         Return True
 
     End Function
-    Public Shared Function LoadStandorte() As String(,)
+    Public Function LoadStandorte() As String(,)
 
         Dim s As String(,)
         Dim sqlcmd As String
@@ -1398,7 +1400,7 @@ Public Class SQL
 
     End Function
 
-    Public Shared Function LoadIDXForStandort(ByVal standort As String) As String
+    Public Function LoadIDXForStandort(ByVal standort As String) As String
 
         Dim sqlcmd As String
 
@@ -1407,5 +1409,47 @@ Public Class SQL
 
     End Function
 
+    ''' <summary>
+    ''' Set while the start-up routine (Jalnevan.AlgeMain) runs.
+    ''' </summary>
+    Public SystemPara As Boolean = False
 
-End Class
+    ''' <summary>
+    ''' The database that the connection string names (Initial Catalog).
+    ''' </summary>
+    Public ReadOnly Property Databasename As String
+        Get
+            Return New Common.DbConnectionStringBuilder With {.ConnectionString = sqlConnectionString}("Initial Catalog").ToString
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The database backup: Databasename.bak in the BLOB folder.
+    ''' </summary>
+    Private Function BackupFile() As String
+        Return GetBLOBPath() & Databasename & ".bak"
+    End Function
+
+    Public Sub DeleteBackupFile()
+        IO.File.Delete(BackupFile())
+    End Sub
+
+    Public Function CheckVisstatBackup() As Boolean
+        Return IO.File.Exists(BackupFile())
+    End Function
+
+    ''' <summary>
+    ''' A yes/no setting of the practice, kept as a Startparameter row (e.g. sicherungOk).
+    ''' </summary>
+    Public Function sqlSelectBooleanFromPraxis(ByVal name As String) As Boolean
+        Return tools.tools.saveCastToBoolean(runSelectAtomicSql(DefaultConnection, "SELECT [Parameter_Value] FROM [ALGE].[dbo].[Startparameter] WHERE Parameter_Name = ?", name))
+    End Function
+
+    ''' <summary>
+    ''' Stores the current quarter by the system clock, e.g. "4/2026", as Startparameter Kvartal.
+    ''' </summary>
+    Public Sub sqlSetActiveKvartalFromSystem()
+        runUpdateAtomicSql(DefaultConnection, "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = ? WHERE Parameter_Name = 'Kvartal'", ((Today.Month + 2) \ 3).ToString & "/" & Today.Year.ToString)
+    End Sub
+
+End Module

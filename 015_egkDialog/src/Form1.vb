@@ -429,11 +429,3 @@ Public Class FormEGK
     End Sub
 
 End Class
-''' <summary>
-''' In the calls shown, msg holds the form's ToString and msg1 the exception text.
-''' </summary>
-Public Class LogEventArgs
-    Inherits EventArgs
-    Public Property msg() As String
-    Public Property msg1() As String
-End Class

@@ -1,0 +1,24 @@
+Namespace My.Resources
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("KoDat.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property card_chip_gold() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("card_chip_gold"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+End Namespace

@@ -1,0 +1,339 @@
+' Stand-in for the DevComponents DotNetBar control suite: the "X" controls over their WinForms counterparts.
+Imports System.ComponentModel
+
+Namespace DevComponents.DotNetBar
+
+    ''' <summary>A button; Office colours are stored only.</summary>
+    Public Class ButtonX
+        Inherits Button
+        Public Property ColorTable As eButtonColor
+        Public Property Style As eDotNetBarStyle
+        Public Property ImageFixedSize As Size
+        Public Property TextAlignment As eButtonTextAlignment
+        Public Property TextColor As Color
+            Get
+                Return ForeColor
+            End Get
+            Set(value As Color)
+                If Not value.IsEmpty Then ForeColor = value
+            End Set
+        End Property
+        Public Property Shape As Object
+        Public Property Symbol As String = ""
+        Public Property SymbolColor As Color
+        Public Property SymbolSize As Single
+        Public Property Tooltip As String = ""
+        Public Property ImagePosition As eImagePosition
+        Public Property Checked As Boolean
+        Public Property AutoCheckOnClick As Boolean
+        Public Property HotTrackingStyle As eHotTrackingStyle
+    End Class
+
+    ''' <summary>A label with an element style.</summary>
+    Public Class LabelX
+        Inherits Label
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property Style As eDotNetBarStyle
+        Public Property TextLineAlignment As StringAlignment
+        Public Property WordWrap As Boolean
+        Public Property PaddingLeft As Integer
+        Public Property PaddingRight As Integer
+        Public Property Symbol As String = ""
+        Public Property SymbolColor As Color
+    End Class
+
+    ''' <summary>A panel with Office colouring.</summary>
+    Public Class PanelEx
+        Inherits Panel
+        Public ReadOnly Property Style As New ItemStyle
+        Public ReadOnly Property StyleMouseDown As New ItemStyle
+        Public ReadOnly Property StyleMouseOver As New ItemStyle
+        Public Property CanvasColor As Color
+        Public Property ColorSchemeStyle As eDotNetBarStyle
+        Public Property DisabledBackColor As Color
+        Public Property DisableSelection As Boolean
+        Public Property ThemeAware As Boolean
+        Public Property AntiAlias As Boolean
+    End Class
+End Namespace
+
+Namespace DevComponents.DotNetBar.Controls
+
+    ''' <summary>A panel with a caption, drawn as a GroupBox-like frame.</summary>
+    Public Class GroupPanel
+        Inherits Panel
+        Public ReadOnly Property Style As New ElementStyle
+        Public ReadOnly Property StyleMouseDown As New ElementStyle
+        Public ReadOnly Property StyleMouseOver As New ElementStyle
+        Public Property CanvasColor As Color
+        Public Property ColorSchemeStyle As eDotNetBarStyle
+        Public Property DisabledBackColor As Color
+        Public Property DrawTitleBox As Boolean
+        Public Property IsShadowEnabled As Boolean
+
+        Public Sub New()
+            Padding = New Padding(3, 18, 3, 3)
+        End Sub
+
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                Invalidate()
+            End Set
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim r = ClientRectangle
+            r.Inflate(-1, -1)
+            r.Y += 7 : r.Height -= 7
+            ControlPaint.DrawBorder(e.Graphics, r, SystemColors.ControlDark, ButtonBorderStyle.Solid)
+            If Text <> "" Then
+                Dim s = TextRenderer.MeasureText(Text, Font)
+                e.Graphics.FillRectangle(New SolidBrush(BackColor), 8, 0, s.Width, s.Height)
+                TextRenderer.DrawText(e.Graphics, Text, Font, New Point(8, 0), ForeColor)
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>Settings of a button shown inside a text box.</summary>
+    <TypeConverter(GetType(ExpandableObjectConverter))>
+    Public Class InputButtonSettings
+        Private _visible As Boolean
+        Private _text As String = "..."
+        Private _enabled As Boolean = True
+        Friend Event Changed As EventHandler
+        Public Property Visible As Boolean
+            Get
+                Return _visible
+            End Get
+            Set(value As Boolean)
+                _visible = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Property Text As String
+            Get
+                Return _text
+            End Get
+            Set(value As String)
+                _text = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Property Enabled As Boolean
+            Get
+                Return _enabled
+            End Get
+            Set(value As Boolean)
+                _enabled = value
+                RaiseEvent Changed(Me, EventArgs.Empty)
+            End Set
+        End Property
+        Public Property [ReadOnly] As Boolean
+        Public Property Symbol As String = ""
+        Public Property Image As Image
+        Public Property Tooltip As String = ""
+        Public Property DisplayPosition As Integer
+        Public Property Shortcut As eShortcut
+    End Class
+
+    ''' <summary>A text box with an optional custom button (raises ButtonCustomClick) and a watermark text.</summary>
+    Public Class TextBoxX
+        Inherits TextBox
+        Private ReadOnly _button As New Button With {.Dock = DockStyle.Right, .Width = 22, .Text = "...", .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
+        Private ReadOnly _button2 As New Button With {.Dock = DockStyle.Right, .Width = 22, .Text = "...", .Visible = False, .Cursor = Cursors.Default, .TabStop = False}
+        Public ReadOnly Property Border As New ElementStyle
+        Public ReadOnly Property ButtonCustom As New InputButtonSettings
+        Public ReadOnly Property ButtonCustom2 As New InputButtonSettings
+        Public Property PreventEnterBeep As Boolean
+        Public Property DisabledBackColor As Color
+        Public Property FocusHighlightEnabled As Boolean
+        Public Property FocusHighlightColor As Color
+        Public Property WatermarkText As String = ""
+        Public Property WatermarkBehavior As eWatermarkBehavior
+        Public Property WatermarkFont As Font
+        Public Property WatermarkColor As Color
+        Public Property WatermarkImage As Image
+        Public Property WatermarkImageAlignment As ContentAlignment
+        Public Property WatermarkEnabled As Boolean = True
+        Public Property Style As eDotNetBarStyle
+        Public Event ButtonCustomClick As EventHandler
+        Public Event ButtonCustom2Click As EventHandler
+
+        Public Sub New()
+            Controls.Add(_button)
+            Controls.Add(_button2)
+            AddHandler _button.Click, Sub(s, e) OnButtonCustomClick(e)
+            AddHandler _button2.Click, Sub(s, e) OnButtonCustom2Click(e)
+            AddHandler ButtonCustom.Changed, Sub(s, e) Sync(_button, ButtonCustom)
+            AddHandler ButtonCustom2.Changed, Sub(s, e) Sync(_button2, ButtonCustom2)
+        End Sub
+
+        Private Shared Sub Sync(b As Button, s As InputButtonSettings)
+            b.Visible = s.Visible
+            b.Text = s.Text
+            b.Enabled = s.Enabled
+        End Sub
+
+        Protected Overridable Sub OnButtonCustomClick(e As EventArgs)
+            RaiseEvent ButtonCustomClick(Me, e)
+        End Sub
+
+        Protected Overridable Sub OnButtonCustom2Click(e As EventArgs)
+            RaiseEvent ButtonCustom2Click(Me, e)
+        End Sub
+
+        Public Sub PerformButtonCustomClick()
+            OnButtonCustomClick(EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>A combo box (DrawMode is kept Normal so items show their text).</summary>
+    Public Class ComboBoxEx
+        Inherits ComboBox
+        Public Property Style As eDotNetBarStyle
+        Public Property FocusHighlightEnabled As Boolean
+        Public Property FocusHighlightColor As Color
+        Public Property WatermarkText As String = ""
+        Public Property WatermarkBehavior As eWatermarkBehavior
+        Public Property WatermarkFont As Font
+        Public Property DropDownColumns As String = ""
+        Public Property DropDownColumnsHeaders As String = ""
+        Public Property DisabledBackColor As Color
+        Public Property DisabledForeColor As Color
+        Public Property RenderBorder As Boolean
+
+        Public Shadows Property DrawMode As DrawMode
+            Get
+                Return MyBase.DrawMode
+            End Get
+            Set(value As DrawMode)
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>What changed in a CheckBoxX and how.</summary>
+    Public Class CheckBoxXChangeEventArgs
+        Inherits EventArgs
+        Public ReadOnly Property OldChecked As CheckBoxX
+        Public ReadOnly Property NewChecked As CheckBoxX
+        Public ReadOnly Property EventSource As eEventSource
+        Public Property Cancel As Boolean
+        Public Sub New(oldChecked As CheckBoxX, newChecked As CheckBoxX, source As eEventSource)
+            Me.OldChecked = oldChecked
+            Me.NewChecked = newChecked
+            EventSource = source
+        End Sub
+    End Class
+
+    ''' <summary>A check box whose state is also given as a value (CheckValue/CheckValueChecked/CheckValueUnchecked).</summary>
+    Public Class CheckBoxX
+        Inherits CheckBox
+        Private _source As eEventSource = eEventSource.Code
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property Style As eDotNetBarStyle
+        Public Property CheckSignSize As Size
+        Public Property CheckBoxStyle As Integer
+        Public Property CheckBoxPosition As Integer
+        Public Property CheckValueChecked As Object = "Y"
+        Public Property CheckValueUnchecked As Object = "N"
+        Public Property CheckValueIndeterminate As Object
+        Public Property TextColor As Color
+            Get
+                Return ForeColor
+            End Get
+            Set(value As Color)
+                If Not value.IsEmpty Then ForeColor = value
+            End Set
+        End Property
+        Public Event CheckedChangedEx As EventHandler(Of CheckBoxXChangeEventArgs)
+        Public Event CheckValueChanged As EventHandler
+
+        <Bindable(True)>
+        Public Property CheckValue As Object
+            Get
+                Select Case CheckState
+                    Case CheckState.Checked : Return CheckValueChecked
+                    Case CheckState.Unchecked : Return CheckValueUnchecked
+                    Case Else : Return CheckValueIndeterminate
+                End Select
+            End Get
+            Set(value As Object)
+                If Same(value, CheckValueChecked) OrElse (TypeOf value Is Boolean AndAlso CBool(value)) Then
+                    CheckState = CheckState.Checked
+                ElseIf ThreeState AndAlso Same(value, CheckValueIndeterminate) Then
+                    CheckState = CheckState.Indeterminate
+                Else
+                    CheckState = CheckState.Unchecked
+                End If
+            End Set
+        End Property
+
+        Private Shared Function Same(a As Object, b As Object) As Boolean
+            If a Is Nothing OrElse TypeOf a Is DBNull Then Return b Is Nothing OrElse TypeOf b Is DBNull
+            If b Is Nothing Then Return False
+            Return String.Equals(a.ToString(), b.ToString(), StringComparison.OrdinalIgnoreCase)
+        End Function
+
+        Protected Overrides Sub OnMouseUp(e As MouseEventArgs)
+            _source = eEventSource.Mouse
+            Try
+                MyBase.OnMouseUp(e)
+            Finally
+                _source = eEventSource.Code
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnKeyUp(e As KeyEventArgs)
+            _source = eEventSource.Keyboard
+            Try
+                MyBase.OnKeyUp(e)
+            Finally
+                _source = eEventSource.Code
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnCheckStateChanged(e As EventArgs)
+            MyBase.OnCheckStateChanged(e)
+            RaiseEvent CheckValueChanged(Me, e)
+            RaiseEvent CheckedChangedEx(Me, New CheckBoxXChangeEventArgs(Me, Me, _source))
+        End Sub
+    End Class
+
+    ''' <summary>A DataGridView.</summary>
+    Public Class DataGridViewX
+        Inherits DataGridView
+        Public Property HighlightSelectedColumnHeaders As Boolean
+        Public Property SelectAllSignVisible As Boolean
+        Public Property PaintEnhancedSelection As Boolean
+        Public Property UseCustomBackgroundColor As Boolean
+    End Class
+
+    ''' <summary>A check box column of a DataGridViewX.</summary>
+    Public Class DataGridViewCheckBoxXColumn
+        Inherits DataGridViewCheckBoxColumn
+        Public Property Checked As Boolean
+        Public Property CheckState As CheckState
+        Public Property CheckValue As Object
+        Public Property CheckValueChecked As Object
+        Public Property CheckValueUnchecked As Object
+    End Class
+
+    ''' <summary>A SplitContainer whose splitter can collapse a panel.</summary>
+    Public Class CollapsibleSplitContainer
+        Inherits SplitContainer
+        Public Property ButtonSize As Integer
+        Public Property ButtonStyle As eButtonColor
+    End Class
+
+    ''' <summary>A picture box (reflection effect not drawn).</summary>
+    Public Class ReflectionImage
+        Inherits PictureBox
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property ReflectionEnabled As Boolean = True
+    End Class
+End Namespace

@@ -1,0 +1,249 @@
+' Stand-in for the DevComponents DotNetBar control suite: forms, message box, style manager, tooltips and balloons.
+Imports System.ComponentModel
+
+Namespace DevComponents.DotNetBar
+
+    ''' <summary>An Office 2007 styled form: a plain Form.</summary>
+    Public Class Office2007Form
+        Inherits Form
+        Public Property EnableGlass As Boolean = True
+        Public Property RenderFormIcon As Boolean = True
+        Public Property RenderFormText As Boolean = True
+        Public Property CaptionFont As Font
+        Public Property BottomLeftCornerSize As Integer
+        Public Property BottomRightCornerSize As Integer
+        Public Property TitleText As String = ""
+    End Class
+
+    ''' <summary>The form that hosts a RibbonControl.</summary>
+    Public Class Office2007RibbonForm
+        Inherits Office2007Form
+    End Class
+
+    ''' <summary>MessageBox with the Office look: hands on to MessageBox.</summary>
+    Public NotInheritable Class MessageBoxEx
+        Public Shared Property EnableGlass As Boolean
+        Public Shared Property UseSystemLocalizedString As Boolean
+
+        Public Shared Function Show(text As String) As DialogResult
+            Return MessageBox.Show(text)
+        End Function
+        Public Shared Function Show(text As String, caption As String) As DialogResult
+            Return MessageBox.Show(text, caption)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(text, caption, buttons)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
+            Return MessageBox.Show(owner, text)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
+            Return MessageBox.Show(owner, text, caption)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon)
+        End Function
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(owner, text, caption, buttons, icon, defaultButton)
+        End Function
+    End Class
+
+    ''' <summary>Holds the application's visual style (stored only).</summary>
+    Public Class StyleManager
+        Inherits Component
+        Public Shared Property Style As eStyle
+        Public Shared Property ColorTint As Color = Color.Empty
+        Public Shared Property MetroColorGeneratorParameters As Metro.ColorTables.MetroColorGeneratorParameters
+        Public Property ManagerStyle As eStyle
+            Get
+                Return Style
+            End Get
+            Set(value As eStyle)
+                Style = value
+            End Set
+        End Property
+        Public Property ManagerColorTint As Color
+            Get
+                Return ColorTint
+            End Get
+            Set(value As Color)
+                ColorTint = value
+            End Set
+        End Property
+        Public Property MetroColorParameters As Metro.ColorTables.MetroColorGeneratorParameters
+            Get
+                Return MetroColorGeneratorParameters
+            End Get
+            Set(value As Metro.ColorTables.MetroColorGeneratorParameters)
+                MetroColorGeneratorParameters = value
+            End Set
+        End Property
+        Public Shared Function IsMetro(s As eStyle) As Boolean
+            Return s = eStyle.Metro
+        End Function
+        Public Shared Sub ChangeStyle(s As eStyle, tint As Color)
+            Style = s
+            ColorTint = tint
+        End Sub
+    End Class
+
+    ''' <summary>Header, body and footer of a super tooltip.</summary>
+    Public Class SuperTooltipInfo
+        Public Property HeaderText As String = ""
+        Public Property FooterText As String = ""
+        Public Property BodyText As String = ""
+        Public Property BodyImage As Image
+        Public Property FooterImage As Image
+        Public Property Color As eTooltipColor
+        Public Sub New()
+        End Sub
+        Public Sub New(headerText As String, footerText As String, bodyText As String, bodyImage As Image, footerImage As Image, color As eTooltipColor)
+            Me.HeaderText = headerText
+            Me.FooterText = footerText
+            Me.BodyText = bodyText
+            Me.BodyImage = bodyImage
+            Me.FooterImage = footerImage
+            Me.Color = color
+        End Sub
+        Friend Function Caption() As String
+            Return If(HeaderText, "")
+        End Function
+        Friend Function Body() As String
+            Dim t = If(BodyText, "")
+            If Not String.IsNullOrEmpty(FooterText) Then t &= vbCrLf & vbCrLf & FooterText
+            Return t
+        End Function
+    End Class
+
+    ''' <summary>Tooltips with header and body for controls, shown by a WinForms ToolTip.</summary>
+    <ProvideProperty("SuperTooltip", GetType(Control))>
+    Public Class SuperTooltip
+        Inherits Component
+        Implements IExtenderProvider
+        Private ReadOnly _tips As New Dictionary(Of Control, SuperTooltipInfo)
+        Private ReadOnly _tip As New ToolTip
+        Public Property LicenseKey As String = ""
+        Public Property DefaultTooltipSettings As New SuperTooltipInfo
+        Public Property ShowTooltipImmediately As Boolean
+        Public Property PositionBelowControl As Boolean = True
+        Public Property DefaultFont As Font
+        Public Property MinimumTooltipSize As Size
+
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
+            Return TypeOf extendee Is Control
+        End Function
+
+        Public Function GetSuperTooltip(c As Control) As SuperTooltipInfo
+            Dim i As SuperTooltipInfo = Nothing
+            _tips.TryGetValue(c, i)
+            Return i
+        End Function
+
+        Public Sub SetSuperTooltip(c As Control, info As SuperTooltipInfo)
+            If info Is Nothing Then
+                _tips.Remove(c)
+                _tip.SetToolTip(c, Nothing)
+            Else
+                _tips(c) = info
+                _tip.SetToolTip(c, If(info.Caption() = "", "", info.Caption() & vbCrLf) & info.Body())
+            End If
+        End Sub
+
+        Public Sub ShowTooltip(c As Control, location As Point)
+            Dim i = If(GetSuperTooltip(c), DefaultTooltipSettings)
+            _tip.ToolTipTitle = i.Caption()
+            _tip.Show(i.Body(), c, c.PointToClient(location), 5000)
+            _tip.ToolTipTitle = ""
+        End Sub
+
+        Public Sub HideTooltip()
+            For Each c In _tips.Keys
+                _tip.Hide(c)
+            Next
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _tip.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    ''' <summary>Balloon help for controls, shown by a WinForms balloon ToolTip.</summary>
+    <ProvideProperty("BalloonText", GetType(Control))>
+    Public Class BalloonTip
+        Inherits Component
+        Implements IExtenderProvider
+        Private ReadOnly _tip As New ToolTip With {.IsBalloon = True}
+        Private ReadOnly _text As New Dictionary(Of Control, String)
+        Private ReadOnly _caption As New Dictionary(Of Control, String)
+        Public Property AlertAnimation As eAlertAnimation
+        Public Property AutoClose As Boolean = True
+        Public Property AutoCloseTimeOut As Integer
+        Public Property ShowBalloonOnFocus As Boolean
+        Public Property Style As eBallonStyle
+        Public Property DefaultBalloonWidth As Integer
+        Public Property CaptionFont As Font
+        Public Property Enabled As Boolean = True
+
+        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
+            Return TypeOf extendee Is Control
+        End Function
+
+        Public Function GetBalloonText(c As Control) As String
+            Dim t As String = Nothing
+            _text.TryGetValue(c, t)
+            Return t
+        End Function
+
+        Public Sub SetBalloonText(c As Control, text As String)
+            _text(c) = text
+            _tip.SetToolTip(c, text)
+        End Sub
+
+        Public Function GetBalloonCaption(c As Control) As String
+            Dim t As String = Nothing
+            _caption.TryGetValue(c, t)
+            Return t
+        End Function
+
+        Public Sub SetBalloonCaption(c As Control, caption As String)
+            _caption(c) = caption
+            _tip.ToolTipTitle = caption
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then _tip.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+    Public Enum eAlertAnimation : None : BottomToTop : TopToBottom : LeftToRight : RightToLeft : End Enum
+End Namespace
+
+Namespace DevComponents.DotNetBar.Metro.ColorTables
+    ''' <summary>The two colours the Metro colour table is built from.</summary>
+    Public Class MetroColorGeneratorParameters
+        Public Shared ReadOnly Property DarkBlue As New MetroColorGeneratorParameters(Color.White, Color.DarkBlue)
+        Public Property CanvasColor As Color
+        Public Property BaseColor As Color
+        Public Sub New(canvasColor As Color, baseColor As Color)
+            Me.CanvasColor = canvasColor
+            Me.BaseColor = baseColor
+        End Sub
+    End Class
+End Namespace

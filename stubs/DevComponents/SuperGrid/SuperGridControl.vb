@@ -1,0 +1,503 @@
+' Stand-in for the DevComponents SuperGrid control (SuperGridControl). It keeps its PrimaryGrid
+' model (GridPanel: columns, rows, cells, binding, active and selected rows) and shows it in a
+' DataGridView inside; user edits, clicks and row changes in that view go back into the model
+' and raise the grid's events.
+Imports System.ComponentModel
+Imports DevComponents.DotNetBar.SuperGrid.Style
+
+Namespace DevComponents.DotNetBar.SuperGrid
+
+    Public Class FilterExprColors
+        Public Property SysFunction As Color
+        Public Property [Operator] As Color
+        Public Property Keyword As Color
+        Public Property Constant As Color
+    End Class
+
+    Public Class SuperGridControl
+        Inherits Control
+
+        Private ReadOnly _panel As GridPanel
+        Private WithEvents _view As New DataGridView
+        Private ReadOnly _caption As New Label With {.Dock = DockStyle.Top, .AutoSize = False, .Height = 20, .TextAlign = ContentAlignment.MiddleLeft, .Visible = False}
+        Private _activeRow As GridContainer
+        Private _activeCell As GridCell
+        Private ReadOnly _selected As New List(Of GridContainer)
+        Private _syncing As Boolean
+        Private _viewPending As Boolean
+
+        Public Sub New()
+            _panel = New GridPanel With {._superGrid = Me}
+            _view.Dock = DockStyle.Fill
+            _view.AllowUserToAddRows = False
+            _view.AllowUserToDeleteRows = False
+            _view.SelectionMode = DataGridViewSelectionMode.FullRowSelect
+            _view.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            Controls.Add(_view)
+            Controls.Add(_caption)
+            Size = New Size(200, 150)
+        End Sub
+
+        Public ReadOnly Property PrimaryGrid As GridPanel
+            Get
+                Return _panel
+            End Get
+        End Property
+
+        Public Property LicenseKey As String
+        Public Property FilterUseExtendedCustomDialog As Boolean
+        Public Property ExpandButtonType As ExpandButtonType
+        Public ReadOnly Property FilterExprColors As New FilterExprColors()
+        Public Property DefaultVisualStyles As New DefaultVisualStyles()
+
+        Public ReadOnly Property ActiveRow As GridContainer
+            Get
+                Return _activeRow
+            End Get
+        End Property
+
+        Public ReadOnly Property ActiveCell As GridCell
+            Get
+                Return _activeCell
+            End Get
+        End Property
+
+        ''' <summary>True while the user edits a cell.</summary>
+        Public ReadOnly Property EditorActive As Boolean
+            Get
+                Return _view.IsCurrentCellInEditMode
+            End Get
+        End Property
+
+        Public Function GetSelectedRows() As SelectedElementCollection
+            Return _panel.GetSelectedRows()
+        End Function
+
+        Public Function GetCell(rowIndex As Integer, columnIndex As Integer) As GridCell
+            Return _panel.GetCell(rowIndex, columnIndex)
+        End Function
+
+#Region "Events"
+        Public Event CellValueChanged As EventHandler(Of GridCellValueChangedEventArgs)
+        Public Event CellClick As EventHandler(Of GridCellClickEventArgs)
+        Public Event CellDoubleClick As EventHandler(Of GridCellDoubleClickEventArgs)
+        Public Event RowClick As EventHandler(Of GridRowClickEventArgs)
+        Public Event RowDoubleClick As EventHandler(Of GridRowDoubleClickEventArgs)
+        Public Event RowHeaderDoubleClick As EventHandler(Of GridRowHeaderDoubleClickEventArgs)
+        Public Event RowActivated As EventHandler(Of GridRowActivatedEventArgs)
+        Public Event RowAdded As EventHandler(Of GridRowAddedEventArgs)
+        Public Event DataBindingComplete As EventHandler(Of GridDataBindingCompleteEventArgs)
+        Public Event BeginEdit As EventHandler(Of GridEditEventArgs)
+        Public Event EndEdit As EventHandler(Of GridEditEventArgs)
+        Public Event PostRenderRow As EventHandler(Of GridPostRenderRowEventArgs)
+        Public Event GetDetailRowHeight As EventHandler(Of GridGetDetailRowHeightEventArgs)
+
+        Friend Sub OnCellValueChanged(e As GridCellValueChangedEventArgs)
+            RaiseEvent CellValueChanged(Me, e)
+        End Sub
+
+        Friend Sub OnRowAdded(e As GridRowAddedEventArgs)
+            RaiseEvent RowAdded(Me, e)
+        End Sub
+
+        Friend Sub OnDataBindingComplete(e As GridDataBindingCompleteEventArgs)
+            RaiseEvent DataBindingComplete(Me, e)
+        End Sub
+#End Region
+
+#Region "Active and selected rows"
+        Friend ReadOnly Property SelectedRows As List(Of GridContainer)
+            Get
+                Return _selected
+            End Get
+        End Property
+
+        Friend Function IsRowSelected(row As GridContainer) As Boolean
+            Return _selected.Contains(row)
+        End Function
+
+        Friend Sub SelectRow(row As GridContainer, selected As Boolean)
+            If TypeOf row Is GridPanel Then
+                If Not selected Then _selected.Clear()
+            ElseIf selected AndAlso Not _selected.Contains(row) Then
+                If Not _panel.MultiSelect Then _selected.Clear()
+                _selected.Add(row)
+            ElseIf Not selected Then
+                _selected.Remove(row)
+            End If
+            ShowSelection()
+        End Sub
+
+        ''' <summary>Makes row (and cell) active and selected, follows with a bound position, raises RowActivated.</summary>
+        Friend Sub SetActive(row As GridContainer, cell As GridCell, Optional follow As Boolean = True)
+            _activeCell = cell
+            If row Is _activeRow Then Return
+            Dim old = _activeRow
+            _activeRow = row
+            _selected.Clear()
+            If row IsNot Nothing Then _selected.Add(row)
+            If follow AndAlso row IsNot Nothing Then row.GridPanel?.FollowActiveRow(row)
+            ShowSelection()
+            RaiseEvent RowActivated(Me, New GridRowActivatedEventArgs(If(row?.GridPanel, _panel), old, row))
+        End Sub
+
+        ''' <summary>Drops a row leaving the grid from the active and selected rows.</summary>
+        Friend Sub Forget(item As GridElement)
+            _selected.Remove(TryCast(item, GridContainer))
+            If _activeRow Is item Then
+                _activeRow = Nothing
+                _activeCell = Nothing
+            End If
+        End Sub
+#End Region
+
+#Region "View"
+        Friend Sub ViewChanged()
+            If _viewPending OrElse Not IsHandleCreated Then Return
+            _viewPending = True
+            BeginInvoke(New MethodInvoker(AddressOf UpdateView))
+        End Sub
+
+        Protected Overrides Sub OnHandleCreated(e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            If _panel.DataSource IsNot Nothing AndAlso _panel.Rows.Count = 0 Then _panel.Rebind()
+            UpdateView()
+        End Sub
+
+        Private Shared Function ViewAlignment(a As Alignment) As DataGridViewContentAlignment
+            Select Case a
+                Case Alignment.TopLeft : Return DataGridViewContentAlignment.TopLeft
+                Case Alignment.TopCenter : Return DataGridViewContentAlignment.TopCenter
+                Case Alignment.TopRight : Return DataGridViewContentAlignment.TopRight
+                Case Alignment.MiddleCenter, Alignment.Center : Return DataGridViewContentAlignment.MiddleCenter
+                Case Alignment.MiddleRight, Alignment.Far : Return DataGridViewContentAlignment.MiddleRight
+                Case Alignment.BottomLeft : Return DataGridViewContentAlignment.BottomLeft
+                Case Alignment.BottomCenter : Return DataGridViewContentAlignment.BottomCenter
+                Case Alignment.BottomRight : Return DataGridViewContentAlignment.BottomRight
+                Case Else : Return DataGridViewContentAlignment.MiddleLeft
+            End Select
+        End Function
+
+        Private Shared Sub ApplyStyle(target As DataGridViewCellStyle, s As CellVisualStyle)
+            If s Is Nothing Then Return
+            If s.Alignment <> Alignment.NotSet Then target.Alignment = ViewAlignment(s.Alignment)
+            If s.AllowWrap = Tbool.True Then target.WrapMode = DataGridViewTriState.True
+            If s.Background IsNot Nothing AndAlso Not s.Background.Color.IsEmpty Then target.BackColor = s.Background.Color
+            If Not s.TextColor.IsEmpty Then target.ForeColor = s.TextColor
+            If s.Font IsNot Nothing Then target.Font = s.Font
+        End Sub
+
+        Private Function ViewColumn(c As GridColumn) As DataGridViewColumn
+            Dim col As DataGridViewColumn
+            If GetType(CheckBox).IsAssignableFrom(c.EditorType) Then
+                col = New DataGridViewCheckBoxColumn
+            ElseIf GetType(Button).IsAssignableFrom(c.EditorType) Then
+                col = New DataGridViewButtonColumn With {.UseColumnTextForButtonValue = False}
+            Else
+                col = New DataGridViewTextBoxColumn
+            End If
+            col.Name = c.Name
+            col.HeaderText = c.PlainHeaderText
+            col.Tag = c
+            col.ReadOnly = c.ReadOnly OrElse Not c.AllowEdit OrElse Not _panel.AllowEdit
+            col.SortMode = DataGridViewColumnSortMode.Programmatic
+            If c.Width > 0 Then col.Width = c.Width
+            If c.MaxInputLength > 0 AndAlso TypeOf col Is DataGridViewTextBoxColumn Then DirectCast(col, DataGridViewTextBoxColumn).MaxInputLength = c.MaxInputLength
+            Select Case c.AutoSizeMode
+                Case ColumnAutoSizeMode.Fill
+                    col.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                    col.FillWeight = Math.Max(1, c.FillWeight)
+                Case ColumnAutoSizeMode.AllCells : col.AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
+                Case ColumnAutoSizeMode.ColumnHeader : col.AutoSizeMode = DataGridViewAutoSizeColumnMode.ColumnHeader
+            End Select
+            ApplyStyle(col.DefaultCellStyle, c.CellStyles.Default)
+            ApplyStyle(col.HeaderCell.Style, c.HeaderStyles.Default)
+            If c.SortDirection = SortDirection.Ascending Then col.HeaderCell.SortGlyphDirection = SortOrder.Ascending
+            If c.SortDirection = SortDirection.Descending Then col.HeaderCell.SortGlyphDirection = SortOrder.Descending
+            Return col
+        End Function
+
+        Private Shared Function ViewValue(c As GridColumn, v As Object) As Object
+            If GetType(CheckBox).IsAssignableFrom(c.EditorType) Then
+                Try
+                    Return CBool(v)
+                Catch ex As Exception
+                    Return False
+                End Try
+            End If
+            Return v
+        End Function
+
+        ''' <summary>Rebuilds the view from the model.</summary>
+        Friend Sub UpdateView()
+            _viewPending = False
+            _syncing = True
+            Try
+                Dim text = If(_panel.Caption.Visible AndAlso Not String.IsNullOrEmpty(_panel.Caption.Text), _panel.Caption.Text, _panel.Header.Text)
+                _caption.Text = text
+                _caption.Visible = Not String.IsNullOrEmpty(text)
+                _view.Rows.Clear()
+                _view.Columns.Clear()
+                _view.RowHeadersVisible = _panel.ShowRowHeaders
+                _view.MultiSelect = _panel.MultiSelect
+                _view.AlternatingRowsDefaultCellStyle = New DataGridViewCellStyle
+                If _panel.UseAlternateRowStyle Then ApplyStyle(_view.AlternatingRowsDefaultCellStyle, _panel.DefaultVisualStyles.AlternateRowCellStyles.Default)
+                Dim cols = _panel.Columns.Where(Function(c) c.Visible).Select(Function(c, i) New With {c, i}).
+                    OrderBy(Function(x) If(x.c.DisplayIndex < 0, x.i, x.c.DisplayIndex)).ThenBy(Function(x) x.i).Select(Function(x) x.c).ToList()
+                For Each c In cols
+                    _view.Columns.Add(ViewColumn(c))
+                Next
+                If cols.Count = 0 Then Return
+                Dim lastGroup As String = Nothing
+                For Each r In _panel.DisplayRows()
+                    If _panel.GroupColumns.Count > 0 Then
+                        Dim g = String.Join(" / ", _panel.GroupColumns.Select(Function(gc) gc.PlainHeaderText & ": " & Convert.ToString(If(gc.ColumnIndex < r.Cells.Count, r.Cells(gc.ColumnIndex).Value, Nothing))))
+                        If g <> lastGroup Then
+                            lastGroup = g
+                            Dim gi = _view.Rows.Add()
+                            Dim gr = _view.Rows(gi)
+                            gr.ReadOnly = True
+                            gr.Cells(0).Value = g
+                            gr.DefaultCellStyle.Font = New Font(_view.Font, FontStyle.Bold)
+                        End If
+                    End If
+                    For Each c In cols
+                        Dim check = TryCast(c.EditControl, GridCheckBoxXEditControl)
+                        If check IsNot Nothing AndAlso c.ColumnIndex < r.Cells.Count Then check.InitializeContext(r.Cells(c.ColumnIndex), r.Cells(c.ColumnIndex).CellStyles.Default)
+                    Next
+                    Dim vi = _view.Rows.Add(cols.Select(Function(c) ViewValue(c, If(c.ColumnIndex < r.Cells.Count, r.Cells(c.ColumnIndex).Value, Nothing))).ToArray())
+                    Dim vr = _view.Rows(vi)
+                    vr.Tag = r
+                    If _panel.ShowRowGridIndex Then vr.HeaderCell.Value = (r.Index + _panel.RowHeaderIndexOffset).ToString
+                    Dim e As New GridGetDetailRowHeightEventArgs(_panel, r, New Size(_view.Width, vr.Height))
+                    RaiseEvent GetDetailRowHeight(Me, e)
+                    r.EffectivePreDetailRowHeight = e.PreDetailHeight
+                    r.EffectivePostDetailRowHeight = e.PostDetailHeight
+                    If e.PreDetailHeight + e.PostDetailHeight > 0 Then vr.Height += e.PreDetailHeight + e.PostDetailHeight
+                    If r.RowHeight > 0 Then vr.Height = r.RowHeight
+                Next
+            Finally
+                _syncing = False
+            End Try
+            ShowSelection()
+        End Sub
+
+        Private Function ViewRowOf(row As GridContainer) As DataGridViewRow
+            If row Is Nothing Then Return Nothing
+            For Each vr As DataGridViewRow In _view.Rows
+                If vr.Tag Is row Then Return vr
+            Next
+            Return Nothing
+        End Function
+
+        Private Sub ShowSelection()
+            If _viewPending OrElse _syncing OrElse _view.Columns.Count = 0 Then Return
+            _syncing = True
+            Try
+                _view.ClearSelection()
+                For Each r In _selected
+                    Dim vr = ViewRowOf(r)
+                    If vr IsNot Nothing Then vr.Selected = True
+                Next
+                Dim ar = ViewRowOf(_activeRow)
+                If ar IsNot Nothing Then
+                    Dim first = ar.Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)
+                    If first IsNot Nothing AndAlso _view.CurrentCell IsNot first Then _view.CurrentCell = first
+                    ar.Selected = True
+                End If
+            Catch ex As InvalidOperationException
+            Finally
+                _syncing = False
+            End Try
+        End Sub
+
+        Friend Sub ScrollToLast()
+            If _view.Rows.Count > 0 Then _view.FirstDisplayedScrollingRowIndex = _view.Rows.Count - 1
+        End Sub
+
+        Friend Function ColumnBounds(c As GridColumn) As Rectangle
+            Dim vc = _view.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is c)
+            Return If(vc Is Nothing, Rectangle.Empty, _view.GetColumnDisplayRectangle(vc.Index, False))
+        End Function
+
+        Friend Function CellBounds(cell As GridCell) As Rectangle
+            Dim vr = ViewRowOf(cell.GridRow)
+            Dim vc = _view.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is cell.GridColumn)
+            Return If(vr Is Nothing OrElse vc Is Nothing, Rectangle.Empty, _view.GetCellDisplayRectangle(vc.Index, vr.Index, False))
+        End Function
+
+        Private Function ModelCell(columnIndex As Integer, rowIndex As Integer) As GridCell
+            If rowIndex < 0 OrElse columnIndex < 0 Then Return Nothing
+            Dim r = TryCast(_view.Rows(rowIndex).Tag, GridRow)
+            Dim c = TryCast(_view.Columns(columnIndex).Tag, GridColumn)
+            If r Is Nothing OrElse c Is Nothing OrElse c.ColumnIndex >= r.Cells.Count Then Return Nothing
+            Return r.Cells(c.ColumnIndex)
+        End Function
+#End Region
+
+#Region "View events"
+        Private Sub View_CurrentCellChanged(sender As Object, e As EventArgs) Handles _view.CurrentCellChanged
+            If _syncing OrElse _view.CurrentCell Is Nothing Then Return
+            Dim r = TryCast(_view.Rows(_view.CurrentCell.RowIndex).Tag, GridRow)
+            If r IsNot Nothing Then SetActive(r, ModelCell(_view.CurrentCell.ColumnIndex, _view.CurrentCell.RowIndex))
+        End Sub
+
+        Private Sub View_SelectionChanged(sender As Object, e As EventArgs) Handles _view.SelectionChanged
+            If _syncing Then Return
+            _selected.Clear()
+            For Each vr As DataGridViewRow In _view.SelectedRows
+                If TypeOf vr.Tag Is GridRow Then _selected.Insert(0, DirectCast(vr.Tag, GridRow))
+            Next
+        End Sub
+
+        Private Sub View_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles _view.CellBeginEdit
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell Is Nothing OrElse cell.ReadOnly OrElse Not cell.AllowEdit Then
+                e.Cancel = True
+                Return
+            End If
+            Dim args As New GridEditEventArgs(_panel, cell, cell.EditControl)
+            RaiseEvent BeginEdit(Me, args)
+            e.Cancel = args.Cancel
+        End Sub
+
+        Private Sub View_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs) Handles _view.CellValueChanged
+            If _syncing Then Return
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell Is Nothing Then Return
+            Dim v = cell.GridColumn.ParseValue(_view.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, cell.Value)
+            If Not Object.Equals(v, cell.Value) Then cell.GridRow.RowDirty = True
+            cell.Value = v
+            RaiseEvent EndEdit(Me, New GridEditEventArgs(_panel, cell, cell.EditControl))
+            Dim check = TryCast(cell.EditControl, GridCheckBoxXEditControl)
+            If check IsNot Nothing Then check.RaiseCheckedChanged(cell)
+        End Sub
+
+        Private Sub View_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles _view.CurrentCellDirtyStateChanged
+            If TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell AndAlso _view.IsCurrentCellDirty Then _view.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ' Row and cell styles are read when a cell is drawn, so style changes show on the next paint.
+        Private Sub View_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles _view.CellFormatting
+            If e.RowIndex < 0 Then Return
+            Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
+            If r Is Nothing Then Return
+            ApplyStyle(e.CellStyle, r.CellStyles.Default)
+            ApplyStyle(e.CellStyle, r.RowStyles.Default)
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell IsNot Nothing Then ApplyStyle(e.CellStyle, cell.CellStyles.Default)
+        End Sub
+
+        Private Sub View_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles _view.DataError
+            e.Cancel = True
+        End Sub
+
+        Private Sub View_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _view.CellMouseClick
+            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
+            If e.RowIndex < 0 Then
+                Dim c = If(e.ColumnIndex >= 0, TryCast(_view.Columns(e.ColumnIndex).Tag, GridColumn), Nothing)
+                If c IsNot Nothing AndAlso e.Button = MouseButtons.Left AndAlso _panel.GroupColumns.Count = 0 Then
+                    _panel.SetSort(c, If(c.SortDirection = SortDirection.Ascending, SortDirection.Descending, SortDirection.Ascending))
+                End If
+                Return
+            End If
+            Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
+            If r Is Nothing Then Return
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell IsNot Nothing Then
+                RaiseEvent CellClick(Me, New GridCellClickEventArgs(_panel, cell, me2))
+                Dim button = TryCast(cell.EditControl, GridButtonXEditControl)
+                If button IsNot Nothing AndAlso e.Button = MouseButtons.Left Then button.RaiseCellClick(cell, me2)
+            End If
+            RaiseEvent RowClick(Me, New GridRowClickEventArgs(_panel, r, me2))
+        End Sub
+
+        Private Sub View_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _view.CellMouseDoubleClick
+            If e.RowIndex < 0 Then Return
+            Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
+            If r Is Nothing Then Return
+            Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell IsNot Nothing Then RaiseEvent CellDoubleClick(Me, New GridCellDoubleClickEventArgs(_panel, cell, me2))
+            RaiseEvent RowDoubleClick(Me, New GridRowDoubleClickEventArgs(_panel, r, me2))
+        End Sub
+
+        Private Sub View_RowHeaderMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _view.RowHeaderMouseDoubleClick
+            Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
+            If r IsNot Nothing Then RaiseEvent RowHeaderDoubleClick(Me, New GridRowHeaderDoubleClickEventArgs(_panel, r, New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)))
+        End Sub
+
+        Private Sub View_RowPostPaint(sender As Object, e As DataGridViewRowPostPaintEventArgs) Handles _view.RowPostPaint
+            Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
+            If r IsNot Nothing Then RaiseEvent PostRenderRow(Me, New GridPostRenderRowEventArgs(e.Graphics, _panel, r, e.RowBounds))
+        End Sub
+
+        ' The grid's own mouse, key and drag events come from the view inside.
+        Private Function ToGrid(e As MouseEventArgs) As MouseEventArgs
+            Dim p = PointToClient(_view.PointToScreen(e.Location))
+            Return New MouseEventArgs(e.Button, e.Clicks, p.X, p.Y, e.Delta)
+        End Function
+
+        Private Sub View_MouseDown(sender As Object, e As MouseEventArgs) Handles _view.MouseDown
+            OnMouseDown(ToGrid(e))
+        End Sub
+
+        Private Sub View_MouseUp(sender As Object, e As MouseEventArgs) Handles _view.MouseUp
+            OnMouseUp(ToGrid(e))
+        End Sub
+
+        Private Sub View_MouseMove(sender As Object, e As MouseEventArgs) Handles _view.MouseMove
+            OnMouseMove(ToGrid(e))
+        End Sub
+
+        Private Sub View_Click(sender As Object, e As EventArgs) Handles _view.Click
+            OnClick(e)
+        End Sub
+
+        Private Sub View_DoubleClick(sender As Object, e As EventArgs) Handles _view.DoubleClick
+            OnDoubleClick(e)
+        End Sub
+
+        Private Sub View_KeyDown(sender As Object, e As KeyEventArgs) Handles _view.KeyDown
+            OnKeyDown(e)
+        End Sub
+
+        Private Sub View_DragEnter(sender As Object, e As DragEventArgs) Handles _view.DragEnter
+            OnDragEnter(e)
+        End Sub
+
+        Private Sub View_DragOver(sender As Object, e As DragEventArgs) Handles _view.DragOver
+            OnDragOver(e)
+        End Sub
+
+        Private Sub View_DragDrop(sender As Object, e As DragEventArgs) Handles _view.DragDrop
+            OnDragDrop(e)
+        End Sub
+
+        Protected Overrides Sub OnEnabledChanged(e As EventArgs)
+            MyBase.OnEnabledChanged(e)
+            _view.Enabled = Enabled
+        End Sub
+
+        Public Overrides Property AllowDrop As Boolean
+            Get
+                Return MyBase.AllowDrop
+            End Get
+            Set(value As Boolean)
+                MyBase.AllowDrop = value
+                _view.AllowDrop = value
+            End Set
+        End Property
+
+        Protected Overrides Sub OnContextMenuStripChanged(e As EventArgs)
+            MyBase.OnContextMenuStripChanged(e)
+            _view.ContextMenuStrip = ContextMenuStrip
+        End Sub
+
+        Protected Overrides Sub OnBackColorChanged(e As EventArgs)
+            MyBase.OnBackColorChanged(e)
+            _view.BackgroundColor = BackColor
+        End Sub
+#End Region
+    End Class
+End Namespace
