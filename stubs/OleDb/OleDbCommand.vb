@@ -111,7 +111,9 @@ Namespace Global.System.Data.OleDb
             Dim total = -1, pIndex = 0
             Dim reader As DbDataReader = Nothing
             RunList(TSql.Split(TSql.Tokenize(If(CommandText, ""))), wantRows, pIndex, total, reader)
-            Return New OleDbDataReader(If(reader, New DataTable().CreateDataReader()), total)
+            Dim res = New OleDbDataReader(If(reader, New DataTable().CreateDataReader()), total)
+            If reader IsNot Nothing Then _conn.Readers.Add(res)
+            Return res
         End Function
 
         Private Sub RunList(stmts As List(Of List(Of Tok)), wantRows As Boolean, ByRef pIndex As Integer, ByRef total As Integer, ByRef reader As DbDataReader)
@@ -145,6 +147,7 @@ Namespace Global.System.Data.OleDb
                             For Each a In st.Attach : _conn.Attach(a) : Next
                             Dim c As New SqliteCommand(st.Sql, _conn.Inner)
                             If _conn.Tx IsNot Nothing Then c.Transaction = _conn.Tx.Inner
+                            If pIndex + nParams > _params.Count Then Throw New OleDbException("No value given for one or more required parameters.", &H80040E10, 0)
                             For k = 0 To nParams - 1
                                 c.Parameters.Add(New SqliteParameter() With {.Value = ToDb(_params(pIndex + k))})
                             Next

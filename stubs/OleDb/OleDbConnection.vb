@@ -107,7 +107,7 @@ Namespace Global.System.Data.OleDb
                 If number = 4060 Then Throw New OleDbException("Cannot open database """ & name & """ requested by the login. The login failed.", OleDbException.E_FAIL, 4060)
                 Throw New OleDbException("Database '" & name & "' does not exist. Make sure that the name is entered correctly.", OleDbException.DB_E_ERRORSINCOMMAND, 911)
             End If
-            Dim c As New SqliteConnection("Data Source=" & f & ";Pooling=False;FailIfMissing=True")
+            Dim c As New SqliteConnection("Data Source=" & f & ";Pooling=False;FailIfMissing=True;Default Timeout=30")
             c.Open()
             Using p = c.CreateCommand()
                 p.CommandText = "PRAGMA busy_timeout = 30000"
@@ -118,8 +118,15 @@ Namespace Global.System.Data.OleDb
             _attached.Clear()
         End Sub
 
+        ''' <summary>Readers handed out on this connection; closing the connection closes them (and ends their read locks).</summary>
+        Friend ReadOnly Readers As New List(Of OleDbDataReader)
+
         Public Overrides Sub Close()
             If Inner Is Nothing Then Return
+            For Each r In Readers
+                r.Close()
+            Next
+            Readers.Clear()
             Inner.Close()
             Inner = Nothing
             Tx = Nothing

@@ -543,7 +543,7 @@ Namespace Global.System.Data.OleDb
                                If v.Trim().Equals("true", StringComparison.OrdinalIgnoreCase) Then nv = "1"
                                If v.Trim().Equals("false", StringComparison.OrdinalIgnoreCase) Then nv = "0"
                            ElseIf ty = "D" Then
-                               Dim d = ParseDate(v)
+                               Dim d = If(v.Trim() = "", "1900-01-01 00:00:00", ParseDate(v))
                                If d IsNot Nothing Then nv = Lit(d)
                            End If
                            If nv IsNot Nothing Then o(o.IndexOf(s(k))) = New Tok(If(ty = "B", TokKind.Num, TokKind.Str), nv)
