@@ -53,7 +53,7 @@ Public Class FormMain
     Private Function Execute(args As String) As String
         Dim myProcess As New Process
         With myProcess.StartInfo
-            Dim openssl As String = "C:\Users\devuser\Documents\2014\Minezo\openssl\openssl.exe"
+            Dim openssl As String = My.Settings.OpensslPath
             .FileName = openssl
             .Arguments = args
             .UseShellExecute = False
@@ -72,11 +72,12 @@ Public Class FormMain
     End Function
 
     Private Function QuotePath(path As String) As String
-        Return """" & path.Trim() & """"
+        ' openssl gets the path as its own argument, so the folder separator is the one of this system.
+        Return """" & path.Trim().Replace("\", IO.Path.DirectorySeparatorChar) & """"
     End Function
 
     Private Function GetKeyfile() As String
-        ' Every path helper ends its result with a space. QuotePath trims it before quoting, e.g.
+        ' Every path helper ends its result with a space. QuotePath, createConfigFile and ExtractFingerprint trim it, e.g.
         ' folder C:\Ablage and IK 123456789 give "C:\Ablage\123456789.key".
         Return Me.ablageordner & "\" & Me.TextBoxXUserIK.Text & ".key "
     End Function
@@ -109,7 +110,7 @@ Public Class FormMain
     ''' overwrites the previous files.
     ''' </summary>
     Private Sub createConfigFile()
-        Dim ConfigFile As String = GetConfigFile()
+        Dim ConfigFile As String = GetConfigFile().Trim()
 
         Dim sw As New StreamWriter(ConfigFile)
         If sw IsNot Nothing Then
@@ -144,7 +145,7 @@ Public Class FormMain
     End Sub
 
     Private Function ExtractFingerprint() As String
-        Dim FingerprintFile As String = GetFingerprintFile()
+        Dim FingerprintFile As String = GetFingerprintFile().Trim()
         Dim contents As String = ""
         If File.Exists(FingerprintFile) Then
             Dim sr As New StreamReader(FingerprintFile)
