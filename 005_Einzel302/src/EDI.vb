@@ -475,7 +475,7 @@ Public Module EDI
 
         ' The service group is the billing code, ":", and the tariff code followed by "000".
         ehe.LE_Gruppe = rechng.sender.Abrechnungscode & ":" & rechng.sender.Tarifkennzeichen & "000"
-        ehe.Art_der_Leistung = rechng.leistung(leistungIdx).a
+        ehe.Art_der_Leistung = rechng.leistung(leistungIdx).Leistung
         ' Each EHE stands for exactly one treatment, so the quantity is always "1,00".
         ehe.Anzahl = "1,00"
         ehe.Einzelbetrag = tools.tools.ReformatDoubleDE(rechng.leistung(leistungIdx).EPreis)
@@ -587,7 +587,7 @@ Public Module EDI
         End If
         Return slga_ust
     End Function
-    Public Function _Fill_SLGA_SKO(ByVal s As sSkonto) As sSLGA_SKO
+    Public Function _Fill_SLGA_SKO(ByVal s As tools.skonto.sSkonto) As sSLGA_SKO
         Dim slga_sko As New sSLGA_SKO
         slga_sko.Skonto = tools.tools.ReformatDoubleDE(s.wert)
         slga_sko.Zahlungsziel = s.tage.ToString
@@ -754,7 +754,7 @@ Public Module EDI
         Dim verordnung As sVerordnung
         Dim empfaenger As sEmpfaenger
         Dim sender As sSender
-        Dim skonto() As sSkonto
+        Dim skonto() As tools.skonto.sSkonto
 
         Dim Verarbeitungskennzeichen As String
         Dim Testindikator As String
@@ -1083,10 +1083,6 @@ Public Module EDI
 
         Dim Follower() As Object
     End Structure
-    Public Structure sSkonto
-        Dim tage As Integer
-        Dim wert As Double
-    End Structure
     Public Structure sSummen
         Dim Ges_Brutto As Double
         Dim Ges_Netto As Double
@@ -1098,7 +1094,7 @@ Public Module EDI
     Public Structure Leistung
         Dim NamePatient As String
         Dim Anzahl As Integer
-        Dim a As String           ' Art   der Leistung
+        Dim Leistung As String    ' Art   der Leistung
         Dim Beschreibung As String
         Dim EPreis As Double
         Dim GPreis As Double

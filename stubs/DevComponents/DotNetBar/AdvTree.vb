@@ -186,6 +186,7 @@ Namespace DevComponents.AdvTree
         Public Property Editable As Boolean = True
         Public Property SortingEnabled As Boolean = True
         Public Property Visible As Boolean = True
+        Public Property EditorType As eCellEditorType
         Public ReadOnly Property Width As New ColumnWidth
         Public Sub New()
         End Sub
@@ -279,6 +280,7 @@ Namespace DevComponents.AdvTree
         Public Property NodeStyleExpanded As ElementStyle
         Public Property NodeStyleSelected As ElementStyle
         Public Property CellStyleDefault As ElementStyle
+        Public Property CellStyleSelected As ElementStyle
         Public Property ColumnStyleNormal As ElementStyle
         Public Property NodesColumnsBackgroundStyle As ElementStyle
         Public Property SelectionBoxStyle As eSelectionStyle

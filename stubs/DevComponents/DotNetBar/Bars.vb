@@ -51,7 +51,6 @@ Namespace DevComponents.DotNetBar
         Public Property ImagePaddingHorizontal As Integer
         Public Property ImagePaddingVertical As Integer
         Public Property ColorTable As eButtonColor
-        Public Property KeyTips As String = ""
         Public Property RibbonWordWrap As Boolean = True
         Public Property AutoExpandOnClick As Boolean
         Public Property AutoCheckOnClick As Boolean
@@ -70,6 +69,7 @@ Namespace DevComponents.DotNetBar
         Public Property PopupWidth As Integer
         Public Property SplitButton As Boolean
         Public Property FixedSize As Size
+        Public Property ForeColor As Color
         Public Property Description As String = ""
         Public Event CheckedChanged As EventHandler
 
@@ -154,6 +154,7 @@ Namespace DevComponents.DotNetBar
         Public Property Height As Integer
         Public Property WordWrap As Boolean
         Public Property SingleLineColor As Color
+        Public Property Font As Font
     End Class
 
     Public Class CheckBoxChangeEventArgs
@@ -546,7 +547,7 @@ Namespace DevComponents.DotNetBar
                     If bi IsNot Nothing Then mi.Checked = bi.Checked
                     AddViews(mi.DropDownItems, subs, True)
                     v = mi
-                ElseIf subs.Count > 0 AndAlso (bi Is Nothing OrElse bi.ShowSubItems) Then
+                ElseIf subs.Count > 0 AndAlso (bi Is Nothing OrElse bi.ShowSubItems OrElse bi.AutoExpandOnClick) Then
                     Dim dd As New ToolStripDropDownButton(it.Text)
                     AddViews(dd.DropDownItems, subs, True)
                     v = dd

@@ -29,6 +29,14 @@ Namespace DevComponents.DotNetBar
         Public Property HotTrackingStyle As eHotTrackingStyle
     End Class
 
+    ''' <summary>Rounded corners of a ButtonX (style only).</summary>
+    Public Class RoundRectangleShapeDescriptor
+        Public Property CornerSize As Integer
+        Public Sub New(cornerSize As Integer)
+            Me.CornerSize = cornerSize
+        End Sub
+    End Class
+
     ''' <summary>A label with an element style.</summary>
     Public Class LabelX
         Inherits Label
@@ -328,6 +336,14 @@ Namespace DevComponents.DotNetBar.Controls
         Inherits SplitContainer
         Public Property ButtonSize As Integer
         Public Property ButtonStyle As eButtonColor
+    End Class
+
+    ''' <summary>A progress bar.</summary>
+    Public Class ProgressBarX
+        Inherits ProgressBar
+        Public ReadOnly Property BackgroundStyle As New ElementStyle
+        Public Property TextVisible As Boolean
+        Public Property ColorTable As eProgressBarItemColor
     End Class
 
     ''' <summary>A picture box (reflection effect not drawn).</summary>

@@ -15,6 +15,7 @@ Namespace DevComponents.Editors
         Public Property Tag As Object
         Public Property Image As Image
         Public Property ForeColor As Color
+        Public Property BackColor As Color
         Public Property Name As String = ""
         Public Sub New()
         End Sub
@@ -34,6 +35,13 @@ Namespace DevComponents.Editors
     <EditorBrowsable(EditorBrowsableState.Never)>
     Public MustInherit Class NumericInputBase
         Inherits UpDownBase
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private _value As Double
         Private _empty As Boolean
         Public ReadOnly Property BackgroundStyle As New ElementStyle
@@ -251,6 +259,13 @@ Namespace DevComponents.Editors.DateTimeAdv
     ''' <summary>Date/time entry over a DateTimePicker.</summary>
     Public Class DateTimeInput
         Inherits DateTimePicker
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private _format As eDateTimePickerFormat = eDateTimePickerFormat.Short
         Private _empty As Boolean
         Public ReadOnly Property BackgroundStyle As New ElementStyle

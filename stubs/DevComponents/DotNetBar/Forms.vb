@@ -87,6 +87,11 @@ Namespace DevComponents.DotNetBar
                 MetroColorGeneratorParameters = value
             End Set
         End Property
+        Public Sub New()
+        End Sub
+        Public Sub New(container As IContainer)
+            container.Add(Me)
+        End Sub
         Public Shared Function IsMetro(s As eStyle) As Boolean
             Return s = eStyle.Metro
         End Function

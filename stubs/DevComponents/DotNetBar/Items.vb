@@ -8,6 +8,9 @@ Namespace DevComponents.DotNetBar
     <ToolboxItem(False), DesignTimeVisible(False)>
     Public Class BaseItem
         Inherits Component
+        Implements IBindableComponent
+        Private _bindings As ControlBindingsCollection
+        Private _context As BindingContext
         Private _text As String = ""
         Private _visible As Boolean = True
         Private _enabled As Boolean = True
@@ -20,6 +23,24 @@ Namespace DevComponents.DotNetBar
         Public Property ItemAlignment As eItemAlignment
         Public Property Stretch As Boolean
         Public Property CanCustomize As Boolean = True
+        Public Property KeyTips As String = ""
+
+        Public ReadOnly Property DataBindings As ControlBindingsCollection Implements IBindableComponent.DataBindings
+            Get
+                If _bindings Is Nothing Then _bindings = New ControlBindingsCollection(Me)
+                Return _bindings
+            End Get
+        End Property
+
+        Public Property BindingContext As BindingContext Implements IBindableComponent.BindingContext
+            Get
+                If _context Is Nothing Then _context = New BindingContext()
+                Return _context
+            End Get
+            Set(value As BindingContext)
+                _context = value
+            End Set
+        End Property
         Public Property Style As eDotNetBarStyle
         Public Property Parent As BaseItem
         ''' <summary>The control that shows this item (set by the host).</summary>
@@ -121,6 +142,11 @@ Namespace DevComponents.DotNetBar
             Return Me.Any(Function(i) i.Name = name)
         End Function
 
+        Public Overloads Sub Remove(name As String)
+            Dim i = IndexOf(name)
+            If i >= 0 Then RemoveAt(i)
+        End Sub
+
         Public Overloads Function IndexOf(name As String) As Integer
             For n = 0 To Count - 1
                 If Me(n).Name = name Then Return n
@@ -213,7 +239,12 @@ Namespace DevComponents.DotNetBar
         Public Property Font As Font
         Public Property Border As eStyleBorderType
         Public Property BorderColor As Color = Color.Empty
+        Public Property BorderColor2 As Color = Color.Empty
+        Public Property TextShadowColor As Color = Color.Empty
+        Public Property TextShadowOffset As Point
+        Public Property Description As String = ""
         Public Property BorderColorSchemePart As eColorSchemePart
+        Public Property BorderTopColorSchemePart As eColorSchemePart
         Public Property BorderLeft As eStyleBorderType
         Public Property BorderRight As eStyleBorderType
         Public Property BorderTop As eStyleBorderType

@@ -231,6 +231,14 @@ Namespace DevComponents.DotNetBar
         Public Property PredefinedTabColor As eTabItemColor
         Public Property Image As Image
         Public Property MinimumSize As Size
+        Public Property Width As Integer
+            Get
+                Return If(Control Is Nothing, 0, Control.Width)
+            End Get
+            Set(value As Integer)
+                If Control IsNot Nothing Then Control.Width = value
+            End Set
+        End Property
         Public Sub New()
         End Sub
         Public Sub New(name As String, text As String)
@@ -248,6 +256,13 @@ Namespace DevComponents.DotNetBar
     ''' its first DockContainerItem under a caption with a close box.</summary>
     Public Class Bar
         Inherits Control
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
         Private ReadOnly _root As New BaseItem
         Private ReadOnly _strip As New ItemStrip With {.Dock = DockStyle.Top}
         Private ReadOnly _caption As New Label With {.Dock = DockStyle.Top, .Height = 20, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ActiveCaption, .ForeColor = SystemColors.ActiveCaptionText}
@@ -318,30 +333,20 @@ Namespace DevComponents.DotNetBar
             If Not Items.Any(Function(i) i.Visible) Then Hide()
         End Sub
 
-        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
-            MyBase.OnVisibleChanged(e)
-            TryCast(Parent, DockSite)?.UpdateVisibility()
-        End Sub
     End Class
 
-    ''' <summary>Where bars dock: shows its bars stacked along its side (hidden while none is visible).</summary>
+    ''' <summary>Where bars dock: the first bar fills the site, later ones stack along its side.</summary>
     Public Class DockSite
         Inherits Panel
         Public Property DocumentDockContainer As DocumentDockContainer
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
-            If TypeOf e.Control Is Bar Then e.Control.Dock = If(Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom, DockStyle.Left, DockStyle.Top)
-            UpdateVisibility()
-        End Sub
-
-        Friend Sub UpdateVisibility()
-            Dim bars = Controls.OfType(Of Bar)().ToList()
-            If bars.Count = 0 Then Return
-            Dim shown = bars.Where(Function(b) b.Visible OrElse Not b.IsHandleCreated).ToList()
-            If shown.Count > 0 Then
-                Dim last = shown(0)
-                last.Dock = DockStyle.Fill
+            If Not TypeOf e.Control Is Bar Then Return
+            If Controls.OfType(Of Bar)().Count() = 1 Then
+                e.Control.Dock = DockStyle.Fill
+            Else
+                e.Control.Dock = If(Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom, DockStyle.Left, DockStyle.Top)
             End If
         End Sub
     End Class

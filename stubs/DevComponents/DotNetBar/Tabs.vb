@@ -124,8 +124,12 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Private Sub Apply()
-            If _selected >= Tabs.Count Then _selected = Tabs.Count - 1
             If _selected < 0 AndAlso Tabs.Count > 0 Then _selected = 0
+            ' A hidden selected tab gives way to the first visible one.
+            If Not _initializing AndAlso _selected >= 0 AndAlso _selected < Tabs.Count AndAlso Not Tabs(_selected).Visible Then
+                Dim firstShown = Tabs.IndexOf(Tabs.FirstOrDefault(Function(t) t.Visible))
+                If firstShown >= 0 Then _selected = firstShown
+            End If
             For i = 0 To Tabs.Count - 1
                 Dim p = PanelOf(Tabs(i))
                 If p Is Nothing Then Continue For
@@ -278,6 +282,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>The page of a SuperTabItem.</summary>
     Public Class SuperTabControlPanel
         Inherits PanelEx
+        Public Property BackgroundImagePosition As eStyleBackgroundImage
         Public Property TabItem As SuperTabItem
         Public Sub New()
             Dock = DockStyle.Fill
@@ -289,6 +294,14 @@ Namespace DevComponents.DotNetBar
         Inherits BaseItem
         Public ReadOnly Property MenuBox As New BaseItem
         Public ReadOnly Property CloseBox As New BaseItem
+    End Class
+
+    <TypeConverter(GetType(ExpandableObjectConverter))>
+    Public Class PaddingSettings
+        Public Property Left As Integer
+        Public Property Right As Integer
+        Public Property Top As Integer
+        Public Property Bottom As Integer
     End Class
 
     Public Class SuperTabStripSelectedTabChangedEventArgs
@@ -307,6 +320,9 @@ Namespace DevComponents.DotNetBar
     Public Class SuperTabControl
         Inherits TabHostBase
         Public ReadOnly Property ControlBox As New SuperTabControlBox
+        Public ReadOnly Property ItemPadding As New PaddingSettings
+        Public Property TabHorizontalSpacing As Integer
+        Public Property TabVerticalSpacing As Integer
         Public Property ReorderTabsEnabled As Boolean
         Public Property TabStyle As eSuperTabStyle
         Public Property TabAlignment As eTabStripAlignment

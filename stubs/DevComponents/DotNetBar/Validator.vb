@@ -17,9 +17,9 @@ Namespace DevComponents.DotNetBar.Validator
         Friend Property SuperValidator As SuperValidator
         Public MustOverride Function Validate(input As Control) As Boolean
 
-        ''' <summary>The value a control stands for: Value of the input editors, else the text.</summary>
+        ''' <summary>The value a control stands for: ValueObject/Value of the input editors, else the text.</summary>
         Protected Shared Function GetValue(input As Control) As Object
-            Dim p = input.GetType().GetProperty("Value", Type.EmptyTypes)
+            Dim p = If(input.GetType().GetProperty("ValueObject", Type.EmptyTypes), input.GetType().GetProperty("Value", Type.EmptyTypes))
             If p IsNot Nothing AndAlso p.CanRead Then
                 Try
                     Return p.GetValue(input, Nothing)
@@ -285,6 +285,23 @@ Namespace DevComponents.DotNetBar.Validator
             _colors(c) = color
             If Not _original.ContainsKey(c) Then _original(c) = c.BackColor
             c.BackColor = Tint(color)
+        End Sub
+
+        ''' <summary>Shows every stored highlight again (after back colours were reset).</summary>
+        Public Sub UpdateHighlights()
+            For Each kv In _colors.ToList()
+                kv.Key.BackColor = Tint(kv.Value)
+            Next
+        End Sub
+
+        ''' <summary>Marks the control with FocusHighlightColor while it has the focus.</summary>
+        Public Sub SetHighlightOnFocus(c As Control, value As Boolean)
+            If Not value Then Return
+            AddHandler c.Enter, Sub(s, e) If FocusHighlightColor <> eHighlightColor.None AndAlso Not _colors.ContainsKey(c) Then _original(c) = c.BackColor : c.BackColor = Tint(FocusHighlightColor)
+            AddHandler c.Leave, Sub(s, e)
+                                    Dim o As Color
+                                    If Not _colors.ContainsKey(c) AndAlso _original.TryGetValue(c, o) Then c.BackColor = o : _original.Remove(c)
+                                End Sub
         End Sub
 
         Private Function Tint(color As eHighlightColor) As Color

@@ -42,12 +42,10 @@ Namespace DevComponents.DotNetBar.SuperGrid
     End Class
 
     Public Class GridCheckBoxXEditControl
-        Inherits CheckBox
+        Inherits DevComponents.DotNetBar.Controls.CheckBoxX
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
         Public Property TextVisible As Boolean
-        Public Property BackgroundStyle As Object
-        Public Event CheckedChangedEx As EventHandler
 
         ''' <summary>Sets the control up for a cell; the grid calls it for every cell of the column it shows.</summary>
         Public Overridable Sub InitializeContext(cell As GridCell, style As Style.CellVisualStyle)
@@ -62,8 +60,13 @@ Namespace DevComponents.DotNetBar.SuperGrid
         ''' <summary>Called by the grid when the user has toggled a cell of this column.</summary>
         Friend Sub RaiseCheckedChanged(cell As GridCell)
             EditorPanel.Host(Me, cell)
-            InitializeContext(cell, cell.CellStyles.Default)
-            RaiseEvent CheckedChangedEx(Me, EventArgs.Empty)
+            Dim wanted As CheckState = If(CBool(cell.Value), CheckState.Checked, CheckState.Unchecked)
+            CheckState = If(wanted = CheckState.Checked, CheckState.Unchecked, CheckState.Checked)
+            ' The user's toggle is replayed inside a mouse-up, so CheckedChangedEx reports the mouse.
+            Dim toggle As MouseEventHandler = Sub(s, e) CheckState = wanted
+            AddHandler MouseUp, toggle
+            OnMouseUp(New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+            RemoveHandler MouseUp, toggle
         End Sub
     End Class
 
@@ -71,12 +74,31 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Inherits ComboBox
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
+
+        ''' <summary>Called by the grid when the user has picked a value for a cell of this column.</summary>
+        Friend Sub RaiseSelected(cell As GridCell)
+            EditorPanel.Host(Me, cell)
+            Dim i = Items.IndexOf(cell.Value)
+            If i <> SelectedIndex Then
+                SelectedIndex = i
+            Else
+                OnSelectedIndexChanged(EventArgs.Empty)
+                OnSelectedValueChanged(EventArgs.Empty)
+            End If
+        End Sub
     End Class
 
     Public Class GridComboTreeEditControl
-        Inherits ComboBox
+        Inherits DevComponents.DotNetBar.Controls.ComboTree
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
+
+        ''' <summary>The text the cell takes from the chosen item.</summary>
+        Public Overridable ReadOnly Property EditorFormattedValue As String
+            Get
+                Return Text
+            End Get
+        End Property
     End Class
 
     Public Class GridDateTimeInputEditControl
@@ -92,7 +114,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
     End Class
 
     Public Class GridDoubleInputEditControl
-        Inherits NumericUpDown
+        Inherits DevComponents.Editors.DoubleInput
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
     End Class
@@ -104,7 +126,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
     End Class
 
     Public Class GridIntegerInputEditControl
-        Inherits NumericUpDown
+        Inherits DevComponents.Editors.IntegerInput
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
     End Class
@@ -122,9 +144,20 @@ Namespace DevComponents.DotNetBar.SuperGrid
     End Class
 
     Public Class GridProgressBarXEditControl
-        Inherits ProgressBar
+        Inherits DevComponents.DotNetBar.Controls.ProgressBarX
         Implements IGridCellEditControl
         Public Property EditorCell As GridCell Implements IGridCellEditControl.EditorCell
+
+        ''' <summary>Sets the control up for a cell; the grid calls it for every cell of the column it shows.</summary>
+        Public Overridable Sub InitializeContext(cell As GridCell, style As Style.CellVisualStyle)
+            EditorCell = cell
+            Try
+                Value = Math.Max(Minimum, Math.Min(Maximum, CInt(cell.Value)))
+            Catch ex As InvalidCastException
+                Value = Minimum
+            End Try
+            Text = Value.ToString
+        End Sub
     End Class
 
     Public Class GridImageEditControl

@@ -80,6 +80,6 @@ Namespace DevComponents.DotNetBar.SuperGrid
         NotSet
         None
         Move
-        Style
+        Style3D
     End Enum
 End Namespace

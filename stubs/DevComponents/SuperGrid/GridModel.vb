@@ -184,6 +184,35 @@ Namespace DevComponents.DotNetBar.SuperGrid
                 Return sg IsNot Nothing AndAlso sg.ActiveRow Is Me
             End Get
         End Property
+
+        ''' <summary>Takes the child rows marked deleted out of Rows (and out of a bound list).</summary>
+        Public Sub PurgeDeletedRows()
+            For i = Rows.Count - 1 To 0 Step -1
+                Dim r = TryCast(Rows(i), GridRow)
+                If r IsNot Nothing AndAlso r.IsDeleted Then
+                    Rows.RemoveAt(i)
+                    RemoveDataItem(r)
+                End If
+            Next
+        End Sub
+
+        Friend Overridable Sub RemoveDataItem(r As GridRow)
+        End Sub
+
+        Public Function GetCell(rowIndex As Integer, columnIndex As Integer) As GridCell
+            If rowIndex < 0 OrElse rowIndex >= Rows.Count Then Return Nothing
+            Dim r = TryCast(Rows(rowIndex), GridRow)
+            If r Is Nothing OrElse columnIndex < 0 OrElse columnIndex >= r.Cells.Count Then Return Nothing
+            Return r.Cells(columnIndex)
+        End Function
+
+        ''' <summary>Makes this row the grid's active (and selected) row.</summary>
+        Public Function SetActive() As Boolean
+            Dim sg = SuperGrid
+            If sg Is Nothing Then Return False
+            sg.SetActive(Me, Nothing)
+            Return True
+        End Function
     End Class
 
     Public Class GridCaption
@@ -396,12 +425,6 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Return TryCast(Rows(index), GridRow)
         End Function
 
-        Public Function GetCell(rowIndex As Integer, columnIndex As Integer) As GridCell
-            Dim r = GetRowFromIndex(rowIndex)
-            If r Is Nothing OrElse columnIndex < 0 OrElse columnIndex >= r.Cells.Count Then Return Nothing
-            Return r.Cells(columnIndex)
-        End Function
-
         Public Function GetSelectedRows() As SelectedElementCollection
             Dim result As New SelectedElementCollection
             Dim sg = SuperGrid
@@ -429,17 +452,6 @@ Namespace DevComponents.DotNetBar.SuperGrid
 
         Public Sub ScrollToBottom()
             SuperGrid?.ScrollToLast()
-        End Sub
-
-        ''' <summary>Takes the rows marked deleted out of the panel (and out of a bound list).</summary>
-        Public Sub PurgeDeletedRows()
-            For i = Rows.Count - 1 To 0 Step -1
-                Dim r = TryCast(Rows(i), GridRow)
-                If r IsNot Nothing AndAlso r.IsDeleted Then
-                    Rows.RemoveAt(i)
-                    RemoveDataItem(r)
-                End If
-            Next
         End Sub
 
 #Region "Binding"
@@ -506,11 +518,13 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Finally
                 Rows.Quiet = False
             End Try
+            Dim sorted = Columns.FirstOrDefault(Function(c) c.SortDirection <> SortDirection.None)
+            If sorted IsNot Nothing Then SetSort(sorted, sorted.SortDirection)
             Invalidate()
             If sg IsNot Nothing Then
                 sg.OnDataBindingComplete(New GridDataBindingCompleteEventArgs(Me))
-                Dim pos = If(_cm IsNot Nothing AndAlso _cm.Count > 0, _cm.Position, activeIdx)
-                If pos >= 0 AndAlso pos < Rows.Count Then sg.SetActive(Rows(pos), Nothing, False)
+                Dim r = If(RowOfPosition(), If(activeIdx >= 0 AndAlso activeIdx < Rows.Count, Rows(activeIdx), Nothing))
+                If r IsNot Nothing Then sg.SetActive(r, Nothing, False)
             End If
         End Sub
 
@@ -520,7 +534,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Return TypeDescriptor.GetProperties(item).Find(name, True)
         End Function
 
-        Private Sub ReadItem(r As GridRow)
+        Friend Sub ReadItem(r As GridRow)
             For Each c As GridColumn In Columns
                 Dim pd = PropertyOf(r.DataItem, c)
                 If pd IsNot Nothing Then r.Cells(c.ColumnIndex).SetValueQuiet(pd.GetValue(r.DataItem))
@@ -549,7 +563,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
             End Try
         End Sub
 
-        Private Sub RemoveDataItem(r As GridRow)
+        Friend Overrides Sub RemoveDataItem(r As GridRow)
             If r.DataItem Is Nothing OrElse _list Is Nothing Then Return
             _writing = True
             Try
@@ -566,9 +580,10 @@ Namespace DevComponents.DotNetBar.SuperGrid
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If _writing Then Return
-            If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < Rows.Count AndAlso e.NewIndex < _list.Count Then
-                Dim r = TryCast(Rows(e.NewIndex), GridRow)
-                If r IsNot Nothing AndAlso r.DataItem Is _list(e.NewIndex) Then
+            If e.ListChangedType = ListChangedType.ItemChanged AndAlso e.NewIndex >= 0 AndAlso e.NewIndex < _list.Count Then
+                Dim item = _list(e.NewIndex)
+                Dim r = Rows.OfType(Of GridRow).FirstOrDefault(Function(x) x.DataItem Is item)
+                If r IsNot Nothing Then
                     ReadItem(r)
                     Invalidate()
                     Return
@@ -578,9 +593,17 @@ Namespace DevComponents.DotNetBar.SuperGrid
         End Sub
 
         Private Sub OnPositionChanged(sender As Object, e As EventArgs)
-            If _cm Is Nothing OrElse _cm.Position < 0 OrElse _cm.Position >= Rows.Count Then Return
-            SuperGrid?.SetActive(Rows(_cm.Position), Nothing, False)
+            Dim r = RowOfPosition()
+            If r IsNot Nothing Then SuperGrid?.SetActive(r, Nothing, False)
         End Sub
+
+        ''' <summary>The row showing the bound list's current item.</summary>
+        Private Function RowOfPosition() As GridRow
+            If _cm Is Nothing OrElse _list Is Nothing OrElse _cm.Position < 0 OrElse _cm.Position >= _list.Count Then Return Nothing
+            Dim item = _list(_cm.Position)
+            Return Rows.OfType(Of GridRow).FirstOrDefault(Function(x) x.DataItem Is item)
+        End Function
+
 
         ''' <summary>Moves the bound position along with the active row.</summary>
         Friend Sub FollowActiveRow(row As GridContainer)
@@ -616,6 +639,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
             item._parent = _owner
             For Each r In _owner.Rows.OfType(Of GridRow)
                 r.EnsureCells()
+                If r.DataItem IsNot Nothing Then _owner.ReadItem(r)
             Next
             _owner.Invalidate()
         End Sub
@@ -663,6 +687,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Public Property InfoImage As Image
         Public Property ResizeMode As ColumnResizeMode
         Public Property SortDirection As SortDirection
+        Public Property SortCycle As SortCycle
         Public Property MaxInputLength As Integer
         Public Property CellStyles As New CellVisualStyles()
         Public Property HeaderStyles As New CellVisualStyles()
@@ -687,6 +712,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Set(value As Type)
                 _editorType = value
                 _editControl = Nothing
+                Invalidate()
             End Set
         End Property
 
@@ -796,9 +822,21 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Return _cells.Skip(i + 1).FirstOrDefault(Function(c) c.GridColumn IsNot Nothing AndAlso c.GridColumn.Visible)
         End Function
 
-        Public Function GetCell(columnIndex As Integer) As GridCell
+        Public Overloads Function GetCell(columnIndex As Integer) As GridCell
             Return If(columnIndex >= 0 AndAlso columnIndex < _cells.Count, _cells(columnIndex), Nothing)
         End Function
+
+        Default Public ReadOnly Property Item(columnIndex As Integer) As GridCell
+            Get
+                Return GetCell(columnIndex)
+            End Get
+        End Property
+
+        Default Public ReadOnly Property Item(columnName As String) As GridCell
+            Get
+                Return _cells(columnName)
+            End Get
+        End Property
     End Class
 
     Public Class GridCell
@@ -873,6 +911,19 @@ Namespace DevComponents.DotNetBar.SuperGrid
                 SuperGrid?.OnCellValueChanged(New GridCellValueChangedEventArgs(p, Me, old, value))
             End Set
         End Property
+
+        ''' <summary>Makes the cell (and its row) active.</summary>
+        Public Function SetActive() As Boolean
+            Dim sg = SuperGrid
+            If sg Is Nothing OrElse GridRow Is Nothing Then Return False
+            sg.SetActive(GridRow, Me)
+            Return True
+        End Function
+
+        ''' <summary>Marks the cell's row as changed.</summary>
+        Public Sub SetEditorDirty(editor As IGridCellEditControl)
+            If GridRow IsNot Nothing Then GridRow.RowDirty = True
+        End Sub
 
         Friend Sub SetValueQuiet(value As Object)
             _value = value

@@ -83,6 +83,19 @@ Namespace DevComponents.DotNetBar.SuperGrid.Style
         Public Property Bottom As Color
     End Class
 
+    Public Class Thickness
+        Public Sub New(all As Integer)
+            Me.New(all, all, all, all)
+        End Sub
+        Public Sub New(left As Integer, top As Integer, right As Integer, bottom As Integer)
+            Me.Left = left : Me.Top = top : Me.Right = right : Me.Bottom = bottom
+        End Sub
+        Public Property Left As Integer
+        Public Property Top As Integer
+        Public Property Right As Integer
+        Public Property Bottom As Integer
+    End Class
+
     ''' <summary>One style, used for cells, rows, headers, captions and the panel alike.</summary>
     Public Class CellVisualStyle
         Public Property Alignment As Alignment
@@ -90,8 +103,10 @@ Namespace DevComponents.DotNetBar.SuperGrid.Style
         Public Property AllowWrap As Tbool
         Public Property Background As New Background()
         Public Property BorderColor As New BorderColor()
+        Public Property BorderThickness As Thickness
         Public Property Font As Font
         Public Property TextColor As Color = Color.Empty
+        Public Property Image As Image
         Public Property ImageAlignment As Alignment
         Public Property Padding As Padding
         Public Property Margin As Padding

@@ -77,6 +77,15 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Return _panel.GetCell(rowIndex, columnIndex)
         End Function
 
+        ''' <summary>The cell (or, on a header, the column) at a point of the grid; Nothing elsewhere.</summary>
+        Public Function GetElementAt(x As Integer, y As Integer) As GridElement
+            Dim p = _view.PointToClient(PointToScreen(New Point(x, y)))
+            Dim hit = _view.HitTest(p.X, p.Y)
+            If hit.ColumnIndex < 0 Then Return Nothing
+            If hit.RowIndex < 0 Then Return TryCast(_view.Columns(hit.ColumnIndex).Tag, GridColumn)
+            Return ModelCell(hit.ColumnIndex, hit.RowIndex)
+        End Function
+
 #Region "Events"
         Public Event CellValueChanged As EventHandler(Of GridCellValueChangedEventArgs)
         Public Event CellClick As EventHandler(Of GridCellClickEventArgs)
@@ -191,6 +200,13 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Dim col As DataGridViewColumn
             If GetType(CheckBox).IsAssignableFrom(c.EditorType) Then
                 col = New DataGridViewCheckBoxColumn
+            ElseIf GetType(ComboBox).IsAssignableFrom(c.EditorType) AndAlso c.EditorType IsNot GetType(GridComboTreeEditControl) AndAlso Not c.EditorType.IsSubclassOf(GetType(GridComboTreeEditControl)) Then
+                ' The choices are the edit control's items plus any value a cell already holds.
+                Dim combo As New DataGridViewComboBoxColumn With {.DisplayStyle = DataGridViewComboBoxDisplayStyle.Nothing}
+                Dim values = DirectCast(c.EditControl, ComboBox).Items.Cast(Of Object).Select(Function(x) Convert.ToString(x)).ToList()
+                values.AddRange(_panel.Rows.OfType(Of GridRow).Where(Function(r) c.ColumnIndex < r.Cells.Count).Select(Function(r) Convert.ToString(r.Cells(c.ColumnIndex).Value)))
+                combo.Items.AddRange(values.Distinct().Cast(Of Object).ToArray())
+                col = combo
             ElseIf GetType(Button).IsAssignableFrom(c.EditorType) Then
                 col = New DataGridViewButtonColumn With {.UseColumnTextForButtonValue = False}
             Else
@@ -217,7 +233,18 @@ Namespace DevComponents.DotNetBar.SuperGrid
             Return col
         End Function
 
-        Private Shared Function ViewValue(c As GridColumn, v As Object) As Object
+        ''' <summary>What the view shows for a cell; check box and progress columns first set their editor up for it.</summary>
+        Private Shared Function ViewValue(c As GridColumn, cell As GridCell) As Object
+            If cell Is Nothing Then Return Nothing
+            Dim v = cell.Value
+            Dim check = TryCast(c.EditControl, GridCheckBoxXEditControl)
+            If check IsNot Nothing Then check.InitializeContext(cell, cell.CellStyles.Default)
+            Dim progress = TryCast(c.EditControl, GridProgressBarXEditControl)
+            If progress IsNot Nothing Then
+                progress.InitializeContext(cell, cell.CellStyles.Default)
+                If progress.TextVisible Then Return progress.Text
+            End If
+            If TypeOf c.EditControl Is GridComboBoxExEditControl Then Return Convert.ToString(v)
             If GetType(CheckBox).IsAssignableFrom(c.EditorType) Then
                 Try
                     Return CBool(v)
@@ -247,6 +274,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
                 For Each c In cols
                     _view.Columns.Add(ViewColumn(c))
                 Next
+                _view.AutoSizeRowsMode = If(cols.Any(Function(c) c.CellStyles.Default.AllowWrap = Tbool.True), DataGridViewAutoSizeRowsMode.AllCells, DataGridViewAutoSizeRowsMode.None)
                 If cols.Count = 0 Then Return
                 Dim lastGroup As String = Nothing
                 For Each r In _panel.DisplayRows()
@@ -261,11 +289,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
                             gr.DefaultCellStyle.Font = New Font(_view.Font, FontStyle.Bold)
                         End If
                     End If
-                    For Each c In cols
-                        Dim check = TryCast(c.EditControl, GridCheckBoxXEditControl)
-                        If check IsNot Nothing AndAlso c.ColumnIndex < r.Cells.Count Then check.InitializeContext(r.Cells(c.ColumnIndex), r.Cells(c.ColumnIndex).CellStyles.Default)
-                    Next
-                    Dim vi = _view.Rows.Add(cols.Select(Function(c) ViewValue(c, If(c.ColumnIndex < r.Cells.Count, r.Cells(c.ColumnIndex).Value, Nothing))).ToArray())
+                    Dim vi = _view.Rows.Add(cols.Select(Function(c) ViewValue(c, If(c.ColumnIndex < r.Cells.Count, r.Cells(c.ColumnIndex), Nothing))).ToArray())
                     Dim vr = _view.Rows(vi)
                     vr.Tag = r
                     If _panel.ShowRowGridIndex Then vr.HeaderCell.Value = (r.Index + _panel.RowHeaderIndexOffset).ToString
@@ -273,8 +297,10 @@ Namespace DevComponents.DotNetBar.SuperGrid
                     RaiseEvent GetDetailRowHeight(Me, e)
                     r.EffectivePreDetailRowHeight = e.PreDetailHeight
                     r.EffectivePostDetailRowHeight = e.PostDetailHeight
-                    If e.PreDetailHeight + e.PostDetailHeight > 0 Then vr.Height += e.PreDetailHeight + e.PostDetailHeight
-                    If r.RowHeight > 0 Then vr.Height = r.RowHeight
+                    If _view.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None Then
+                        If e.PreDetailHeight + e.PostDetailHeight > 0 Then vr.Height += e.PreDetailHeight + e.PostDetailHeight
+                        If r.RowHeight > 0 Then vr.Height = r.RowHeight
+                    End If
                 Next
             Finally
                 _syncing = False
@@ -371,10 +397,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
             RaiseEvent EndEdit(Me, New GridEditEventArgs(_panel, cell, cell.EditControl))
             Dim check = TryCast(cell.EditControl, GridCheckBoxXEditControl)
             If check IsNot Nothing Then check.RaiseCheckedChanged(cell)
+            Dim combo = TryCast(cell.EditControl, GridComboBoxExEditControl)
+            If combo IsNot Nothing Then combo.RaiseSelected(cell)
         End Sub
 
         Private Sub View_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles _view.CurrentCellDirtyStateChanged
-            If TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell AndAlso _view.IsCurrentCellDirty Then _view.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            If (TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf _view.CurrentCell Is DataGridViewComboBoxCell) AndAlso _view.IsCurrentCellDirty Then _view.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
         ' Row and cell styles are read when a cell is drawn, so style changes show on the next paint.
@@ -403,13 +431,16 @@ Namespace DevComponents.DotNetBar.SuperGrid
             End If
             Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
             If r Is Nothing Then Return
-            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
-            If cell IsNot Nothing Then
-                RaiseEvent CellClick(Me, New GridCellClickEventArgs(_panel, cell, me2))
-                Dim button = TryCast(cell.EditControl, GridButtonXEditControl)
-                If button IsNot Nothing AndAlso e.Button = MouseButtons.Left Then button.RaiseCellClick(cell, me2)
+            ' A click on the row header is a row click, a click on a cell a cell click.
+            If e.ColumnIndex < 0 Then
+                RaiseEvent RowClick(Me, New GridRowClickEventArgs(_panel, r, me2))
+                Return
             End If
-            RaiseEvent RowClick(Me, New GridRowClickEventArgs(_panel, r, me2))
+            Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
+            If cell Is Nothing Then Return
+            RaiseEvent CellClick(Me, New GridCellClickEventArgs(_panel, cell, me2))
+            Dim button = TryCast(cell.EditControl, GridButtonXEditControl)
+            If button IsNot Nothing AndAlso e.Button = MouseButtons.Left Then button.RaiseCellClick(cell, me2)
         End Sub
 
         Private Sub View_CellMouseDoubleClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _view.CellMouseDoubleClick
