@@ -127,7 +127,7 @@ Public Class Form1
 
         ' With UseShellExecute off, sqlcmd.exe is looked up through the normal process search
         ' order, including PATH.
-        p.StartInfo.FileName = "sqlcmd.exe"
+        p.StartInfo.FileName = My.Settings.SqlCmd
         p.StartInfo.Arguments = args
         p.StartInfo.UseShellExecute = False
         p.StartInfo.RedirectStandardOutput = True

@@ -1,0 +1,24 @@
+Namespace My.Resources
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>
+    Friend Module Resources
+
+        Private resourceMan As Global.System.Resources.ResourceManager
+
+        Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
+            Get
+                If resourceMan Is Nothing Then
+                    resourceMan = New Global.System.Resources.ResourceManager("dbCreate.Resources", GetType(Resources).Assembly)
+                End If
+                Return resourceMan
+            End Get
+        End Property
+
+        Friend ReadOnly Property logo_vollstaendig() As System.Drawing.Bitmap
+            Get
+                Return CType(ResourceManager.GetObject("logo_vollstaendig"), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+    End Module
+End Namespace
