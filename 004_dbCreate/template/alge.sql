@@ -27,7 +27,7 @@ GO
 CREATE TABLE [dbo].[Behandlungen_ERGO_64] (
  [IDX] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Patient] int, [Arzt] int, [Rezept_Datum] datetime, [Rezept_Link] nvarchar(255),
  [Soziale_Einrichtung] bit, [Arztbericht] bit, [Arztbericht_Link] nvarchar(255), [Indikationsschluessel] nvarchar(10), [ICD] nvarchar(50),
- [Diagnose] nvarchar(500), [Anzahl] int, [Hausbesuch] bit, [Entfernung] int, [Erstverordnung] bit, [Befund] nvarchar(max),
+ [Diagnose] nvarchar(500), [Anzahl] int, [Hausbesuch] bit, [Entfernung] int, [Erstverordnung] nvarchar(20), [Befund] nvarchar(max),
  [Behandl_1_Schl] nvarchar(5), [Behandl_2_Schl] nvarchar(5), [Hausbesuch_Schl] nvarchar(5), [freigegeben] bit, [abgerechnet] bit,
  [selbstzahler] bit, [auserhalbRegelfall] bit, [Behandlungsbegin] datetime, [Gruppentherapie] bit, [Unfall] bit, [BVG] bit, [HMVTyp] int,
  [Eigentuemer] int, [Zuzahlungsbefreit] bit, [Status] nchar(4) DEFAULT '0000', [Bemerkung] nvarchar(max), [IKUnfallverstraeger] nvarchar(9),
