@@ -5,7 +5,6 @@ Imports DevComponents.DotNetBar
 
 
 Public Class FormSelectLeistungOnly
-    Dim sql As sql.SQL
     Public Sub New()
         InitializeComponent()
 
