@@ -62,7 +62,7 @@ Partial Public Class FormAerzte
             clearDataChangeStatus()
         End If
 
-        If returnValue = DBUpdateHandlerAerzte.eUpdateResult.Fehler Then
+        If returnValue = DBUpdateHandlerAerzte.eUpdateResult.Failed Then
             showDataChangeStatus()
         End If
 

@@ -51,7 +51,7 @@ Public Class FormDatenannahmestellen
         If updateStatus = DBUpdateHandlerDatenstellen.eUpdateResult.OK Then
             'Speichern war erfolgreich
             clearDataChangeStatus()
-        ElseIf updateStatus = DBUpdateHandlerDatenstellen.eUpdateResult.Fehler Then
+        ElseIf updateStatus = DBUpdateHandlerDatenstellen.eUpdateResult.Failed Then
             'Es ist ein Fehler aufgetreten
             showDataChangeStatus()
         ElseIf updateStatus = DBUpdateHandlerDatenstellen.eUpdateResult.Abgebrochen Then

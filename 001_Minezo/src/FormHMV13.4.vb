@@ -1,7 +1,6 @@
 Imports VerordnugVorlagen
 Imports KoDat
 Imports import
-Imports System.Text.Encoding
 Imports tools.SuperGrid
 Imports tools.tools
 

@@ -32,7 +32,7 @@ Partial Public Class FormHMVBVG
         cTermin.Behandlung_2 = "False"
         cTermin.Bemerkung = Patient
         cTermin.Zugeordnet = True
-        cTermin.Patient = __PatientIDX
+        cTermin.Patient = PatientIDX
         cTermin.Subject = ""
         cTermin.Text = ""
         cTermin.kategorie = 6 'noch nicht festgelegt
@@ -119,7 +119,7 @@ Partial Public Class FormHMVBVG
         Dim cVerordnung As HMVSql.sVerordnung
         cVerordnung = New HMVSql.sVerordnung
         With cVerordnung
-            .Patient = __PatientIDX
+            .Patient = PatientIDX
             .Arzt = __ArztIDX
             .Rezept_Datum = Me.TextBoxRezeptDatum.Text
             .Rezept_Link = ""
@@ -336,7 +336,7 @@ Partial Public Class FormHMVBVG
             UcPatientSelector1.Nachname = "Patient nicht gefunden!"
             Return False
         Else
-            __PatientIDX = patientID
+            PatientIDX = patientID
             __GebDatum = CDate(data(4))
             __FreiPatient = saveCastToBoolean(data(11))
             ' When the patient is not exempt, __BefreitAb keeps whatever it held before.
@@ -385,13 +385,13 @@ Partial Public Class FormHMVBVG
     Private Sub LoadHeilmittelDataIntoDetail(ByVal VerordnungIDX As Integer)
         Dim data() As String
         Dim cEintrage(,) As String
-        __VerordnungIDX = VerordnungIDX
+        Me.VerordnungIDX = VerordnungIDX
         cEintrage = GetHeilmittelData(VerordnungIDX)
         Dim i As Integer = 0
         For i = 0 To getAnzahlDatensaetze(cEintrage) - 1
             data = getDatensatz(cEintrage, i)
             If data(8) = "0" Then
-                __HeilmittelIDX_1 = Convert.ToInt32(data(0))
+                HeilmittelIDX_1 = Convert.ToInt32(data(0))
                 TextBoxHeilmittelMenge1.Text = data(2)
                 TextBoxLeistung1.Text = data(3)
                 TextBoxHeilmittelBeschreibung1.Text = data(4)
@@ -400,7 +400,7 @@ Partial Public Class FormHMVBVG
                 TextBoxZuzahlg1.Text = data(7)
             End If
             If data(8) = "1" Then
-                __HeilmittelIDX_2 = Convert.ToInt32(data(0))
+                HeilmittelIDX_2 = Convert.ToInt32(data(0))
                 TextBoxHeilmittelMenge2.Text = data(2)
                 TextBoxLeistung2.Text = data(3)
                 TextBoxHeilmittelBeschreibung2.Text = data(4)
@@ -410,7 +410,7 @@ Partial Public Class FormHMVBVG
             End If
 
             If data(8) = "2" Then
-                __HeilmittelIDX_Hausbesuch = Convert.ToInt32(data(0))
+                HeilmittelIDX_Hausbesuch = Convert.ToInt32(data(0))
                 TextBoxMengeHausbesuch.Text = data(2)
                 TextBoxLeistungHausbesuch.Text = data(3)
                 TextBoxBeschrHausbesuch.Text = data(4)
@@ -419,7 +419,7 @@ Partial Public Class FormHMVBVG
                 TextBoxZuzahlHausbesuch.Text = data(7)
             End If
             If data(8) = "3" Then
-                __HeilmittelIDX_Hausbesuch2 = Convert.ToInt32(data(0))
+                HeilmittelIDX_Hausbesuch2 = Convert.ToInt32(data(0))
                 TextBoxMengeHausbesuch2.Text = data(2)
                 TextBoxLeistungHausbesuch2.Text = data(3)
                 TextBoxBeschrHausbesuch2.Text = data(4)

@@ -7,9 +7,9 @@ Partial Public Class FormHMVBVG
         If (save()) Then
             Dim HMV As New HMKCheckvb
             Dim HMVData As New HMKCheckvb.HMVData
-            HMVData.HMVIdx = __VerordnungIDX
+            HMVData.HMVIdx = VerordnungIDX
             HMVData.hmvTyp = 18
-            HMVData.patientIDX = __PatientIDX
+            HMVData.patientIDX = PatientIDX
             HMVData.arztIDX = __ArztIDX
             HMVData.patientName = UcPatientSelector1.Nachname
             HMVData.arztName = UcArztSelector1.Nachname
@@ -32,8 +32,8 @@ Partial Public Class FormHMVBVG
 
     Private Sub ButtonXGenehmigung_Click(sender As Object, e As EventArgs) Handles ButtonXGenehmigung.Click
         ' Unlike the rule check, this does not save first, so the approval dialog receives
-        ' whatever __VerordnungIDX holds at the time of the click.
-        FormGenehmigung.setVerordnungIDX(__VerordnungIDX)
+        ' whatever VerordnungIDX holds at the time of the click.
+        FormGenehmigung.setVerordnungIDX(VerordnungIDX)
         FormGenehmigung.ShowDialog()
     End Sub
 

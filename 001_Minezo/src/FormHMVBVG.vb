@@ -160,20 +160,20 @@ Partial Public Class FormHMVBVG
     ''' These keys stay 0 until code assigns them, so 0 is what the form holds while no patient,
     ''' doctor or prescription has been set.
     ''' </summary>
-    Dim __PatientIDX As Integer
+    Dim PatientIDX As Integer
     Dim __ArztIDX As Integer
-    Dim __VerordnungIDX As Integer
+    Dim VerordnungIDX As Integer
 
     ''' <summary>
     ''' Each remedy, home-visit and Verwaltung slot, as well as __MittarbeiterIDX and __Eigentuemr,
     ''' also starts at 0 until code assigns it.
     ''' </summary>
-    Dim __HeilmittelIDX_1 As Integer
-    Dim __HeilmittelIDX_2 As Integer
-    Dim __HeilmittelIDX_3 As Integer
-    Dim __HeilmittelIDX_Hausbesuch As Integer
-    Dim __HeilmittelIDX_Hausbesuch2 As Integer
-    Dim __HeilmittelIDX_Verwaltung As Integer
+    Dim HeilmittelIDX_1 As Integer
+    Dim HeilmittelIDX_2 As Integer
+    Dim HeilmittelIDX_3 As Integer
+    Dim HeilmittelIDX_Hausbesuch As Integer
+    Dim HeilmittelIDX_Hausbesuch2 As Integer
+    Dim HeilmittelIDX_Verwaltung As Integer
     Dim __MittarbeiterIDX As Integer
     Dim __Eigentuemr As Integer
 

@@ -32,7 +32,7 @@ Partial Public Class FormHMVBarverkauf
                 ' by counter. Row index and counter only match because the grid was emptied first.
                 SuperGridControlTermine.PrimaryGrid.Rows.Add(New GridRow("", "", "", "", "", "festlegen", "W"))
                 Dim Termin() As String = SQL.getDatensatz(termine, counter)
-                Dim MitarbeiterName As String = user.LoadNameForUser(saveCastToInteger(Termin(3)))
+                Dim MitarbeiterName As String = sql.user.LoadNameForUser(saveCastToInteger(Termin(3)))
                 ' An empty date marks a slot that exists but has not been booked yet.
                 If Termin(0) <> "" Then
                     zuzahlung = " na."

@@ -1,7 +1,7 @@
 Partial Class FormHMVPrivat
     Inherits DevComponents.DotNetBar.Office2007Form
 
-    Friend WithEvents ErrorProvider1 As ErrorProvider
+    Friend WithEvents ErrorProvider1 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter1 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents RequiredFieldValidator1 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents RequiredFieldValidator2 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
@@ -9,18 +9,18 @@ Partial Class FormHMVPrivat
     Friend WithEvents RequiredFieldValidator3 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents RequiredFieldValidator6 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents SuperValidatorCheckArzt As DevComponents.DotNetBar.Validator.SuperValidator
-    Friend WithEvents ErrorProvider2 As ErrorProvider
+    Friend WithEvents ErrorProvider2 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter2 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents SuperValidatorCheckHMMenge1 As DevComponents.DotNetBar.Validator.SuperValidator
-    Friend WithEvents ErrorProvider3 As ErrorProvider
+    Friend WithEvents ErrorProvider3 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter3 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents SuperValidatorCheckHMMenge2 As DevComponents.DotNetBar.Validator.SuperValidator
-    Friend WithEvents ErrorProvider4 As ErrorProvider
+    Friend WithEvents ErrorProvider4 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter4 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents RequiredFieldValidator7 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents RequiredFieldValidator4 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents SuperValidatorSave As DevComponents.DotNetBar.Validator.SuperValidator
-    Friend WithEvents ErrorProvider5 As ErrorProvider
+    Friend WithEvents ErrorProvider5 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter5 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents RequiredFieldValidator14 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
     Friend WithEvents RequiredFieldValidator10 As DevComponents.DotNetBar.Validator.RequiredFieldValidator
@@ -49,7 +49,7 @@ Partial Class FormHMVPrivat
     Friend WithEvents TextBoxEntfernung As TextBox
     Friend WithEvents Label34 As Label
     Friend WithEvents SuperValidatorCheckMengeHausbesuch As DevComponents.DotNetBar.Validator.SuperValidator
-    Friend WithEvents ErrorProvider6 As ErrorProvider
+    Friend WithEvents ErrorProvider6 As System.Windows.Forms.ErrorProvider
     Friend WithEvents Highlighter6 As DevComponents.DotNetBar.Validator.Highlighter
     Friend WithEvents TextBoxZuzahlHausbesuch2 As DevComponents.Editors.DoubleInput
     Friend WithEvents TextBoxGPreisHausbesuch2 As DevComponents.Editors.DoubleInput

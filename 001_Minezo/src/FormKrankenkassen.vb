@@ -71,7 +71,7 @@ Public Class FormKrankenkassen
 
             ' Both an error and a cancelled update keep the unsaved status, since the in-memory
             ' changes are still pending.
-            If result = DBUpdateHandlerKassen.eUpdateResult.Fehler Then
+            If result = DBUpdateHandlerKassen.eUpdateResult.Failed Then
                 showDataChangeStatus()
             End If
 

@@ -42,7 +42,7 @@ Public Class FormResourcen : Implements ALGEForm
         End If
         ' On a cancelled save the edits stay in the dataset, so the status keeps showing unsaved
         ' changes.
-        If (result = DBUpdateHandlerResourcen.eUpdateResult.KeinUpdateAbbruch) Then
+        If (result = DBUpdateHandlerResourcen.eUpdateResult.Failed) Then
             showDataChangeStatus()
         End If
         If (result = DBUpdateHandlerResourcen.eUpdateResult.Abgebrochen) Then

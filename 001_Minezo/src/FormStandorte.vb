@@ -44,7 +44,7 @@ Public Class FormStandorte
             clearDataChangeStatus()
         End If
 
-        If result = DBUpdateHandlerStandorte.eUpdateResult.Fehler Then
+        If result = DBUpdateHandlerStandorte.eUpdateResult.Failed Then
             showDataChangeStatus()
         End If
 

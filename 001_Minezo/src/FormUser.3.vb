@@ -77,7 +77,7 @@ Partial Public Class FormUser
             clearDataChangeStatus()
         End If
 
-        If result = DBUpdateHandlerUser.eUpdateResult.Fehler Then
+        If result = DBUpdateHandlerUser.eUpdateResult.Failed Then
             showDataChangeStatus()
         End If
 

@@ -68,7 +68,7 @@ Partial Public Class FormVerguetungssaetze
         If retVal = DBUpdateHandlerVSaetze.eUpdateResult.OK Then
             clearDataChangeStatus()
         End If
-        If retVal = DBUpdateHandlerVSaetze.eUpdateResult.Fehler Then
+        If retVal = DBUpdateHandlerVSaetze.eUpdateResult.Failed Then
             showDataChangeStatus()
         End If
         If retVal = DBUpdateHandlerVSaetze.eUpdateResult.Abgebrochen Then

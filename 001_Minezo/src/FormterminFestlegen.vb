@@ -10,6 +10,7 @@ Public Class FormterminFestlegen
         wahrgenommen = 2
         versaumt = 1
         stehtAus = 6
+        ohneEinstufung = 0
     End Enum
 
     Structure sResult

@@ -1,5 +1,10 @@
 Module HMVTools
 
+    ''' <summary>Colour category of a date entered without a time (AddNewAppointment leaves 0 at the default colour).</summary>
+    Enum eState
+        Abgesagt = 0
+    End Enum
+
     ''' <summary>
     ''' Writes the appointment to the database, then replaces its calendar entry. The old view is
     ''' removed by its stored start, and a new one is added with the new times.
@@ -177,7 +182,7 @@ Module HMVTools
                         ' cancelled state and without classification. The grid status is left as
                         ' it was.
                         neuerTerminEnde = neuerTerminStart + (New TimeSpan(1, 0, 0, 0))
-                        UpdateTermin(IdxHMV, idxUser, username, neuerTerminStart, neuerTerminEnde, eState.Abgesagt, eKlasse.ohneEinstufung, HMVTyp)
+                        UpdateTermin(IdxHMV, idxUser, username, neuerTerminStart, neuerTerminEnde, eState.Abgesagt, FormterminFestlegen.eKlasse.ohneEinstufung, HMVTyp)
                     End If
 
                     ' Date and employee are written to the grid in both branches.

@@ -10,6 +10,10 @@ Public Module StaticText
     ''' indices must stay unique across all groups.
     ''' </summary>
     Public Const Idx_TextZuzahlungNichtZuverlaessig As Integer = 100
+
+    Public Enum enumHinweise
+        PatientAbrechenbarUeberschritten = Idx_TextZuzahlungNichtZuverlaessig
+    End Enum
     Private Const Header_TextZuzahlungNichtZuverlaessig As String = "Warum ist das Feld 'Gesamt Zuzahlung' Orange hinerlegt ?"
     Private Const Content_TextZuzahlungNichtZuverlaessig As String = "Sie haben in den Programmeinstellungen 'Zuzahlung terminexakt berechnen' gewählt. " +
         "Daher versucht Jalnevan den Zuzahlungsstatus des Patienten zu jedem Behandlungstermin separat zu bestimmen" +

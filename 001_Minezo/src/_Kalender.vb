@@ -917,7 +917,7 @@ Partial Module _Kalender
     ''' also avoids continuing the For Each over the changed collection. An unknown id does nothing.
     ''' </summary>
     Public Sub removeAppointmentView(index As Integer, d As Date)
-        Dim x As Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
+        Dim x As DevComponents.Schedule.Model.Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
 
         For Each app As Appointment In x.Appointments
             If app.Id = index Then
@@ -932,7 +932,7 @@ Partial Module _Kalender
     ''' Same lookup as removeAppointmentView, but no refresh is done here.
     ''' </summary>
     Public Sub setAppointmentViewCategorie(index As Integer, d As Date, marker As String)
-        Dim x As Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
+        Dim x As DevComponents.Schedule.Model.Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
 
         For Each app As Appointment In x.Appointments
             If app.Id = index Then
@@ -1847,7 +1847,7 @@ Partial Module _Kalender
 
         Try
             Dim d As Date = Date.Parse(x)
-            Dim tv As Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
+            Dim tv As DevComponents.Schedule.Model.Day = FormKalender.CalendarView1.CalendarModel.GetDay(d)
 
             For Each app As Appointment In tv.Appointments
                 If (app.Id = index) Then

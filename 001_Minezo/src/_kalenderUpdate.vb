@@ -129,7 +129,7 @@ Public Module _kalenderUpdate
         While currentDate < toDate
             Dim day As Model.Day
             day = CalendarView.CalendarModel.GetDay(currentDate)
-            For Each termin In day.Appointments
+            For Each termin As Model.Appointment In day.Appointments
                 If termin.OwnerKey = user Then
                     ReDim Preserve result(count)
                     result(count) = termin

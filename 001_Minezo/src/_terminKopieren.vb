@@ -28,7 +28,7 @@ Public Module _terminKopieren
                     'interner Termin 7 Tage hinzufügen
                     Dim _startTime_plus7 As DateTime = _startTime.AddHours(168)
                     Dim _endTime_plus7 As DateTime = _endTime.AddHours(168)
-                    Dim UserNr As Integer = tools.tools.saveCastToInteger(user.LoadDataForUser(term.OwnerKey)(0))
+                    Dim UserNr As Integer = tools.tools.saveCastToInteger(sql.user.LoadDataForUser(term.OwnerKey)(0))
                     Dim TerminData() As String = sql.SQL.GetTerminFromIDX(term.Id)
                     ' Room, table and name come from fields 12, 13 and 10 of the stored
                     ' appointment row for term.Id.

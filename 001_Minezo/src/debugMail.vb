@@ -56,8 +56,8 @@ Public Module debugMail
 
         ' Neue Credentials setzen
 
-        mySmtpsvr.Host = "smtp.1und1.de"
-        mySmtpsvr.Port = "25"                           ' sic!
+        mySmtpsvr.Host = My.Settings.DebugMailHost
+        mySmtpsvr.Port = My.Settings.DebugMailPort
 
         ' Must come before Credentials; setting it to False afterwards would clear them.
         mySmtpsvr.UseDefaultCredentials = False

@@ -13,6 +13,11 @@ Public Module errorProvider
     Public Const _WarningHMV As Integer = 3
     Public Const _WarningHMVGenehmigung As Integer = 4
 
+    Public Enum eErrorKind
+        HMVError = _WarningHMV
+        HMVGenehmigungspflichtig = _WarningHMVGenehmigung
+    End Enum
+
     Private Err_Idx As Integer = 0
 
 

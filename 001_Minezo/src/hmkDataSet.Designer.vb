@@ -3440,3 +3440,50 @@ Public Class hmkDataSet
         End Property
     End Class
 End Class
+
+Namespace hmkDataSetTableAdapters
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>
+    Public Class HeilmittelTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New(My.Settings.hmkConnectionString, "Heilmittel", "IDX:I,bemerkung,heilmittel,heilmittel_text", "IDX", True)
+        End Sub
+    End Class
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>
+    Public Class ICD10NTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New(My.Settings.hmkConnectionString, "ICD10N", "Param1:I,Param2,Param3,Param4_Kapitel:I,Param5_Gruppe,Param6,Param7,Param8,Param9_Titel,Param10_Text,Param11_Text,Param12_Text,Param13,Param14,Param15,Param16,Param17,Param18,Param19,Param20,Param21,Param22,Param23,Param24,Param25,Param26,Param27,Param28,Param29,Param30,IDX:I", "IDX", True)
+        End Sub
+    End Class
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>
+    Public Class hmkTableAdapter
+        Inherits TableAdapterBase
+
+        Public Sub New()
+            MyBase.New(My.Settings.hmkConnectionString, "hmk", "IDX:I,kategorie:I,kapitel:B,kapiteltext,gruppe,gruppe_text,gruppe_erlauterung,leitsymptomatik:I,leitsymptomatik_text,h_vorrangig_1,h_vorrangig_2,h_vorrangig_3,h_optional,h_ergaenzend,E_max:I,F_max:I,G_max:I,freq_min:I,freq_max:I", "IDX", True)
+        End Sub
+
+        Public Function Insert(kategorie As Nullable(Of Integer), kapitel As Nullable(Of Byte), kapiteltext As String, gruppe As String, gruppe_text As String, gruppe_erlauterung As String, leitsymptomatik As Nullable(Of Integer), leitsymptomatik_text As String, h_vorrangig_1 As String, h_vorrangig_2 As String, h_vorrangig_3 As String, h_optional As String, h_ergaenzend As String, E_max As Nullable(Of Integer), F_max As Nullable(Of Integer), G_max As Nullable(Of Integer), freq_min As Nullable(Of Integer), freq_max As Nullable(Of Integer)) As Integer
+            Return InsertValues(kategorie, kapitel, kapiteltext, gruppe, gruppe_text, gruppe_erlauterung, leitsymptomatik, leitsymptomatik_text, h_vorrangig_1, h_vorrangig_2, h_vorrangig_3, h_optional, h_ergaenzend, E_max, F_max, G_max, freq_min, freq_max)
+        End Function
+    End Class
+
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code")>
+    Public Class TableAdapterManager
+        Inherits TableAdapterManagerBase
+
+        Public Property HeilmittelTableAdapter As HeilmittelTableAdapter
+        Public Property ICD10NTableAdapter As ICD10NTableAdapter
+        Public Property hmkTableAdapter As hmkTableAdapter
+
+        Protected Overrides Function Adapters() As TableAdapterBase()
+            Return {HeilmittelTableAdapter, ICD10NTableAdapter, hmkTableAdapter}
+        End Function
+    End Class
+End Namespace

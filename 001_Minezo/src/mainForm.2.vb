@@ -679,7 +679,7 @@ Partial Public Class mainForm
             ' undone in the other branch only when the previous style was Metro.
             If StyleManager.IsMetro(style) Then
                 ' Make top level tabs appear as uppercase since it's the right way for this style
-                For Each item As BaseItem In RibbonControl.Items
+                For Each item As BaseItem In RibbonControl1.Items
                     Dim tab As RibbonTabItem = TryCast(item, RibbonTabItem)
                     If tab IsNot Nothing Then
                         tab.Text = tab.Text.ToUpper()
@@ -704,7 +704,7 @@ Partial Public Class mainForm
                 If StyleManager.IsMetro(StyleManager.Style) Then
                     RibbonControl1.RibbonStripFont = Nothing
                     buttonFile.Text = ToTitleCase(buttonFile.Text)
-                    For Each item As BaseItem In RibbonControl.Items
+                    For Each item As BaseItem In RibbonControl1.Items
                         Dim tab As Global.DevComponents.DotNetBar.RibbonTabItem = TryCast(item, Global.DevComponents.DotNetBar.RibbonTabItem)
                         If tab IsNot Nothing Then
                             tab.Text = ToTitleCase(tab.Text)

@@ -26,27 +26,6 @@ Partial Public Class mainForm 'Partial Class ist zwar tricky, aber besser als al
     Friend WithEvents ButtonItemFeedback As DevComponents.DotNetBar.ButtonItem
     Friend WithEvents ButtonItemArbeitszeitAuswertung As DevComponents.DotNetBar.ButtonItem
 
-    ''' <summary>
-    ''' Field order and sizes must match the native low-level keyboard hook structure, because it is
-    ''' passed ByRef to the hook callback.
-    ''' </summary>
-    Public Structure KBDLLHOOKSTRUCT
-        Public vkCode As Keys
-        Public scanCode As UInt32
-        Public flags As UInt32
-        Public time As UInt32
-        Public dwExtraInfo As UInt32
-
-        Public Sub New(key As Keys, scancod As UInt32, flagss As UInt32, zeit As UInt32, extra As UInt32)
-            vkCode = key
-            scanCode = scancod
-            flags = flagss
-            time = zeit
-            dwExtraInfo = extra
-        End Sub
-    End Structure
-
-    Private Delegate Function HOOKPROCDelegate(ByVal nCode As Integer, ByVal wParam As IntPtr, ByRef lParam As KBDLLHOOKSTRUCT) As IntPtr
 
     Private Enum eTabClose
         CloseAll

@@ -25,7 +25,7 @@ Partial Public Class mainForm
     '# Used for the barcodescan
     '##########################################################################################################
 
-    Public mainProperties As mainForm = Nothing
+    Public mainProperties As JalnevanProperties = Nothing
     <DllImport("user32.dll")> Private Shared Function GetForegroundWindow() As IntPtr
     End Function
 
@@ -79,7 +79,7 @@ Partial Public Class mainForm
 
     Private mHandle As IntPtr
 
-    Private scannerBallonNotification As BalloonNotification = Nothing
+    Private scannerBallonNotification As balloonScannervb = Nothing
 
     Private scannerActive As Boolean = False
 
@@ -99,7 +99,11 @@ Partial Public Class mainForm
                 ' for every application. The callback runs on the installing thread, so that
                 ' thread must keep pumping messages. GetModuleHandleW(IntPtr.Zero) returns the
                 ' handle of this executable.
-                mHandle = SetWindowsHookExW(WH_KEYBOARD_LL, HookProc, GetModuleHandleW(IntPtr.Zero), 0)
+                Try
+                    mHandle = SetWindowsHookExW(WH_KEYBOARD_LL, HookProc, GetModuleHandleW(IntPtr.Zero), 0)
+                Catch ex As Exception
+                    ' No user32/kernel32 (Mono outside Windows): no global hook; the program runs without it.
+                End Try
             Else
                 UnhookWindowsHookEx(mHandle)
                 mHandle = IntPtr.Zero
@@ -340,7 +344,7 @@ Partial Public Class mainForm
 
     Private Sub LogOff()
 
-        user = sql.SQL.runSelectSql("Minezo", "SELECT Vorname FROM Benutzer where Anzeige = 1")
+        Dim user() As String = sql.SQL.runSelectSql("Minezo", "SELECT Vorname FROM Benutzer where Anzeige = 1")
         FormLogin.ComboBox1.Items.Clear()
         If Not user Is Nothing Then
             FormLogin.ComboBox1.Items.AddRange(user)
@@ -622,7 +626,7 @@ Partial Public Class mainForm
 
             Try
                 If My.Settings.QATLayout IsNot Nothing And My.Settings.QATLayout <> "" Then
-                    RibbonControl.QatLayout = (My.Settings.QATLayout)
+                    RibbonControl1.QatLayout = (My.Settings.QATLayout)
                 End If
             Catch ex As Exception
                 ' A layout string that cannot be applied is reported, and startup continues.
@@ -675,7 +679,7 @@ Partial Public Class mainForm
         Try
             DotNetBarManager1.SaveLayout((Jalnevan.APPDATA_PATH + "\layout.dbm"))
             Dim Temp As String
-            Temp = RibbonControl.QatLayout
+            Temp = RibbonControl1.QatLayout
             My.Settings.QATLayout = Temp
         Catch ex As Exception
 

@@ -4,7 +4,7 @@ Module rueckmeldungStart
     ''' Returns the path the filled letter is stored under, or an empty string when the template
     ''' file does not exist. The path is returned even when replace is False.
     ''' </summary>
-    Public Function aa(Verordnung_ID As Integer, load As String, fehlerText As String, replace As Boolean) As String
+    Public Function aa(Verordnung_ID As Integer, load As String, fehlerText As String, replace As Boolean, Optional storePath As String = Nothing) As String
 
         ' Checked before any database access or window creation, so a wrong template setting
         ' leaves nothing half-built.
@@ -61,7 +61,9 @@ Module rueckmeldungStart
         ' The name starts with a backslash, so Therapiebericht_Path must not end with one. For
         ' example, path "C:\Berichte" and ID 42 give "C:\Berichte\Rueckmeldung_42.rtf".
         Dim Outputfilename As String = "\Rueckmeldung_" & Verordnung_ID.ToString & ".rtf"
-        Therapiebericht.SetFileToStore(Therapiebericht_Path & Outputfilename)
+        ' berichtStart and genehmigungStart fill their letters the same way and name their own file.
+        If storePath Is Nothing Then storePath = Therapiebericht_Path & Outputfilename
+        Therapiebericht.SetFileToStore(storePath)
 
         ' Each placeholder is mapped to a fixed column index. Reordering the columns returned by
         ' the Load…FromID functions silently shifts the merged values.
@@ -186,6 +188,6 @@ Module rueckmeldungStart
 
 
         End If
-        Return Therapiebericht_Path & Outputfilename
+        Return storePath
     End Function
 End Module

@@ -13,7 +13,6 @@ Namespace DevComponents.AdvTree
         Public Property Tag As Object
         Public Property Images As Object
         Public Property StyleNormal As ElementStyle
-        Public Property StyleSelected As ElementStyle
         Public Property Editable As Boolean
         Public Property EditorType As eCellEditorType
         Public Sub New()
@@ -104,7 +103,6 @@ Namespace DevComponents.AdvTree
         Public Property Image As Image
         Public Property FullRowBackground As Boolean
         Public Property Style As ElementStyle
-        Public Property Selectable As Boolean = True
         Public Property Parent As Node
         Friend Property OwnerTree As AdvTree
 
@@ -181,10 +179,8 @@ Namespace DevComponents.AdvTree
         Inherits Component
         Public Property Name As String = ""
         Public Property Text As String = ""
-        Public Property DataFieldName As String = ""
         Public Property StretchToFill As Boolean
         Public Property Editable As Boolean = True
-        Public Property SortingEnabled As Boolean = True
         Public Property Visible As Boolean = True
         Public Property EditorType As eCellEditorType
         Public ReadOnly Property Width As New ColumnWidth
@@ -198,9 +194,7 @@ Namespace DevComponents.AdvTree
     <TypeConverter(GetType(ExpandableObjectConverter))>
     Public Class ColumnWidth
         Public Property Absolute As Integer
-        Public Property Relative As Integer
         Public Property AutoSize As Boolean
-        Public Property AutoSizeMinHeader As Boolean
     End Class
 
     Public Class ColumnHeaderCollection
@@ -217,7 +211,6 @@ Namespace DevComponents.AdvTree
     Public Class NodeConnector
         Inherits Component
         Public Property LineColor As Color
-        Public Property LineWidth As Integer = 1
         Public Property DashStyle As Drawing.Drawing2D.DashStyle
     End Class
 
@@ -441,10 +434,6 @@ Namespace DevComponents.AdvTree
 
         Public Function FindNodeByName(name As String) As Node
             Return AllNodes(Nodes).FirstOrDefault(Function(n) n.Name = name)
-        End Function
-
-        Public Function FindNodeByText(text As String) As Node
-            Return AllNodes(Nodes).FirstOrDefault(Function(n) n.Text = text)
         End Function
 
         Public Sub ExpandAll()

@@ -56,19 +56,10 @@ Namespace DevComponents.DotNetBar
         Public Property AutoCheckOnClick As Boolean
         Public Property HotTrackingStyle As eHotTrackingStyle
         Public Property ShowSubItems As Boolean = True
-        Public Property Shortcuts As New List(Of eShortcut)
-        Public Property PopupSide As Integer
-        Public Property OptionGroup As String = ""
         Public Property CommandParameter As Object Implements ICommandSource.CommandParameter
         Public Property Symbol As String = ""
         Public Property SymbolColor As Color
         Public Property Icon As Icon
-        Public Property HotFontBold As Boolean
-        Public Property FontBold As Boolean
-        Public Property Category As String = ""
-        Public Property PopupWidth As Integer
-        Public Property SplitButton As Boolean
-        Public Property FixedSize As Size
         Public Property ForeColor As Color
         Public Property Description As String = ""
         Public Event CheckedChanged As EventHandler
@@ -153,7 +144,6 @@ Namespace DevComponents.DotNetBar
         Public Property Width As Integer
         Public Property Height As Integer
         Public Property WordWrap As Boolean
-        Public Property SingleLineColor As Color
         Public Property Font As Font
     End Class
 
@@ -177,7 +167,6 @@ Namespace DevComponents.DotNetBar
         Public Property ThreeState As Boolean
         Public Property TextColor As Color
         Public Event CheckedChanged As EventHandler(Of CheckBoxChangeEventArgs)
-        Public Event CheckedChanging As EventHandler(Of CheckBoxChangeEventArgs)
 
         <Bindable(True)>
         Public Property Checked As Boolean
@@ -220,8 +209,6 @@ Namespace DevComponents.DotNetBar
         Public Property SwitchWidth As Integer
         Public Property ButtonWidth As Integer
         Public Property ButtonHeight As Integer
-        Public Property OnText As String = "ON"
-        Public Property OffText As String = "OFF"
         Public Property Command As Command Implements ICommandSource.Command
         Public Property CommandParameter As Object Implements ICommandSource.CommandParameter
         Public Event ValueChanged As EventHandler
@@ -331,14 +318,6 @@ Namespace DevComponents.DotNetBar
         Public Property WatermarkColor As Color
         Public Property WatermarkText As String = ""
         Public Property Caption As String = ""
-        Public Property TextBoxWidth As Integer
-            Get
-                Return TextBox.Width
-            End Get
-            Set(value As Integer)
-                TextBox.Width = value
-            End Set
-        End Property
         Public Shadows Event TextChanged As EventHandler
         Public Event InputTextChanged As EventHandler
         Public Sub New()
@@ -367,8 +346,6 @@ Namespace DevComponents.DotNetBar
         Inherits HostItemBase
         Private ReadOnly _bar As New ProgressBar With {.Width = 100}
         Public Property ColorTable As eProgressBarItemColor
-        Public Property ChunkColor As Color
-        Public Property ChunkColor2 As Color
         Public Property TextVisible As Boolean
         Friend Overrides ReadOnly Property HostedControl As Control
             Get
@@ -399,27 +376,15 @@ Namespace DevComponents.DotNetBar
                 _bar.Maximum = value
             End Set
         End Property
-        Public Property ProgressType As eProgressItemType
-            Get
-                Return If(_bar.Style = ProgressBarStyle.Marquee, eProgressItemType.Marquee, eProgressItemType.Standard)
-            End Get
-            Set(value As eProgressItemType)
-                _bar.Style = If(value = eProgressItemType.Marquee, ProgressBarStyle.Marquee, ProgressBarStyle.Blocks)
-            End Set
-        End Property
         Public Sub Increment(value As Integer)
             Me.Value += value
         End Sub
     End Class
 
-    Public Enum eProgressItemType : Standard : Marquee : End Enum
-
     ''' <summary>Hosts any control in a bar.</summary>
     Public Class ControlContainerItem
         Inherits HostItemBase
         Private _control As Control
-        Public Property AllowItemResize As Boolean
-        Public Property MenuVisibility As Integer
         Public Sub New()
         End Sub
         Public Sub New(name As String)
@@ -458,11 +423,9 @@ Namespace DevComponents.DotNetBar
         Inherits ItemContainer
         Public Property EnableGalleryPopup As Boolean
         Public Property PopupUsesStandardScrollbars As Boolean
-        Public Property DefaultSize As Size
-        Public Property StretchGallery As Boolean
     End Class
 
-    ''' <summary>Quick access toolbar customise entry (not shown).</summary>
+    ''' <summary>Quick access toolbar customise entry (not shown: the toolbar is not customised here).</summary>
     Public Class QatCustomizeItem
         Inherits BaseItem
     End Class
@@ -473,6 +436,7 @@ Namespace DevComponents.DotNetBar
         Inherits ToolStrip
         Private _items As SubItemsCollection
         Private _pending As Boolean
+        Friend Event Rebuilt As EventHandler
 
         Public Sub New()
             MyBase.New(New ToolStripItem() {})
@@ -504,6 +468,7 @@ Namespace DevComponents.DotNetBar
             Items.Clear()
             AddViews(Items, _items, False)
             ResumeLayout()
+            RaiseEvent Rebuilt(Me, EventArgs.Empty)
         End Sub
 
         ''' <summary>A context menu of the items.</summary>
@@ -515,7 +480,7 @@ Namespace DevComponents.DotNetBar
 
         Private Shared Sub AddViews(target As ToolStripItemCollection, items As IEnumerable(Of BaseItem), inMenu As Boolean)
             For Each it In items.ToList()
-                If Not it.Visible Then Continue For
+                If Not it.Visible OrElse TypeOf it Is QatCustomizeItem Then Continue For
                 If it.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
                 If TypeOf it Is ItemContainer Then
                     AddViews(target, it.SubItems, inMenu)

@@ -22,8 +22,18 @@ Namespace DevComponents.DotNetBar
         Public Property Symbol As String = ""
         Public Property SymbolColor As Color
         Public Property SymbolSize As Single
-        Public Property Tooltip As String = ""
         Public Property ImagePosition As eImagePosition
+        Private _tip As ToolTip
+
+        Public Property Tooltip As String
+            Get
+                Return If(_tip?.GetToolTip(Me), "")
+            End Get
+            Set(value As String)
+                If _tip Is Nothing Then _tip = New ToolTip
+                _tip.SetToolTip(Me, value)
+            End Set
+        End Property
         Public Property Checked As Boolean
         Public Property AutoCheckOnClick As Boolean
         Public Property HotTrackingStyle As eHotTrackingStyle
@@ -59,7 +69,6 @@ Namespace DevComponents.DotNetBar
         Public Property CanvasColor As Color
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property DisabledBackColor As Color
-        Public Property DisableSelection As Boolean
         Public Property ThemeAware As Boolean
         Public Property AntiAlias As Boolean
     End Class
@@ -76,8 +85,6 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property CanvasColor As Color
         Public Property ColorSchemeStyle As eDotNetBarStyle
         Public Property DisabledBackColor As Color
-        Public Property DrawTitleBox As Boolean
-        Public Property IsShadowEnabled As Boolean
 
         Public Sub New()
             Padding = New Padding(3, 18, 3, 3)
@@ -145,7 +152,6 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property Symbol As String = ""
         Public Property Image As Image
         Public Property Tooltip As String = ""
-        Public Property DisplayPosition As Integer
         Public Property Shortcut As eShortcut
     End Class
 
@@ -167,7 +173,6 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property WatermarkColor As Color
         Public Property WatermarkImage As Image
         Public Property WatermarkImageAlignment As ContentAlignment
-        Public Property WatermarkEnabled As Boolean = True
         Public Property Style As eDotNetBarStyle
         Public Event ButtonCustomClick As EventHandler
         Public Event ButtonCustom2Click As EventHandler
@@ -194,10 +199,6 @@ Namespace DevComponents.DotNetBar.Controls
         Protected Overridable Sub OnButtonCustom2Click(e As EventArgs)
             RaiseEvent ButtonCustom2Click(Me, e)
         End Sub
-
-        Public Sub PerformButtonCustomClick()
-            OnButtonCustomClick(EventArgs.Empty)
-        End Sub
     End Class
 
     ''' <summary>A combo box (DrawMode is kept Normal so items show their text).</summary>
@@ -212,8 +213,6 @@ Namespace DevComponents.DotNetBar.Controls
         Public Property DropDownColumns As String = ""
         Public Property DropDownColumnsHeaders As String = ""
         Public Property DisabledBackColor As Color
-        Public Property DisabledForeColor As Color
-        Public Property RenderBorder As Boolean
 
         Public Shadows Property DrawMode As DrawMode
             Get
@@ -315,10 +314,6 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A DataGridView.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
-        Public Property HighlightSelectedColumnHeaders As Boolean
-        Public Property SelectAllSignVisible As Boolean
-        Public Property PaintEnhancedSelection As Boolean
-        Public Property UseCustomBackgroundColor As Boolean
     End Class
 
     ''' <summary>A check box column of a DataGridViewX.</summary>
@@ -334,7 +329,6 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A SplitContainer whose splitter can collapse a panel.</summary>
     Public Class CollapsibleSplitContainer
         Inherits SplitContainer
-        Public Property ButtonSize As Integer
         Public Property ButtonStyle As eButtonColor
     End Class
 
@@ -350,6 +344,5 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class ReflectionImage
         Inherits PictureBox
         Public ReadOnly Property BackgroundStyle As New ElementStyle
-        Public Property ReflectionEnabled As Boolean = True
     End Class
 End Namespace

@@ -36,12 +36,6 @@ Namespace DevComponents.Editors
     Public MustInherit Class NumericInputBase
         Inherits UpDownBase
         Implements ISupportInitialize
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
         Private _value As Double
         Private _empty As Boolean
         Public ReadOnly Property BackgroundStyle As New ElementStyle
@@ -143,6 +137,12 @@ Namespace DevComponents.Editors
 
         Public Overrides Sub DownButton()
             DoubleValue = DoubleValue - Step_
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
     End Class
 
@@ -260,12 +260,6 @@ Namespace DevComponents.Editors.DateTimeAdv
     Public Class DateTimeInput
         Inherits DateTimePicker
         Implements ISupportInitialize
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
         Private _format As eDateTimePickerFormat = eDateTimePickerFormat.Short
         Private _empty As Boolean
         Public ReadOnly Property BackgroundStyle As New ElementStyle
@@ -318,6 +312,12 @@ Namespace DevComponents.Editors.DateTimeAdv
             _empty = False
             MyBase.OnValueChanged(eventargs)
         End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     ''' <summary>Time entry: a DateTimePicker showing the time; SelectedTime is its time of day.</summary>
@@ -329,8 +329,6 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property OkButtonVisible As Boolean = True
         Public Property ClearText As String = ""
         Public Property HourText As String = ""
-        Public Property MinuteText As String = ""
-        Public Property OkText As String = ""
         Public Property ContainerControlProcessDialogKey As Boolean
         Public Event SelectedTimeChanged As EventHandler
 

@@ -7,11 +7,7 @@ Namespace DevComponents.DotNetBar
     Public Class Office2007Form
         Inherits Form
         Public Property EnableGlass As Boolean = True
-        Public Property RenderFormIcon As Boolean = True
-        Public Property RenderFormText As Boolean = True
         Public Property CaptionFont As Font
-        Public Property BottomLeftCornerSize As Integer
-        Public Property BottomRightCornerSize As Integer
         Public Property TitleText As String = ""
     End Class
 
@@ -22,38 +18,8 @@ Namespace DevComponents.DotNetBar
 
     ''' <summary>MessageBox with the Office look: hands on to MessageBox.</summary>
     Public NotInheritable Class MessageBoxEx
-        Public Shared Property EnableGlass As Boolean
-        Public Shared Property UseSystemLocalizedString As Boolean
-
-        Public Shared Function Show(text As String) As DialogResult
-            Return MessageBox.Show(text)
-        End Function
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return MessageBox.Show(text, caption)
-        End Function
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(text, caption, buttons)
-        End Function
         Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
             Return MessageBox.Show(text, caption, buttons, icon)
-        End Function
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(text, caption, buttons, icon, defaultButton)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return MessageBox.Show(owner, text)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return MessageBox.Show(owner, text, caption)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon)
-        End Function
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(owner, text, caption, buttons, icon, defaultButton)
         End Function
     End Class
 
@@ -130,18 +96,14 @@ Namespace DevComponents.DotNetBar
     End Class
 
     ''' <summary>Tooltips with header and body for controls, shown by a WinForms ToolTip.</summary>
-    <ProvideProperty("SuperTooltip", GetType(Control))>
     Public Class SuperTooltip
         Inherits Component
-        Implements IExtenderProvider
         Private ReadOnly _tips As New Dictionary(Of Control, SuperTooltipInfo)
         Private ReadOnly _tip As New ToolTip
         Public Property LicenseKey As String = ""
         Public Property DefaultTooltipSettings As New SuperTooltipInfo
         Public Property ShowTooltipImmediately As Boolean
         Public Property PositionBelowControl As Boolean = True
-        Public Property DefaultFont As Font
-        Public Property MinimumTooltipSize As Size
 
         Public Sub New()
         End Sub
@@ -149,11 +111,7 @@ Namespace DevComponents.DotNetBar
             container.Add(Me)
         End Sub
 
-        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
-            Return TypeOf extendee Is Control
-        End Function
-
-        Public Function GetSuperTooltip(c As Control) As SuperTooltipInfo
+        Private Function GetSuperTooltip(c As Control) As SuperTooltipInfo
             Dim i As SuperTooltipInfo = Nothing
             _tips.TryGetValue(c, i)
             Return i
@@ -176,65 +134,21 @@ Namespace DevComponents.DotNetBar
             _tip.ToolTipTitle = ""
         End Sub
 
-        Public Sub HideTooltip()
-            For Each c In _tips.Keys
-                _tip.Hide(c)
-            Next
-        End Sub
-
         Protected Overrides Sub Dispose(disposing As Boolean)
             If disposing Then _tip.Dispose()
             MyBase.Dispose(disposing)
         End Sub
     End Class
 
-    ''' <summary>Balloon help for controls, shown by a WinForms balloon ToolTip.</summary>
-    <ProvideProperty("BalloonText", GetType(Control))>
+    ''' <summary>Balloon help for controls (no balloon texts are set by the program).</summary>
     Public Class BalloonTip
         Inherits Component
-        Implements IExtenderProvider
-        Private ReadOnly _tip As New ToolTip With {.IsBalloon = True}
-        Private ReadOnly _text As New Dictionary(Of Control, String)
-        Private ReadOnly _caption As New Dictionary(Of Control, String)
         Public Property AlertAnimation As eAlertAnimation
         Public Property AutoClose As Boolean = True
         Public Property AutoCloseTimeOut As Integer
-        Public Property ShowBalloonOnFocus As Boolean
         Public Property Style As eBallonStyle
-        Public Property DefaultBalloonWidth As Integer
         Public Property CaptionFont As Font
         Public Property Enabled As Boolean = True
-
-        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
-            Return TypeOf extendee Is Control
-        End Function
-
-        Public Function GetBalloonText(c As Control) As String
-            Dim t As String = Nothing
-            _text.TryGetValue(c, t)
-            Return t
-        End Function
-
-        Public Sub SetBalloonText(c As Control, text As String)
-            _text(c) = text
-            _tip.SetToolTip(c, text)
-        End Sub
-
-        Public Function GetBalloonCaption(c As Control) As String
-            Dim t As String = Nothing
-            _caption.TryGetValue(c, t)
-            Return t
-        End Function
-
-        Public Sub SetBalloonCaption(c As Control, caption As String)
-            _caption(c) = caption
-            _tip.ToolTipTitle = caption
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then _tip.Dispose()
-            MyBase.Dispose(disposing)
-        End Sub
     End Class
 
     Public Enum eAlertAnimation : None : BottomToTop : TopToBottom : LeftToRight : RightToLeft : End Enum

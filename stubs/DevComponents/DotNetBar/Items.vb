@@ -18,7 +18,6 @@ Namespace DevComponents.DotNetBar
         Public Property Tooltip As String = ""
         Public Property Tag As Object
         Public Property GlobalItem As Boolean
-        Public Property GlobalName As String = ""
         Public Property BeginGroup As Boolean
         Public Property ItemAlignment As eItemAlignment
         Public Property Stretch As Boolean
@@ -43,8 +42,6 @@ Namespace DevComponents.DotNetBar
         End Property
         Public Property Style As eDotNetBarStyle
         Public Property Parent As BaseItem
-        ''' <summary>The control that shows this item (set by the host).</summary>
-        Public Property ContainerControl As Object
         Public ReadOnly Property SubItems As SubItemsCollection
         Public Event Click As EventHandler
         Public Event TextChanged As EventHandler
@@ -91,10 +88,6 @@ Namespace DevComponents.DotNetBar
         End Property
 
         Public Sub RaiseClick()
-            OnClick(EventArgs.Empty)
-        End Sub
-
-        Public Sub RaiseClick(source As eEventSource)
             OnClick(EventArgs.Empty)
         End Sub
 
@@ -191,7 +184,6 @@ Namespace DevComponents.DotNetBar
     Public Class ColorEx
         Public Property Color As Color = Color.Empty
         Public Property ColorSchemePart As eColorSchemePart
-        Public Property Alpha As Integer = 255
     End Class
 
     ''' <summary>The look of a panel or its title (only stored).</summary>
@@ -202,7 +194,6 @@ Namespace DevComponents.DotNetBar
         Public ReadOnly Property ForeColor As New ColorEx
         Public ReadOnly Property BorderColor As New ColorEx
         Public Property Alignment As StringAlignment
-        Public Property LineAlignment As StringAlignment
         Public Property Border As eBorderType
         Public Property BorderSide As eBorderSide
         Public Property BorderWidth As Integer = 1
@@ -243,7 +234,6 @@ Namespace DevComponents.DotNetBar
         Public Property TextShadowColor As Color = Color.Empty
         Public Property TextShadowOffset As Point
         Public Property Description As String = ""
-        Public Property BorderColorSchemePart As eColorSchemePart
         Public Property BorderTopColorSchemePart As eColorSchemePart
         Public Property BorderLeft As eStyleBorderType
         Public Property BorderRight As eStyleBorderType
@@ -253,18 +243,10 @@ Namespace DevComponents.DotNetBar
         Public Property BorderRightWidth As Integer
         Public Property BorderTopWidth As Integer
         Public Property BorderBottomWidth As Integer
-        Public Property BorderLeftColor As Color = Color.Empty
-        Public Property BorderRightColor As Color = Color.Empty
-        Public Property BorderTopColor As Color = Color.Empty
-        Public Property BorderBottomColor As Color = Color.Empty
         Public Property BorderWidth As Integer
         Public Property PaddingLeft As Integer
         Public Property PaddingRight As Integer
         Public Property PaddingTop As Integer
         Public Property PaddingBottom As Integer
-        Public Property MarginLeft As Integer
-        Public Property MarginRight As Integer
-        Public Property MarginTop As Integer
-        Public Property MarginBottom As Integer
     End Class
 End Namespace

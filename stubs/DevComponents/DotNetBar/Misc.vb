@@ -167,8 +167,6 @@ Namespace DevComponents.DotNetBar.Layout
         Public Property Text As String = ""
         Public Property TextVisible As Boolean = True
         Public Property Width As Integer = 100
-        Public Property WidthType As eLayoutSizeType
-        Public Property HeightType As eLayoutSizeType
         Public Property MinSize As Size
         Public Property Visible As Boolean = True
         Public Overridable Property Height As Integer

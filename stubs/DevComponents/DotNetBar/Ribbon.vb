@@ -33,7 +33,6 @@ Namespace DevComponents.DotNetBar
     Public Class RibbonTabItemGroup
         Inherits Component
         Public Property Name As String = ""
-        Public Property GroupTitle As String = ""
         Public Property Color As eRibbonTabGroupColor
         Public ReadOnly Property Style As New ElementStyle
     End Class
@@ -86,18 +85,20 @@ Namespace DevComponents.DotNetBar
         Public Property Style As eDotNetBarStyle
         Public Property TabGroupHeight As Integer
         Public Property CanCustomize As Boolean = True
-        Public Property MdiSystemItemVisible As Boolean
-        Public Property AutoExpand As Boolean
         Public Property TitleText As String = ""
         Public Event ExpandedChanged As EventHandler
         Public Event SelectedRibbonTabChanged As EventHandler
 
         Public Sub New()
+            Dock = DockStyle.Top
+            Height = 125
             Controls.Add(_strip)
             Controls.Add(_qatStrip)
             _strip.Bind(_root)
             _qatStrip.Bind(_qat)
             AddHandler _root.Changed, Sub(s, e) SyncPanels()
+            AddHandler _qat.Changed, Sub(s, e) _qatStrip.Visible = QuickToolbarItems.Any(Function(i) i.Visible AndAlso Not TypeOf i Is QatCustomizeItem)
+            _qatStrip.Visible = False
         End Sub
 
         Public ReadOnly Property Items As SubItemsCollection
@@ -177,6 +178,9 @@ Namespace DevComponents.DotNetBar
     ''' <summary>The page of a ribbon tab; holds RibbonBars.</summary>
     Public Class RibbonPanel
         Inherits Panel
+        Public Sub New()
+            Dock = DockStyle.Fill
+        End Sub
         Public ReadOnly Property Style As New ElementStyle
         Public ReadOnly Property StyleMouseDown As New ElementStyle
         Public ReadOnly Property StyleMouseOver As New ElementStyle
@@ -200,16 +204,18 @@ Namespace DevComponents.DotNetBar
         Public Property DragDropSupport As Boolean
         Public Property LicenseKey As String = ""
         Public Property Style As eDotNetBarStyle
-        Public Property TitleVisible As Boolean = True
         Public Property LayoutOrientation As eOrientation
         Public Property HorizontalItemAlignment As eHorizontalItemsAlignment
-        Public Property ResizeItemsToFit As Boolean
         Public Event ItemClick As EventHandler
 
         Public Sub New()
+            Dock = DockStyle.Left
+            Width = 160
             Controls.Add(_strip)
             Controls.Add(_title)
             _strip.Bind(_root)
+            ' The bar is as wide as its items (or its title).
+            AddHandler _strip.Rebuilt, Sub(s, e) Width = Math.Max(_strip.GetPreferredSize(Size.Empty).Width, TextRenderer.MeasureText(Text, Font).Width) + 6
         End Sub
 
         Public ReadOnly Property Items As SubItemsCollection
@@ -227,7 +233,17 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A dockable window's entry in a Bar: Control is the PanelDockContainer it shows.</summary>
     Public Class DockContainerItem
         Inherits BaseItem
+        Private _control As Control
+
         Public Property Control As Control
+            Get
+                Return _control
+            End Get
+            Set(value As Control)
+                _control = value
+                OnChanged()
+            End Set
+        End Property
         Public Property PredefinedTabColor As eTabItemColor
         Public Property Image As Image
         Public Property MinimumSize As Size
@@ -257,16 +273,10 @@ Namespace DevComponents.DotNetBar
     Public Class Bar
         Inherits Control
         Implements ISupportInitialize
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
         Private ReadOnly _root As New BaseItem
         Private ReadOnly _strip As New ItemStrip With {.Dock = DockStyle.Top}
         Private ReadOnly _caption As New Label With {.Dock = DockStyle.Top, .Height = 20, .TextAlign = ContentAlignment.MiddleLeft, .BackColor = SystemColors.ActiveCaption, .ForeColor = SystemColors.ActiveCaptionText}
-        Private ReadOnly _close As New Button With {.Text = "x", .Dock = DockStyle.Right, .Width = 20, .FlatStyle = FlatStyle.Flat}
+        Private ReadOnly _close As New Button With {.Text = "x", .Dock = DockStyle.Right, .Width = 20, .FlatStyle = FlatStyle.Flat, .BackColor = SystemColors.Control, .ForeColor = SystemColors.ControlText}
         Private _layout As eLayoutType
         Public Property AutoHide As Boolean
         Public Property AutoSyncBarCaption As Boolean
@@ -275,11 +285,6 @@ Namespace DevComponents.DotNetBar
         Public Property Stretch As Boolean
         Public Property Style As eDotNetBarStyle
         Public Property DockOrientation As eOrientation
-        Public Property CanHide As Boolean = True
-        Public Property DockSide As Integer
-        Public Property SelectedDockTab As Integer
-        Public Event BarClosing As EventHandler
-        Public Event BarDock As EventHandler
 
         Public Sub New()
             _caption.Controls.Add(_close)
@@ -287,7 +292,7 @@ Namespace DevComponents.DotNetBar
             Controls.Add(_caption)
             _strip.Bind(_root)
             AddHandler _root.Changed, Sub(s, e) SyncLayout()
-            AddHandler _close.Click, Sub(s, e) CloseBar()
+            AddHandler _close.Click, Sub(s, e) Hide()
             SyncLayout()
         End Sub
 
@@ -323,22 +328,39 @@ Namespace DevComponents.DotNetBar
             _caption.Text = If(shown Is Nothing, Text, shown.Text)
         End Sub
 
-        Private Sub CloseBar()
-            RaiseEvent BarClosing(Me, EventArgs.Empty)
-            Hide()
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 
-        Public Sub CloseDockTab(item As DockContainerItem)
-            item.Visible = False
-            If Not Items.Any(Function(i) i.Visible) Then Hide()
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
-
     End Class
 
     ''' <summary>Where bars dock: the first bar fills the site, later ones stack along its side.</summary>
     Public Class DockSite
         Inherits Panel
+        Private _layout As DocumentDockContainer
+
+        ''' <summary>The bars' sizes as laid out in the designer; each bar takes its size from it.</summary>
         Public Property DocumentDockContainer As DocumentDockContainer
+            Get
+                Return _layout
+            End Get
+            Set(value As DocumentDockContainer)
+                _layout = value
+                If value IsNot Nothing Then ApplySizes(value)
+            End Set
+        End Property
+
+        Private Shared Sub ApplySizes(c As DocumentBaseContainer)
+            Dim bc = TryCast(c, DocumentBarContainer)
+            If bc IsNot Nothing AndAlso bc.Bar IsNot Nothing AndAlso bc.LayoutBounds.Width > 0 Then bc.Bar.Size = bc.LayoutBounds.Size
+            Dim dc = TryCast(c, DocumentDockContainer)
+            If dc IsNot Nothing Then
+                For Each d In dc.Documents
+                    ApplySizes(d)
+                Next
+            End If
+        End Sub
 
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
@@ -384,15 +406,85 @@ Namespace DevComponents.DotNetBar
         Public Property LicenseKey As String = ""
         Public Property Style As eDotNetBarStyle
         Public Property EnableFullSizeDock As Boolean
+        Private ReadOnly _sites(8) As DockSite
         Public Property BottomDockSite As DockSite
+            Get
+                Return _sites(0)
+            End Get
+            Set(value As DockSite)
+                _sites(0) = Place(value, DockStyle.Bottom)
+            End Set
+        End Property
         Public Property TopDockSite As DockSite
+            Get
+                Return _sites(1)
+            End Get
+            Set(value As DockSite)
+                _sites(1) = Place(value, DockStyle.Top)
+            End Set
+        End Property
         Public Property LeftDockSite As DockSite
+            Get
+                Return _sites(2)
+            End Get
+            Set(value As DockSite)
+                _sites(2) = Place(value, DockStyle.Left)
+            End Set
+        End Property
         Public Property RightDockSite As DockSite
+            Get
+                Return _sites(3)
+            End Get
+            Set(value As DockSite)
+                _sites(3) = Place(value, DockStyle.Right)
+            End Set
+        End Property
         Public Property FillDockSite As DockSite
+            Get
+                Return _sites(4)
+            End Get
+            Set(value As DockSite)
+                _sites(4) = Place(value, DockStyle.Fill)
+            End Set
+        End Property
         Public Property ToolbarBottomDockSite As DockSite
+            Get
+                Return _sites(5)
+            End Get
+            Set(value As DockSite)
+                _sites(5) = Place(value, DockStyle.Bottom)
+            End Set
+        End Property
         Public Property ToolbarTopDockSite As DockSite
+            Get
+                Return _sites(6)
+            End Get
+            Set(value As DockSite)
+                _sites(6) = Place(value, DockStyle.Top)
+            End Set
+        End Property
         Public Property ToolbarLeftDockSite As DockSite
+            Get
+                Return _sites(7)
+            End Get
+            Set(value As DockSite)
+                _sites(7) = Place(value, DockStyle.Left)
+            End Set
+        End Property
         Public Property ToolbarRightDockSite As DockSite
+            Get
+                Return _sites(8)
+            End Get
+            Set(value As DockSite)
+                _sites(8) = Place(value, DockStyle.Right)
+            End Set
+        End Property
+
+        ''' <summary>A site without a dock side docks at the side it stands for.</summary>
+        Private Shared Function Place(site As DockSite, side As DockStyle) As DockSite
+            If site IsNot Nothing AndAlso site.Dock = DockStyle.None Then site.Dock = side
+            Return site
+        End Function
         Public ReadOnly Property AutoDispatchShortcuts As New List(Of eShortcut)
 
         Public Sub New()
@@ -402,8 +494,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Private Function Bars() As IEnumerable(Of Bar)
-            Dim sites = {BottomDockSite, TopDockSite, LeftDockSite, RightDockSite, FillDockSite, ToolbarBottomDockSite, ToolbarTopDockSite, ToolbarLeftDockSite, ToolbarRightDockSite}
-            Return sites.Where(Function(s) s IsNot Nothing).SelectMany(Function(s) s.Controls.OfType(Of Bar)())
+            Return _sites.Where(Function(s) s IsNot Nothing).SelectMany(Function(s) s.Controls.OfType(Of Bar)())
         End Function
 
         ''' <summary>Writes each bar's name and visibility, one per line.</summary>
@@ -421,13 +512,10 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Context menus built from items: SetContextMenuEx gives a control the sub items of a ButtonItem.</summary>
-    <ProvideProperty("ContextMenuEx", GetType(Control))>
+    ''' <summary>Holds context menus as items (ButtonItems whose sub items ButtonItem.Popup shows); not shown itself.</summary>
     Public Class ContextMenuBar
         Inherits Control
-        Implements IExtenderProvider
         Private ReadOnly _root As New BaseItem
-        Private ReadOnly _menus As New Dictionary(Of Control, BaseItem)
         Public Property LicenseKey As String = ""
         Public Property Style As eDotNetBarStyle
         Public Property AntiAlias As Boolean
@@ -443,35 +531,6 @@ Namespace DevComponents.DotNetBar
                 Return _root.SubItems
             End Get
         End Property
-
-        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
-            Return TypeOf extendee Is Control
-        End Function
-
-        Public Function GetContextMenuEx(c As Control) As BaseItem
-            Dim b As BaseItem = Nothing
-            _menus.TryGetValue(c, b)
-            Return b
-        End Function
-
-        Public Sub SetContextMenuEx(c As Control, menu As BaseItem)
-            _menus(c) = menu
-            If menu Is Nothing Then
-                c.ContextMenuStrip = Nothing
-            Else
-                Dim m As New ContextMenuStrip
-                AddHandler m.Opening, Sub(s, e)
-                                          m.Items.Clear()
-                                          Dim built = ItemStrip.BuildMenu(menu.SubItems)
-                                          While built.Items.Count > 0
-                                              m.Items.Add(built.Items(0))
-                                          End While
-                                          e.Cancel = m.Items.Count = 0
-                                      End Sub
-                m.Items.Add(New ToolStripSeparator)
-                c.ContextMenuStrip = m
-            End If
-        End Sub
     End Class
 
     ''' <summary>Tabs of the MDI children of MdiForm: a tab opens with each child (TabItemOpen), selecting a tab
@@ -493,6 +552,7 @@ Namespace DevComponents.DotNetBar
         Public Event SelectedTabChanged As EventHandler(Of TabStripTabChangedEventArgs)
 
         Public Sub New()
+            Dock = DockStyle.Top
             Height = 26
         End Sub
 
@@ -552,10 +612,10 @@ Namespace DevComponents.DotNetBar
         Public Property AlertAnimationDuration As Integer
         Public Property AutoClose As Boolean = True
         Public Property AutoCloseTimeOut As Integer = 5
-        Public Property CaptionText As String = ""
-        Public Property CaptionImage As Image
+        Public Property CaptionFont As Font
+        Public Property BackColor2 As Color
+        Public Property BorderColor As Color
         Public Property Style As eBallonStyle
-        Public Property AutoResize As Boolean
 
         Public Sub New()
             FormBorderStyle = FormBorderStyle.FixedToolWindow

@@ -366,13 +366,6 @@ Namespace DevComponents.DotNetBar.Schedule
         Public Property DateSelectionStart As Date?
         Public Property DateSelectionEnd As Date?
         Public Property LicenseKey As String = ""
-        Public Property HighlightCurrentDay As Boolean
-        Public Property AllowTabReorder As Boolean
-        Public Property ShowTabs As Boolean = True
-        Public Property IsMultiCalendar As Boolean = True
-        Public Property EnableDragDrop As Boolean = True
-        Public Property LabelTimeSlots As Boolean
-        Public Property FixedAllDayPanelHeight As Integer
         Public Shadows Event MouseDown As MouseEventHandler
         Public Shadows Event MouseUp As MouseEventHandler
         Public Shadows Event MouseMove As MouseEventHandler
@@ -445,12 +438,6 @@ Namespace DevComponents.DotNetBar.Schedule
             Set(value As String)
                 SelectedOwnerIndex = DisplayedOwners.IndexOf(value)
             End Set
-        End Property
-
-        Public ReadOnly Property SelectedAppointments As List(Of AppointmentView)
-            Get
-                Return _views.Where(Function(v) v.IsSelected).ToList()
-            End Get
         End Property
 
         ' ---- geometry -------------------------------------------------------------------------------------------

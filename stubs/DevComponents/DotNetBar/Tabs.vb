@@ -10,11 +10,9 @@ Namespace DevComponents.DotNetBar
         Private _expanded As Boolean = True
         Private _fullHeight As Integer
         Public ReadOnly Property TitleStyle As New ItemStyle
-        Public ReadOnly Property TitleStyleMouseDown As New ItemStyle
         Public ReadOnly Property TitleStyleMouseOver As New ItemStyle
         Public Property ExpandButtonVisible As Boolean = True
         Public Property HideControlsWhenCollapsed As Boolean
-        Public Property CollapseDirection As Integer
         Public Property ExpandOnTitleClick As Boolean
         Public Event ExpandedChanged As EventHandler
 
@@ -222,8 +220,6 @@ Namespace DevComponents.DotNetBar
         Public Property CanReorderTabs As Boolean
         Public Property Style As eTabStripStyle
         Public Property TabLayoutType As eTabLayoutType
-        Public Property TabsVisible As Boolean = True
-        Public Property TabItemsAlignment As eTabStripAlignment
         Public Property TabAlignment As eTabStripAlignment
         Public Property ColorScheme As Object
         Public Property ThemeAware As Boolean
@@ -237,23 +233,6 @@ Namespace DevComponents.DotNetBar
                 SelectItem(value)
             End Set
         End Property
-
-        Public Sub SelectNextTab()
-            If SelectedTabIndex < Tabs.Count - 1 Then SelectedTabIndex += 1
-        End Sub
-
-        Public Sub SelectPreviousTab()
-            If SelectedTabIndex > 0 Then SelectedTabIndex -= 1
-        End Sub
-
-        Public Function CreateTab(text As String) As TabItem
-            Dim t As New TabItem With {.Text = text}
-            Dim p As New TabControlPanel With {.TabItem = t}
-            t.AttachedControl = p
-            Controls.Add(p)
-            Tabs.Add(t)
-            Return t
-        End Function
 
         Protected Overrides Function PanelOf(item As BaseItem) As Control
             Return TryCast(item, TabItem)?.AttachedControl
@@ -338,15 +317,6 @@ Namespace DevComponents.DotNetBar
                 SelectItem(value)
             End Set
         End Property
-
-        Public Function CreateTab(text As String) As SuperTabItem
-            Dim t As New SuperTabItem With {.Text = text}
-            Dim p As New SuperTabControlPanel With {.TabItem = t}
-            t.AttachedControl = p
-            Controls.Add(p)
-            Tabs.Add(t)
-            Return t
-        End Function
 
         Protected Overrides Function PanelOf(item As BaseItem) As Control
             Return TryCast(item, SuperTabItem)?.AttachedControl

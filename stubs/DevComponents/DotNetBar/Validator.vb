@@ -10,8 +10,6 @@ Namespace DevComponents.DotNetBar.Validator
         Public Property ErrorMessage As String = ""
         Public Property HighlightColor As eHighlightColor = eHighlightColor.Red
         Public Property Enabled As Boolean = True
-        Public Property DisplayError As Boolean = True
-        Public Property OptionalValidationGroup As String = ""
         Public Property Tag As Object
         Public Property LastValidationResult As Boolean = True
         Friend Property SuperValidator As SuperValidator
@@ -138,13 +136,9 @@ Namespace DevComponents.DotNetBar.Validator
         End Function
     End Class
 
-    Public Enum eValidationType : Manual : ValidatingEventPerControl : ValidatingEventOnContainer : End Enum
-
     ''' <summary>Validates the controls that have validators attached; shows failures through ErrorProvider and Highlighter.</summary>
-    <ProvideProperty("Validator1", GetType(Control)), ProvideProperty("Validator2", GetType(Control)), ProvideProperty("Validator3", GetType(Control))>
     Public Class SuperValidator
         Inherits Component
-        Implements IExtenderProvider
         Private ReadOnly _validators As New Dictionary(Of Control, ValidatorBase())
         Private ReadOnly _order As New List(Of Control)
         Public Property ContainerControl As Control
@@ -152,9 +146,7 @@ Namespace DevComponents.DotNetBar.Validator
         Public Property Highlighter As Highlighter
         Public Property LicenseKey As String = ""
         Public Property Enabled As Boolean = True
-        Public Property ValidationType As eValidationType = eValidationType.Manual
         Public Property CancelValidatingOnControl As Boolean = True
-        Public Property SteppedValidation As Boolean
         Public Property DefaultTooltipSettings As SuperTooltipInfo
         Public Event CustomValidatorValidateValue As ValidateValueEventHandler
 
@@ -164,10 +156,6 @@ Namespace DevComponents.DotNetBar.Validator
             container.Add(Me)
         End Sub
 
-        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
-            Return TypeOf extendee Is Control
-        End Function
-
         Friend Sub OnCustomValidatorValidateValue(sender As Object, e As ValidateValueEventArgs)
             RaiseEvent CustomValidatorValidateValue(sender, e)
         End Sub
@@ -175,7 +163,7 @@ Namespace DevComponents.DotNetBar.Validator
         Private Sub SetValidator(c As Control, slot As Integer, v As ValidatorBase)
             Dim arr As ValidatorBase() = Nothing
             If Not _validators.TryGetValue(c, arr) Then
-                arr = New ValidatorBase(2) {}
+                arr = New ValidatorBase(1) {}
                 _validators(c) = arr
                 _order.Add(c)
             End If
@@ -183,29 +171,12 @@ Namespace DevComponents.DotNetBar.Validator
             If v IsNot Nothing Then v.SuperValidator = Me
         End Sub
 
-        Private Function GetValidator(c As Control, slot As Integer) As ValidatorBase
-            Dim arr As ValidatorBase() = Nothing
-            Return If(_validators.TryGetValue(c, arr), arr(slot), Nothing)
-        End Function
-
         Public Sub SetValidator1(c As Control, v As ValidatorBase)
             SetValidator(c, 0, v)
         End Sub
         Public Sub SetValidator2(c As Control, v As ValidatorBase)
             SetValidator(c, 1, v)
         End Sub
-        Public Sub SetValidator3(c As Control, v As ValidatorBase)
-            SetValidator(c, 2, v)
-        End Sub
-        Public Function GetValidator1(c As Control) As ValidatorBase
-            Return GetValidator(c, 0)
-        End Function
-        Public Function GetValidator2(c As Control) As ValidatorBase
-            Return GetValidator(c, 1)
-        End Function
-        Public Function GetValidator3(c As Control) As ValidatorBase
-            Return GetValidator(c, 2)
-        End Function
 
         ''' <summary>Validates every control with validators; True when all pass.</summary>
         Public Function Validate() As Boolean
@@ -237,19 +208,11 @@ Namespace DevComponents.DotNetBar.Validator
             ErrorProvider?.SetError(c, "")
             Highlighter?.SetHighlightColor(c, eHighlightColor.None)
         End Sub
-
-        Public Sub ClearFailedValidations()
-            For Each c In _order
-                ClearFailure(c)
-            Next
-        End Sub
     End Class
 
     ''' <summary>Marks controls with a highlight colour (a tinted back colour; None restores it).</summary>
-    <ProvideProperty("HighlightColor", GetType(Control))>
     Public Class Highlighter
         Inherits Component
-        Implements IExtenderProvider
         Private ReadOnly _colors As New Dictionary(Of Control, eHighlightColor)
         Private ReadOnly _original As New Dictionary(Of Control, Color)
         Public Property ContainerControl As Control
@@ -262,15 +225,6 @@ Namespace DevComponents.DotNetBar.Validator
         Public Sub New(container As IContainer)
             container.Add(Me)
         End Sub
-
-        Public Function CanExtend(extendee As Object) As Boolean Implements IExtenderProvider.CanExtend
-            Return TypeOf extendee Is Control
-        End Function
-
-        Public Function GetHighlightColor(c As Control) As eHighlightColor
-            Dim h As eHighlightColor
-            Return If(_colors.TryGetValue(c, h), h, eHighlightColor.None)
-        End Function
 
         Public Sub SetHighlightColor(c As Control, color As eHighlightColor)
             If color = eHighlightColor.None Then

@@ -1,0 +1,26 @@
+Option Strict On
+Option Explicit On
+
+Namespace My
+
+    ''' <summary>
+    ''' The application framework: SplashScreen is the startup form (its Load and Shown run the start chain and end
+    ''' with mainForm.Show; mainForm_Load closes the splash), so the program ends when the last form closes.
+    ''' </summary>
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.IsSingleInstance = False
+            Me.EnableVisualStyles = True
+            Me.SaveMySettingsOnExit = True
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.Minezo.SplashScreen
+        End Sub
+    End Class
+End Namespace

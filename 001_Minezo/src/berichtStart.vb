@@ -1,0 +1,17 @@
+''' <summary>
+''' The therapy report of a prescription: the report template filled like the feedback letter (rueckmeldungStart.aa),
+''' stored as Therapiebericht_&lt;ID&gt;.rtf in the report folder; with replace False the stored report is opened again.
+''' </summary>
+Public Module berichtStart
+
+    Public Function w(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
+        Return rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
+    End Function
+
+    ''' <summary>Opens the editor with an empty document.</summary>
+    Public Sub editStart()
+        Dim editor As New TX_Text_Control_Words_Express.FormMain
+        editor.Show()
+    End Sub
+
+End Module
