@@ -211,7 +211,7 @@ Public Class FormPrivatRechnung
         End If
 
         ToolStripStatusLabel1.Text = " "
-        Dim n As Integer = multiPrivat.LoadRezepteFrei(ComboBox1.SelectedText)
+        Dim n As Integer = multiPrivat.LoadRezepteFrei(ComboBox1.Text)
 
         ' With no prescriptions the form stays on the CreateList step.
         If n = 0 Then
@@ -407,7 +407,7 @@ Public Class FormPrivatRechnung
             ' file name.
             Dim rechng() As EDI.PrivRechng = deserialize(DTAXMLFiles(i), "ArbrechnungsfallGesamt.xml")
 
-            Dim frm As New FormMain
+            Dim frm As New TX_Text_Control_Words_Express.FormMain
             frm.Show()
             frm.SetFileToLoad(templatePath & "\Privatrechnung.rtf")
             ' BelegeDruckenToolStripMenuItem_Click builds the same name from Path and Rechng_Nr,
@@ -674,7 +674,7 @@ Public Class FormPrivatRechnung
                 ix = ix + 1
             End If
         Next
-        Dim frm As New FormMain
+        Dim frm As New TX_Text_Control_Words_Express.FormMain
         frm.Show()
         If filesToPrint.Length > 0 Then
 

@@ -11,7 +11,6 @@ Public Module multi302
     Public rechng() As EDI.PrivRechng
     Public indexes() As Integer
 
-    Private sqlConn As New sql.SQL
     Private rechngPDF() As String
     Private FormMain As Form302
     Private Sender_IK As String = "765432100"
@@ -517,7 +516,7 @@ Public Module segment
         Return ret
     End Function
     Public Function getVerordnungsbesonderheiten(arzt() As String) As String
-
+        If arzt Is Nothing Then Return ""
         Select Case arzt(13)
             Case "1"
                 Return "1"

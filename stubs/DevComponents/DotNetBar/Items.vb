@@ -50,8 +50,12 @@ Namespace DevComponents.DotNetBar
         Public Event Changed As EventHandler
 
         Public Sub New()
-            SubItems = New SubItemsCollection(Me)
+            SubItems = CreateSubItems()
         End Sub
+
+        Protected Overridable Function CreateSubItems() As SubItemsCollection
+            Return New SubItemsCollection(Me)
+        End Function
 
         Public Overridable Property Text As String
             Get

@@ -250,3 +250,75 @@ Namespace DevComponents.Tree
         Inherits DevComponents.AdvTree.ColumnHeader
     End Class
 End Namespace
+
+Namespace DevComponents.DotNetBar
+
+    Public Enum eToastPosition
+        TopLeft
+        TopCenter
+        TopRight
+        MiddleLeft
+        MiddleCenter
+        MiddleRight
+        BottomLeft
+        BottomCenter
+        BottomRight
+    End Enum
+
+    Public Enum eToastGlowColor
+        None
+        Red
+        Blue
+        Green
+        Orange
+    End Enum
+
+    Public Enum eImageContentAlignment
+        TopLeft
+        TopCenter
+        TopRight
+        MiddleLeft
+        MiddleCenter
+        MiddleRight
+        BottomLeft
+        BottomCenter
+        BottomRight
+    End Enum
+
+    ''' <summary>A short message shown over a control: it closes after DefaultTimeoutInterval milliseconds, or on Close.</summary>
+    Public NotInheritable Class ToastNotification
+        Public Shared Property DefaultToastPosition As eToastPosition = eToastPosition.BottomCenter
+        Public Shared Property DefaultTimeoutInterval As Integer = 2000
+        Public Shared Property DefaultToastGlowColor As eToastGlowColor
+        Public Shared Property ToastForeColor As Color = Color.White
+        Private Shared ReadOnly _shown As New Dictionary(Of Control, Label)
+
+        Public Shared Sub Show(parent As Control, text As String)
+            Close(parent)
+            Dim toast As New Label With {.Text = text, .AutoSize = True, .Padding = New Padding(12), .ForeColor = ToastForeColor,
+                                         .BackColor = Color.FromArgb(64, 64, 64)}
+            parent.Controls.Add(toast)
+            Dim col As Integer = CInt(DefaultToastPosition) Mod 3, row As Integer = CInt(DefaultToastPosition) \ 3
+            toast.Location = New Point(Math.Max(0, col * (parent.ClientSize.Width - toast.Width) \ 2),
+                                       Math.Max(0, row * (parent.ClientSize.Height - toast.Height) \ 2))
+            toast.BringToFront()
+            _shown(parent) = toast
+            Dim timer As New Timer With {.Interval = Math.Max(1, DefaultTimeoutInterval)}
+            AddHandler timer.Tick, Sub()
+                                       timer.Dispose()
+                                       If _shown.ContainsKey(parent) AndAlso _shown(parent) Is toast Then Close(parent)
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Public Shared Sub Close(parent As Control)
+            Dim toast As Label = Nothing
+            If _shown.TryGetValue(parent, toast) Then
+                _shown.Remove(parent)
+                parent.Controls.Remove(toast)
+                toast.Dispose()
+            End If
+        End Sub
+    End Class
+
+End Namespace

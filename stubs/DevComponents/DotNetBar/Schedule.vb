@@ -28,7 +28,7 @@ Namespace DevComponents.Schedule.Model
         Public Property Tooltip As String = ""
         Public Property DisplayTemplate As String = ""
         Public Property ImageKey As String = ""
-        Public Property ImageAlign As Integer
+        Public Property ImageAlign As DevComponents.DotNetBar.eImageContentAlignment
         Public Property Tag As Object
         Public Property Locked As Boolean
         Public ReadOnly Property IsRecurringInstance As Boolean

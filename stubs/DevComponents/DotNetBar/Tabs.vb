@@ -67,7 +67,7 @@ Namespace DevComponents.DotNetBar
         Inherits Panel
         Implements ISupportInitialize
         Private Const StripHeight As Integer = 24
-        Private ReadOnly _root As New BaseItem
+        Private ReadOnly _root As New TabsRoot
         Private _selected As Integer = -1
         Private _initializing As Boolean
         Private _rects As New List(Of KeyValuePair(Of Rectangle, Integer))
@@ -78,11 +78,18 @@ Namespace DevComponents.DotNetBar
             AddHandler _root.Changed, Sub(s, e) Invalidate()
         End Sub
 
-        Public ReadOnly Property Tabs As SubItemsCollection
+        Public ReadOnly Property Tabs As TabsCollection
             Get
-                Return _root.SubItems
+                Return DirectCast(_root.SubItems, TabsCollection)
             End Get
         End Property
+
+        Private Class TabsRoot
+            Inherits BaseItem
+            Protected Overrides Function CreateSubItems() As SubItemsCollection
+                Return New TabsCollection(Me)
+            End Function
+        End Class
 
         Public Property SelectedTabFont As Font
         Public Property TabFont As Font
@@ -171,6 +178,24 @@ Namespace DevComponents.DotNetBar
             _initializing = False
             Apply()
         End Sub
+    End Class
+
+    ''' <summary>The tabs of a tab control; an element is read late bound, as a TabItem or a SuperTabItem.</summary>
+    Public Class TabsCollection
+        Inherits SubItemsCollection
+        Public Sub New(owner As BaseItem)
+            MyBase.New(owner)
+        End Sub
+        Default Public Shadows ReadOnly Property Item(index As Integer) As Object
+            Get
+                Return MyBase.Item(index)
+            End Get
+        End Property
+        Default Public Shadows ReadOnly Property Item(name As String) As Object
+            Get
+                Return MyBase.Item(name)
+            End Get
+        End Property
     End Class
 
     ''' <summary>A tab of a TabControl; AttachedControl is its TabControlPanel.</summary>

@@ -3,12 +3,17 @@
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar.SuperGrid.Style
+Imports DevComponents.DotNetBar.SuperGrid.Primitives
 
-Namespace DevComponents.DotNetBar.SuperGrid
+Namespace DevComponents.DotNetBar.SuperGrid.Primitives
 
     Public Class CustomCollection(Of T)
         Inherits Collection(Of T)
     End Class
+
+End Namespace
+
+Namespace DevComponents.DotNetBar.SuperGrid
 
     Public Class SelectedElementCollection
         Inherits CustomCollection(Of GridElement)
