@@ -29,7 +29,11 @@ Public Class Base64SettingsProvider
 
     Public Overrides Function GetPropertyValues(context As SettingsContext, properties As SettingsPropertyCollection) As SettingsPropertyValueCollection
         Dim values As SettingsPropertyValueCollection = New LocalFileSettingsProvider().GetPropertyValues(context, properties)
-        For Each value As SettingsPropertyValue In values
+        ' Only the settings that name this provider: under Mono it is also handed settings of the default provider, and
+        ' LocalFileSettingsProvider returns the other settings it finds in the config files, with no value.
+        For Each prop As SettingsProperty In properties
+            If Not TypeOf prop.Provider Is Base64SettingsProvider Then Continue For
+            Dim value As SettingsPropertyValue = values(prop.Name)
             Try
                 ' Every stored value must be valid Base64, or the catch below runs.
                 value.PropertyValue = System.Text.Encoding.ASCII.GetString(Convert.FromBase64String(value.PropertyValue.ToString()))

@@ -15,7 +15,7 @@ Partial Public Class FormPatienten
         ' to False, and False opens the inconsistency dialog.
         Dim EGKFehler As Boolean = True
 
-        Dim myres As String
+        Dim myres As Object
 
         Dim eGKForm As New egkDialog.FormEGK
 
@@ -321,7 +321,7 @@ Partial Public Class FormPatienten
     End Sub
 
     Private Sub ToolStripButtonListeExportieren_Click(sender As Object, e As EventArgs) Handles ToolStripButtonListeExportieren.Click
-        Dim formExport As New import.FormExport
+        Dim formExport As New Global.import.FormExport
 
         formExport.SetGrid(SuperGridControl1)
         formExport.ShowDialog()

@@ -1,5 +1,3 @@
-Imports DevComponents.DotNetBar
-
 ''' <summary>
 ''' The rest of module Jalnevan (Jalnevan.vb): the shared message boxes, the program's paths and state, the logged-in
 ''' user and the small helpers that the forms and the plug-ins (Minezo.Jalnevan.UserErr / UserMessageYesNo) call.
@@ -54,23 +52,23 @@ Partial Public Module Jalnevan
     Public Chat_Update_Intervall As Integer = 10000
 
     Public Sub UserMessage(ByVal s1 As String, ByVal s2 As String)
-        MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        DevComponents.DotNetBar.MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Public Sub UserErr(ByVal s1 As String, ByVal s2 As String)
-        MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        DevComponents.DotNetBar.MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     Public Function UserMessageYesNo(ByVal s1 As String, ByVal s2 As String) As Boolean
-        Return MessageBoxEx.Show(s1, s2, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
+        Return DevComponents.DotNetBar.MessageBoxEx.Show(s1, s2, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes
     End Function
 
     Public Sub UserMessageAccessDenied(ByVal s1 As String, ByVal s2 As String)
-        MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Stop)
+        DevComponents.DotNetBar.MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Stop)
     End Sub
 
     Public Sub UserMessageDBConnectStart(ByVal s1 As String, ByVal s2 As String)
-        MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Error)
+        DevComponents.DotNetBar.MessageBoxEx.Show(s1, s2, MessageBoxButtons.OK, MessageBoxIcon.Error)
     End Sub
 
     ''' <summary>A table adapter's Fill failed.</summary>

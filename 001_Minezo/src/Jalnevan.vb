@@ -43,6 +43,8 @@ Module Jalnevan
     Public S2 As Integer = 13
 #End Region
 
+#If False Then ' AlgeMain: never called, the start routine of another product (Visstat/Pitservice); its helpers (sqlReadConfig,
+    ' sqlCreateTablePitList, writeAllIpsToFile, ...) exist nowhere. Out of the build until they are decided on.
      ''' <summary>
      ''' FormMain load
      ''' </summary>
@@ -131,5 +133,7 @@ SkippErrShowMsg:
          End If
          sql.SQL.SystemPara = False
     End Sub
+
+#End If
 
 End Module

@@ -1,15 +1,12 @@
-Imports System.ComponentModel
-Imports System.Drawing.Design
-
 ''' <summary>The settings grid's "..." editor for a folder (JalnevanProperties paths).</summary>
 Public Class pathSelectDialog
-    Inherits UITypeEditor
+    Inherits Drawing.Design.UITypeEditor
 
-    Public Overrides Function GetEditStyle(context As ITypeDescriptorContext) As UITypeEditorEditStyle
-        Return UITypeEditorEditStyle.Modal
+    Public Overrides Function GetEditStyle(context As ComponentModel.ITypeDescriptorContext) As Drawing.Design.UITypeEditorEditStyle
+        Return Drawing.Design.UITypeEditorEditStyle.Modal
     End Function
 
-    Public Overrides Function EditValue(context As ITypeDescriptorContext, provider As IServiceProvider, value As Object) As Object
+    Public Overrides Function EditValue(context As ComponentModel.ITypeDescriptorContext, provider As IServiceProvider, value As Object) As Object
         Using dlg As New FolderBrowserDialog With {.SelectedPath = CStr(value)}
             If dlg.ShowDialog() = DialogResult.OK Then Return dlg.SelectedPath
         End Using
@@ -19,7 +16,7 @@ End Class
 
 ''' <summary>The settings grid's "..." editor for a file (the appointment slip template).</summary>
 Public Class fileSelectDialog
-    Inherits UITypeEditor
+    Inherits Drawing.Design.UITypeEditor
 
     Protected Overridable ReadOnly Property Filter As String
         Get
@@ -27,11 +24,11 @@ Public Class fileSelectDialog
         End Get
     End Property
 
-    Public Overrides Function GetEditStyle(context As ITypeDescriptorContext) As UITypeEditorEditStyle
-        Return UITypeEditorEditStyle.Modal
+    Public Overrides Function GetEditStyle(context As ComponentModel.ITypeDescriptorContext) As Drawing.Design.UITypeEditorEditStyle
+        Return Drawing.Design.UITypeEditorEditStyle.Modal
     End Function
 
-    Public Overrides Function EditValue(context As ITypeDescriptorContext, provider As IServiceProvider, value As Object) As Object
+    Public Overrides Function EditValue(context As ComponentModel.ITypeDescriptorContext, provider As IServiceProvider, value As Object) As Object
         Using dlg As New OpenFileDialog With {.FileName = CStr(value), .Filter = Filter}
             If dlg.ShowDialog() = DialogResult.OK Then Return dlg.FileName
         End Using
@@ -52,20 +49,20 @@ End Class
 
 ''' <summary>A drop-down of fixed strings in the settings grid.</summary>
 Public MustInherit Class ListConverter
-    Inherits StringConverter
+    Inherits ComponentModel.StringConverter
 
     Protected MustOverride ReadOnly Property Values As String()
 
-    Public Overrides Function GetStandardValuesSupported(context As ITypeDescriptorContext) As Boolean
+    Public Overrides Function GetStandardValuesSupported(context As ComponentModel.ITypeDescriptorContext) As Boolean
         Return True
     End Function
 
-    Public Overrides Function GetStandardValuesExclusive(context As ITypeDescriptorContext) As Boolean
+    Public Overrides Function GetStandardValuesExclusive(context As ComponentModel.ITypeDescriptorContext) As Boolean
         Return True
     End Function
 
-    Public Overrides Function GetStandardValues(context As ITypeDescriptorContext) As StandardValuesCollection
-        Return New StandardValuesCollection(Values)
+    Public Overrides Function GetStandardValues(context As ComponentModel.ITypeDescriptorContext) As ComponentModel.TypeConverter.StandardValuesCollection
+        Return New ComponentModel.TypeConverter.StandardValuesCollection(Values)
     End Function
 End Class
 
@@ -96,7 +93,7 @@ Public Class getBefreiungenReset
         End Get
     End Property
 
-    Public Overrides Function GetStandardValuesExclusive(context As ITypeDescriptorContext) As Boolean
+    Public Overrides Function GetStandardValuesExclusive(context As ComponentModel.ITypeDescriptorContext) As Boolean
         Return False
     End Function
 End Class

@@ -84,7 +84,9 @@ Partial Public Class mainForm
         Me.TextbstTableAdapter.Fill(Me.DataSet3.textbst)
         SplitContainerTextbausteineEdit.SplitterDistance = 140
         SplitContainerTextbausteineEdit.Panel1Collapsed = True
-        ' cat must be filled before this runs, because AddRange rejects Nothing.
+        ' The categories as the reserve column stores them ("B, Befund"): the list of the grid's category editor.
+        Dim categories As New MyComboTreeEditControl
+        cat = (From n In Enumerable.Range(0, categories.AdvTree.Nodes.Count) Select categories.GetTreeItemText(n)).ToArray()
         ComboBoxExTextbausteineKategorie.Items.AddRange(cat)
         SuperGridControlBibliothek.PrimaryGrid.Columns("reserve").EditorType = GetType(MyComboTreeEditControl)
         tools.SuperGrid.enableMultiline(SuperGridControlBibliothek)

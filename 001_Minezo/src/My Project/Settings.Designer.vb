@@ -546,7 +546,9 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute()>
+        <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>
+<ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")>
         Public Property KalenderShowUsers() As Global.System.Collections.Specialized.StringCollection
             Get
                 Return CType(Me("KalenderShowUsers"), Global.System.Collections.Specialized.StringCollection)

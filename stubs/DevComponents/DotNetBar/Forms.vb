@@ -156,7 +156,7 @@ End Namespace
 
 Namespace DevComponents.DotNetBar.Metro.ColorTables
     ''' <summary>The two colours the Metro colour table is built from.</summary>
-    Public Class MetroColorGeneratorParameters
+    Public Structure MetroColorGeneratorParameters
         Public Shared ReadOnly Property DarkBlue As New MetroColorGeneratorParameters(Color.White, Color.DarkBlue)
         Public Property CanvasColor As Color
         Public Property BaseColor As Color
@@ -164,5 +164,5 @@ Namespace DevComponents.DotNetBar.Metro.ColorTables
             Me.CanvasColor = canvasColor
             Me.BaseColor = baseColor
         End Sub
-    End Class
+    End Structure
 End Namespace

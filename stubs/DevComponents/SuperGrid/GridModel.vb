@@ -218,6 +218,13 @@ Namespace DevComponents.DotNetBar.SuperGrid
             sg.SetActive(Me, Nothing)
             Return True
         End Function
+
+        ''' <summary>Makes this row the grid's active row, selected or not.</summary>
+        Public Function SetActive(selected As Boolean) As Boolean
+            If Not SetActive() Then Return False
+            IsSelected = selected
+            Return True
+        End Function
     End Class
 
     Public Class GridCaption
