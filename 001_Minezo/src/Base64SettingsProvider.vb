@@ -30,9 +30,13 @@ Public Class Base64SettingsProvider
     Public Overrides Function GetPropertyValues(context As SettingsContext, properties As SettingsPropertyCollection) As SettingsPropertyValueCollection
         Dim values As SettingsPropertyValueCollection = New LocalFileSettingsProvider().GetPropertyValues(context, properties)
         ' Only the settings that name this provider: under Mono it is also handed settings of the default provider, and
-        ' LocalFileSettingsProvider returns the other settings it finds in the config files, with no value.
+        ' LocalFileSettingsProvider returns the other settings it finds in the config files, with no value: those are left
+        ' to the default provider.
         For Each prop As SettingsProperty In properties
-            If Not TypeOf prop.Provider Is Base64SettingsProvider Then Continue For
+            If Not TypeOf prop.Provider Is Base64SettingsProvider Then
+                values.Remove(prop.Name)
+                Continue For
+            End If
             Dim value As SettingsPropertyValue = values(prop.Name)
             Try
                 ' Every stored value must be valid Base64, or the catch below runs.

@@ -1,4 +1,4 @@
-Module HMVStatus
+Public Module HMVStatus
 
     ''' <summary>
     ''' Each flag is one character of the four-character Status column. The enum value counts from
@@ -9,6 +9,8 @@ Module HMVStatus
         Fehlerstatus = 1
         Genehmigungspflicht = 2
         Genehmigungsstatus = 3
+        ' Archived is the Rezeptstatus flag, as FormRezeptListe's "archivieren" column sets it.
+        status_archiviert = Rezeptstatus
     End Enum
 
 
