@@ -540,6 +540,15 @@ Partial Module _Kalender
             End If
         End If
 
+        ' The appointment searches work on the calendar's selected owner.
+        If Not FormKalender.InContentContextMenu.SubItems.Contains("terminSucheButton") Then
+            Dim bi_terminSuche As New ButtonItem("terminSucheButton", "Freie Termine suchen...") With {.BeginGroup = True}
+            AddHandler bi_terminSuche.Click, Sub() FormTerminSuche.ShowDialog()
+            Dim bi_volltextSuche As New ButtonItem("volltextSucheButton", "Terminsuche")
+            AddHandler bi_volltextSuche.Click, Sub() FormVolltextSuche.Show()
+            FormKalender.InContentContextMenu.SubItems.AddRange({bi_terminSuche, bi_volltextSuche})
+        End If
+
         ShowContextMenu(FormKalender.InContentContextMenu)
     End Sub
 

@@ -650,6 +650,10 @@ Partial Public Class mainForm
         ' The splash screen is closed before preInit shows the login dialog. The hook is installed
         ' only afterwards, so keys typed during login are not intercepted.
         SplashScreen.Close()
+        ' Checks the private invoices not yet generated, beside the private billing button.
+        Dim biDatenpruefung As New DevComponents.DotNetBar.ButtonItem("ButtonItemRechngDatenpruefung", "Datenprüfung")
+        AddHandler biDatenpruefung.Click, Sub() openMdiChildForm(FormRechngDatenpruefung)
+        RibbonBar7.Items.Add(biDatenpruefung)
         preInit()
         KeyHookEnable = True
     End Sub
