@@ -43,7 +43,7 @@ Module Jalnevan
     Public S2 As Integer = 13
 #End Region
 
-#If False Then ' AlgeMain: never called, the start routine of another product (Visstat/Pitservice); its helpers (sqlReadConfig,
+#If False Then ' AlgeMain: never called, the start routine of another program; its helpers (sqlReadConfig,
     ' sqlCreateTablePitList, writeAllIpsToFile, ...) exist nowhere. Out of the build until they are decided on.
      ''' <summary>
      ''' FormMain load
