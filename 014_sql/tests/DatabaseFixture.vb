@@ -2,12 +2,12 @@ Imports System.IO
 Imports Xunit
 
 ''' <summary>
-''' The main database, made once for the tests of 003, 005 and 009 (linked there), as 014_sql's tests make it:
+''' The main database, made once for the tests of the "database" collection (linked into the other parts' tests):
 ''' the dbCreate template with its marker lines filled, run through the sqlcmd stand-in into a temporary MINEZO_DB_DIR.
 ''' </summary>
 Public Class DatabaseFixture
     Public Sub New()
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "minezo_billing_" & Guid.NewGuid().ToString("N"))
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "minezo_db_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
         Environment.SetEnvironmentVariable("MINEZO_DB_DIR", dir)
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
