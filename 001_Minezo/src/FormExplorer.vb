@@ -112,6 +112,18 @@ Public Class FormExplorer
         Call InitExplorerContent()
         Call InitKalenderUebersicht()
         initPlugins()
+        initModules()
+    End Sub
+
+    ''' <summary>
+    ''' Button für das Modul Schlüsselverwaltung (RSAEncryption.MenuEntry), ruft ModuleButtonHandler auf
+    ''' </summary>
+    Private Sub initModules()
+        rsaMenuEntry = New RSAEncryption.MenuEntry
+        Dim moduleBox As New PictureBox With {.Name = "PictureBox7", .Image = rsaMenuEntry.MenuImage, .SizeMode = PictureBoxSizeMode.AutoSize, .Cursor = Cursors.Hand}
+        Call New ToolTip().SetToolTip(moduleBox, rsaMenuEntry.Header & ": " & rsaMenuEntry.Text)
+        AddHandler moduleBox.Click, AddressOf Me.ModuleButtonHandler
+        Me.TableLayoutPanelPlugIns.Controls.Add(moduleBox)
     End Sub
 
 

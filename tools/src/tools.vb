@@ -8,6 +8,15 @@ Imports System.Globalization
 Public Module tools
     Private ReadOnly de As CultureInfo = CultureInfo.GetCultureInfo("de-DE")
 
+    ''' <summary>Mono writes a setting that was not read, or still holds its default, as an empty value, which the
+    ''' next start reads back: each value is read first, and a default is written as the default itself. Called
+    ''' from the parts' SettingsSaving.</summary>
+    Public Sub keepDefaultSettings(ByVal settings As System.Configuration.ApplicationSettingsBase)
+        For Each value As System.Configuration.SettingsPropertyValue In settings.PropertyValues
+            If value.PropertyValue Is Nothing OrElse value.UsingDefaultValue Then value.SerializedValue = value.Property.DefaultValue
+        Next
+    End Sub
+
     ''' <summary>Reads numbers and number texts with a comma or a point as decimal sign.</summary>
     Public Function saveCastToDouble(ByVal value As Object) As Double
         If value Is Nothing OrElse TypeOf value Is DBNull Then Return 0

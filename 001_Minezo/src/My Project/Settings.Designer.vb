@@ -20,6 +20,10 @@ Namespace My
             End Get
         End Property
 
+        Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            Global.tools.tools.keepDefaultSettings(Me)
+        End Sub
+
         ''' <summary>Stored Base64 (dbCreate's "Verschlüsselt speichern"); Base64SettingsProvider decodes it.</summary>
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
          Global.System.Configuration.SettingsProviderAttribute(GetType(Global.Minezo.Base64SettingsProvider)),
@@ -547,7 +551,8 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>
+         Global.System.Configuration.DefaultSettingValueAttribute("<?xml version=""1.0"" encoding=""utf-16""?>
+
 <ArrayOfString xmlns:xsi=""http://www.w3.org/2001/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/2001/XMLSchema"" />")>
         Public Property KalenderShowUsers() As Global.System.Collections.Specialized.StringCollection
             Get

@@ -10,5 +10,9 @@ Namespace My
             Next
         End Sub
 
+        Private Sub MySettings_SettingsSaving(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            Global.tools.tools.keepDefaultSettings(Me)
+        End Sub
+
     End Class
 End Namespace

@@ -586,7 +586,7 @@ Namespace DevComponents.DotNetBar
                 AddHandler child.TextChanged, Sub(s, a) tab.Text = child.Text
                 AddHandler child.FormClosed, Sub(s, a)
                                                  Tabs.Remove(tab)
-                                                 RaiseEvent TabRemoved(Me, EventArgs.Empty)
+                                                 RaiseEvent TabRemoved(tab, EventArgs.Empty)
                                              End Sub
                 RaiseEvent TabItemOpen(tab, EventArgs.Empty)
             End If
