@@ -121,10 +121,27 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Application menu button of the ribbon.</summary>
+    ''' <summary>Application menu button of the ribbon: its backstage view (BackstageTab) stays hidden until the button
+    ''' is clicked, and then fills the form until it is clicked again.</summary>
     Public Class ApplicationButton
         Inherits ButtonItem
+        Private _backstage As Control
+
         Public Property BackstageTab As Object
+            Get
+                Return _backstage
+            End Get
+            Set(value As Object)
+                _backstage = TryCast(value, Control)
+                If _backstage Is Nothing Then Return
+                _backstage.Visible = False
+                _backstage.Dock = DockStyle.Fill
+                AddHandler Click, Sub(s, e)
+                                      _backstage.Visible = Not _backstage.Visible
+                                      If _backstage.Visible Then _backstage.BringToFront()
+                                  End Sub
+            End Set
+        End Property
     End Class
 
     ''' <summary>A text label.</summary>

@@ -362,9 +362,15 @@ Namespace DevComponents.DotNetBar
             End If
         End Sub
 
+        ''' <summary>A site without bars takes no room; the first bar gives it room.</summary>
+        Public Sub New()
+            Size = Size.Empty
+        End Sub
+
         Protected Overrides Sub OnControlAdded(e As ControlEventArgs)
             MyBase.OnControlAdded(e)
             If Not TypeOf e.Control Is Bar Then Return
+            If Width = 0 OrElse Height = 0 Then Size = New Size(200, 150)
             If Controls.OfType(Of Bar)().Count() = 1 Then
                 e.Control.Dock = DockStyle.Fill
             Else
