@@ -27,7 +27,7 @@ Partial Public Class FormHMV18
     ''' <summary>
     ''' Initialisierr die Form und läd den GridControll
     ''' </summary>
-    Private Sub FormHMV13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormHMV13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A load error is reported and the form still opens, with editing disabled.
         Try
@@ -56,7 +56,12 @@ Partial Public Class FormHMV18
         _GridInitialised = True
     End Sub
 
-    Private Sub FormHMV13_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    ' Mono stacks the selectors under GroupBoxPatientArzt, which hides them
+    Private Sub FormHMV18_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        UcArztSelector1.BringToFront() : UcPatientSelector1.BringToFront()
+    End Sub
+
+    Private Sub FormHMV13_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
 

@@ -77,6 +77,7 @@ Partial Class UCArztSelector
         'AerzteverzeichnisDataGridView
         '
         Me.AerzteverzeichnisDataGridView.AutoGenerateColumns = False
+        Me.AerzteverzeichnisDataGridView.AllowUserToAddRows = False
         Me.AerzteverzeichnisDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.AerzteverzeichnisDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
         Me.AerzteverzeichnisDataGridView.DataSource = Me.AerzteverzeichnisBindingSource

@@ -59,6 +59,7 @@ Partial Class UCPatientSelector
         'PatientenDataGridView
         '
         Me.PatientenDataGridView.AutoGenerateColumns = False
+        Me.PatientenDataGridView.AllowUserToAddRows = False
         Me.PatientenDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.[AutoSize]
         Me.PatientenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
         Me.PatientenDataGridView.DataSource = Me.PatientenBindingSource
