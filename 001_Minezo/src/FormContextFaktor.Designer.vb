@@ -73,8 +73,8 @@ Partial Class FormContextFaktor
         '
         'VFaktorBindingSource
         '
-        Me.VFaktorBindingSource.DataMember = "VFaktor"
         Me.VFaktorBindingSource.DataSource = Me.DataSetVFaktorBindingSource
+        Me.VFaktorBindingSource.DataMember = "VFaktor"
         '
         'DataSetVFaktorBindingSource
         '

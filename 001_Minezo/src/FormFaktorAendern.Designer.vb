@@ -52,8 +52,8 @@ Partial Class FormFaktorAendern
         '
         'VFaktorBindingSource
         '
-        Me.VFaktorBindingSource.DataMember = "VFaktor"
         Me.VFaktorBindingSource.DataSource = Me.DataSetVFaktorBindingSource
+        Me.VFaktorBindingSource.DataMember = "VFaktor"
         '
         'DataSetVFaktorBindingSource
         '

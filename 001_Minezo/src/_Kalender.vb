@@ -1635,9 +1635,9 @@ Partial Module _Kalender
         ' subject test and the id.
         FormKalender.CalendarView1.CalendarModel.Appointments.Remove(view.Appointment)
 
-        ' Compares the whole subject text. A treatment row is kept, cleared and set back to
+        ' A treatment (subject "Behandlung" with its faktor) is kept, cleared and set back to
         ' category 6, so its prescription slot stays. Any other row is deleted.
-        If (view.Appointment.Subject = "Behandlung") Then
+        If view.Appointment.Subject.StartsWith("Behandlung (Faktor:") Then
             sql.SQL.ClearTermin(termin_id)
             sql.SQL.UpdateTerminKategorie(termin_id, TypeNothing + 6)
         Else

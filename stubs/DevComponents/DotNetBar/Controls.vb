@@ -338,6 +338,15 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property TextVisible As Boolean
         Public Property ColorTable As eProgressBarItemColor
+        ''' <summary>A negative maximum (an empty list's count - 1) is taken as 0, as DotNetBar's bar does not refuse it.</summary>
+        Public Shadows Property Maximum As Integer
+            Get
+                Return MyBase.Maximum
+            End Get
+            Set(value As Integer)
+                MyBase.Maximum = Math.Max(value, 0)
+            End Set
+        End Property
     End Class
 
     ''' <summary>A picture box (reflection effect not drawn).</summary>

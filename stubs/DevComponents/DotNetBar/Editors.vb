@@ -302,6 +302,17 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Set
         End Property
 
+        ''' <summary>A date's text in any form the culture reads (callers assign a Date) sets the value.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(v As String)
+                Dim d As Date
+                If Date.TryParse(v, d) Then Value = d Else MyBase.Text = v
+            End Set
+        End Property
+
         Public ReadOnly Property IsEmpty As Boolean
             Get
                 Return _empty
