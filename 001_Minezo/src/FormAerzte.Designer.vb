@@ -1138,7 +1138,7 @@ Partial Class FormAerzte
         Me.AerzteverzeichnisBindingNavigator.BackColor = System.Drawing.SystemColors.Window
         Me.AerzteverzeichnisBindingNavigator.BindingSource = Me.AerzteverzeichnisBindingSource
         Me.AerzteverzeichnisBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.AerzteverzeichnisBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.AerzteverzeichnisBindingNavigator.DeleteItem = Nothing
         Me.AerzteverzeichnisBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorAddNewItem, Me.AerzteverzeichnisBindingNavigatorSaveItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorDeleteItem, Me.ToolStripLabel1, Me.ToolStripTextBox1, Me.ToolStripLabel2, Me.ToolStripComboBox1, Me.ToolStripButtonReload})
         Me.AerzteverzeichnisBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.AerzteverzeichnisBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

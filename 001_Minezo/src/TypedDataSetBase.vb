@@ -137,6 +137,11 @@ Public MustInherit Class TableAdapterBase
         _adapter.InsertCommand = NewCommand("INSERT INTO [" & table & "] (" & String.Join(", ", insCols.Select(Function(c) "[" & c & "]")) &
                                             ") VALUES (" & String.Join(", ", insCols.Select(Function(c) "?")) & ")")
         AddParameters(_adapter.InsertCommand, insCols, DataRowVersion.Current)
+        If auto Then
+            ' As the designer's "refresh the data table": the inserted row takes the identity the database gave it.
+            _adapter.InsertCommand.CommandText &= "; SELECT SCOPE_IDENTITY() AS [" & keyCols(0) & "]"
+            _adapter.InsertCommand.UpdatedRowSource = UpdateRowSource.FirstReturnedRecord
+        End If
         If keyCols.Length = 0 Then Return
         ' WHERE: the keys, then every other column as loaded (Double and Decimal columns are left out: their stored and
         ' loaded values need not compare equal).
@@ -346,7 +351,7 @@ Public MustInherit Class TableAdapterManagerBase
                 {DataViewRowState.Added, DataViewRowState.ModifiedCurrent, DataViewRowState.Deleted})
             For Each state As DataViewRowState In states
                 For Each a As TableAdapterBase In used
-                    Dim rows As DataRow() = dataSet.Tables(a.TableName).Select(Nothing, Nothing, state)
+                    Dim rows As DataRow() = dataSet.Tables(a.TableName).Select(Nothing, Nothing, state).Except(added).ToArray()
                     If rows.Length = 0 Then Continue For
                     result += a.Update(rows)
                     If state = DataViewRowState.Added Then added.AddRange(rows) Else changed.AddRange(rows)

@@ -32,7 +32,7 @@ Public Module SQL
         args.ErrCode = SQLErrors.UnknownErr
         args.exceptionText = ex.ToString
         If oleDbEx IsNot Nothing Then
-            If oleDbEx.ErrorCode = &H80040E14 Then
+            If oleDbEx.ErrorCode = &H80040E2F Then
                 args.ErrCode = SQLErrors.KeyDuplicate
             End If
             If oleDbEx.ErrorCode = &H80004005 Then

@@ -108,8 +108,8 @@ Namespace Global.System.Data.OleDb
             Me.Number = number
         End Sub
 
-        ''' <summary>SQLite's error told as SQL Server tells it. A duplicate key carries the code that sql.SQL reads as KeyDuplicate
-        ''' (0x80040E14); NOT NULL and CHECK violations carry DB_E_INTEGRITYVIOLATION.</summary>
+        ''' <summary>SQLite's error told as SQL Server tells it. Through SQLNCLI a duplicate key, NOT NULL and CHECK violations
+        ''' carry DB_E_INTEGRITYVIOLATION (0x80040E2F).</summary>
         Friend Shared Function FromSqlite(ex As SqliteException, cmd As OleDbCommand, toks As List(Of Tok), firstParam As Integer) As OleDbException
             Dim detail = ex.Message.Split(ChrW(10)).Last().Trim()
             Dim after = Function(prefix As String) detail.Substring(prefix.Length).Trim()
@@ -118,7 +118,7 @@ Namespace Global.System.Data.OleDb
                 Dim table = cols(0).Split("."c)(0)
                 Dim vals = cols.Select(Function(c) ValueOf(c.Split("."c).Last(), cmd, toks, firstParam))
                 Return New OleDbException("Violation of PRIMARY KEY constraint 'PK_" & table & "'. Cannot insert duplicate key in object 'dbo." & table &
-                                          "'. The duplicate key value is (" & String.Join(", ", vals) & ").", DB_E_ERRORSINCOMMAND, 2627)
+                                          "'. The duplicate key value is (" & String.Join(", ", vals) & ").", DB_E_INTEGRITYVIOLATION, 2627)
             End If
             If detail.StartsWith("NOT NULL constraint failed:") Then
                 Dim c = after("NOT NULL constraint failed:").Split("."c)

@@ -330,6 +330,21 @@ Namespace DevComponents.DotNetBar.Controls
     Public Class CollapsibleSplitContainer
         Inherits SplitContainer
         Public Property ButtonStyle As eButtonColor
+
+        ' Bound to a setting in the designer, the container takes its binding context before its panels hold their
+        ' controls; Mono hands that context only to controls parented after creation, so it is handed on again here.
+        Protected Overrides Sub OnCreateControl()
+            MyBase.OnCreateControl()
+            HandOn(Me)
+        End Sub
+
+        Private Shared Sub HandOn(c As Control)
+            For Each k As Control In c.Controls
+                If TypeOf k Is ContainerControl Then Continue For
+                k.BindingContext = c.BindingContext
+                HandOn(k)
+            Next
+        End Sub
     End Class
 
     ''' <summary>A progress bar.</summary>

@@ -9,6 +9,32 @@ Namespace DevComponents.DotNetBar
         Public Property EnableGlass As Boolean = True
         Public Property CaptionFont As Font
         Public Property TitleText As String = ""
+
+        ' Mono's BindingSource.AddNew leaves the position on the old item and its ContainerControl.Validate does not
+        ' validate: as on .NET, a navigator's new item becomes current and Validate writes the focused field's value.
+        Protected Overrides Sub OnLoad(e As EventArgs)
+            For Each nav In Descendants(Me).OfType(Of BindingNavigator)().Where(Function(n) n.AddNewItem IsNot Nothing)
+                AddHandler nav.AddNewItem.Click, Sub() nav.BindingSource?.MoveLast()
+            Next
+            MyBase.OnLoad(e)
+        End Sub
+
+        Public Shadows Function Validate() As Boolean
+            Dim c As Control = ActiveControl
+            While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+                c = DirectCast(c, ContainerControl).ActiveControl
+            End While
+            If c IsNot Nothing Then
+                For Each b As Binding In c.DataBindings
+                    b.WriteValue()
+                Next
+            End If
+            Return MyBase.Validate()
+        End Function
+
+        Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Descendants(k)))
+        End Function
     End Class
 
     ''' <summary>The form that hosts a RibbonControl.</summary>

@@ -585,6 +585,10 @@ Namespace DevComponents.DotNetBar
         Private Sub ChildActivated(sender As Object, e As EventArgs)
             Dim child = _mdi.ActiveMdiChild
             If child Is Nothing Then Return
+            ' In MDI mode the strip holds the children's tabs only (a tab of the designer goes).
+            For Each t In Tabs.OfType(Of TabItem)().Where(Function(x) x.AttachedControl Is Nothing).ToList()
+                Tabs.Remove(t)
+            Next
             Dim tab = Tabs.OfType(Of TabItem)().FirstOrDefault(Function(t) t.AttachedControl Is child)
             If tab Is Nothing Then
                 tab = New TabItem With {.Text = child.Text, .AttachedControl = child}
