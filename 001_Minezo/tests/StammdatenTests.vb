@@ -4,15 +4,13 @@ Imports Xunit
 Public Class StammdatenTests
     <Fact>
     Public Sub Probe()
-        Dim ds As New ERGO32_2014DataSet()
-        Dim ta As New ERGO32_2014DataSetTableAdapters.AerzteverzeichnisTableAdapter()
-        Dim row = ds.Aerzteverzeichnis.NewAerzteverzeichnisRow()
-        row.Nachname = "X" : row.Zahnartzt = False
-        ds.Aerzteverzeichnis.AddAerzteverzeichnisRow(row)
-        ta.Update(ds.Aerzteverzeichnis)
-        Console.WriteLine("key " & row.satzzaehler & " state " & row.RowState.ToString)
-        row.Vorname = "Y"
-        ta.Update(ds.Aerzteverzeichnis)
-        Console.WriteLine("ok")
+        sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Aerzteverzeichnis]", {"Nachname", "Vorname", "Zahnartzt"}, {"'Alt'", "'Eva'", "0"})
+        Dim f As FormAerzte = Global.Minezo.My.MyProject.Forms.FormAerzte
+        f.Show()
+        Application.DoEvents()
+        Console.WriteLine("rows " & f.SuperGridControl1.PrimaryGrid.Rows.Count & " vorname " & f.VornameTextBoxX.Text)
+        f.loadData()
+        Console.WriteLine("rows " & f.SuperGridControl1.PrimaryGrid.Rows.Count & " vorname " & f.VornameTextBoxX.Text)
+        f.Close()
     End Sub
 End Class
