@@ -119,7 +119,7 @@ Public Module tools
     ''' <summary>Runs a program and returns what it wrote to standard output; an empty text where it cannot be started.</summary>
     Public Function ShellExec(ByVal file As String, ByVal arguments As String) As String
         Try
-            Dim psi As New ProcessStartInfo(file, arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .CreateNoWindow = True}
+            Dim psi As New ProcessStartInfo(IO.Path.GetFullPath(file), arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True, .CreateNoWindow = True}
             Using p As Process = Process.Start(psi)
                 Dim output As String = p.StandardOutput.ReadToEnd()
                 p.WaitForExit()

@@ -180,6 +180,7 @@ Namespace DevComponents.DotNetBar
         Inherits Panel
         Public Sub New()
             Dock = DockStyle.Fill
+            AutoScroll = True ' bars wider than the window stay reachable
         End Sub
         Public ReadOnly Property Style As New ElementStyle
         Public ReadOnly Property StyleMouseDown As New ElementStyle
