@@ -3469,8 +3469,10 @@ Namespace hmkDataSetTableAdapters
             MyBase.New(My.Settings.hmkConnectionString, "hmk", "IDX:I,kategorie:I,kapitel:B,kapiteltext,gruppe,gruppe_text,gruppe_erlauterung,leitsymptomatik:I,leitsymptomatik_text,h_vorrangig_1,h_vorrangig_2,h_vorrangig_3,h_optional,h_ergaenzend,E_max:I,F_max:I,G_max:I,freq_min:I,freq_max:I", "IDX", True)
         End Sub
 
-        Public Function Insert(kategorie As Nullable(Of Integer), kapitel As Nullable(Of Byte), kapiteltext As String, gruppe As String, gruppe_text As String, gruppe_erlauterung As String, leitsymptomatik As Nullable(Of Integer), leitsymptomatik_text As String, h_vorrangig_1 As String, h_vorrangig_2 As String, h_vorrangig_3 As String, h_optional As String, h_ergaenzend As String, E_max As Nullable(Of Integer), F_max As Nullable(Of Integer), G_max As Nullable(Of Integer), freq_min As Nullable(Of Integer), freq_max As Nullable(Of Integer)) As Integer
-            Return InsertValues(kategorie, kapitel, kapiteltext, gruppe, gruppe_text, gruppe_erlauterung, leitsymptomatik, leitsymptomatik_text, h_vorrangig_1, h_vorrangig_2, h_vorrangig_3, h_optional, h_ergaenzend, E_max, F_max, G_max, freq_min, freq_max)
+        ''' <summary>A row of the catalogue import (HMKTabelle): the 18 columns of the file, IDX first.</summary>
+        Public Function Insert(IDX As Integer, kategorie As Nullable(Of Integer), kapitel As Nullable(Of Byte), kapiteltext As String, gruppe As String, gruppe_text As String, leitsymptomatik As Nullable(Of Integer), leitsymptomatik_text As String, h_vorrangig_1 As String, h_vorrangig_2 As String, h_vorrangig_3 As String, h_optional As String, h_ergaenzend As String, E_max As Nullable(Of Integer), F_max As Nullable(Of Integer), G_max As Nullable(Of Integer), freq_min As Nullable(Of Integer), freq_max As Nullable(Of Integer)) As Integer
+            Return Execute("INSERT INTO [hmk] ([IDX], [kategorie], [kapitel], [kapiteltext], [gruppe], [gruppe_text], [leitsymptomatik], [leitsymptomatik_text], [h_vorrangig_1], [h_vorrangig_2], [h_vorrangig_3], [h_optional], [h_ergaenzend], [E_max], [F_max], [G_max], [freq_min], [freq_max]) VALUES (" & String.Join(", ", Enumerable.Repeat("?", 18)) & ")",
+                           IDX, kategorie, kapitel, kapiteltext, gruppe, gruppe_text, leitsymptomatik, leitsymptomatik_text, h_vorrangig_1, h_vorrangig_2, h_vorrangig_3, h_optional, h_ergaenzend, E_max, F_max, G_max, freq_min, freq_max)
         End Function
     End Class
 
