@@ -188,6 +188,8 @@ INSERT INTO [dbo].[Verguetungssaetze_Fuer] ([Idx], [Txt], [Eig_Anteil]) VALUES (
 INSERT INTO [dbo].[Verguetungssaetze_Fuer] ([Idx], [Txt], [Eig_Anteil]) VALUES (6, 'Sonstige 3', 1)
 INSERT INTO [dbo].[Verguetungssaetze_Fuer] ([Idx], [Txt], [Eig_Anteil]) VALUES (7, 'Privat 1', 0)
 INSERT INTO [dbo].[Verguetungssaetze_Fuer] ([Idx], [Txt], [Eig_Anteil]) VALUES (8, 'Privat 2', 0)
+INSERT INTO [dbo].[Textbausteine_Kategorie] ([Kategorie]) VALUES ('Diagnose')
+INSERT INTO [dbo].[Textbausteine_Kategorie] ([Kategorie]) VALUES ('Befund')
 INSERT INTO [dbo].[Verguetungssaetze_berechnungsoption] ([ID], [berechnung]) VALUES (0, 'Behandlungstage')
 INSERT INTO [dbo].[Verguetungssaetze_berechnungsoption] ([ID], [berechnung]) VALUES (1, 'erster Behandlungstag')
 INSERT INTO [dbo].[Verguetungssaetze_berechnungsoption] ([ID], [berechnung]) VALUES (2, 'Rezeptdatum')
