@@ -1160,16 +1160,16 @@ Public Module EDI
         ByVal email As String, ByRef pathAbrechnung As String, ByRef sd As String) As String
         Dim jetzt As Date
         If Not IO.Directory.Exists(path & IK) Then
-            IO.Directory.CreateDirectory(path & IK)
+            IO.Directory.CreateDirectory((path & IK).Replace("\", IO.Path.DirectorySeparatorChar))
         End If
 
         jetzt = Now
         If sd = "" Then sd = tools.tools.toDateString(jetzt)
         If Not IO.Directory.Exists(path & IK & "\" & sd) Then
-            IO.Directory.CreateDirectory(path & IK & "\" & sd)
+            IO.Directory.CreateDirectory((path & IK & "\" & sd).Replace("\", IO.Path.DirectorySeparatorChar))
         End If
 
-        IO.Directory.CreateDirectory(path & IK & "\" & sd & "\" & IK_DS_Kasse_Kostelle & "\" & email)
+        IO.Directory.CreateDirectory((path & IK & "\" & sd & "\" & IK_DS_Kasse_Kostelle & "\" & email).Replace("\", IO.Path.DirectorySeparatorChar))
 
         ' Returned separately: the folder of the billing run, without the recipient and address
         ' levels.
