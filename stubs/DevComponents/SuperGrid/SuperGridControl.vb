@@ -420,6 +420,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
             e.Cancel = True
         End Sub
 
+        Private Sub View_MouseClick(sender As Object, e As MouseEventArgs) Handles _view.MouseClick
+            Dim hit = _view.HitTest(e.X, e.Y)
+            Dim r = If(hit.Type = DataGridViewHitTestType.RowHeader AndAlso hit.RowIndex >= 0, TryCast(_view.Rows(hit.RowIndex).Tag, GridRow), Nothing)
+            If r IsNot Nothing Then RaiseEvent RowClick(Me, New GridRowClickEventArgs(_panel, r, e))
+        End Sub
+
         Private Sub View_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles _view.CellMouseClick
             Dim me2 As New MouseEventArgs(e.Button, e.Clicks, e.X, e.Y, 0)
             If e.RowIndex < 0 Then
@@ -431,11 +437,8 @@ Namespace DevComponents.DotNetBar.SuperGrid
             End If
             Dim r = TryCast(_view.Rows(e.RowIndex).Tag, GridRow)
             If r Is Nothing Then Return
-            ' A click on the row header is a row click, a click on a cell a cell click.
-            If e.ColumnIndex < 0 Then
-                RaiseEvent RowClick(Me, New GridRowClickEventArgs(_panel, r, me2))
-                Return
-            End If
+            ' A click on the row header is a row click (View_MouseClick; Mono raises no cell click there).
+            If e.ColumnIndex < 0 Then Return
             Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
             If cell Is Nothing Then Return
             RaiseEvent CellClick(Me, New GridCellClickEventArgs(_panel, cell, me2))
