@@ -248,7 +248,7 @@ Public Class FormTerminSuche
             Dim pat As String = "Patient: " & TerData(6)
             ' Created only after the database update, so a failed update leaves the calendar
             ' unchanged.
-            Dim app As Appointment = _Kalender.AddNewAppointment(FormKalender.CalendarView1.SelectedOwner, 2, TerminIDX, StartDate, EndDate, "Behandlung", 1, pat, "0")
+            Dim app As Appointment = _Kalender.AddNewAppointment(FormKalender.CalendarView1.SelectedOwner, 2, TerminIDX, StartDate, EndDate, "Behandlung", pat, 1, "0")
             FormKalender.CalendarView1.EnsureVisible(app)
         Catch ex As Exception
         End Try

@@ -136,7 +136,7 @@ GO
 CREATE TABLE [dbo].[Termin] (
  [IDX] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Therapeut] int, [Datum] datetime, [Uhrzeit] datetime, [Behandlung_IDX] int, [Behandlung_2] bit,
  [Bemerkung] nvarchar(255), [Zugeordnet] bit, [Patient] int, [Subject] nvarchar(255), [Text] nvarchar(max), [Kategorie] int, [Standort] int,
- [Resource] int, [HMVTyp] int, [reminder] datetime, [alarm] datetime, [faktor] float)
+ [Resource] int, [HMVTyp] int, [reminder] datetime, [alarm] datetime, [faktor] float DEFAULT 1)
 GO
 CREATE TABLE [dbo].[Textbausteine] ([IDX] int IDENTITY(1,1) NOT NULL PRIMARY KEY, [Kategorie] int, [Text] nvarchar(max))
 GO

@@ -58,6 +58,11 @@ Namespace DevComponents.DotNetBar
         Public Property PaddingRight As Integer
         Public Property Symbol As String = ""
         Public Property SymbolColor As Color
+
+        ''' <summary>Text taller than the label is drawn clipped, as DotNetBar does (Mono's Label leaves such a line out).</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Font.Height <= ClientSize.Height Then MyBase.OnPaint(e) Else TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
     ''' <summary>A panel with Office colouring.</summary>
