@@ -1041,7 +1041,7 @@ Partial Module _Kalender
 
 
             Dim bschreibung As String = createDecription("Patient: " & termin(6), _standort, _resource)
-            Dim a As Appointment = AddNewAppointment(_owner, CategoryBlue, free_idx, _datum, _enddate, "Behandlung", bschreibung, faktor)
+            Dim a As Appointment = AddNewAppointment(_owner, CategoryBlue, free_idx, _datum, _enddate, "Behandlung", bschreibung, 1.0, faktor)
             ' The appointment is added blue first and then stored as ClassZugeordnet, so the
             ' database row and the view match.
             sql.SQL.UpdateTerminKategorie(a.Id, ClassZugeordnet)

@@ -1,0 +1,167 @@
+Imports System.Globalization
+Imports DevComponents.DotNetBar.Schedule
+Imports DevComponents.Schedule.Model
+Imports Xunit
+
+<Collection("database")>
+Public Class KalenderJobsTests
+
+    Private Shared ReadOnly Property Kalender As FormKalender
+        Get
+            Jalnevan.currentUser.UserName = "Admin"
+            Dim f As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender
+            ' init wires the menu handlers; a second call would run every click twice
+            If f.kalenderProperties Is Nothing Then f.init()
+            If Not f.CalendarView1.DisplayedOwners.Contains("Admin") Then f.CalendarView1.DisplayedOwners.Add("Admin")
+            f.CalendarView1.SelectedOwner = "Admin"
+            Return f
+        End Get
+    End Property
+
+    ''' <summary>A prescription for patient 1 with undated treatments; returns its id and the remedy's.</summary>
+    Private Shared Function Verordnung(anzahl As Integer, ByRef hm As Integer) As Integer
+        Dim admin As Integer = CInt(sql.user.LoadIDForUser("Admin"))
+        Dim vIdx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = 1, .Rezept_Datum = #12/1/2026#, .Behandlungsbegin = #12/1/2026#, .HMVTyp = 13})
+        hm = HMVSql.InsertHeilmittel(New HMVSql.sHeilmittel With {.Behandlung_IDX = vIdx, .Anzahl = anzahl, .Leistung = "54102"})
+        For i As Integer = 1 To anzahl
+            HMVSql.InsertBehandlungstermin(New HMVSql.sTermin With {.Therapeut = admin, .Behandlung_IDX = hm, .Bemerkung = "Eva Berger", .Zugeordnet = True, .kategorie = sql.KategTermin.dummy_Termin, .HMVTyp = 13})
+        Next
+        Return vIdx
+    End Function
+
+    ''' <summary>
+    ''' A booked treatment gets factor 2 from the factor list; deleting it from the calendar clears its time but keeps
+    ''' the prescription's slot.
+    ''' </summary>
+    <Fact>
+    Public Sub ChangesATreatmentsFactorAndDeletesItKeepingItsSlot()
+        Dim f As FormKalender = Kalender
+        Dim hm As Integer
+        Dim vIdx As Integer = Verordnung(1, hm)
+        Dim start As Date = #12/9/2026 10:00:00 AM#
+        _Kalender.neuerZugeordneterTermin(vIdx, CInt(sql.user.LoadIDForUser("Admin")), "Admin", start, start.AddMinutes(45), 0, 0)
+        Dim id As Integer = CInt(sql.SQL.getDatensatz(sql.SQL.GetTermineFromHeilmittelIDX(hm), 0)(0))
+
+        Dim fa As New FormFaktorAendern With {.IDX = id, .appointmentItem = f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id)}
+        fa.Show()
+        Assert.Equal(3, fa.ComboBoxEx1.Items.Count)
+        fa.ComboBoxEx1.SelectedValue = 2.0
+        fa.ButtonXOK.PerformClick()
+        Assert.Equal(2.0, tools.tools.saveCastToDouble(sql.SQL.GetTerminFromIDX(id)(15)))
+        Dim app As Appointment = f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id)
+        Assert.StartsWith("Behandlung (Faktor:2", app.Subject)
+
+        f.AppointmentContextMenu.Tag = New AppointmentView(app)
+        f.ButtonItemTerminLoeschen.RaiseClick()
+        Assert.DoesNotContain(f.CalendarView1.CalendarModel.Appointments, Function(a) a.Id = id)
+        Dim termine(,) As String = sql.SQL.GetTermineFromHeilmittelIDX(hm)
+        Assert.Equal(1, sql.SQL.getAnzahlDatensaetze(termine))
+        Assert.Equal("", termine(2, 0))
+    End Sub
+
+    ''' <summary>
+    ''' The free-slot search lists the chosen weekday up to the search end and books a ticked slot as the prescription's
+    ''' next treatment, shown in the calendar; the appointment search finds appointments by their text from two letters on.
+    ''' </summary>
+    <Fact>
+    Public Sub SearchesFreeSlotsBooksOneAndFindsAppointmentsByText()
+        Dim f As FormKalender = Kalender
+        Dim hm As Integer
+        Dim vIdx As Integer = Verordnung(2, hm)
+        Dim s As FormTerminSuche = Global.Minezo.My.MyProject.Forms.FormTerminSuche
+        s.Show()
+        s.TextBoxXPatient.Text = "Eva Berger"
+        s.ComboBoxMittarbeiter.SelectedItem = "Admin"
+        Dim node As New DevComponents.AdvTree.Node("01.12.2026")
+        node.Cells.Add(New DevComponents.AdvTree.Cell("Arthrose"))
+        node.Cells.Add(New DevComponents.AdvTree.Cell(""))
+        node.Cells.Add(New DevComponents.AdvTree.Cell(vIdx.ToString))
+        s.ComboTreeRezepte.Nodes.Add(node)
+        s.ComboTreeRezepte.SelectedNode = node
+        Assert.Equal(2, s.AdvTreeTerminliste.Nodes.Count)
+        s.CheckBoxMo.Checked = True
+        s.IntegerInputDauer.Value = 45
+        s.TimeSelector1.SelectedTime = New TimeSpan(9, 0, 0)
+        s.ButtonSuchen.PerformClick()
+        Dim rows As Integer = s.SuperGridControl1.PrimaryGrid.Rows.Count
+        Assert.InRange(rows, 4, 5)
+        Dim slot As Date = CDate(tools.SuperGrid.getCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Datum))
+        Assert.Equal(DayOfWeek.Monday, slot.DayOfWeek)
+        Assert.Equal("Montag", tools.SuperGrid.getCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Wochentag))
+
+        tools.SuperGrid.setCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Uebernehmen, "True")
+        s.ButtonEintragen.PerformClick()
+        Dim termine(,) As String = sql.SQL.GetTermineFromHeilmittelIDX(hm)
+        Assert.Equal(slot, Date.Parse(termine(2, 0)))
+        Assert.Equal("", termine(2, 1))
+        Dim app As Appointment = f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = CInt(termine(0, 0)))
+        Assert.Equal(slot.AddMinutes(45), app.EndTime)
+        s.Close()
+
+        sql.SQL.InsertTermin(1, #12/10/2026 2:00:00 PM#, #12/10/2026 2:30:00 PM#, 0, "", "Kontrolltermin Weber", "", _Kalender.ClassFreierTermin, 0, 0)
+        Dim v As FormVolltextSuche = Global.Minezo.My.MyProject.Forms.FormVolltextSuche
+        v.Show()
+        v.DateTimeInput1.Value = #12/1/2026#
+        v.TextBox1.Text = "W"
+        Assert.Equal(0, v.SuperGridControl1.PrimaryGrid.Rows.Count)
+        v.TextBox1.Text = "Kontrolltermin W"
+        Assert.Equal(1, v.SuperGridControl1.PrimaryGrid.Rows.Count)
+        Assert.Equal("Admin", tools.SuperGrid.getCellContent(v.SuperGridControl1, 0, 3))
+        v.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The calendar's minute tick re-reads the range it shows: a row another workstation wrote appears, a row it
+    ''' deleted goes.
+    ''' </summary>
+    <Fact>
+    Public Sub BackgroundSyncPicksUpAppointmentsWrittenElsewhere()
+        Dim cv As CalendarView = Kalender.CalendarView1
+        cv.SelectedView = eCalendarView.Week
+        cv.EnsureVisible(Date.Today)
+        _kalenderUpdate.updateKalender(cv)
+        Dim id As Integer = sql.SQL.InsertTermin(1, Date.Today.AddHours(11), Date.Today.AddHours(12), 0, "", "Supervision", "", _Kalender.ClassFreierTermin, 0, 0)
+        _kalenderUpdate.refreshKalender(cv)
+        Assert.Equal("Supervision (Faktor:1)", cv.CalendarModel.Appointments.Single(Function(a) a.Id = id).Subject)
+        sql.SQL.RemoveTermin(id)
+        _kalenderUpdate.refreshKalender(cv)
+        Assert.DoesNotContain(cv.CalendarModel.Appointments, Function(a) a.Id = id)
+    End Sub
+
+    ''' <summary>
+    ''' The working-time report of a month: each appointment under its weekday with its hours, absences left out, the
+    ''' week and month totals. The program runs under German settings (month names, dates in its SQL).
+    ''' </summary>
+    <Fact>
+    Public Sub ReportsAMonthsWorkingHoursByWeekday()
+        Dim culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Try
+            Dim admin As Integer = CInt(sql.user.LoadIDForUser("Admin"))
+            sql.SQL.InsertTermin(admin, #2/2/2021 9:00:00 AM#, #2/2/2021 10:30:00 AM#, 0, "", "Fortbildung", "", _Kalender.ClassFreierTermin, 0, 0)
+            sql.SQL.InsertTermin(admin, #2/10/2021 2:00:00 PM#, #2/10/2021 2:45:00 PM#, 0, "", "Hausbesuch", "", _Kalender.ClassFreierTermin, 0, 0)
+            sql.SQL.InsertTermin(admin, #2/11/2021 8:00:00 AM#, #2/11/2021 4:00:00 PM#, 0, "", "Urlaub", "", _Kalender.ClassAbwesend, 0, 0)
+            Dim f As FormArbeitszeit = Global.Minezo.My.MyProject.Forms.FormArbeitszeit
+            f.Show()
+            f.ToolStripComboBoxMonat.SelectedItem = "Februar"
+            f.ToolStripComboBoxJahr.SelectedItem = "2021"
+            f.ComboBoxExTherapeut.SelectedValue = CShort(admin)
+            f.ToolStripButton1.PerformClick()
+
+            Dim g = CType(f.Controls.Find("SuperGridControl1", True)(0), DevComponents.DotNetBar.SuperGrid.SuperGridControl)
+            Dim zelle = Function(r As Integer, c As Integer) CStr(tools.SuperGrid.getCellContent(g, r, c))
+            Dim n As Integer = g.PrimaryGrid.Rows.Count
+            Dim fortbildung As Integer = Enumerable.Range(0, n).Single(Function(r) zelle(r, 2) = "Fortbildung")
+            Assert.Equal("1,5", zelle(fortbildung, 3))
+            Assert.Equal("01.02.2021", zelle(fortbildung - 1, 1))
+            Assert.Equal("0,75", zelle(Enumerable.Range(0, n).Single(Function(r) zelle(r, 4) = "Hausbesuch"), 5))
+            Assert.DoesNotContain(Enumerable.Range(0, n), Function(r) zelle(r, 6) = "Urlaub")
+            Assert.Equal("Monat gesamt:", zelle(n - 1, 12))
+            Assert.Equal("2,25", zelle(n - 1, 13))
+            f.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
+End Class
