@@ -164,4 +164,19 @@ Public Class KalenderJobsTests
         End Try
     End Sub
 
+    ''' <summary>The appointment list shows every appointment row in its grid; a changed text is saved back.</summary>
+    <Fact>
+    Public Sub ListsAllAppointmentsAndSavesAChangedText()
+        Dim id As Integer = sql.SQL.InsertTermin(1, #12/11/2026 9:00:00 AM#, #12/11/2026 9:30:00 AM#, 0, "", "Teambesprechung", "", _Kalender.ClassFreierTermin, 0, 0)
+        Dim f As FormTerminliste = Global.Minezo.My.MyProject.Forms.FormTerminliste
+        f.Show()
+        ' the rows and the line for a new record
+        Assert.Equal(f.DataSetTermineDebug.Termin.Rows.Count + 1, f.TerminDataGridViewX.Rows.Count)
+        Assert.Contains(f.TerminDataGridViewX.Rows.Cast(Of DataGridViewRow), Function(r) id.Equals(r.Cells(0).Value))
+        f.DataSetTermineDebug.Termin.Select("IDX = " & id)(0)("Subject") = "Teambesprechung Raum 3"
+        f.TerminBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal("Teambesprechung Raum 3", sql.SQL.GetTerminFromIDX(id)(9))
+        f.Close()
+    End Sub
+
 End Class

@@ -319,6 +319,15 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A DataGridView.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ''' <summary>
+        ''' Mono's grid moves onto its new-row line when a bound list is filled, before it has rows for the data, and
+        ''' would add an empty record there; a record is added only once the grid shows the list's rows.
+        ''' </summary>
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If DataSource IsNot Nothing AndAlso BindingContext(DataSource, DataMember).Count > Rows.Count - 1 Then Return
+            MyBase.OnUserAddedRow(e)
+        End Sub
     End Class
 
     ''' <summary>A check box column of a DataGridViewX.</summary>
