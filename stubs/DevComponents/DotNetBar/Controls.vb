@@ -58,6 +58,11 @@ Namespace DevComponents.DotNetBar
         Public Property PaddingRight As Integer
         Public Property Symbol As String = ""
         Public Property SymbolColor As Color
+
+        ''' <summary>Text taller than the label is drawn clipped, as DotNetBar does (Mono's Label leaves such a line out).</summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If Font.Height <= ClientSize.Height Then MyBase.OnPaint(e) Else TextRenderer.DrawText(e.Graphics, Text, Font, ClientRectangle, ForeColor, TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 
     ''' <summary>A panel with Office colouring.</summary>
@@ -314,6 +319,15 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A DataGridView.</summary>
     Public Class DataGridViewX
         Inherits DataGridView
+
+        ''' <summary>
+        ''' Mono's grid moves onto its new-row line when a bound list is filled, before it has rows for the data, and
+        ''' would add an empty record there; a record is added only once the grid shows the list's rows.
+        ''' </summary>
+        Protected Overrides Sub OnUserAddedRow(e As DataGridViewRowEventArgs)
+            If DataSource IsNot Nothing AndAlso BindingContext(DataSource, DataMember).Count > Rows.Count - 1 Then Return
+            MyBase.OnUserAddedRow(e)
+        End Sub
     End Class
 
     ''' <summary>A check box column of a DataGridViewX.</summary>
