@@ -27,7 +27,7 @@ Partial Public Class FormHMV18
     ''' <summary>
     ''' Initialisierr die Form und läd den GridControll
     ''' </summary>
-    Private Sub FormHMV13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormHMV13_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' A load error is reported and the form still opens, with editing disabled.
         Try
