@@ -55,11 +55,7 @@ Partial Public Class FormPKartei
     Friend WithEvents ToolStripStatusLabelEinfügefehler As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Label2 As System.Windows.Forms.Label
 
-    ''' <summary>
-    ''' This field stays Nothing until it is assigned, so any call through it before that throws a
-    ''' NullReferenceException.
-    ''' </summary>
-    Private updateManager As DBUpdateHandlerPKartei
+    Private updateManager As New DBUpdateHandlerPKartei
     ''' <summary>Der aktuell ausgewählte Patient</summary>
     Public Patient_IDX As Integer
     ''' <summary>

@@ -549,7 +549,8 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Friend Sub ReadItem(r As GridRow)
             For Each c As GridColumn In Columns
                 Dim pd = PropertyOf(r.DataItem, c)
-                If pd IsNot Nothing Then r.Cells(c.ColumnIndex).SetValueQuiet(pd.GetValue(r.DataItem))
+                ' A database NULL reads as Nothing, as the callers' String conversions expect.
+                If pd IsNot Nothing Then r.Cells(c.ColumnIndex).SetValueQuiet(If(TypeOf pd.GetValue(r.DataItem) Is DBNull, Nothing, pd.GetValue(r.DataItem)))
             Next
         End Sub
 
