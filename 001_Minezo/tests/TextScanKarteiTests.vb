@@ -1,0 +1,83 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>Text modules, scanned prescriptions and the patient card, through their forms' own buttons.</summary>
+<Collection("database")>
+Public Class TextScanKarteiTests
+
+    Private Shared Function Atomic(sqlText As String) As String
+        Return sql.SQL.runSelectAtomicSql("Minezo", sqlText)
+    End Function
+
+    ''' <summary>New text modules are stored under their category; a category not yet known is added first.</summary>
+    <Fact>
+    Public Sub SavesNewTextModulesUnderTheirCategory()
+        Using f As New FormTextbausteine
+            f.Show()
+            For Each kat In {"Befund", "Verlauf"}
+                f.ToolStripButtonNeu.PerformClick()
+                Dim row = f.SuperGridControl1.PrimaryGrid.GetRowFromIndex(f.SuperGridControl1.PrimaryGrid.VisibleRowCount - 1)
+                row.GetCell(2).Value = kat
+                row.GetCell(3).Value = kat & ": Schulter frei beweglich"
+            Next
+            f.ToolStripButtonSave.PerformClick()
+        End Using
+        Dim befund As String = Atomic("SELECT [IDX] FROM [Textbausteine_Kategorie] WHERE [Kategorie] = 'Befund'")
+        Dim verlauf As String = Atomic("SELECT [IDX] FROM [Textbausteine_Kategorie] WHERE [Kategorie] = 'Verlauf'")
+        Assert.Equal(befund, Atomic("SELECT [Kategorie] FROM [Textbausteine] WHERE [Text] = 'Befund: Schulter frei beweglich'"))
+        Assert.Equal(verlauf, Atomic("SELECT [Kategorie] FROM [Textbausteine] WHERE [Text] = 'Verlauf: Schulter frei beweglich'"))
+    End Sub
+
+    ''' <summary>A scanned page is stored under the prescription number its barcode reads and linked to that
+    ''' prescription; a page without a barcode is marked as an error and links nothing.</summary>
+    <Fact>
+    Public Sub StoresScannedPrescriptionsUnderTheirBarcodeNumber()
+        Dim idx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = 1, .Rezept_Datum = #12/10/2026#, .HMVTyp = 18})
+        Dim scan As String = Path.Combine(Path.GetTempPath(), "scan_" & Guid.NewGuid().ToString("N"))
+        Dim ablage As String = scan & "_ablage"
+        Directory.CreateDirectory(scan) : Directory.CreateDirectory(ablage)
+        For Each page In {"1", "2"}
+            Using bmp As New Bitmap(600, 400), g As Graphics = Graphics.FromImage(bmp)
+                g.Clear(Color.White)
+                If page = "1" Then g.DrawImage(Zen.Barcode.BarcodeDrawFactory.Code128WithChecksum.Draw(idx.ToString, 80, 3), 60, 60)
+                bmp.Save(Path.Combine(scan, page & ".jpg"), Imaging.ImageFormat.Jpeg)
+            End Using
+        Next
+        Environment.SetEnvironmentVariable("MINEZO_SCAN_DIR", scan)
+        Jalnevan.ScannVerordnung_Path = ablage
+
+        Using f As New FormSingleScann
+            f.Show()
+            f.ToolStripButtonStart.PerformClick()
+            f.ToolStripButtonAnalyse.PerformClick()
+            Assert.Equal({idx.ToString, "Fehler!"}, {0, 1}.Select(Function(i) CStr(tools.SuperGrid.getCellContent(f.SuperGridControl1, i, 1))))
+            f.ToolStripButtonSave.PerformClick()
+        End Using
+        Environment.SetEnvironmentVariable("MINEZO_SCAN_DIR", Nothing)
+
+        Dim ziel As String = ablage & "\Verordnung_" & idx
+        Assert.True(File.Exists(Path.Combine(ablage, "Verordnung_" & idx)))
+        Assert.Equal(ziel, Atomic("SELECT [Rezept_Link] FROM [Behandlungen_ERGO_64] WHERE [IDX] = " & idx))
+    End Sub
+
+    ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it.</summary>
+    <Fact>
+    Public Sub AddsAndSavesAnEntryOnThePatientCard()
+        Dim patient As Integer = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Kartei", .Vorname = "Karl", .DT_GebDatum = #3/4/1950#, .VersNummer = "K000000001"})
+        Dim settings = Global.Minezo.My.MySettings.Default
+        settings.ShowDBUpdateHandlerDialogMessages = False
+        ' the default instance, which the card's update handler works on
+        Dim f As FormPKartei = Global.Minezo.My.MyProject.Forms.FormPKartei
+        f.Patient_IDX = patient
+        f.Show()
+        f.ToolStripButtonNeu.PerformClick()
+        Assert.Equal(1, f.DataSetPKartei.PKartei.Count)
+        f.DataSetPKartei.PKartei(0)("Inhalt") = "Schulter schmerzt beim Heben"
+        f.PKarteiBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        settings.ShowDBUpdateHandlerDialogMessages = True
+        Assert.Equal("Schulter schmerzt beim Heben", Atomic("SELECT [Inhalt] FROM [PKartei] WHERE [IDX_Patient] = " & patient))
+        Assert.Equal(Date.Today, CDate(Atomic("SELECT [Datum] FROM [PKartei] WHERE [IDX_Patient] = " & patient)))
+    End Sub
+
+End Class
