@@ -335,6 +335,7 @@ Namespace DevComponents.DotNetBar.Controls
     ''' <summary>A progress bar.</summary>
     Public Class ProgressBarX
         Inherits ProgressBar
+        Public Shadows Property Style As eDotNetBarStyle
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property TextVisible As Boolean
         Public Property ColorTable As eProgressBarItemColor
