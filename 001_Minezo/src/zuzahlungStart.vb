@@ -38,7 +38,7 @@ Module zuzahlungStart
                                      ByVal target_file As String,
                                      ByVal replace As Boolean) As String
         ' This check runs before the form is created, so a wrong template path opens nothing.
-        If Not File.Exists(load) Then
+        If Not File.Exists(load.Replace("\", Path.DirectorySeparatorChar)) Then
             Jalnevan.UserErr("Der Pafd: " & load & "  auf die Berichtsvorlage ist falsch." & vbCrLf & "Bitte prüfen Sie die Programmeinstellungen", "Fehler")
             Return ""
         End If
