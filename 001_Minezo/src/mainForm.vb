@@ -102,7 +102,8 @@ Partial Public Class mainForm
                 Try
                     mHandle = SetWindowsHookExW(WH_KEYBOARD_LL, HookProc, GetModuleHandleW(IntPtr.Zero), 0)
                 Catch ex As Exception
-                    ' No user32/kernel32 (Mono outside Windows): no global hook; the program runs without it.
+                    ' No user32/kernel32 (Mono outside Windows): no global hook; the form's own KeyDown gets the keys.
+                    KeyPreview = True
                 End Try
             Else
                 UnhookWindowsHookEx(mHandle)
@@ -681,6 +682,7 @@ Partial Public Class mainForm
 
         ' Layout errors are swallowed so the form can still finish closing.
         Try
+            IO.Directory.CreateDirectory(Jalnevan.APPDATA_PATH)
             DotNetBarManager1.SaveLayout((Jalnevan.APPDATA_PATH + "\layout.dbm"))
             Dim Temp As String
             Temp = RibbonControl1.QatLayout

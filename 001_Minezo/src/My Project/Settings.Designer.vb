@@ -166,7 +166,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("localhost")>
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>
         Public Property DebugMailHost() As String
             Get
                 Return CType(Me("DebugMailHost"), String)
@@ -177,7 +177,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("25")>
+         Global.System.Configuration.DefaultSettingValueAttribute("2525")>
         Public Property DebugMailPort() As Integer
             Get
                 Return CType(Me("DebugMailPort"), Integer)

@@ -509,6 +509,7 @@ Namespace DevComponents.DotNetBar
         End Sub
 
         Public Sub LoadLayout(fileName As String)
+            fileName = fileName.Replace("\"c, IO.Path.DirectorySeparatorChar) ' Mono's File.Exists maps no "\"
             If Not IO.File.Exists(fileName) Then Return
             Dim state = IO.File.ReadAllLines(fileName).Select(Function(l) l.Split("="c)).Where(Function(p) p.Length = 2).ToDictionary(Function(p) p(0), Function(p) p(1))
             For Each b In Bars()

@@ -212,6 +212,9 @@ Namespace DevComponents.DotNetBar
         End Sub
         Public ReadOnly Property IsSelected As Boolean
             Get
+                ' A tab of an MDI TabStrip is selected while its form is the active child.
+                Dim f = TryCast(AttachedControl, Form)
+                If f?.MdiParent IsNot Nothing Then Return f.MdiParent.ActiveMdiChild Is f
                 Dim host = TryCast(AttachedControl?.Parent, TabControl)
                 Return host IsNot Nothing AndAlso host.SelectedTab Is Me
             End Get
