@@ -6,6 +6,8 @@ Public Module main
 
     Public Sub Main()
         Jalnevan.EXEC_PATH = Application.StartupPath
+        ' The data folder that the log (protokoll.txt) and the dock layout (layout.dbm) are written to.
+        IO.Directory.CreateDirectory(Jalnevan.APPDATA_PATH)
     End Sub
 
     ''' <summary>sql.SQL.logEvent and egkDialog's logEvent: e is a tools.LogEventArgs.</summary>

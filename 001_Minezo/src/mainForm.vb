@@ -682,7 +682,6 @@ Partial Public Class mainForm
 
         ' Layout errors are swallowed so the form can still finish closing.
         Try
-            IO.Directory.CreateDirectory(Jalnevan.APPDATA_PATH)
             DotNetBarManager1.SaveLayout((Jalnevan.APPDATA_PATH + "\layout.dbm"))
             Dim Temp As String
             Temp = RibbonControl1.QatLayout
