@@ -285,7 +285,7 @@ Partial Public Class mainForm
                 Dim t As DevComponents.DotNetBar.TabItem = TabStrip1.Tabs(i)
                 ' The tab is matched by control name. The loop does not stop, so with duplicate
                 ' names the last match stays selected.
-                If Not originalName Is Nothing AndAlso t.AttachedControl IsNot Nothing AndAlso t.AttachedControl.Name = originalName Then
+                If Not originalName Is Nothing And t.AttachedControl.Name = originalName Then
                     TabStrip1.SelectedTab = t
                 End If
             Next
