@@ -604,16 +604,6 @@ Namespace DevComponents.DotNetBar
             Return Nothing
         End Function
 
-        ''' <summary>An MDI tab strip holds only the tabs of the MDI children: designer tabs without a form go.</summary>
-        Protected Overrides Sub OnHandleCreated(e As EventArgs)
-            MyBase.OnHandleCreated(e)
-            If _mdi IsNot Nothing Then
-                For Each t In Tabs.OfType(Of TabItem)().Where(Function(x) x.AttachedControl Is Nothing).ToList()
-                    Tabs.Remove(t)
-                Next
-            End If
-        End Sub
-
         Protected Overrides Sub RaiseSelectedTabChanged(oldTab As BaseItem, newTab As BaseItem)
             Dim f = TryCast(TryCast(newTab, TabItem)?.AttachedControl, Form)
             If f IsNot Nothing AndAlso AutoSelectAttachedControl AndAlso _mdi?.ActiveMdiChild IsNot f Then f.Activate()
