@@ -192,7 +192,9 @@ Public Class DataSetTests
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
         Dim stdout As TextWriter = Console.Out
         Console.SetOut(New StringWriter())
-        AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(bin, "sqlcmd.exe"), {"-U", "sa", "-P", "sa", "-S", "localhost", "-i", Path.Combine(bin, "hmk.sql")})
+        If Not File.Exists(Path.Combine(Environment.GetEnvironmentVariable("MINEZO_DB_DIR"), "hmk.db")) Then
+            AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(bin, "sqlcmd.exe"), {"-U", "sa", "-P", "sa", "-S", "localhost", "-i", Path.Combine(bin, "hmk.sql")})
+        End If
         Console.SetOut(stdout)
         Dim ds As New hmkDataSet()
         Dim ta As New hmkDataSetTableAdapters.ICD10NTableAdapter()

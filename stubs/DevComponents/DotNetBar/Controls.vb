@@ -338,6 +338,7 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property BackgroundStyle As New ElementStyle
         Public Property TextVisible As Boolean
         Public Property ColorTable As eProgressBarItemColor
+        Public Shadows Property Style As eDotNetBarStyle
     End Class
 
     ''' <summary>A picture box (reflection effect not drawn).</summary>
