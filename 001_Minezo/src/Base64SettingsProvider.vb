@@ -54,11 +54,14 @@ Public Class Base64SettingsProvider
     Public Overrides Sub SetPropertyValues(context As SettingsContext, values As SettingsPropertyValueCollection)
         Dim provider As New LocalFileSettingsProvider()
         For Each value As SettingsPropertyValue In values
-            ' Overwrites the caller's values in place; non-ASCII characters are stored as '?'.
-            ' Example: "abc" is stored as "YWJj".
+            ' Stored encoded, then the values in memory are plain again; non-ASCII characters are
+            ' stored as '?'. Example: "abc" is stored as "YWJj".
             value.PropertyValue = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(value.PropertyValue.ToString()))
         Next
         provider.SetPropertyValues(context, values)
+        For Each value As SettingsPropertyValue In values
+            value.PropertyValue = System.Text.Encoding.ASCII.GetString(Convert.FromBase64String(value.PropertyValue.ToString()))
+        Next
     End Sub
 
 End Class

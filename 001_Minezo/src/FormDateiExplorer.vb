@@ -141,7 +141,7 @@ Public Class FormDateiExplorer
                                 ' handle that.
                                 If sFilePDF.Contains("Rechnung") Then
                                     PathRechng = sFilePDF
-                                    Dim s() As String = PathRechng.Split("\")
+                                    Dim s() As String = PathRechng.Split(IO.Path.DirectorySeparatorChar)
                                     FileName = s(s.Length - 1)
                                     'Rechnungsnummer aus Dateiname extrahieren
                                     Nummer = FileName.Split("_")(1).Split(".")(0)
@@ -275,7 +275,7 @@ Public Class FormDateiExplorer
                             For Each sFilePDF As String In System.IO.Directory.GetFiles(pathRechngFolder)
                                 If sFilePDF.Contains("Rechnung") Then
                                     PathRechng = sFilePDF
-                                    Dim s() As String = PathRechng.Split("\")
+                                    Dim s() As String = PathRechng.Split(IO.Path.DirectorySeparatorChar)
                                     FileName = s(s.Length - 1)
                                     'Rechnungsnummer aus Dateiname extrahieren
                                     Nummer = FileName.Split("_")(1).Split(".")(0)
@@ -301,7 +301,7 @@ Public Class FormDateiExplorer
                             ' The folder name must match this pattern exactly under the invariant
                             ' culture; otherwise the row is still added, with a marker text in
                             ' place of the date.
-                            Dim d = DateTime.ParseExact(dirDirName, "yyyyMMddhhmmss", dateInfo)
+                            Dim d = DateTime.ParseExact(dirDirName, "yyyyMMddHHmmss", dateInfo)
                             Call tools.SuperGrid.setCellContent(Me.SuperGridControlPrivatrechng, i, "Datum", d.ToString)
                         Catch ex As System.FormatException
                             Call tools.SuperGrid.setCellContent(Me.SuperGridControlPrivatrechng, i, "Datum", "falsches Datumsformat!")
