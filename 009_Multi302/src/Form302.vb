@@ -519,7 +519,7 @@ Public Class Form302
             'init, show and fill the text control
             Dim Frm As TX_Text_Control_Words_Express.FormMain = New TX_Text_Control_Words_Express.FormMain
             Frm.Show()
-            Frm.SetFileToLoad(Me.templatePath & "\Kassenrechnung.rtf")
+            Frm.SetFileToLoad(Me.templatePath & "\Kassenrechnung2.rtf")
             ' Same name pattern that BelegeDrucken uses to find the invoice for printing.
             Dim destFile As String = EDIData(0).Path & "Rechnung_" & EDIData(0).Rechng_Nr.ToString() & ".rtf"
             Frm.SetFileToStore(destFile)
