@@ -68,4 +68,33 @@ Public Class BillingTests
         Assert.Equal("10", CDec(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Betrag] FROM [ALGE].[dbo].[KasseOffenePosten] WHERE [Bezeichnung] = ?", "Zuzahlung 9103")).ToString)
     End Sub
 
+    ''' <summary>No-show and co-payment invoices of a prescription: filled from their templates, saved from the editor, one row each.</summary>
+    <Fact>
+    Public Sub WritesNoShowAndCoPaymentInvoices()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim user As Integer = Insert("Benutzer", {"BerName1", "BerName2", "BerIK", "Strasse", "PLZ", "Ort", "Zusatzoption"}, {"'Praxis Mond'", "'Mond Anna'", "'123456783'", "'Weg 1'", "'10115'", "'Berlin'", "0"})
+        Dim patient As Integer = Insert("Patienten", {"Nachname", "Vorname", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"}, {"'Ausfall'", "'Udo'", "'Gasse 2'", "'10117'", "'Berlin'", "0", "0"})
+        Dim rezept As Integer = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "HMVTyp", "Eigentuemer"}, {patient.ToString, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "18", user.ToString})
+        Dim remedy As Integer = Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept.ToString, "2", "'54102'", "'Ergotherapie'", "30.5", "61", "0"})
+        Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy.ToString, patient.ToString, "CONVERT(DATETIME,'05.12.2026', 104)", "1"})
+        Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"), "123456783")).Parent.FullName
+        Jalnevan.Template_Path = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles")
+        Jalnevan.Ausfallrechnungen_Path = dir
+        Jalnevan.ZuzahlRg_Path = dir
+        For Each c In {(FormAusfallRechngEinzel.eRgTyp.Ausfallrechnung, 0.0, "Ausfallrechnung", "05.12.2026"), (FormAusfallRechngEinzel.eRgTyp.Zuzahlungsrechnung, 16.1, "Zuzahlungsrechnung", "6,10")}
+            Dim f As New FormAusfallRechngEinzel(rezept, 1, c.Item1, c.Item2)
+            f.Show()
+            f.ComboBoxTemplate.Text = c.Item3
+            f.ToolStripButtonVorschau.PerformClick()
+            Dim editor = Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last()
+            editor.FileSave()
+            editor.Close()
+            f.Close()
+            Dim text As String = IO.File.ReadAllText(IO.Directory.GetFiles(dir, c.Item3 & "_*.rtf", IO.SearchOption.AllDirectories).Single())
+            Assert.Contains("Udo Ausfall", text)
+            Assert.Contains(c.Item4, text)
+            Assert.Equal(c.Item3, sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Typ] FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ? AND [Typ] = ?", rezept, c.Item3))
+        Next
+    End Sub
+
 End Class
