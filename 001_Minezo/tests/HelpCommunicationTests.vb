@@ -34,6 +34,18 @@ Public Class HelpCommunicationTests
         Global.Minezo.My.MyProject.Forms.FormStartprotokoll.Close()
     End Sub
 
+    ''' <summary>Job 67: the fatal-error report, as UserMessageFatal fills it, holds the machine's data and the error ID.</summary>
+    <Fact>
+    Public Sub FatalErrorReportHoldsMachineDataAndErrorId()
+        Using report As New FormSendFatalError
+            report.Show()
+            report.setProtokoll("Fataler Fehler beim Start" & vbCrLf, 8)
+            Assert.Contains("MachineName = " & Environment.MachineName, report.RichTextBoxProtokoll.Text)
+            Assert.Contains("Fataler Fehler beim Start", report.RichTextBoxProtokoll.Text)
+            Assert.Contains("Error ID = 8", report.RichTextBoxProtokoll.Text)
+        End Using
+    End Sub
+
     ''' <summary>Job 68: a message is sent, another user's message comes with the next poll, "delete all" empties the Chat table.</summary>
     <Fact>
     Public Sub MessengerSendsPollsAndDeletesAll()
