@@ -91,6 +91,33 @@ Public Class HelpCommunicationTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' B1 and B9: a newer build on the update server (a folder here) is found and its setup downloaded for the start on
+    ''' exit; an older or no build, or no server, gives none.
+    ''' </summary>
+    <Fact>
+    Public Sub NewerBuildOnTheUpdateServerIsDownloaded()
+        Dim server As String = Path.Combine(Path.GetTempPath(), "minezo_update_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(server)
+        Dim newer As String = (changeset.changesetID + 1).ToString
+        File.WriteAllText(Path.Combine(server, "setup_" & newer & ".exe"), "setup")
+        Try
+            Global.Minezo.My.MySettings.Default.UpdateServerPath = ""
+            Assert.False(New updateManager().checkForUpdates())
+            Global.Minezo.My.MySettings.Default.UpdateServerPath = server
+            File.WriteAllText(Path.Combine(server, "changeset"), changeset.changesetID.ToString)
+            Assert.False(New updateManager().checkForUpdates())
+            File.WriteAllText(Path.Combine(server, "changeset"), newer)
+            Dim updater As New updateManager
+            Assert.True(updater.checkForUpdates())
+            Assert.True(updater.downloadChangeset())
+            Assert.Equal("setup", File.ReadAllText(updater.speicherort))
+            Assert.False(updater.downloadChangeset("abc"))
+        Finally
+            Global.Minezo.My.MySettings.Default.UpdateServerPath = ""
+        End Try
+    End Sub
+
     ''' <summary>B8 and job 71: a log entry goes to the LogFile table (LogInDB) and the message window, whose menu empties it.</summary>
     <Fact>
     Public Sub LogReachesDatabaseAndMessageWindowWhichIsCleared()
