@@ -53,12 +53,13 @@ Public Class Base64SettingsProvider
 
     Public Overrides Sub SetPropertyValues(context As SettingsContext, values As SettingsPropertyValueCollection)
         Dim provider As New LocalFileSettingsProvider()
+        Dim stored As New SettingsPropertyValueCollection()
         For Each value As SettingsPropertyValue In values
-            ' Overwrites the caller's values in place; non-ASCII characters are stored as '?'.
+            ' Stores copies, so the values in use stay plain; non-ASCII characters are stored as '?'.
             ' Example: "abc" is stored as "YWJj".
-            value.PropertyValue = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(value.PropertyValue.ToString()))
+            stored.Add(New SettingsPropertyValue(value.Property) With {.PropertyValue = Convert.ToBase64String(System.Text.Encoding.ASCII.GetBytes(value.PropertyValue.ToString()))})
         Next
-        provider.SetPropertyValues(context, values)
+        provider.SetPropertyValues(context, stored)
     End Sub
 
 End Class
