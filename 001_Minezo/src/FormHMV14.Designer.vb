@@ -699,8 +699,8 @@ Partial Class FormHMV14
         '
         'BenutzerBindingSource
         '
-        Me.BenutzerBindingSource.DataMember = "Benutzer"
         Me.BenutzerBindingSource.DataSource = Me.DataSet1BindingSource
+        Me.BenutzerBindingSource.DataMember = "Benutzer"
         '
         'DataSet1BindingSource
         '

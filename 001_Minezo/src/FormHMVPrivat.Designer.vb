@@ -1890,8 +1890,8 @@ Partial Class FormHMVPrivat
         '
         'BenutzerBindingSource
         '
-        Me.BenutzerBindingSource.DataMember = "Benutzer"
         Me.BenutzerBindingSource.DataSource = Me.DataSet1BindingSource
+        Me.BenutzerBindingSource.DataMember = "Benutzer"
         '
         'DataSet1BindingSource
         '
