@@ -1863,8 +1863,8 @@ Partial Class FormHMVBarverkauf
         '
         'BenutzerBindingSource
         '
-        Me.BenutzerBindingSource.DataMember = "Benutzer"
         Me.BenutzerBindingSource.DataSource = Me.DataSet1BindingSource
+        Me.BenutzerBindingSource.DataMember = "Benutzer"
         '
         'DataSet1BindingSource
         '
