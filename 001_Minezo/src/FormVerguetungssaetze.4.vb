@@ -22,27 +22,26 @@ Partial Public Class FormVerguetungssaetze
     End Sub
 
     Private Sub loadGueltigAb()
-        ' The Date result is assigned through Text, so the picker parses it back from its string
-        ' form.
-        TextBoxGab1.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 1)"))
-        TextBoxGab2.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 2)"))
-        TextBoxGab3.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 3)"))
-        TextBoxGab4.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 4)"))
-        TextBoxGab5.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 5)"))
-        TextBoxGab6.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 6)"))
-        TextBoxGab7.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 7)"))
-        TextBoxGab8.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 8)"))
+        ' No stored date shows today, as the picker did parsing the empty date's text ("00:00:00").
+        TextBoxGab1.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 1)"), Today)
+        TextBoxGab2.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 2)"), Today)
+        TextBoxGab3.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 3)"), Today)
+        TextBoxGab4.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 4)"), Today)
+        TextBoxGab5.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 5)"), Today)
+        TextBoxGab6.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 6)"), Today)
+        TextBoxGab7.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 7)"), Today)
+        TextBoxGab8.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltig_Ab FROM Verguetungssaetze_Fuer Where (Idx = 8)"), Today)
     End Sub
 
     Private Sub loadGueltigBis()
-        DateTimePickerBis1.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 1)"))
-        DateTimePickerBis2.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 2)"))
-        DateTimePickerBis3.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 3)"))
-        DateTimePickerBis4.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 4)"))
-        DateTimePickerBis5.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 5)"))
-        DateTimePickerBis6.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 6)"))
-        DateTimePickerBis7.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 7)"))
-        DateTimePickerBis8.Text = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 8)"))
+        DateTimePickerBis1.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 1)"), Today)
+        DateTimePickerBis2.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 2)"), Today)
+        DateTimePickerBis3.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 3)"), Today)
+        DateTimePickerBis4.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 4)"), Today)
+        DateTimePickerBis5.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 5)"), Today)
+        DateTimePickerBis6.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 6)"), Today)
+        DateTimePickerBis7.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 7)"), Today)
+        DateTimePickerBis8.Value = saveCastToDateTime(SQL.runSelectAtomicSql("Minezo", "SELECT Gueltib_Bis FROM Verguetungssaetze_Fuer Where (Idx = 8)"), Today)
     End Sub
 
     Public Sub presetGrid(ByVal pos As String)

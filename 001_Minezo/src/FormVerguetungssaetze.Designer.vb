@@ -1488,7 +1488,7 @@ Partial Class FormVerguetungssaetze
         'VerguetungssaetzeKategorieBindingSource
         '
         Me.VerguetungssaetzeKategorieBindingSource.DataMember = "Verguetungssaetze_Kategorie"
-        Me.VerguetungssaetzeKategorieBindingSource.DataSource = Me.DataSetKategorieBindingSource
+        Me.VerguetungssaetzeKategorieBindingSource.DataSource = Me.DataSetKategorie
         '
         'DataSetKategorieBindingSource
         '

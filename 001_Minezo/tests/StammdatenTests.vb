@@ -4,13 +4,10 @@ Imports Xunit
 Public Class StammdatenTests
     <Fact>
     Public Sub Probe()
-        sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Aerzteverzeichnis]", {"Nachname", "Vorname", "Zahnartzt"}, {"'Alt'", "'Eva'", "0"})
-        Dim f As FormAerzte = Global.Minezo.My.MyProject.Forms.FormAerzte
+        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
         f.Show()
         Application.DoEvents()
-        Console.WriteLine("rows " & f.SuperGridControl1.PrimaryGrid.Rows.Count & " vorname " & f.VornameTextBoxX.Text)
-        f.loadData()
-        Console.WriteLine("rows " & f.SuperGridControl1.PrimaryGrid.Rows.Count & " vorname " & f.VornameTextBoxX.Text)
+        f.BindingNavigatorAddNewItem.PerformClick()
         f.Close()
     End Sub
 End Class
