@@ -927,6 +927,11 @@ Namespace ERGO32_2014DataSetTableAdapters
         Public Sub New()
             MyBase.New(My.Settings.MinezoConnectionString, "Verguetungssaetze_Neu", "Position,Leistung,Selbstbeteiligung,AOK:F,VDAK:F,Sonstige:F,Sonstige_1:F,Sonstige_2:F,Sonstige_3:F,Privat_1:F,Privat_2:F,AOK_Alt:F,VDAK_Alt:F,Sonstige_Alt:F,Sonstige_Alt_1:F,Sonstige_Alt_2:F,Sonstige_Alt_3:F,Privat_1_Alt:F,Privat_2_Alt:F,Kategorie:H,Dauer:H,Wertstellung:H,Zuordnung_HMK:H", "Position")
         End Sub
+
+        ''' <summary>The fee data import (016 DataImport) inserts each row of the list file through this, its values in column order.</summary>
+        Public Function Insert(ParamArray values As Object()) As Integer
+            Return InsertValues(values)
+        End Function
     End Class
 
     <Global.System.ComponentModel.DesignerCategoryAttribute("code")>

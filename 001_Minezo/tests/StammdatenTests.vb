@@ -1,13 +1,83 @@
+Imports System.Data.Common
+Imports System.IO
 Imports Xunit
 
+''' <summary>The master data jobs (doctors, insurers, fee schedules) through their forms and adapters as the program
+''' joins them, against the database made from the dbCreate template.</summary>
 <Collection("database")>
 Public Class StammdatenTests
+
+    Private Shared Function Doctors() As ERGO32_2014DataSet.AerzteverzeichnisDataTable
+        Dim t As New ERGO32_2014DataSet.AerzteverzeichnisDataTable()
+        Call New ERGO32_2014DataSetTableAdapters.AerzteverzeichnisTableAdapter().Fill(t)
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' FormAerzte: a new record typed into the bound fields is saved, shows in the list, is changed and saved again
+    ''' (the key the database gave it is known), and deleted; a record without its required name is not saved.
+    ''' </summary>
     <Fact>
-    Public Sub Probe()
-        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
+    Public Sub EntersChangesAndDeletesADoctorInTheForm()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormAerzte = Global.Minezo.My.MyProject.Forms.FormAerzte
         f.Show()
-        Application.DoEvents()
-        f.BindingNavigatorAddNewItem.PerformClick()
-        f.Close()
+        Dim type = Sub(box As TextBox, text As String)
+                       box.Text = text
+                       box.DataBindings(0).WriteValue()
+                   End Sub
+        Try
+            f.BindingNavigatorAddNewItem.PerformClick()
+            type(f.NachnameTextBoxX, "Hausmann")
+            type(f.VornameTextBoxX, "Hans")
+            type(f.IKArztTextBoxX, "123456789")
+            type(f.BetrNrTextBoxX, "987654321")
+            f.AerzteverzeichnisBindingNavigatorSaveItem.PerformClick()
+            Dim row = Doctors().Single(Function(r) r.Nachname = "Hausmann")
+            Assert.Equal("Hans", row.Vorname)
+
+            f.loadData()
+            Assert.Equal(f.ERGO32_2014DataSet.Aerzteverzeichnis.Count, f.SuperGridControl1.PrimaryGrid.Rows.Count)
+            f.presetGrid(row.satzzaehler)
+            Assert.Equal("Hausmann", f.NachnameTextBoxX.Text)
+            type(f.VornameTextBoxX, "Hanna")
+            f.saveData()
+            Assert.Equal("Hanna", Doctors().FindBysatzzaehler(row.satzzaehler).Vorname)
+
+            f.BindingNavigatorAddNewItem.PerformClick()
+            type(f.VornameTextBoxX, "Ohne Name")
+            f.AerzteverzeichnisBindingNavigatorSaveItem.PerformClick()
+            Assert.DoesNotContain(Doctors(), Function(r) Not r.IsVornameNull() AndAlso r.Vorname = "Ohne Name")
+
+            f.loadData()
+            f.ERGO32_2014DataSet.Aerzteverzeichnis.FindBysatzzaehler(row.satzzaehler).Delete()
+            f.saveData()
+            Assert.Null(Doctors().FindBysatzzaehler(row.satzzaehler))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>The fee data import as FormVerguetungssaetze runs it: a list file of 23 columns goes into
+    ''' Verguetungssaetze_Neu through its adapter; a position entered twice is refused with the code the save handlers read
+    ''' as a duplicate key (DB_E_INTEGRITYVIOLATION, as SQLNCLI reports it); a missing file is reported as such.</summary>
+    <Fact>
+    Public Sub ImportsFeeSchedulesFromAListFile()
+        Dim list As String = Path.Combine(Path.GetTempPath(), "vsaetze_" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim header = String.Join(";", Enumerable.Range(1, 23).Select(Function(i) "S" & i))
+        File.WriteAllLines(list, {header, "X5410;KG Einzel;;20.5;21;;;;;;;;;;;;;;;;;;"})
+        Dim ta As New ERGO32_2014DataSetTableAdapters.Verguetungssaetze_NeuTableAdapter()
+        Dim errRow As Integer
+        Assert.Equal(Global.import.eDataImportError.ok, New Global.import.DataImport(list).read(ta, 23, True, errRow))
+        Dim ds As New ERGO32_2014DataSet()
+        ta.Fill(ds.Verguetungssaetze_Neu)
+        Dim row = ds.Verguetungssaetze_Neu.Select("Position = 'X5410'").Single()
+        Assert.Equal("KG Einzel", row("Leistung"))
+        Assert.Equal(20.5F, CSng(row("AOK")))
+        Dim ex = Assert.ThrowsAny(Of DbException)(Function() ta.Insert("X5410", "KG doppelt"))
+        Assert.Equal(&H80040E2F, ex.ErrorCode)
+
+        Assert.Equal(Global.import.eDataImportError.FileNotExist, New Global.import.DataImport(list & ".fehlt").read(ta, 23, True, errRow))
+        File.Delete(list)
     End Sub
 End Class
