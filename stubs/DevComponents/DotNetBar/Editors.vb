@@ -293,7 +293,8 @@ Namespace DevComponents.Editors.DateTimeAdv
                 Return If(_empty, Nothing, CObj(Value))
             End Get
             Set(v As Object)
-                If v Is Nothing OrElse TypeOf v Is DBNull Then
+                ' A date before the picker's first day (as 01.01.0001) shows empty, as the suite's input does not throw on it.
+                If v Is Nothing OrElse TypeOf v Is DBNull OrElse CDate(v) < MinDate Then
                     _empty = True
                 Else
                     _empty = False

@@ -12,8 +12,8 @@ Namespace DevComponents.DotNetBar
 
         ' Mono's BindingSource.AddNew leaves the position on the old item and its ContainerControl.Validate does not
         ' validate: as on .NET, a navigator's new item becomes current and Validate writes the focused field's value.
-        ' Mono's binding throws on an empty (DBNull) value for a date or check box, which cuts the list off from its table;
-        ' .NET keeps the control's value, so that value is the binding's NullValue; .NET also turns a Boolean into a
+        ' Mono's binding throws on an empty (DBNull) value for a date, check box or list selection, which cuts the list off
+        ' from its table; .NET keeps the control's value (no selection), so that is the binding's NullValue; .NET also turns a Boolean into a
         ' CheckState and back, which Mono does not.
         Protected Overrides Sub OnLoad(e As EventArgs)
             For Each nav In Descendants(Me).OfType(Of BindingNavigator)().Where(Function(n) n.AddNewItem IsNot Nothing)
@@ -23,6 +23,7 @@ Namespace DevComponents.DotNetBar
                 For Each b As Binding In c.DataBindings
                     Dim pd = TypeDescriptor.GetProperties(c)(b.PropertyName)
                     If b.NullValue Is Nothing AndAlso pd IsNot Nothing AndAlso pd.PropertyType.IsValueType Then b.NullValue = pd.GetValue(c)
+                    If b.NullValue Is Nothing AndAlso TypeOf c Is ListControl AndAlso b.PropertyName = "SelectedValue" Then b.NullValue = DBNull.Value
                     If pd IsNot Nothing AndAlso pd.PropertyType Is GetType(CheckState) Then
                         AddHandler b.Format, Sub(s, a) If TypeOf a.Value Is Boolean Then a.Value = If(CBool(a.Value), CheckState.Checked, CheckState.Unchecked)
                         AddHandler b.Parse, Sub(s, a) If TypeOf a.Value Is CheckState Then a.Value = CType(a.Value, CheckState) <> CheckState.Unchecked
