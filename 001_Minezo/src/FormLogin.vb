@@ -83,7 +83,7 @@ Public Class FormLogin
 
     End Sub
 
-    Private Sub FormLogin_Deactivate(sender As Object, e As System.EventArgs) Handles MyBase.Deactivate
+    Private Sub FormLogin_Deactivate(sender As Object, e As System.EventArgs) Handles MyBase.Deactivate, Me.FormClosing
         My.Settings.LastUser = ComboBox1.Text
     End Sub
 

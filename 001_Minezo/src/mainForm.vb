@@ -332,6 +332,7 @@ Partial Public Class mainForm
         FormLogin.ComboBox1.Items.Add(sender.Text)
         FormLogin.ComboBox1.SelectedIndex = 0
         FormLogin.ComboBox1.Enabled = False
+        My.Settings.LastUser = sender.Text
         FormLogin.ShowDialog()
 
         If FormLogin.cancelButtonPressed = False Then
@@ -733,7 +734,7 @@ Partial Public Class mainForm
 
     Private Sub ButtonItemUpdateVersion_Click(sender As Object, e As EventArgs) Handles ButtonItemUpdateVersion.Click
         Dim updater As New updateManager
-        Dim Temp As String = Me.TextBoxItemVersionUpdate.Text
+        Dim Temp As String = Me.TextBoxItemVersionUpdate.ControlText
         ToastNotification.DefaultToastPosition = eToastPosition.MiddleCenter
         ToastNotification.DefaultTimeoutInterval = 1000
         ToastNotification.DefaultToastGlowColor = eToastGlowColor.Red
