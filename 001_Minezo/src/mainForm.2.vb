@@ -7,10 +7,11 @@ Partial Public Class mainForm
     Private Sub ButtonItemCheckUpdate_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemCheckUpdate.Click
         Dim uMan As New updateManager
 
-        ' A message appears only when no update is found. What happens when an update exists is
-        ' left to updateManager.
+        ' No update: a message. An update: the update balloon offers the download.
         If Not uMan.checkForUpdates Then
             UserMessage("Es sind keine Aktualisierungen für ALGE vorhanden", "Updatemanager")
+        Else
+            uMan.startBallon(Me)
         End If
     End Sub
 
