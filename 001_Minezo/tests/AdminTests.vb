@@ -1,0 +1,85 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>Administration jobs of the main window: default templates with the database check, the schema update
+''' through sqlcmd, the update check and loading a given build.</summary>
+<Collection("database")>
+Public Class AdminTests
+    Private Shared ReadOnly Settings As Configuration.ApplicationSettingsBase =
+        CType(GetType(updateManager).Assembly.GetType("Minezo.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+
+    ''' <summary>FormInstallTemplates copies the four templates from initFiles and enters them in Formulare; the
+    ''' consistency check finds a Property row whose template is gone. A folder that does not
+    ''' exist stops the install before any row is written.</summary>
+    <Fact>
+    Public Sub InstallsTheTemplatesAndTheCheckFindsOrphanedProperties()
+        Jalnevan.EXEC_PATH = AppDomain.CurrentDomain.BaseDirectory
+        Dim target As String = Path.Combine(Path.GetTempPath(), "minezo_tpl_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(target)
+        Dim f As New FormInstallTemplates()
+        f.Show()
+        f.TextBoxX1.Text = Path.Combine(target, "fehlt")
+        f.ButtonX1.PerformClick()
+        Assert.Contains("abgebrochen", f.RichTextBox2.Text)
+        Assert.Equal("0", sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Formulare] WHERE UseFor = 'Begleitschein'"))
+
+        f.TextBoxX1.Text = target
+        f.ButtonX1.PerformClick()
+        f.Close()
+        Assert.True(File.Exists(Path.Combine(target, "Kassenrechnung2.rtf")))
+        Assert.Equal("1", sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Formulare] WHERE UseFor = 'Begleitschein'"))
+
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Property] (IDX_Formulare, Name, LinkTo) VALUES (?, 'X', 'Y')", 99999)
+        Dim check As New FormDBConsistenzCheck()
+        check.Show()
+        Assert.Equal("Fehler vorhanden", tools.SuperGrid.getCellContent(check.SuperGridControl1, 0, 1))
+        check.Close()
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [ALGE].[dbo].[Property] WHERE IDX_Formulare = ?", 99999)
+    End Sub
+
+    ''' <summary>A database one version below the program's: FormDBUpdate runs the patch through sqlcmd.exe beside
+    ''' the program, which raises DB_Version to 6.0 (the patches stop there), and marks the row installed.</summary>
+    <Fact>
+    Public Sub SchemaUpdateRunsThePatchesThroughSqlcmd()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        sql.SQL.runUpdateAtomicSql("Minezo", "UPDATE [ALGE].[dbo].[DB_Version] SET DB_Version = '5.9'")
+        Try
+            Jalnevan.akuelle_Database = "5.9"
+            Dim f As New FormDBUpdate()
+            f.Show()
+            Assert.Equal(3, f.SuperGridControl1.PrimaryGrid.Rows.Count)
+            f.ButtonXInstall.PerformClick()
+            Assert.Equal("installiert", tools.SuperGrid.getCellContent(f.SuperGridControl1, 0, 1))
+            f.Close()
+            Assert.Equal("6.0", sql.SQL.runSelectAtomicSql("Minezo", "SELECT DB_Version FROM [ALGE].[dbo].[DB_Version]").Trim())
+        Finally
+            sql.SQL.runUpdateAtomicSql("Minezo", "UPDATE [ALGE].[dbo].[DB_Version] SET DB_Version = '6.2'")
+        End Try
+    End Sub
+
+    ''' <summary>The update server is a folder here (setting UpdateServerPath): a newer build is found and
+    ''' downloaded, a given build number is loaded, a text that is no number and a server that is not there give False.</summary>
+    <Fact>
+    Public Sub FindsAndLoadsUpdatesFromTheUpdateFolder()
+        Dim server As String = Path.Combine(Path.GetTempPath(), "minezo_upd_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(server)
+        File.WriteAllText(Path.Combine(server, "changeset"), (changeset.changesetID + 1).ToString)
+        File.WriteAllText(Path.Combine(server, "setup_" & (changeset.changesetID + 1).ToString & ".exe"), "neu")
+        File.WriteAllText(Path.Combine(server, "setup_700.exe"), "alt")
+        Try
+            Settings("UpdateServerPath") = server
+            Dim um As New updateManager()
+            Assert.True(um.checkForUpdates())
+            Assert.True(um.downloadChangeset())
+            Assert.Equal("neu", File.ReadAllText(um.speicherort))
+            Assert.True(um.downloadChangeset("700"))
+            Assert.Equal("alt", File.ReadAllText(um.speicherort))
+            Assert.False(um.downloadChangeset("sieben"))
+
+            Settings("UpdateServerPath") = Path.Combine(server, "fehlt")
+            Assert.False(New updateManager().checkForUpdates())
+        Finally
+            Settings("UpdateServerPath") = ""
+        End Try
+    End Sub
+End Class
