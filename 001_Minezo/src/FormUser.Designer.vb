@@ -873,12 +873,12 @@ Partial Class FormUser
         '
         'VLEGruppeBindingSource
         '
-        Me.VLEGruppeBindingSource.DataMember = "VLEGruppe"
+        Me.DataSetLEGruppeBindingSource.DataSource = Me.DataSetLEGruppe
         Me.VLEGruppeBindingSource.DataSource = Me.DataSetLEGruppeBindingSource
+        Me.VLEGruppeBindingSource.DataMember = "VLEGruppe"
         '
         'DataSetLEGruppeBindingSource
         '
-        Me.DataSetLEGruppeBindingSource.DataSource = Me.DataSetLEGruppe
         Me.DataSetLEGruppeBindingSource.Position = 0
         '
         'DataSetLEGruppe
@@ -1250,7 +1250,7 @@ Partial Class FormUser
         '
         'UpdateUhrzeitNumericUpDown
         '
-        Me.UpdateUhrzeitNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BenutzerBindingSource, "UpdateUhrzeit", True))
+        Me.UpdateUhrzeitNumericUpDown.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.BenutzerBindingSource, "UpdateUhrzeit", True, DataSourceUpdateMode.OnValidation, 0D))
         Me.UpdateUhrzeitNumericUpDown.Location = New System.Drawing.Point(142, 58)
         Me.UpdateUhrzeitNumericUpDown.Maximum = New Decimal(New Integer() {23, 0, 0, 0})
         Me.UpdateUhrzeitNumericUpDown.Name = "UpdateUhrzeitNumericUpDown"
@@ -1260,7 +1260,7 @@ Partial Class FormUser
         'TagesupdateCheckBox
         '
         Me.TagesupdateCheckBox.BackColor = System.Drawing.Color.White
-        Me.TagesupdateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.BenutzerBindingSource, "Tagesupdate", True))
+        Me.TagesupdateCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.BenutzerBindingSource, "Tagesupdate", True, DataSourceUpdateMode.OnValidation, False))
         Me.TagesupdateCheckBox.Location = New System.Drawing.Point(13, 34)
         Me.TagesupdateCheckBox.Name = "TagesupdateCheckBox"
         Me.TagesupdateCheckBox.Size = New System.Drawing.Size(189, 24)
@@ -1767,12 +1767,12 @@ Partial Class FormUser
         '
         'VBenTypBindingSource
         '
-        Me.VBenTypBindingSource.DataMember = "VBenTyp"
+        Me.DataSetBenTypBindingSource.DataSource = Me.DataSetBenTyp
         Me.VBenTypBindingSource.DataSource = Me.DataSetBenTypBindingSource
+        Me.VBenTypBindingSource.DataMember = "VBenTyp"
         '
         'DataSetBenTypBindingSource
         '
-        Me.DataSetBenTypBindingSource.DataSource = Me.DataSetBenTyp
         Me.DataSetBenTypBindingSource.Position = 0
         '
         'DataSetBenTyp
@@ -1859,8 +1859,8 @@ Partial Class FormUser
         '
         'VComboAnzeigeBindingSource
         '
-        Me.VComboAnzeigeBindingSource.DataMember = "vComboAnzeige"
         Me.VComboAnzeigeBindingSource.DataSource = Me.DataSetComboItemsBindingSource
+        Me.VComboAnzeigeBindingSource.DataMember = "vComboAnzeige"
         '
         'VComboAnzeigeTableAdapter
         '

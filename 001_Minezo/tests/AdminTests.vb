@@ -82,4 +82,24 @@ Public Class AdminTests
             Settings("UpdateServerPath") = ""
         End Try
     End Sub
+
+    ''' <summary>The user screen as it opens: the users in its grid and the fields, the user types in their list; a new
+    ''' row (its time and daily-update fields still empty) can be chosen and left again.</summary>
+    <Fact>
+    Public Sub UserScreenShowsTheUsersAndTakesANewRow()
+        Dim f As New FormUser()
+        f.Show()
+        Application.DoEvents()
+        Dim users As Integer = CInt(sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Benutzer]"))
+        Assert.Equal(users, f.SuperGridControl1.PrimaryGrid.Rows.Count)
+        Assert.Equal("Admin", f.VornameTextBoxX.Text)
+        Assert.Equal("Praxisinhaber", f.ComboBoxBenutzertyp.Text)
+        Assert.Equal(3, f.ComboBoxBenutzertyp.Items.Count)
+        f.BenutzerBindingSource.AddNew()
+        f.BenutzerBindingSource.Position = 0
+        f.BenutzerBindingSource.Position = users
+        Assert.Equal(users + 1, f.SuperGridControl1.PrimaryGrid.Rows.Count)
+        Assert.Equal(0D, f.UpdateUhrzeitNumericUpDown.Value)
+        f.Close()
+    End Sub
 End Class
