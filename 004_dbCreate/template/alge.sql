@@ -82,7 +82,7 @@ CREATE TABLE [dbo].[KasseOffenePosten] (
  [Buchen_Auf] nvarchar(50), [IDX_Verordnung] int)
 GO
 CREATE TABLE [dbo].[Krankenkassen] (
- [Anrede] nvarchar(50), [Kurzbez] nvarchar(50), [Kassennr] nvarchar(9), [Kassenname] nvarchar(100), [Zuhd] nvarchar(50),
+ [Anrede] nvarchar(50), [Kurzbez] nvarchar(50) DEFAULT (NEWID()), [Kassennr] nvarchar(9), [Kassenname] nvarchar(100), [Zuhd] nvarchar(50),
  [Pfplz] nvarchar(5), [Pfnr] nvarchar(20), [Strasse] nvarchar(100), [Plz] nvarchar(5), [Ort] nvarchar(50), [Telefon] nvarchar(50), [Fax] nvarchar(50),
  [Saetze] int, [Formular] nvarchar(50), [Textbaustein] nvarchar(50), [SelbstSatz] real, [Datenstelle] int, [SelbstSatz_2] real, [gueltig_ab] int,
  [IKKostentr] nvarchar(9), [Tarifbereich] nvarchar(2), [Sondertarif] nvarchar(3), [AbrgCode] nvarchar(2), [BerOpt] int, [Papierstelle] int)

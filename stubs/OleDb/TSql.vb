@@ -404,6 +404,8 @@ Namespace Global.System.Data.OleDb
                 ElseIf (up = "GETDATE" OrElse up = "SYSDATETIME" OrElse up = "CURRENT_TIMESTAMP") Then
                     o.Add(Raw("datetime('now','localtime')"))
                     If up <> "CURRENT_TIMESTAMP" Then i = NextSig(t, j1)
+                ElseIf up = "NEWID" AndAlso At(t, j1).Text = "(" Then
+                    o.Add(Raw("lower(hex(randomblob(16)))")) : i = Close(t, j1)
                 ElseIf up = "ISNULL" AndAlso At(t, j1).Text = "(" Then
                     o.Add(New Tok(TokKind.Word, "IFNULL"))
                 ElseIf up = "LEN" AndAlso At(t, j1).Text = "(" Then
