@@ -43,6 +43,17 @@ Public Class DataSetTests
     End Sub
 
     <Fact>
+    Public Sub LoadsInsurersWrittenByTheKoDatImport()
+        ' As KoDat.FormMain writes new insurers: no Kurzbez, which the DataSet holds as its key.
+        For Each ik As String In {"109876543", "109876544"}
+            sql.SQL.runUpdateAtomicSql("ERGO_32", "INSERT Into Krankenkassen (Kassennr,Kassenname,Saetze) Values ('" & ik & "','Kasse','1')")
+        Next
+        Dim ds As New ERGO32_2014DataSet()
+        Call New ERGO32_2014DataSetTableAdapters.KrankenkassenTableAdapter().Fill(ds.Krankenkassen)
+        Assert.Equal(2, ds.Krankenkassen.Where(Function(r) CStr(r("Kassennr")).StartsWith("10987654")).Count())
+    End Sub
+
+    <Fact>
     Public Sub ChangesAPatientAndSaves()
         Dim id As Integer = NewPatient("Muster")
         Dim ds As New ERGO32_2014DataSet()
