@@ -25,6 +25,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Private ReadOnly _selected As New List(Of GridContainer)
         Private _syncing As Boolean
         Private _viewPending As Boolean
+        Private _checkClick As GridCellClickEventArgs
 
         Public Sub New()
             _panel = New GridPanel With {._superGrid = Me}
@@ -405,6 +406,14 @@ Namespace DevComponents.DotNetBar.SuperGrid
             If (TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf _view.CurrentCell Is DataGridViewComboBoxCell) AndAlso _view.IsCurrentCellDirty Then _view.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
+        ' Mono's check box cell toggles only its edited value on a content click and reports no dirty state: commit it at once.
+        Private Sub View_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles _view.CellContentClick
+            If TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell AndAlso _view.IsCurrentCellInEditMode Then _view.EndEdit()
+            Dim click = _checkClick
+            _checkClick = Nothing
+            If click IsNot Nothing Then RaiseEvent CellClick(Me, click)
+        End Sub
+
         ' Row and cell styles are read when a cell is drawn, so style changes show on the next paint.
         Private Sub View_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs) Handles _view.CellFormatting
             If e.RowIndex < 0 Then Return
@@ -441,6 +450,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
             If e.ColumnIndex < 0 Then Return
             Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
             If cell Is Nothing Then Return
+            ' Mono toggles a check box after this (View_CellContentClick); its click is raised there, with the new value.
+            Dim vc = _view.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            If TypeOf vc Is DataGridViewCheckBoxCell AndAlso vc.GetContentBounds(e.RowIndex).Contains(e.Location) Then
+                _checkClick = New GridCellClickEventArgs(_panel, cell, me2)
+                Return
+            End If
             RaiseEvent CellClick(Me, New GridCellClickEventArgs(_panel, cell, me2))
             Dim button = TryCast(cell.EditControl, GridButtonXEditControl)
             If button IsNot Nothing AndAlso e.Button = MouseButtons.Left Then button.RaiseCellClick(cell, me2)
