@@ -24,6 +24,15 @@ Namespace DevComponents.DotNetBar
                     Dim pd = TypeDescriptor.GetProperties(c)(b.PropertyName)
                     If b.NullValue Is Nothing AndAlso pd IsNot Nothing AndAlso pd.PropertyType.IsValueType Then b.NullValue = pd.GetValue(c)
                     If b.NullValue Is Nothing AndAlso TypeOf c Is ListControl AndAlso b.PropertyName = "SelectedValue" Then b.NullValue = DBNull.Value
+                    ' .NET finds a list value as the list's own type (the text "1000" selects the Integer 1000); Mono compares as is.
+                    Dim cb = TryCast(c, ComboBox)
+                    If cb IsNot Nothing AndAlso b.PropertyName = "SelectedValue" Then
+                        AddHandler b.Format, Sub(s, a)
+                                                 Dim v = cb.Items.Cast(Of Object)().Select(Function(i) TypeDescriptor.GetProperties(i)(cb.ValueMember)?.GetValue(i)).
+                                                     FirstOrDefault(Function(x) x IsNot Nothing AndAlso a.Value IsNot Nothing AndAlso x.ToString() = a.Value.ToString())
+                                                 If v IsNot Nothing Then a.Value = v
+                                             End Sub
+                    End If
                     If pd IsNot Nothing AndAlso pd.PropertyType Is GetType(CheckState) Then
                         AddHandler b.Format, Sub(s, a) If TypeOf a.Value Is Boolean Then a.Value = If(CBool(a.Value), CheckState.Checked, CheckState.Unchecked)
                         AddHandler b.Parse, Sub(s, a) If TypeOf a.Value Is CheckState Then a.Value = CType(a.Value, CheckState) <> CheckState.Unchecked
