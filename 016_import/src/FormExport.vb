@@ -94,7 +94,7 @@ Public Class FormExport
                     ' "a;b;c". The text box limits it to one character.
                     For c = 0 To row.Cells.Count - 1
                         Dim cell As GridCell = row.Cells(c)
-                        l &= cell.Value.ToString
+                        l &= Convert.ToString(cell.Value)
                         If c < row.Cells.Count - 1 Then
                             l &= TextBoxXTrennzeichen.Text
                         End If
@@ -135,7 +135,7 @@ Public Class FormExport
                     Dim row As GridRow = sel.Rows(r)
                     For c = 0 To row.Cells.Count - 1
                         Dim cell As GridCell = row.Cells(c)
-                        l &= cell.Value.ToString
+                        l &= Convert.ToString(cell.Value)
                         If c < row.Cells.Count - 1 Then
                             l &= TextBoxXTrennzeichen.Text
                         End If
