@@ -5,7 +5,7 @@ Imports Xunit
 
 Public Class ImportTests
 
-    ' As FormAerzte exports its grid: SetGrid, enter folder, file and separator, click "Exportieren".
+    ' As FormAerzte exports its grid: SetGrid, enter folder, file and separator, click "Exportieren"; an empty cell gives empty text.
     <Fact>
     Public Sub ExportGrid_WritesHeaderAndRows()
         Dim dir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
@@ -13,7 +13,7 @@ Public Class ImportTests
         grid.PrimaryGrid.Columns.Add(New GridColumn("Name") With {.HeaderText = "Name"})
         grid.PrimaryGrid.Columns.Add(New GridColumn("Ort") With {.HeaderText = "Ort"})
         grid.PrimaryGrid.Rows.Add(New GridRow("Müller", "Köln"))
-        grid.PrimaryGrid.Rows.Add(New GridRow("Schmidt", "Bonn"))
+        grid.PrimaryGrid.Rows.Add(New GridRow("Schmidt", Nothing))
 
         Dim frm As New FormExport()
         frm.SetGrid(grid)
@@ -34,7 +34,7 @@ Public Class ImportTests
         frm.ButtonXExport.PerformClick()
         t.Stop()
 
-        Assert.Equal({"Name;Ort", "Müller;Köln", "Schmidt;Bonn"},
+        Assert.Equal({"Name;Ort", "Müller;Köln", "Schmidt;"},
                      File.ReadAllLines(Path.Combine(dir, "aerzte.csv"), Encoding.GetEncoding("ISO-8859-1")))
     End Sub
 
