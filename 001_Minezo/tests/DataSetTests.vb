@@ -10,7 +10,7 @@ Public Class DataSetTests
     Private Shared Function NewPatient(name As String) As Integer
         ' As FormPatienten's card import: the adapter writes straight to the database.
         Dim ta As New ERGO32_2014DataSetTableAdapters.PatientenTableAdapter()
-        ta.Insert(Nothing, name, "Eva", #1/2/1960#, "Weg 1", "12345", "Ort", Nothing, Nothing, "1000", False, "101234567", Nothing,
+        ta.Insert(Nothing, name, "Eva", #1/2/1960#, "Weg 1", "12345", "Ort", Nothing, Nothing, "1", False, "101234567", Nothing,
                   "A123456789", 1, False, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, "101234567", Nothing,
                   Nothing, Nothing, Nothing, "W", Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, False, 0)
         Dim ds As New ERGO32_2014DataSet()
