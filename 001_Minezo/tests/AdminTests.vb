@@ -84,10 +84,11 @@ Public Class AdminTests
     End Sub
 
     ''' <summary>The user screen as it opens: the users in its grid and the fields, the user types in their list; a new
-    ''' row (its time and daily-update fields still empty) can be chosen and left again.</summary>
+    ''' row (its time and daily-update fields still empty) can be chosen and left again. Without tariff and Zusatzoption the
+    ''' save is refused; with name, password, tariff and Zusatzoption from their lists the user is saved, the password as MD5.</summary>
     <Fact>
     Public Sub UserScreenShowsTheUsersAndTakesANewRow()
-        Dim f As New FormUser()
+        Dim f As FormUser = Global.Minezo.My.MyProject.Forms.FormUser
         f.Show()
         Application.DoEvents()
         Dim users As Integer = CInt(sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Benutzer]"))
@@ -100,6 +101,21 @@ Public Class AdminTests
         f.BenutzerBindingSource.Position = users
         Assert.Equal(users + 1, f.SuperGridControl1.PrimaryGrid.Rows.Count)
         Assert.Equal(0D, f.UpdateUhrzeitNumericUpDown.Value)
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        f.VornameTextBoxX.Text = "Erika"
+        f.TextBoxPW1.Text = "Sommer2026!"
+        f.TextBoxPW2.Text = "Sommer2026!"
+        f.BenutzerBindingNavigatorSaveItem.PerformClick()
+        Assert.Equal(CStr(users), sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Benutzer]"))
+        f.SchluesselComboBoxEx.SelectedIndex = 0
+        f.ZusatzoptionComboBoxEx.SelectedIndex = 1
+        f.BenutzerBindingNavigatorSaveItem.PerformClick()
         f.Close()
+        Try
+            Assert.Equal(Jalnevan.MD5StringHash("Sommer2026!"), sql.SQL.runSelectAtomicSql("Minezo", "SELECT PwdMd5 FROM [ALGE].[dbo].[Benutzer] WHERE Vorname = 'Erika'"))
+            Assert.Equal("22", sql.SQL.runSelectAtomicSql("Minezo", "SELECT Zusatzoption FROM [ALGE].[dbo].[Benutzer] WHERE Vorname = 'Erika'"))
+        Finally
+            sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [ALGE].[dbo].[Benutzer] WHERE Vorname = 'Erika'")
+        End Try
     End Sub
 End Class
