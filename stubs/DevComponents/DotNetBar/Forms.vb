@@ -13,13 +13,12 @@ Namespace DevComponents.DotNetBar
         ' Mono's BindingSource.AddNew leaves the position on the old item and its ContainerControl.Validate does not
         ' validate: as on .NET, a navigator's new item becomes current and Validate writes the focused field's value.
         ' Mono's binding throws on an empty (DBNull) value for a date, check box or list selection, which cuts the list off
-        ' from its table; .NET keeps the control's value (no selection), so that is the binding's NullValue; .NET also turns a Boolean into a
-        ' CheckState and back, which Mono does not.
+        ' from its table; .NET keeps the control's value (no selection), so that is the binding's NullValue; .NET also
+        ' turns a Boolean into a CheckState and back, which Mono does not.
         Protected Overrides Sub OnLoad(e As EventArgs)
-            For Each nav In Descendants(Me).OfType(Of BindingNavigator)().Where(Function(n) n.AddNewItem IsNot Nothing)
-                AddHandler nav.AddNewItem.Click, Sub() nav.BindingSource?.MoveLast()
-            Next
             For Each c In Descendants(Me)
+                Dim nav = TryCast(c, BindingNavigator)
+                If nav?.AddNewItem IsNot Nothing Then AddHandler nav.AddNewItem.Click, Sub() nav.BindingSource?.MoveLast()
                 For Each b As Binding In c.DataBindings
                     Dim pd = TypeDescriptor.GetProperties(c)(b.PropertyName)
                     If b.NullValue Is Nothing AndAlso pd IsNot Nothing AndAlso pd.PropertyType.IsValueType Then b.NullValue = pd.GetValue(c)

@@ -549,8 +549,10 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Friend Sub ReadItem(r As GridRow)
             For Each c As GridColumn In Columns
                 Dim pd = PropertyOf(r.DataItem, c)
+                If pd Is Nothing Then Continue For
                 ' A database NULL reads as Nothing, as the callers' String conversions expect.
-                If pd IsNot Nothing Then r.Cells(c.ColumnIndex).SetValueQuiet(If(TypeOf pd.GetValue(r.DataItem) Is DBNull, Nothing, pd.GetValue(r.DataItem)))
+                Dim v = pd.GetValue(r.DataItem)
+                r.Cells(c.ColumnIndex).SetValueQuiet(If(TypeOf v Is DBNull, Nothing, v))
             Next
         End Sub
 
