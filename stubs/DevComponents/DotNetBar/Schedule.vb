@@ -116,9 +116,27 @@ Namespace DevComponents.Schedule.Model
         End Property
     End Class
 
+    ''' <summary>A time of day: an hour outside 0-23 or a minute outside 0-59 is refused.</summary>
     Public Class WorkTime
+        Private _hour, _minute As Integer
         Public Property Hour As Integer
+            Get
+                Return _hour
+            End Get
+            Set(value As Integer)
+                If value < 0 OrElse value > 23 Then Throw New ArgumentOutOfRangeException(NameOf(Hour))
+                _hour = value
+            End Set
+        End Property
         Public Property Minute As Integer
+            Get
+                Return _minute
+            End Get
+            Set(value As Integer)
+                If value < 0 OrElse value > 59 Then Throw New ArgumentOutOfRangeException(NameOf(Minute))
+                _minute = value
+            End Set
+        End Property
         Public Sub New()
         End Sub
         Public Sub New(hour As Integer, minute As Integer)
