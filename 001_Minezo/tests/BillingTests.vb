@@ -3,15 +3,11 @@ Imports Xunit
 <Collection("database")>
 Public Class BillingTests
 
-    Private Shared Function Insert(table As String, cols() As String, vals() As String) As Integer
-        Return sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals)
-    End Function
-
     ''' <summary>The billing centre lists the active prescriptions; a flag cleared in its grid is written by "save".</summary>
     <Fact>
     Public Sub BillingCentreSavesTheBilledFlag()
-        Dim patient As Integer = Insert("Patienten", {"Nachname", "Vorname", "Frei"}, {"'Abrecht'", "'Eva'", "0"})
-        Dim rezept As Integer = Insert("Behandlungen_ERGO_64", {"Patient", "Rezept_Datum", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Status"},
+        Dim patient As Integer = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "Frei"}, {"'Abrecht'", "'Eva'", "0"})
+        Dim rezept As Integer = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Rezept_Datum", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Status"},
                                        {patient.ToString, "CONVERT(DATETIME,'01.12.2026', 104)", "1", "1", "0", "18", "1", "'0000'"})
         Dim f As New FormRezeptListe
         f.Show()
@@ -46,13 +42,13 @@ Public Class BillingTests
         Dim cs As String = Global.Minezo.My.MySettings.Default.MinezoConnectionString
         Global.Minezo.My.MySettings.Default.Save()
         Assert.Equal(cs, Global.Minezo.My.MySettings.Default.MinezoConnectionString)
-        Insert("Rechnung", {"Nummer", "Eigner", "Typ", "Brutto", "Netto", "FilePath", "Verordng_IDX"}, {"9101", "1", "'Privatrechnung'", "11.9", "10", "'r.rtf'", "1"})
+        DatabaseFixture.Insert("Rechnung", {"Nummer", "Eigner", "Typ", "Brutto", "Netto", "FilePath", "Verordng_IDX"}, {"9101", "1", "'Privatrechnung'", "11.9", "10", "'r.rtf'", "1"})
         Dim r As New FormRechnungen
         r.Show()
         Assert.Contains(r.DataSetRechnung.Rechnungen.Rows.Cast(Of DataRow), Function(x) x("Expr1").ToString = "9101")
         r.Close()
 
-        Insert("PrivRechng", {"Rechng_Nr", "Rezept_Nr", "Name", "Erzeugt"}, {"9102", "1", "'Krause'", "0"})
+        DatabaseFixture.Insert("PrivRechng", {"Rechng_Nr", "Rezept_Nr", "Name", "Erzeugt"}, {"9102", "1", "'Krause'", "0"})
         Dim d As New FormRechngDatenpruefung
         d.Show()
         Assert.Contains(d.DataSetRechnung.PrivRechng.Rows.Cast(Of DataRow), Function(x) x("Rechng_Nr").ToString = "9102")
@@ -72,11 +68,11 @@ Public Class BillingTests
     <Fact>
     Public Sub WritesNoShowAndCoPaymentInvoices()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim user As Integer = Insert("Benutzer", {"BerName1", "BerName2", "BerIK", "Strasse", "PLZ", "Ort", "Zusatzoption"}, {"'Praxis Mond'", "'Mond Anna'", "'123456783'", "'Weg 1'", "'10115'", "'Berlin'", "0"})
-        Dim patient As Integer = Insert("Patienten", {"Nachname", "Vorname", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"}, {"'Ausfall'", "'Udo'", "'Gasse 2'", "'10117'", "'Berlin'", "0", "0"})
-        Dim rezept As Integer = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "HMVTyp", "Eigentuemer"}, {patient.ToString, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "18", user.ToString})
-        Dim remedy As Integer = Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept.ToString, "2", "'54102'", "'Ergotherapie'", "30.5", "61", "0"})
-        Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy.ToString, patient.ToString, "CONVERT(DATETIME,'05.12.2026', 104)", "1"})
+        Dim user As Integer = DatabaseFixture.Insert("Benutzer", {"BerName1", "BerName2", "BerIK", "Strasse", "PLZ", "Ort", "Zusatzoption"}, {"'Praxis Mond'", "'Mond Anna'", "'123456783'", "'Weg 1'", "'10115'", "'Berlin'", "0"})
+        Dim patient As Integer = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"}, {"'Ausfall'", "'Udo'", "'Gasse 2'", "'10117'", "'Berlin'", "0", "0"})
+        Dim rezept As Integer = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "HMVTyp", "Eigentuemer"}, {patient.ToString, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "18", user.ToString})
+        Dim remedy As Integer = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept.ToString, "2", "'54102'", "'Ergotherapie'", "30.5", "61", "0"})
+        DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy.ToString, patient.ToString, "CONVERT(DATETIME,'05.12.2026', 104)", "1"})
         Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"), "123456783")).Parent.FullName
         Jalnevan.Template_Path = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles")
         Jalnevan.Ausfallrechnungen_Path = dir

@@ -4,27 +4,23 @@ Imports Xunit
 <Collection("database")>
 Public Class FormPrivatRechnungTests
 
-    Private Shared Function Insert(table As String, cols() As String, vals() As String) As String
-        Return sql.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals).ToString
-    End Function
-
     <Fact>
     Public Sub WritesTheInvoiceFilesOfAPrivateBillingRun()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim user As String = Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption"}, {"'Praxis Stern'", "'Stern'", "'123456781'", "0"})
-        Dim doctor As String = Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
+        Dim user As String = DatabaseFixture.Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption"}, {"'Praxis Stern'", "'Stern'", "'123456781'", "0"})
+        Dim doctor As String = DatabaseFixture.Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
         For Each template In {"Begleitschein", "Privatrechnung"}
-            Insert("Formulare", {"Name"}, {"'" & template & "'"})
+            DatabaseFixture.Insert("Formulare", {"Name"}, {"'" & template & "'"})
         Next
         ' The second prescription names a doctor who is not in the directory.
         For Each p In {({"Berger", doctor}), ({"Krause", "9999"})}
-            Dim patient As String = Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
+            Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
                                            {"'" & p(0) & "'", "'Eva'", "CONVERT(DATETIME,'12.03.1950', 104)", "'Hauptstr. 1'", "'10115'", "'Berlin'", "0", "0"})
-            Dim rezept As String = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
+            Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
                                           {patient, p(1), "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "3", user, "0"})
-            Dim remedy As String = Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "61.00", "0"})
+            Dim remedy As String = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "61.00", "0"})
             For Each day In {"02.12.2026", "09.12.2026"}
-                Insert("Termin", {"Behandlung_IDX", "Patient", "Datum"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)"})
+                DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)"})
             Next
         Next
         Dim dir As String = Path.Combine(Path.GetTempPath(), "privat_" & Guid.NewGuid().ToString("N"))

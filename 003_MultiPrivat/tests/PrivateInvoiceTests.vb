@@ -4,26 +4,22 @@ Imports Xunit
 <Collection("database")>
 Public Class PrivateInvoiceTests
 
-    Private Shared Function Insert(table As String, cols() As String, vals() As String) As String
-        Return sql.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals).ToString
-    End Function
-
     ''' <summary>A private billing run up to the invoice: filled from the Privatrechnung template, one invoice row.</summary>
     <Fact>
     Public Sub WritesThePrivateInvoiceFromItsTemplate()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim user As String = Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption"}, {"'Praxis Mond'", "'MondPrivat'", "'123456784'", "0"})
-        Dim doctor As String = Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
+        Dim user As String = DatabaseFixture.Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption"}, {"'Praxis Mond'", "'MondPrivat'", "'123456784'", "0"})
+        Dim doctor As String = DatabaseFixture.Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
         For Each template In {"Begleitschein", "Privatrechnung"}
-            Insert("Formulare", {"Name"}, {"'" & template & "'"})
+            DatabaseFixture.Insert("Formulare", {"Name"}, {"'" & template & "'"})
         Next
-        Dim patient As String = Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
+        Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
                                        {"'Krause'", "'Kurt'", "CONVERT(DATETIME,'01.05.1960', 104)", "'Gartenweg 3'", "'10117'", "'Berlin'", "0", "0"})
-        Dim rezept As String = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
+        Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
                                       {patient, doctor, "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "3", user, "0"})
-        Dim remedy As String = Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54104'", "'Ergotherapie'", "40", "80", "0"})
+        Dim remedy As String = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54104'", "'Ergotherapie'", "40", "80", "0"})
         For Each day In {"03.12.2026", "10.12.2026"}
-            Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)", "2"})
+            DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)", "2"})
         Next
         Dim dir As String = Path.Combine(Path.GetTempPath(), "privrg_" & Guid.NewGuid().ToString("N"))
         Dim form As New FormPrivatRechnung

@@ -4,28 +4,24 @@ Imports Xunit
 <Collection("database")>
 Public Class Form302BillingTests
 
-    Private Shared Function Insert(table As String, cols() As String, vals() As String) As String
-        Return sql.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals).ToString
-    End Function
-
     ''' <summary>A collective run: DTA file with its transfer order, cover sheet and insurer invoice from the templates, invoice row.</summary>
     <Fact>
     Public Sub WritesDtaCoverSheetAndInvoiceOfAnInsurerRun()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        Dim user As String = Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption", "Schluessel"}, {"'Praxis Stern'", "'Stern302'", "'123456782'", "26", "'00'"})
-        Dim office As String = Insert("Datenannahmestellen", {"Name_1", "IKDatenstelle", "Email"}, {"'Datenstelle'", "'987654322'", "'dta@stelle.example'"})
-        Insert("Krankenkassen", {"Kassennr", "Kassenname", "Datenstelle"}, {"'101234562'", "'Sternkasse'", office})
-        Dim doctor As String = Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
+        Dim user As String = DatabaseFixture.Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption", "Schluessel"}, {"'Praxis Stern'", "'Stern302'", "'123456782'", "26", "'00'"})
+        Dim office As String = DatabaseFixture.Insert("Datenannahmestellen", {"Name_1", "IKDatenstelle", "Email"}, {"'Datenstelle'", "'987654322'", "'dta@stelle.example'"})
+        DatabaseFixture.Insert("Krankenkassen", {"Kassennr", "Kassenname", "Datenstelle"}, {"'101234562'", "'Sternkasse'", office})
+        Dim doctor As String = DatabaseFixture.Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
         For Each template In {"Begleitschein", "Kassenrechnung"}
-            Insert("Formulare", {"Name"}, {"'" & template & "'"})
+            DatabaseFixture.Insert("Formulare", {"Name"}, {"'" & template & "'"})
         Next
-        Dim patient As String = Insert("Patienten", {"Nachname", "Vorname", "geboren", "Kasse", "IKKostentr", "Mitgliedsnr", "Status", "Frei"},
+        Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Kasse", "IKKostentr", "Mitgliedsnr", "Status", "Frei"},
                                        {"'Berger'", "'Eva'", "CONVERT(DATETIME,'12.03.1950', 104)", "'101234562'", "'101234562'", "'A123456789'", "'1000'", "0"})
-        Dim rezept As String = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
+        Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
                                       {patient, doctor, "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "18", user, "0"})
-        Dim remedy As String = Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "0"})
+        Dim remedy As String = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "0"})
         For Each day In {"02.12.2026", "09.12.2026"}
-            Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)", "2"})
+            DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)", "2"})
         Next
         Dim dir As String = Path.Combine(Path.GetTempPath(), "dta_" & Guid.NewGuid().ToString("N"))
         Dim form As New Form302

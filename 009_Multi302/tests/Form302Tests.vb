@@ -3,18 +3,14 @@ Imports Xunit
 <Collection("database")>
 Public Class Form302Tests
 
-    Private Shared Function Insert(table As String, cols() As String, vals() As String) As String
-        Return sql.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals).ToString
-    End Function
-
     <Fact>
     Public Sub ListsTheOpenPrescriptionsOfAMandantWithTheirDataOffice()
-        Dim user As String = Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption", "Schluessel"}, {"'Praxis Mond'", "'Mond'", "'123456780'", "26", "'00'"})
-        Dim office As String = Insert("Datenannahmestellen", {"Name_1", "IKDatenstelle", "Email"}, {"'Datenstelle'", "'109876540'", "'dta@datenstelle.example'"})
-        Insert("Krankenkassen", {"Kassennr", "Kassenname", "Datenstelle"}, {"'101234560'", "'Testkasse'", office})
-        Dim doctor As String = Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
+        Dim user As String = DatabaseFixture.Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption", "Schluessel"}, {"'Praxis Mond'", "'Mond'", "'123456780'", "26", "'00'"})
+        Dim office As String = DatabaseFixture.Insert("Datenannahmestellen", {"Name_1", "IKDatenstelle", "Email"}, {"'Datenstelle'", "'109876540'", "'dta@datenstelle.example'"})
+        DatabaseFixture.Insert("Krankenkassen", {"Kassennr", "Kassenname", "Datenstelle"}, {"'101234560'", "'Testkasse'", office})
+        Dim doctor As String = DatabaseFixture.Insert("Aerzteverzeichnis", {"Nachname", "IKArzt", "BetrNr"}, {"'Dr. Weiss'", "'123456700'", "'987654300'"})
         For Each template In {"Begleitschein", "Kassenrechnung"}
-            Insert("Formulare", {"Name"}, {"'" & template & "'"})
+            DatabaseFixture.Insert("Formulare", {"Name"}, {"'" & template & "'"})
         Next
         Dim form As New Form302
         form.SetDTAPath(IO.Path.GetTempPath())
@@ -28,11 +24,11 @@ Public Class Form302Tests
         Assert.False(form.ToolStripButtonDTA.Enabled)
 
         For Each name In {"Berger", "Krause"}
-            Dim patient As String = Insert("Patienten", {"Nachname", "Vorname", "geboren", "Kasse", "IKKostentr", "Mitgliedsnr", "Status", "Frei"},
+            Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Kasse", "IKKostentr", "Mitgliedsnr", "Status", "Frei"},
                                            {"'" & name & "'", "'Eva'", "CONVERT(DATETIME,'12.03.1950', 104)", "'101234560'", "'101234560'", "'A123456789'", "'1000'", "0"})
-            Dim rezept As String = Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
+            Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
                                           {patient, doctor, "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "18", user, "0"})
-            Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "HMType"}, {rezept, "10", "'54102'", "'Ergotherapie'", "30.50", "0"})
+            DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "HMType"}, {rezept, "10", "'54102'", "'Ergotherapie'", "30.50", "0"})
         Next
         form.ToolStripButtonCreateList.PerformClick()
 

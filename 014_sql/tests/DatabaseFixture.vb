@@ -21,6 +21,11 @@ Public Class DatabaseFixture
         If captured.ToString().Contains("Msg ") Then Throw New Exception(captured.ToString())
         sql.Init("Provider=SQLNCLI11;Data Source=localhost;Password=sa;User ID=sa;Initial Catalog=ALGE")
     End Sub
+
+    ''' <summary>Inserts a row into a table of the main database (values as SQL literals); returns its new IDX.</summary>
+    Public Shared Function Insert(table As String, cols() As String, vals() As String) As String
+        Return sql.insertIntoSql("Minezo", "[ALGE].[dbo].[" & table & "]", cols, vals).ToString
+    End Function
 End Class
 
 <CollectionDefinition("database")>
