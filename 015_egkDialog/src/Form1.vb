@@ -57,7 +57,7 @@ Public Class FormEGK
                               "Möglicherweise ist kein Kartenleser an den PC angeschlossen!", "Kommunikationsfehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Tells the caller that no card was read.
             ReaderResult = False
-            trd.Join()
+            BeginInvoke(New MethodInvoker(AddressOf Close))
             Exit Sub
         End Try
 

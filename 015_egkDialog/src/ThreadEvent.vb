@@ -74,14 +74,9 @@ Public Class ThreadEvent
 
     Public Sub stopped()
 
+        ' The thread ends after its current wait without raising again. No abort: stopped() is called from the
+        ' handler that the thread waits for in Invoke, and aborting it there can hang the caller.
         _stopped = True
-
-        If Me.ThreadReceive IsNot Nothing Then
-            If Me.ThreadReceive.IsAlive Then
-                ' Abort can hit the thread while it is running a handler.
-                Me.ThreadReceive.Abort()
-            End If
-        End If
 
     End Sub
 

@@ -28,8 +28,12 @@ Public Class egkDialogTests
         Environment.SetEnvironmentVariable("MINEZO_CARD_FILE", card)
         Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
 
-        Dim dialog As New FormEGK
-        dialog.ShowDialog()
+        ' Five reads in a row: each dialog closes by itself once the card is read.
+        Dim dialog As FormEGK = Nothing
+        For read As Integer = 1 To 5
+            dialog = New FormEGK
+            Assert.True(ShowUntilClosed(dialog, Nothing), "read " & read & ": the dialog stayed open")
+        Next
         Dim data As FormEGK.eGKDaten = dialog.getEGK()
 
         Assert.True(dialog.ReaderResult)
@@ -46,29 +50,40 @@ Public Class egkDialogTests
     End Sub
 
     <Fact>
-    Public Sub NoCardReportsCommunicationErrorAndReadsNothing()
+    Public Sub NoCardReportsCommunicationErrorAndClosesTheDialog()
         Environment.SetEnvironmentVariable("MINEZO_CARD_FILE", Nothing)
         Dim dialog As New FormEGK
         Dim message As String = Nothing
-        ' The error box is shown from the dialog's reader thread; once it is answered the dialog
-        ' (which then waits for no card any more) is closed by hand, as a user would.
-        Dim watch As New Windows.Forms.Timer With {.Interval = 200}
-        AddHandler watch.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If f IsNot dialog Then
-                                           message = f.Text
-                                           f.BeginInvoke(Sub() f.DialogResult = DialogResult.OK)
-                                       End If
-                                   Next
-                                   If Not dialog.ReaderResult Then dialog.Close()
-                               End Sub
-        watch.Start()
-        dialog.ShowDialog()
-        watch.Stop()
+
+        Assert.True(ShowUntilClosed(dialog, Sub(text) message = text), "the dialog stayed open")
 
         Assert.Equal("Kommunikationsfehler", message)
         Assert.False(dialog.ReaderResult)
         Assert.Null(dialog.getEGK().cardType)
     End Sub
+
+    ''' <summary>Shows the dialog, answers the message boxes it opens (their captions go to answered) as a user would,
+    ''' and tells whether it closed by itself within ten seconds; if not, it is closed here.</summary>
+    Private Function ShowUntilClosed(dialog As FormEGK, answered As Action(Of String)) As Boolean
+        Dim started As Date = Date.Now
+        Dim closedByItself As Boolean = True
+        Dim watch As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler watch.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f IsNot dialog Then
+                                           answered?.Invoke(f.Text)
+                                           f.BeginInvoke(Sub() f.DialogResult = DialogResult.OK)
+                                       End If
+                                   Next
+                                   If (Date.Now - started).TotalSeconds > 10 Then
+                                       closedByItself = False
+                                       dialog.Close()
+                                   End If
+                               End Sub
+        watch.Start()
+        dialog.ShowDialog()
+        watch.Stop()
+        Return closedByItself
+    End Function
 
 End Class
