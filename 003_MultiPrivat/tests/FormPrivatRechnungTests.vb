@@ -26,6 +26,7 @@ Public Class FormPrivatRechnungTests
         Dim dir As String = Path.Combine(Path.GetTempPath(), "privat_" & Guid.NewGuid().ToString("N"))
         Dim form As New FormPrivatRechnung
         form.SetDTAPath(dir)
+        form.setTemplatePath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles"))
         form.Show()
         form.ComboBox1.SelectedItem = "Stern"
         form.ComboBoxVorlageBegleitschein.SelectedItem = "Begleitschein"
@@ -33,12 +34,18 @@ Public Class FormPrivatRechnungTests
 
         form.ToolStripButtonCreateList.PerformClick()
         form.ToolStripButtonDTA.PerformClick()
+        form.ToolStripButtonUrbelege.PerformClick()
 
         Assert.Equal(2, form.SuperGridControl1.PrimaryGrid.Rows.Count)
         Assert.Equal("", multiPrivat.rechng(1).verordnung.Arztnummer)
+        ' Each patient gets an invoice of his own, numbered one after the other in the EDIFACT file and the Rechnung row.
+        Assert.Equal(multiPrivat.rechng(0).Rechng_Nr + 1, multiPrivat.rechng(1).Rechng_Nr)
         For Each r In multiPrivat.rechng
             Assert.True(r.verarbeitung.DTAgespeichert)
-            Assert.Contains("INV+", File.ReadAllText(r.Path & r.empfaenger.Dateiname))
+            Dim edifact As String = File.ReadAllText(r.Path & r.empfaenger.Dateiname)
+            Assert.Contains("INV+", edifact)
+            Assert.Contains("REC+" & r.Rechng_Nr & ":0", edifact)
+            Assert.Equal(r.Rechng_Nr.ToString, sql.runSelectAtomicSql("Minezo", "SELECT [Nummer] FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ?", r.Rezept_Nr))
             Assert.True(File.Exists(r.Path & r.empfaenger.Dateiname & "AUF"))
         Next
         Assert.Single(Directory.GetFiles(dir, "Abrechnungsfall.xml", SearchOption.AllDirectories))

@@ -26,10 +26,20 @@ Public Module ausfallRechng
     End Function
 
     ''' <summary>
-    ''' Next invoice number of an owner (Eigner, the billing user): one above the highest he has issued, 1 for the first.
+    ''' Next invoice number of an owner (Eigner, the billing user), drawn from his counter in Startparameter
+    ''' (PrivRechnungNummer_&lt;owner&gt;) as getNextRechnungsnummer draws from PrivRechnungNummer: each call moves it on,
+    ''' as a billing run draws a number per invoice before it writes the Rechnung rows. The counter starts one above
+    ''' the highest number the owner has issued, 1 for the first.
     ''' </summary>
     Public Function getNextPrivatRechnungNummer(ByVal userIDX As Integer) As Integer
-        Return tools.tools.saveCastToInteger(runSelectAtomicSql(DefaultConnection, "SELECT MAX(Nummer) FROM [ALGE].[dbo].[Rechnung] WHERE Eigner = ?", userIDX)) + 1
+        Dim counter As String = "PrivRechnungNummer_" & userIDX.ToString
+        Dim nummer As Integer = tools.tools.saveCastToInteger(runSelectAtomicSql(DefaultConnection, "SELECT [Parameter_Value] FROM [ALGE].[dbo].[Startparameter] WHERE Parameter_Name = ?", counter))
+        If nummer = 0 Then
+            nummer = tools.tools.saveCastToInteger(runSelectAtomicSql(DefaultConnection, "SELECT MAX(Nummer) FROM [ALGE].[dbo].[Rechnung] WHERE Eigner = ?", userIDX)) + 1
+            runUpdateAtomicSql(DefaultConnection, "INSERT INTO [ALGE].[dbo].[Startparameter] ([IDX],[Parameter_Name],[Parameter_Type]) SELECT MAX([IDX]) + 1, ?, 'Integer' FROM [ALGE].[dbo].[Startparameter]", counter)
+        End If
+        runUpdateAtomicSql(DefaultConnection, "UPDATE [ALGE].[dbo].[Startparameter] SET Parameter_Value = ? WHERE Parameter_Name = ?", (nummer + 1).ToString, counter)
+        Return nummer
     End Function
 
 End Module
