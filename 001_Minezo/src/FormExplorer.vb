@@ -120,10 +120,15 @@ Public Class FormExplorer
     ''' </summary>
     Private Sub initModules()
         rsaMenuEntry = New RSAEncryption.MenuEntry
-        Dim moduleBox As New PictureBox With {.Name = "PictureBox7", .Image = rsaMenuEntry.MenuImage, .SizeMode = PictureBoxSizeMode.AutoSize, .Cursor = Cursors.Hand}
+        ' Like the plug-in buttons it shows its image above its name (the header), and it stands below the first of them.
+        Dim moduleBox As New PictureBox With {.Name = "PictureBox7", .Image = rsaMenuEntry.MenuImage, .SizeMode = PictureBoxSizeMode.CenterImage, .BackColor = Color.PaleGreen, .Cursor = Cursors.Hand}
+        Dim caption As Size = TextRenderer.MeasureText(rsaMenuEntry.Header, moduleBox.Font)
+        moduleBox.Padding = New Padding(0, 0, 0, caption.Height)
+        moduleBox.Size = New Size(caption.Width + 12, caption.Height + 32)
+        AddHandler moduleBox.Paint, Sub(s, pe) TextRenderer.DrawText(pe.Graphics, rsaMenuEntry.Header, moduleBox.Font, moduleBox.ClientRectangle, moduleBox.ForeColor, TextFormatFlags.Bottom Or TextFormatFlags.HorizontalCenter)
         Call New ToolTip().SetToolTip(moduleBox, rsaMenuEntry.Header & ": " & rsaMenuEntry.Text)
         AddHandler moduleBox.Click, AddressOf Me.ModuleButtonHandler
-        Me.TableLayoutPanelPlugIns.Controls.Add(moduleBox)
+        Me.TableLayoutPanelPlugIns.Controls.Add(moduleBox, 0, 1)
     End Sub
 
 

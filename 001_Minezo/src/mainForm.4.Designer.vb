@@ -557,6 +557,7 @@ Partial Class mainForm
         Me.ButtonItemFeedback.ImagePaddingVertical = 2
         Me.ButtonItemFeedback.ImagePosition = DevComponents.DotNetBar.eImagePosition.Bottom
         Me.ButtonItemFeedback.Name = "ButtonItemFeedback"
+        resources.ApplyResources(Me.ButtonItemFeedback, "ButtonItemFeedback")
         '
         'QatCustomizeItem1
         '

@@ -131,4 +131,21 @@ Public Class HelpCommunicationTests
         Assert.Equal("", main.RichTextBoxTxt.Text)
     End Sub
 
+    ''' <summary>Job 29: the report bar's save with no report loaded reports the error and stores no file (its target label
+    ''' starts empty).</summary>
+    <Fact>
+    Public Sub ReportBarSaveWithoutReportStoresNoFile()
+        Dim main As mainForm = Global.Minezo.My.MyProject.Forms.mainForm
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "minezo_bericht_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim before As String = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            Assert.Single(DialogsOf(Sub() main.ToolStripButtonBerichteSave.PerformClick()))
+        Finally
+            Environment.CurrentDirectory = before
+        End Try
+        Assert.Empty(Directory.GetFiles(folder))
+    End Sub
+
 End Class

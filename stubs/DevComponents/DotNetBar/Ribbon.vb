@@ -336,7 +336,8 @@ Namespace DevComponents.DotNetBar
         End Sub
     End Class
 
-    ''' <summary>Where bars dock: the first bar fills the site, later ones stack along its side.</summary>
+    ''' <summary>Where bars dock: the first bar fills the site, later ones stack along its side (on a top or bottom site
+    ''' one above the other, as its DocumentDockContainer lays them out, so each keeps its share of the site).</summary>
     Public Class DockSite
         Inherits Panel
         Private _layout As DocumentDockContainer
@@ -349,6 +350,8 @@ Namespace DevComponents.DotNetBar
             Set(value As DocumentDockContainer)
                 _layout = value
                 If value IsNot Nothing Then ApplySizes(value)
+                ' The bars of a top or bottom site stand one above the other: the site is as high as they are together.
+                If value IsNot Nothing AndAlso (Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom) Then Height = value.Documents.Sum(Function(d) d.LayoutBounds.Height)
             End Set
         End Property
 
@@ -375,7 +378,7 @@ Namespace DevComponents.DotNetBar
             If Controls.OfType(Of Bar)().Count() = 1 Then
                 e.Control.Dock = DockStyle.Fill
             Else
-                e.Control.Dock = If(Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom, DockStyle.Left, DockStyle.Top)
+                e.Control.Dock = If(Dock = DockStyle.Top OrElse Dock = DockStyle.Bottom, DockStyle.Bottom, DockStyle.Top)
             End If
         End Sub
     End Class
