@@ -1,17 +1,119 @@
 Imports System.IO
+Imports System.Text.RegularExpressions
 Imports Xunit
 
 <Collection("database")>
 Public Class PrescriptionTests
 
-    Private Shared Function NeueVerordnung(menge As Integer) As Integer
-        Dim patient As Integer = sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Patienten]", {"Nachname", "Vorname", "Kasse"}, {"'Lang'", "'Ida'", "'108310400'"})
+    Private Shared Function NeueVerordnung(menge As Integer, Optional hmvTyp As Integer = 18) As Integer
+        Dim patient As Integer = sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Patienten]", {"Nachname", "Vorname", "Kasse", "geboren", "Frei"}, {"'Lang'", "'Ida'", "'108310400'", "CONVERT(DATETIME,'12.03.1950', 104)", "0"})
         Dim arzt As Integer = sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Aerzteverzeichnis]", {"Nachname", "Vorname", "Titel"}, {"'Huber'", "'Max'", "'Dr.'"})
         Dim vIdx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = patient, .Arzt = arzt, .Rezept_Datum = #12/1/2026#,
-            .Indikationsschluessel = "EN1", .Erstverordnung = "Folgeverordnung", .Behandlungsbegin = #12/3/2026#, .HMVTyp = 18, .Eigentuemer = 1})
+            .Indikationsschluessel = "EN1", .Erstverordnung = "Folgeverordnung", .Behandlungsbegin = #12/3/2026#, .HMVTyp = hmvTyp, .Eigentuemer = 1})
         HMVSql.InsertHeilmittel(New HMVSql.sHeilmittel With {.Behandlung_IDX = vIdx, .Anzahl = menge, .Leistung = "54102", .HMType = 0})
         Return vIdx
     End Function
+
+    ''' <summary>
+    ''' Runs a print job of the program and confirms its print dialog; gives the PDF that the PDF printer (CUPS with
+    ''' cups-pdf, README) writes for it into ~/PDF, found by the words it holds.
+    ''' </summary>
+    Private Shared Function Printed(print As Action, ParamArray words() As String) As String
+        Dim start As Date = Date.Now.AddSeconds(-1)
+        Using t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                       f.DialogResult = DialogResult.OK
+                                   Next
+                               End Sub
+            t.Start()
+            print()
+        End Using
+        Dim dir As String = Path.Combine(File.ReadLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(u) u(0) = Environment.UserName)(5), "PDF")
+        For i As Integer = 1 To 120
+            Dim pdf As String = If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {}).Where(Function(f) File.GetLastWriteTime(f) >= start).FirstOrDefault(
+                Function(f) words.Except(Run("pdftotext", f & " -").Split(DirectCast(Nothing, Char()), StringSplitOptions.RemoveEmptyEntries)).Count = 0)
+            If pdf IsNot Nothing Then Return pdf
+            Threading.Thread.Sleep(500)
+        Next
+        Throw New FileNotFoundException("no printed PDF holds " & String.Join(", ", words) & " in " & dir)
+    End Function
+
+    Private Shared Function Run(tool As String, args As String) As String
+        Using p = Process.Start(New ProcessStartInfo(tool, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd()
+        End Using
+    End Function
+
+    ''' <summary>Asserts the place of a word's left and top edge on the page against the layout's millimetres.</summary>
+    Private Shared Sub AssertPlace(pdf As String, word As String, x As Integer, y As Integer)
+        Dim m = Regex.Match(Run("pdftotext", "-bbox " & pdf & " -"), "<word xMin=""([\d.]+)"" yMin=""([\d.]+)""[^>]*>" & Regex.Escape(word) & "</word>")
+        Assert.True(m.Success, word & " is not in " & pdf)
+        ' text starts about half a millimetre within its place
+        Assert.InRange(Val(m.Groups(1).Value) * 25.4 / 72, x, x + 1)
+        Assert.InRange(Val(m.Groups(2).Value) * 25.4 / 72, y, y + 1)
+    End Sub
+
+    ''' <summary>Shows the grid's prescription form at the row of the prescription, as a click on it does.</summary>
+    Private Shared Sub ShowAt(grid As DevComponents.DotNetBar.SuperGrid.SuperGridControl, vIdx As Integer)
+        grid.FindForm().Show()
+        grid.PrimaryGrid.GetCell(Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).Single(Function(i) CStr(tools.SuperGrid.getCellContent(grid, i, 0)) = vIdx.ToString), 0).SetActive()
+    End Sub
+
+    ''' <summary>
+    ''' Stores a prescription of the type and prints it from its form with the item "Taxierung + Barcode": the page holds
+    ''' the practice's IK (the user's, as the form takes it) and the barcode's prescription number at the form's places.
+    ''' </summary>
+    Private Shared Function PrintsTaxationAndBarcode(grid As DevComponents.DotNetBar.SuperGrid.SuperGridControl, item As ToolStripItem, hmvTyp As Integer) As String
+        Dim ik As String = "5901" & hmvTyp & "999"
+        sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Benutzer] SET [BerIK] = ? WHERE [lfdnr] = 1", ik)
+        Dim vIdx As Integer = NeueVerordnung(10, hmvTyp)
+        ShowAt(grid, vIdx)
+        Dim pdf As String = Printed(Sub() item.PerformClick(), ik, vIdx.ToString)
+        AssertPlace(pdf, ik, 110, 20)
+        AssertPlace(pdf, vIdx.ToString, 95, 156)
+        Return pdf
+    End Function
+
+    ''' <summary>HMV18 prints taxation and barcode at the form's millimetre places, the barcode 8.5 mm high (100 pixels at 300 dpi).</summary>
+    <Fact>
+    Public Sub HMV18PrintsTheTaxationAndBarcodeOfThePrescription()
+        Using f As New FormHMV18
+            Dim pdf As String = PrintsTaxationAndBarcode(f.SuperGridControl1, f.TaxierungBarcodeToolStripMenuItem, 18)
+            Dim barcode() As String = Run("pdfimages", "-list " & pdf).Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Last().Split(" "c).Where(Function(c) c <> "").ToArray()
+            Assert.Equal({"100", "300", "300"}, {barcode(4), barcode(barcode.Length - 4), barcode(barcode.Length - 3)})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HMV14PrintsTheTaxationAndBarcodeOfThePrescription()
+        Using f As New FormHMV14
+            PrintsTaxationAndBarcode(f.SuperGridControl1, f.TaxierungBarcodeToolStripMenuItem, 14)
+        End Using
+    End Sub
+
+    ''' <summary>Private prescription, print button: the gross total the form shows and the barcode's number at their places.</summary>
+    <Fact>
+    Public Sub PrivatePrescriptionPrintsItsTotalAndBarcode()
+        Dim vIdx As Integer = NeueVerordnung(10, 3)
+        Using f As New FormHMVPrivat
+            ShowAt(f.SuperGridControl1, vIdx)
+            Dim pdf As String = Printed(Sub() f.ToolStripButtonBedrucken.PerformClick(), f.TextBoxXGesBrutto.Text, vIdx.ToString)
+            AssertPlace(pdf, f.TextBoxXGesBrutto.Text, 120, 29)
+            AssertPlace(pdf, vIdx.ToString, 95, 156)
+        End Using
+    End Sub
+
+    ''' <summary>The printer offsets' test print (HMV13): the sample IK lands moved by the offset typed in, 7 mm to the right.</summary>
+    <Fact>
+    Public Sub PrinterOffsetsTestPrintMovesTheTaxation()
+        Using f As New FormDruckParameter
+            f.Show()
+            f.IntegerInputHMV13TaxierungX.Value = 7
+            Dim pdf As String = Printed(Sub() f.ButtonXHMV13Test.PerformClick(), "123456789", "123,45")
+            AssertPlace(pdf, "123456789", 117, 20)
+        End Using
+    End Sub
 
     ''' <summary>HMV18 opened as from its ribbon button lists the stored prescriptions.</summary>
     <Fact>

@@ -218,25 +218,28 @@ Public Class hmv18
         Dim blackBrush As New SolidBrush(Color.Black)
         Dim printFont = New Font("Arial", 10)
         Dim IKPrintFont = New Font("Arial", 20)
-        ' All coordinates below are taken as millimetres, including the Point for the barcode.
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
-        e.Graphics.DrawString(hmvData.IK, printFont, blackBrush, pos.X_IK, pos.Y_IK)
-        e.Graphics.DrawString(hmvData.GesamtZuzahlg, printFont, blackBrush, pos.X_GesamtZuzahlg, pos.Y_GesamtZuzahlg)
-        e.Graphics.DrawString(hmvData.GesamtBrutto, printFont, blackBrush, pos.X_GesamtBrutto, pos.Y_GesamtBrutto)
-        e.Graphics.DrawString(hmvData.HeilmittelPosNr_1, printFont, blackBrush, pos.X_HeilmittelPosNr_1, pos.Y_HeilmittelPosNr_1)
-        e.Graphics.DrawString(hmvData.Faktor_1, printFont, blackBrush, pos.X_Faktor_1, pos.Y_Faktor_1)
-        e.Graphics.DrawString(hmvData.HeilmittelPosNr_2, printFont, blackBrush, pos.X_HeilmittelPosNr_2, pos.Y_HeilmittelPosNr_2)
-        e.Graphics.DrawString(hmvData.Faktor_2, printFont, blackBrush, pos.X_Faktor_2, pos.Y_Faktor_2)
-        e.Graphics.DrawString(hmvData.HeilmittelPosNr_3, printFont, blackBrush, pos.X_HeilmittelPosNr_3, pos.Y_HeilmittelPosNr_3)
-        e.Graphics.DrawString(hmvData.Hausbesuch_1, printFont, blackBrush, pos.X_Hausbesuch_1, pos.Y_Hausbesuch_1)
-        e.Graphics.DrawString(hmvData.Faktor_HB1, printFont, blackBrush, pos.X_Faktor_HB1, pos.Y_Faktor_HB1)
-        e.Graphics.DrawString(hmvData.Hausbesuch_2, printFont, blackBrush, pos.X_Hausbesuch_2, pos.Y_Hausbesuch_2)
-        e.Graphics.DrawString(hmvData.Faktor_HB2, printFont, blackBrush, pos.X_Faktor_HB2, pos.Y_Faktor_HB2)
-        e.Graphics.DrawString(hmvData.Wegegeld, printFont, blackBrush, pos.X_Wegegeld, pos.Y_Wegegeld)
-        e.Graphics.DrawString(hmvData.Faktor_WG, printFont, blackBrush, pos.X_Faktor_WG, pos.Y_Faktor_WG)
-        e.Graphics.DrawString(hmvData.Wegegeld_Km, printFont, blackBrush, pos.X_Wegegeld_Km, pos.Y_Wegegeld_Km)
-        e.Graphics.DrawString(hmvData.RG_Nummer, printFont, blackBrush, pos.X_RG_Nummer, pos.Y_RG_Nummer)
-        e.Graphics.DrawString(hmvData.Belegnummer, printFont, blackBrush, pos.X_Belegnummer, pos.Y_Belegnummer)
+        ' All coordinates below are taken as millimetres, including the Point for the barcode; mm turns
+        ' them into points, the page unit. Mono's DrawString ignores PageUnit and places text in the
+        ' printer's points, so millimetres as the page unit would put the text at 0.353 of its place.
+        Dim mm As Single = 72 / 25.4F
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.DrawString(hmvData.IK, printFont, blackBrush, pos.X_IK * mm, pos.Y_IK * mm)
+        e.Graphics.DrawString(hmvData.GesamtZuzahlg, printFont, blackBrush, pos.X_GesamtZuzahlg * mm, pos.Y_GesamtZuzahlg * mm)
+        e.Graphics.DrawString(hmvData.GesamtBrutto, printFont, blackBrush, pos.X_GesamtBrutto * mm, pos.Y_GesamtBrutto * mm)
+        e.Graphics.DrawString(hmvData.HeilmittelPosNr_1, printFont, blackBrush, pos.X_HeilmittelPosNr_1 * mm, pos.Y_HeilmittelPosNr_1 * mm)
+        e.Graphics.DrawString(hmvData.Faktor_1, printFont, blackBrush, pos.X_Faktor_1 * mm, pos.Y_Faktor_1 * mm)
+        e.Graphics.DrawString(hmvData.HeilmittelPosNr_2, printFont, blackBrush, pos.X_HeilmittelPosNr_2 * mm, pos.Y_HeilmittelPosNr_2 * mm)
+        e.Graphics.DrawString(hmvData.Faktor_2, printFont, blackBrush, pos.X_Faktor_2 * mm, pos.Y_Faktor_2 * mm)
+        e.Graphics.DrawString(hmvData.HeilmittelPosNr_3, printFont, blackBrush, pos.X_HeilmittelPosNr_3 * mm, pos.Y_HeilmittelPosNr_3 * mm)
+        e.Graphics.DrawString(hmvData.Hausbesuch_1, printFont, blackBrush, pos.X_Hausbesuch_1 * mm, pos.Y_Hausbesuch_1 * mm)
+        e.Graphics.DrawString(hmvData.Faktor_HB1, printFont, blackBrush, pos.X_Faktor_HB1 * mm, pos.Y_Faktor_HB1 * mm)
+        e.Graphics.DrawString(hmvData.Hausbesuch_2, printFont, blackBrush, pos.X_Hausbesuch_2 * mm, pos.Y_Hausbesuch_2 * mm)
+        e.Graphics.DrawString(hmvData.Faktor_HB2, printFont, blackBrush, pos.X_Faktor_HB2 * mm, pos.Y_Faktor_HB2 * mm)
+        e.Graphics.DrawString(hmvData.Wegegeld, printFont, blackBrush, pos.X_Wegegeld * mm, pos.Y_Wegegeld * mm)
+        e.Graphics.DrawString(hmvData.Faktor_WG, printFont, blackBrush, pos.X_Faktor_WG * mm, pos.Y_Faktor_WG * mm)
+        e.Graphics.DrawString(hmvData.Wegegeld_Km, printFont, blackBrush, pos.X_Wegegeld_Km * mm, pos.Y_Wegegeld_Km * mm)
+        e.Graphics.DrawString(hmvData.RG_Nummer, printFont, blackBrush, pos.X_RG_Nummer * mm, pos.Y_RG_Nummer * mm)
+        e.Graphics.DrawString(hmvData.Belegnummer, printFont, blackBrush, pos.X_Belegnummer * mm, pos.Y_Belegnummer * mm)
         ' VB string comparison treats Nothing as "", so a null or empty value skips both the
         ' barcode and its caption.
         If hmvData.Code39 <> "" Then
@@ -246,12 +249,12 @@ Public Class hmv18
             Dim bmp As New Bitmap(img)
             ' Printed size follows from this resolution: at 300 dpi, 100 pixels come out about 8.5
             ' mm (100 / 300 × 25.4). A 100-pixel-high image therefore ends above the caption drawn
-            ' 11 mm below its top.
+            ' 11 mm below its top. The size is given, as Mono draws an image one page unit per pixel.
             bmp.SetResolution(300, 300)
 
             Dim loc As New Point(pos.X_Code39, pos.Y_Code39)
-            e.Graphics.DrawImage(bmp, loc)
-            e.Graphics.DrawString(hmvData.Code39, printFont, blackBrush, pos.X_Code39, pos.Y_Code39 + 11)
+            e.Graphics.DrawImage(bmp, loc.X * mm, loc.Y * mm, bmp.Width / bmp.HorizontalResolution * 72, bmp.Height / bmp.VerticalResolution * 72)
+            e.Graphics.DrawString(hmvData.Code39, printFont, blackBrush, pos.X_Code39 * mm, (pos.Y_Code39 + 11) * mm)
         End If
         ' Always a single page.
         e.HasMorePages = False

@@ -85,20 +85,22 @@ Public Class hmv3
         Dim blackBrush As New SolidBrush(Color.Black)
         Dim printFont = New Font("Arial", 10)
         Dim IKPrintFont = New Font("Arial", 20)
-        e.Graphics.PageUnit = GraphicsUnit.Millimeter
-        e.Graphics.DrawString(hmvData.GesamtBrutto, printFont, blackBrush, pos.X_GesamtBrutto, pos.Y_GesamtBrutto)
+        ' Millimetres turned into points as in hmv18 (Mono's DrawString ignores PageUnit).
+        Dim mm As Single = 72 / 25.4F
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        e.Graphics.DrawString(hmvData.GesamtBrutto, printFont, blackBrush, pos.X_GesamtBrutto * mm, pos.Y_GesamtBrutto * mm)
         ' Nothing compares equal to "", so a missing barcode value prints only the total.
         If hmvData.Code39 <> "" Then
             Dim img As Image = BarcodeDrawFactory.Code128WithChecksum.Draw(hmvData.Code39.ToString, 100, 6)
 
             Dim bmp As New Bitmap(img)
             ' At 300 dpi, 100 pixels print about 8.5 mm, which keeps the caption at +11 mm below
-            ' the bars.
+            ' the bars. The size is given, as Mono draws an image one page unit per pixel.
             bmp.SetResolution(300, 300)
 
             Dim loc As New Point(pos.X_Code39, pos.Y_Code39)
-            e.Graphics.DrawImage(bmp, loc)
-            e.Graphics.DrawString(hmvData.Code39, printFont, blackBrush, pos.X_Code39, pos.Y_Code39 + 11)
+            e.Graphics.DrawImage(bmp, loc.X * mm, loc.Y * mm, bmp.Width / bmp.HorizontalResolution * 72, bmp.Height / bmp.VerticalResolution * 72)
+            e.Graphics.DrawString(hmvData.Code39, printFont, blackBrush, pos.X_Code39 * mm, (pos.Y_Code39 + 11) * mm)
         End If
         e.HasMorePages = False
     End Sub

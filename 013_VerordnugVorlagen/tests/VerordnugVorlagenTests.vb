@@ -3,8 +3,8 @@ Imports Xunit
 
 Public Class VerordnugVorlagenTests
 
-    ' print() asks for the printer and prints on it; this machine has none, so the page that print()
-    ' prepared is drawn into a bitmap through the form's own PrintPage handler.
+    ' print() asks for the printer and prints on it (without a printer it throws); the page that print()
+    ' prepared is then drawn into a bitmap through the form's own PrintPage handler.
     <Fact>
     Public Sub Hmv14PagePrintsFieldsAndReadableBarcode()
         Dim form As New hmv14
@@ -22,7 +22,6 @@ Public Class VerordnugVorlagenTests
         End Try
         confirm.Stop()
 
-        ' Wide enough for Mono's libgdiplus, which draws the 300-dpi barcode image one millimetre per pixel.
         Using page As New Bitmap(2000, 1200), g As Graphics = Graphics.FromImage(page)
             g.Clear(Color.White)
             Dim bounds As New Rectangle(0, 0, 583, 827)
