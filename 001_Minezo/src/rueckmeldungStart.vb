@@ -7,8 +7,9 @@ Module rueckmeldungStart
     Public Function aa(Verordnung_ID As Integer, load As String, fehlerText As String, replace As Boolean, Optional storePath As String = Nothing) As String
 
         ' Checked before any database access or window creation, so a wrong template setting
-        ' leaves nothing half-built.
-        If System.IO.File.Exists(load) = False Then
+        ' leaves nothing half-built. Tested below the working folder: Mono's MONO_IOMAP maps the "\"
+        ' of a relative path such as "Berichte\Therapiebericht.rtf" when it opens it, not in this test.
+        If System.IO.File.Exists(System.IO.Path.Combine(Environment.CurrentDirectory, load)) = False Then
             UserErr("Der Pafd: " & load & "  auf die Vorlage ist falsch." & vbCrLf & "Bitte prüfen Sie die Programmeinstellungen", "Fehler")
             Return ""
         End If

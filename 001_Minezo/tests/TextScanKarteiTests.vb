@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports Xunit
 
 ''' <summary>Text modules, scanned prescriptions and the patient card, through their forms' own buttons.</summary>
@@ -8,6 +9,21 @@ Public Class TextScanKarteiTests
     Private Shared Function Atomic(sqlText As String) As String
         Return sql.SQL.runSelectAtomicSql("Minezo", sqlText)
     End Function
+
+    ''' <summary>Picks the file in the next file dialog (Mono's dialog form: its file name box and open button).</summary>
+    Private Shared Sub PickFile(file As String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType.Name = "DialogForm")
+                               If dialog Is Nothing Then Return
+                               t.Stop()
+                               Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+                               Dim owner As Object = dialog.GetType.GetField("owner", flags).GetValue(dialog)
+                               CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(owner), ComboBox).Text = file
+                               CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(owner), Button).PerformClick()
+                           End Sub
+        t.Start()
+    End Sub
 
     ''' <summary>New text modules are stored under their category; a category not yet known is added first.</summary>
     <Fact>
@@ -28,14 +44,13 @@ Public Class TextScanKarteiTests
         Assert.Equal(verlauf, Atomic("SELECT [Kategorie] FROM [Textbausteine] WHERE [Text] = 'Verlauf: Schulter frei beweglich'"))
     End Sub
 
-    ''' <summary>A scanned page is stored under the prescription number its barcode reads and linked to that
-    ''' prescription; a page without a barcode is marked as an error and links nothing.</summary>
+    ''' <summary>A scanned page is stored under the prescription number its barcode reads, in the scan folder the build
+    ''' makes, and linked to that prescription; a page without a barcode is marked as an error and links nothing.</summary>
     <Fact>
     Public Sub StoresScannedPrescriptionsUnderTheirBarcodeNumber()
         Dim idx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = 1, .Rezept_Datum = #12/10/2026#, .HMVTyp = 18})
         Dim scan As String = Path.Combine(Path.GetTempPath(), "scan_" & Guid.NewGuid().ToString("N"))
-        Dim ablage As String = scan & "_ablage"
-        Directory.CreateDirectory(scan) : Directory.CreateDirectory(ablage)
+        Directory.CreateDirectory(scan)
         For Each page In {"1", "2"}
             Using bmp As New Bitmap(600, 400), g As Graphics = Graphics.FromImage(bmp)
                 g.Clear(Color.White)
@@ -44,23 +59,26 @@ Public Class TextScanKarteiTests
             End Using
         Next
         Environment.SetEnvironmentVariable("MINEZO_SCAN_DIR", scan)
-        Jalnevan.ScannVerordnung_Path = ablage
+        PrescriptionTests.InMinezoFolder()
 
         Using f As New FormSingleScann
             f.Show()
             f.ToolStripButtonStart.PerformClick()
             f.ToolStripButtonAnalyse.PerformClick()
             Assert.Equal({idx.ToString, "Fehler!"}, {0, 1}.Select(Function(i) CStr(tools.SuperGrid.getCellContent(f.SuperGridControl1, i, 1))))
-            f.ToolStripButtonSave.PerformClick()
+            Assert.Empty(HelpCommunicationTests.DialogsOf(Sub() f.ToolStripButtonSave.PerformClick()))
         End Using
         Environment.SetEnvironmentVariable("MINEZO_SCAN_DIR", Nothing)
 
-        Dim ziel As String = ablage & "\Verordnung_" & idx
-        Assert.True(File.Exists(Path.Combine(ablage, "Verordnung_" & idx)))
-        Assert.Equal(ziel, Atomic("SELECT [Rezept_Link] FROM [Behandlungen_ERGO_64] WHERE [IDX] = " & idx))
+        Assert.True(File.Exists(Path.Combine("Scann", "Verordnung_" & idx)))
+        Assert.Equal("Scann\Verordnung_" & idx, Atomic("SELECT [Rezept_Link] FROM [Behandlungen_ERGO_64] WHERE [IDX] = " & idx))
+        For Each page In {idx.ToString, "Fehler!"}
+            File.Delete(Path.Combine("Scann", "Verordnung_" & page))
+        Next
     End Sub
 
-    ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it.</summary>
+    ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it and the PDF attached
+    ''' to it, which is copied into the BLOB folder the build makes.</summary>
     <Fact>
     Public Sub AddsAndSavesAnEntryOnThePatientCard()
         Dim patient As Integer = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Kartei", .Vorname = "Karl", .DT_GebDatum = #3/4/1950#, .VersNummer = "K000000001"})
@@ -73,11 +91,19 @@ Public Class TextScanKarteiTests
         f.ToolStripButtonNeu.PerformClick()
         Assert.Equal(1, f.DataSetPKartei.PKartei.Count)
         f.DataSetPKartei.PKartei(0)("Inhalt") = "Schulter schmerzt beim Heben"
+        Dim pdf As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "pk_" & Guid.NewGuid().ToString("N"))).FullName, "befund.pdf")
+        File.WriteAllText(pdf, "%PDF-1.4")
+        PrescriptionTests.InMinezoFolder()
+        PickFile(pdf)
+        f.BestehendesDokumentAnhängenToolStripMenuItem.PerformClick()
         f.PKarteiBindingNavigatorSaveItem.PerformClick()
         f.Close()
         settings.ShowDBUpdateHandlerDialogMessages = True
         Assert.Equal("Schulter schmerzt beim Heben", Atomic("SELECT [Inhalt] FROM [PKartei] WHERE [IDX_Patient] = " & patient))
         Assert.Equal(Date.Today, CDate(Atomic("SELECT [Datum] FROM [PKartei] WHERE [IDX_Patient] = " & patient)))
+        Dim blob As String = Path.Combine("BLOB", Atomic("SELECT [Reserve_1] FROM [PKartei] WHERE [IDX_Patient] = " & patient))
+        Assert.Equal("%PDF-1.4", File.ReadAllText(blob))
+        File.Delete(blob)
     End Sub
 
 End Class
