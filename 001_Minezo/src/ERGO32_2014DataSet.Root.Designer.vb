@@ -589,6 +589,8 @@ Partial Public Class ERGO32_2014DataSet
             columnBerOpt = Columns.Add("BerOpt", GetType(Integer))
             columnPapierstelle = Columns.Add("Papierstelle", GetType(Integer))
             Constraints.Add(New UniqueConstraint("Constraint1", {columnKurzbez}, True))
+            ' A new insurer's key is a new GUID, as the table's NEWID() default gives one.
+            AddHandler TableNewRow, Sub(sender, e) e.Row(columnKurzbez) = Guid.NewGuid().ToString()
         End Sub
 
         Friend Sub InitVars()

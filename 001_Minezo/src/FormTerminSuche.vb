@@ -166,9 +166,9 @@ Public Class FormTerminSuche
                         Dim _mytime As TimeSpan = TimeSelector1.SelectedTime
                         Dim starttime = _datteit.Add(_mytime)
                         Dim endtime = starttime.AddMinutes(IntegerInputDauer.Value)
-                        Dim _da1 As String = "SELECT IDX FROM [DALDEMEX].[dbo].[Termin] Where ( ('" & starttime.ToString & "' >= Datum  and '" & starttime.ToString & "' <= Uhrzeit) or ('" & endtime.ToString & "' >= Datum  and '" & endtime.ToString & "' <= Uhrzeit) ) and Therapeut = 512"
+                        Dim _da1 As String = "SELECT IDX FROM [DALDEMEX].[dbo].[Termin] Where ( ('" & starttime.ToString & "' >= Datum  and '" & starttime.ToString & "' <= Uhrzeit) or ('" & endtime.ToString & "' >= Datum  and '" & endtime.ToString & "' <= Uhrzeit) ) and Therapeut = ?"
                         ' A slot is listed only when the overlap query returns a single space.
-                        If sql.SQL.runSelectAtomicSql("Minezo", _da1) = " " Then
+                        If sql.SQL.runSelectAtomicSql("Minezo", _da1, _mittarbeiter) = " " Then
                             SuperGridControl1.PrimaryGrid.Rows.Add(New DevComponents.DotNetBar.SuperGrid.GridRow(New Object() {"", "", "", "", ""}))
 
                             tools.SuperGrid.setCellContent(SuperGridControl1, _i, eGridCellDef.Datum, starttime)

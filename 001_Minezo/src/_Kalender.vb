@@ -1376,7 +1376,7 @@ Partial Module _Kalender
         ' Column order of this SELECT fixes the indices below: 0 Text, 1 Standort, 2 Resource, 3
         ' Kategorie, 4 Bemerkung, 5 Patient, 6 Subject.
         Dim termin_data(,) As String = sql.SQL.runSelectMultiColSql("Minezo", s, 7)
-        Dim text As String = view.Appointment.Subject
+        Dim text As String = termin_data(6, 0)
         Dim bemerkung As String = view.Appointment.Description
 
         Dim Mitarbeiter As Integer

@@ -196,10 +196,8 @@ Public Class DataSetTests
         Assert.Contains(status.VStatus, Function(r) CStr(r("StatusText")) = "Rentner")
     End Sub
 
-    ''' <summary>The start-up loads the ICD-10 codes and the remedy catalogue from the hmk database (made here from
-    ''' the template hmk.sql).</summary>
-    <Fact>
-    Public Sub LoadsTheCatalogueFromTheHmkDatabase()
+    ''' <summary>Makes the hmk database from the template hmk.sql where it is not there yet.</summary>
+    Friend Shared Sub MakeHmk()
         Dim bin As String = AppDomain.CurrentDomain.BaseDirectory
         Dim stdout As TextWriter = Console.Out
         Console.SetOut(New StringWriter())
@@ -207,6 +205,12 @@ Public Class DataSetTests
             AppDomain.CurrentDomain.ExecuteAssembly(Path.Combine(bin, "sqlcmd.exe"), {"-U", "sa", "-P", "sa", "-S", "localhost", "-i", Path.Combine(bin, "hmk.sql")})
         End If
         Console.SetOut(stdout)
+    End Sub
+
+    ''' <summary>The start-up loads the ICD-10 codes and the remedy catalogue from the hmk database.</summary>
+    <Fact>
+    Public Sub LoadsTheCatalogueFromTheHmkDatabase()
+        MakeHmk()
         Dim ds As New hmkDataSet()
         Dim ta As New hmkDataSetTableAdapters.ICD10NTableAdapter()
         ta.Fill(ds.ICD10N)

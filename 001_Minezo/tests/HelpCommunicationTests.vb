@@ -7,7 +7,7 @@ Imports Xunit
 Public Class HelpCommunicationTests
 
     ''' <summary>Runs the action while closing each dialog it opens; gives the types of the dialogs closed.</summary>
-    Private Shared Function DialogsOf(action As Action) As List(Of String)
+    Friend Shared Function DialogsOf(action As Action) As List(Of String)
         Dim closed As New List(Of String)
         Using t As New Timer With {.Interval = 300}
             AddHandler t.Tick, Sub()

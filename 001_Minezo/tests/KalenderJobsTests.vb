@@ -18,6 +18,17 @@ Public Class KalenderJobsTests
         End Get
     End Property
 
+    ''' <summary>Runs the action under German settings, as the program runs (month names, dates in its SQL).</summary>
+    Private Shared Sub German(action As Action)
+        Dim culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>A prescription for patient 1 with undated treatments; returns its id and the remedy's.</summary>
     Private Shared Function Verordnung(anzahl As Integer, ByRef hm As Integer) As Integer
         Dim admin As Integer = CInt(sql.user.LoadIDForUser("Admin"))
@@ -82,11 +93,14 @@ Public Class KalenderJobsTests
         s.CheckBoxMo.Checked = True
         s.IntegerInputDauer.Value = 45
         s.TimeSelector1.SelectedTime = New TimeSpan(9, 0, 0)
-        s.ButtonSuchen.PerformClick()
+        ' the chosen therapist is booked on the first Monday searched (next week's) at that time
+        Dim monday As Date = Date.Today.AddDays(8 - If(Date.Today.DayOfWeek = DayOfWeek.Sunday, 7, Date.Today.DayOfWeek))
+        sql.SQL.InsertTermin(CInt(sql.user.LoadIDForUser("Admin")), monday.AddHours(9), monday.AddHours(10), 0, "", "Hausbesuch", "", _Kalender.ClassFreierTermin, 0, 0)
+        German(Sub() s.ButtonSuchen.PerformClick())
         Dim rows As Integer = s.SuperGridControl1.PrimaryGrid.Rows.Count
-        Assert.InRange(rows, 4, 5)
+        Assert.InRange(rows, 3, 4)
         Dim slot As Date = CDate(tools.SuperGrid.getCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Datum))
-        Assert.Equal(DayOfWeek.Monday, slot.DayOfWeek)
+        Assert.Equal(monday.AddDays(7).AddHours(9), slot)
         Assert.Equal("Montag", tools.SuperGrid.getCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Wochentag))
 
         tools.SuperGrid.setCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Uebernehmen, "True")
@@ -108,6 +122,29 @@ Public Class KalenderJobsTests
         Assert.Equal(1, v.SuperGridControl1.PrimaryGrid.Rows.Count)
         Assert.Equal("Admin", tools.SuperGrid.getCellContent(v.SuperGridControl1, 0, 3))
         v.Close()
+    End Sub
+
+    ''' <summary>Editing an appointment from its menu shows and stores its own subject, not the shown one with the
+    ''' factor; the remark typed in is stored.</summary>
+    <Fact>
+    Public Sub EditingAnAppointmentKeepsItsSubject()
+        Dim f As FormKalender = Kalender
+        Dim id As Integer = sql.SQL.InsertTermin(1, #12/14/2026 8:00:00 AM#, #12/14/2026 8:30:00 AM#, 0, "", "Teamsitzung", "", _Kalender.ClassFreierTermin, 0, 0)
+        _Kalender.reloadTermin(id)
+        f.AppointmentContextMenu.Tag = New AppointmentView(f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id))
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each dialog In Application.OpenForms.OfType(Of FormNeuerTermin)().Where(Function(x) x.Modal).ToList()
+                                       dialog.TextBoxBemerkung.Text = "Raum 2"
+                                       dialog.ButtonOK.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            f.ButtonItemAendern.RaiseClick()
+        End Using
+        Dim stored As String() = sql.SQL.GetTerminFromIDX(id)
+        Assert.Equal("Teamsitzung", stored(9))
+        Assert.Equal("Raum 2", stored(10))
     End Sub
 
     ''' <summary>
@@ -134,9 +171,7 @@ Public Class KalenderJobsTests
     ''' </summary>
     <Fact>
     Public Sub ReportsAMonthsWorkingHoursByWeekday()
-        Dim culture As CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New CultureInfo("de-DE")
-        Try
+        German(Sub()
             Dim admin As Integer = CInt(sql.user.LoadIDForUser("Admin"))
             sql.SQL.InsertTermin(admin, #2/2/2021 9:00:00 AM#, #2/2/2021 10:30:00 AM#, 0, "", "Fortbildung", "", _Kalender.ClassFreierTermin, 0, 0)
             sql.SQL.InsertTermin(admin, #2/10/2021 2:00:00 PM#, #2/10/2021 2:45:00 PM#, 0, "", "Hausbesuch", "", _Kalender.ClassFreierTermin, 0, 0)
@@ -159,9 +194,7 @@ Public Class KalenderJobsTests
             Assert.Equal("Monat gesamt:", zelle(n - 1, 12))
             Assert.Equal("2,25", zelle(n - 1, 13))
             f.Close()
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = culture
-        End Try
+        End Sub)
     End Sub
 
     ''' <summary>The appointment list shows every appointment row in its grid; a changed text is saved back.</summary>

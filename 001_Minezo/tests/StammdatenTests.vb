@@ -13,6 +13,12 @@ Public Class StammdatenTests
         Return t
     End Function
 
+    ''' <summary>Types into a bound box as a user does: the value reaches the row at once.</summary>
+    Private Shared Sub TypeInto(box As TextBox, text As String)
+        box.Text = text
+        box.DataBindings(0).WriteValue()
+    End Sub
+
     ''' <summary>
     ''' FormAerzte: a new record typed into the bound fields is saved, shows in the list, is changed and saved again
     ''' (the key the database gave it is known), and deleted; a record without its required name is not saved.
@@ -22,16 +28,12 @@ Public Class StammdatenTests
         Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
         Dim f As FormAerzte = Global.Minezo.My.MyProject.Forms.FormAerzte
         f.Show()
-        Dim type = Sub(box As TextBox, text As String)
-                       box.Text = text
-                       box.DataBindings(0).WriteValue()
-                   End Sub
         Try
             f.BindingNavigatorAddNewItem.PerformClick()
-            type(f.NachnameTextBoxX, "Hausmann")
-            type(f.VornameTextBoxX, "Hans")
-            type(f.IKArztTextBoxX, "123456789")
-            type(f.BetrNrTextBoxX, "987654321")
+            TypeInto(f.NachnameTextBoxX, "Hausmann")
+            TypeInto(f.VornameTextBoxX, "Hans")
+            TypeInto(f.IKArztTextBoxX, "123456789")
+            TypeInto(f.BetrNrTextBoxX, "987654321")
             f.AerzteverzeichnisBindingNavigatorSaveItem.PerformClick()
             Dim row = Doctors().Single(Function(r) r.Nachname = "Hausmann")
             Assert.Equal("Hans", row.Vorname)
@@ -40,12 +42,12 @@ Public Class StammdatenTests
             Assert.Equal(f.ERGO32_2014DataSet.Aerzteverzeichnis.Count, f.SuperGridControl1.PrimaryGrid.Rows.Count)
             f.presetGrid(row.satzzaehler)
             Assert.Equal("Hausmann", f.NachnameTextBoxX.Text)
-            type(f.VornameTextBoxX, "Hanna")
+            TypeInto(f.VornameTextBoxX, "Hanna")
             f.saveData()
             Assert.Equal("Hanna", Doctors().FindBysatzzaehler(row.satzzaehler).Vorname)
 
             f.BindingNavigatorAddNewItem.PerformClick()
-            type(f.VornameTextBoxX, "Ohne Name")
+            TypeInto(f.VornameTextBoxX, "Ohne Name")
             f.AerzteverzeichnisBindingNavigatorSaveItem.PerformClick()
             Assert.DoesNotContain(Doctors(), Function(r) Not r.IsVornameNull() AndAlso r.Vorname = "Ohne Name")
 
@@ -56,6 +58,41 @@ Public Class StammdatenTests
         Finally
             f.Close()
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' FormKrankenkassen: a new insurer typed into the form (its key box is read-only) is saved without an error and
+    ''' shows again when the form reloads its data.
+    ''' </summary>
+    <Fact>
+    Public Sub EntersANewInsurerInTheForm()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormKrankenkassen = Global.Minezo.My.MyProject.Forms.FormKrankenkassen
+        f.Show()
+        f.BindingNavigatorAddNewItem.PerformClick()
+        TypeInto(f.KassennrTextBoxX, "108877665")
+        TypeInto(f.KassennameTextBoxX, "Testkasse Nord")
+        TypeInto(f.IKKostentrTextBoxX, "108877665")
+        Assert.Empty(HelpCommunicationTests.DialogsOf(Sub() f.KrankenkassenBindingNavigatorSaveItem.PerformClick()))
+        Dim stored As New ERGO32_2014DataSet.KrankenkassenDataTable()
+        Call New ERGO32_2014DataSetTableAdapters.KrankenkassenTableAdapter().Fill(stored)
+        Assert.Equal("Testkasse Nord", stored.Single(Function(r) CStr(r("Kassennr")) = "108877665")("Kassenname"))
+        f.refreshData()
+        f.presetGrid("108877665")
+        Assert.Equal("Testkasse Nord", f.KassennameTextBoxX.Text)
+        f.Close()
+    End Sub
+
+    ''' <summary>FormVerguetungssaetze: each fee group's co-payment box shows its stored flag (a bit column; the
+    ''' template stores 1 for group 1, 0 for group 7).</summary>
+    <Fact>
+    Public Sub ShowsTheFeeGroupsCoPaymentFlags()
+        DataSetTests.MakeHmk()
+        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
+        f.Show()
+        Assert.True(f.CheckBox1.Checked)
+        Assert.False(f.CheckBox7.Checked)
+        f.Close()
     End Sub
 
     ''' <summary>The fee data import as FormVerguetungssaetze runs it: a list file of 23 columns goes into

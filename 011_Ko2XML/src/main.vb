@@ -601,7 +601,7 @@ Module main
 
         Dim binReader As StreamReader
         Try
-            binReader = New StreamReader(inputFile, System.Text.Encoding.Default)
+            binReader = New StreamReader(inputFile, Encoding.GetEncoding("ISO-8859-1"))
         Catch exc As Exception
             Console.WriteLine("Ko2XML.exe")
             Console.WriteLine("Fehler beim Oeffnen der input Datei")

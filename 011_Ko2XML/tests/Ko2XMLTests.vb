@@ -24,7 +24,7 @@ Public Class Ko2XMLTests
             "VDT+20240101'",
             "FKT+01'",
             "NAM+01+AOK Testkasse+Geschaeftsstelle'",
-            "ANS+1+12345+Musterstadt+Hauptstrasse 1'",
+            "ANS+1+12345+München+Hauptstraße 1'",
             "UNT+000007+00001'",
             "UNZ+000001+00001'"})
         Dim output As String = Convert(ke0)
@@ -35,7 +35,8 @@ Public Class Ko2XMLTests
         Assert.Equal("UNA", doc.DocumentElement.Name)
         Assert.Contains("101575519", xml)
         Assert.Contains("AOK Testkasse", xml)
-        Assert.Contains("Musterstadt", xml)
+        ' the file is ISO-8859-1 (UNOC): its umlauts come through
+        Assert.Contains("München", xml)
     End Sub
 
     <Fact>

@@ -26,7 +26,10 @@ Public Module tools
         Return 0
     End Function
 
+    ''' <summary>Bit text as the data layer gives it ("True"/"False") reads as 1/0.</summary>
     Public Function saveCastToInteger(ByVal value As Object) As Integer
+        Dim b As Boolean
+        If Boolean.TryParse(Convert.ToString(value), b) Then Return If(b, 1, 0)
         Dim d As Double = saveCastToDouble(value)
         If d > Integer.MaxValue OrElse d < Integer.MinValue Then Return 0
         Return CInt(d)
