@@ -19,6 +19,33 @@ Public Class BillingTests
         Assert.False(CBool(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [abgerechnet] FROM [ALGE].[dbo].[Behandlungen_ERGO_64] WHERE IDX = ?", rezept)))
     End Sub
 
+    ''' <summary>Ticks clicked one after the other in the flags of two prescriptions (the second in a row not active yet)
+    ''' are both written by "save".</summary>
+    <Fact>
+    Public Sub BillingCentreSavesTicksInTwoPrescriptions()
+        Dim patient As Integer = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "Frei"}, {"'Haken'", "'Ida'", "0"})
+        Dim ticks = {"freigegeben", "abgerechnet"}.Select(Function(flag) (flag, idx:=DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Rezept_Datum", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Status"},
+                                       {patient.ToString, "CONVERT(DATETIME,'01.12.2026', 104)", "0", "0", "0", "18", "1", "'0000'"}))).ToList()
+        Dim f As New FormRezeptListe
+        f.Show()
+        ' the user's click on a check box, as the grid's view receives it, after what the last one showed
+        Dim view = f.SuperGridControl1.Controls.OfType(Of DataGridView)().Single()
+        For Each tick In ticks
+            Application.DoEvents()
+            Dim row As Integer = view.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("IDX").Value) = tick.idx).Index
+            Dim box = view.GetCellDisplayRectangle(view.Columns(tick.flag).Index, row, False)
+            Dim e As New MouseEventArgs(MouseButtons.Left, 1, box.X + box.Width \ 2, box.Y + box.Height \ 2, 0)
+            For Each handler In {"OnMouseDown", "OnClick", "OnMouseClick", "OnMouseUp"}
+                GetType(DataGridView).GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {e})
+            Next
+        Next
+        f.ToolStripButton1.PerformClick()
+        f.Close()
+        For Each tick In ticks
+            Assert.True(CBool(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [" & tick.flag & "] FROM [ALGE].[dbo].[Behandlungen_ERGO_64] WHERE IDX = ?", tick.idx)))
+        Next
+    End Sub
+
     ''' <summary>The billing file explorer lists the invoices under IK\run\patient\address with number and run date.</summary>
     <Fact>
     Public Sub FileExplorerListsThePrivateInvoices()

@@ -47,4 +47,42 @@ Public Class PatientenTests
             f.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A card read for a stored patient that differs only where the comparison shows nothing (the record lacks the gender)
+    ''' opens the card comparison with no field marked, the birth date included.
+    ''' </summary>
+    <Fact>
+    Public Sub CardComparisonOfAMatchingCardMarksNoField()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Status", "Frei", "Kasse", "IKKostentr", "Mitgliedsnr", "Ost_West"},
+                               {"'Karte'", "'Kai'", "CONVERT(DATETIME,'15.03.1980', 104)", "'Ring 4'", "'12345'", "'Musterstadt'", "'1'", "0", "'101575519'", "'109519005'", "'K100200300'", "'1'"})
+        Dim card As String = IO.Path.Combine(IO.Path.GetTempPath(), "card_" & Guid.NewGuid().ToString("N") & ".xml")
+        IO.File.WriteAllText(card, "<Karte Typ=""eGK""><PD><Versicherter><Versicherten_ID>K100200300</Versicherten_ID><Person><Geburtsdatum>19800315</Geburtsdatum>" &
+            "<Vorname>Kai</Vorname><Nachname>Karte</Nachname><Geschlecht>M</Geschlecht><StrassenAdresse><Postleitzahl>12345</Postleitzahl><Ort>Musterstadt</Ort>" &
+            "<Strasse>Ring</Strasse><Hausnummer>4</Hausnummer></StrassenAdresse></Person></Versicherter></PD><VD><Versicherter><Versicherungsschutz><Kostentraeger>" &
+            "<Kostentraegerkennung>101575519</Kostentraegerkennung><AbrechnenderKostentraeger><Kostentraegerkennung>109519005</Kostentraegerkennung>" &
+            "</AbrechnenderKostentraeger></Kostentraeger></Versicherungsschutz><Zusatzinfos><Versichertenart>1</Versichertenart><Rechtskreis>1</Rechtskreis>" &
+            "</Zusatzinfos></Versicherter></VD></Karte>")
+        Environment.SetEnvironmentVariable("MINEZO_CARD_FILE", card)
+        Dim f As FormPatienten = Global.Minezo.My.MyProject.Forms.FormPatienten
+        f.Show()
+        Dim marked As List(Of String) = Nothing
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of FormEGKInkonsistent)().FirstOrDefault()
+                                   If d Is Nothing OrElse Not d.Visible Then Return
+                                   marked = d.Controls.OfType(Of TextBox)().Where(Function(b) b.BackColor = Color.LightCoral).Select(Function(b) b.Name).ToList()
+                                   d.Close()
+                               End Sub
+            t.Start()
+            Try
+                f.ToolStripButton1.PerformClick()
+            Finally
+                Environment.SetEnvironmentVariable("MINEZO_CARD_FILE", Nothing)
+                f.Close()
+            End Try
+        End Using
+        Assert.Empty(marked)
+    End Sub
 End Class

@@ -28,6 +28,28 @@ Public Class TextScanKarteiTests
         Assert.Equal(verlauf, Atomic("SELECT [Kategorie] FROM [Textbausteine] WHERE [Text] = 'Verlauf: Schulter frei beweglich'"))
     End Sub
 
+    ''' <summary>A category typed into the grid's category cell (not one of its choices) is added with the new text module.</summary>
+    <Fact>
+    Public Sub SavesATextModuleUnderANewlyTypedCategory()
+        Using f As New FormTextbausteine
+            f.Show()
+            f.ToolStripButtonNeu.PerformClick()
+            Application.DoEvents()
+            Dim view = f.SuperGridControl1.Controls.OfType(Of DataGridView)().Single()
+            Dim row As Integer = view.Rows.Count - 1
+            For Each entry In {("Kategorie", "Hausbesuch"), ("Text", "Hausbesuch: Treppe mit Gelaender")}
+                view.CurrentCell = view(entry.Item1, row)
+                view.BeginEdit(True)
+                view.EditingControl.Text = entry.Item2
+            Next
+            view.EndEdit()
+            f.ToolStripButtonSave.PerformClick()
+        End Using
+        Dim kategorie As String = Atomic("SELECT [IDX] FROM [Textbausteine_Kategorie] WHERE [Kategorie] = 'Hausbesuch'")
+        Assert.NotEmpty(kategorie)
+        Assert.Equal(kategorie, Atomic("SELECT [Kategorie] FROM [Textbausteine] WHERE [Text] = 'Hausbesuch: Treppe mit Gelaender'"))
+    End Sub
+
     ''' <summary>A scanned page is stored under the prescription number its barcode reads and linked to that
     ''' prescription; a page without a barcode is marked as an error and links nothing.</summary>
     <Fact>

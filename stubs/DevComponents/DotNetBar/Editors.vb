@@ -276,6 +276,11 @@ Namespace DevComponents.Editors.DateTimeAdv
         Public Property AllowEmptyState As Boolean = True
         Public Property IsInputReadOnly As Boolean
 
+        ' The picker's own default is the long date; the suite's input shows the short one.
+        Public Sub New()
+            MyBase.Format = DateTimePickerFormat.Short
+        End Sub
+
         Public Shadows Property Format As eDateTimePickerFormat
             Get
                 Return _format

@@ -218,7 +218,8 @@ Namespace DevComponents.DotNetBar.Layout
         Public ReadOnly Property Items As New LayoutItemCollection
     End Class
 
-    ''' <summary>Stacks the controls of its root group's items from top to bottom at full width.</summary>
+    ''' <summary>Lays the controls of its root group's items out left to right at the items' widths, starting a new line
+    ''' below where the next one does not fit; scrolls what lies outside.</summary>
     Public Class LayoutControl
         Inherits Panel
         Public ReadOnly Property RootGroup As New LayoutGroup
@@ -226,14 +227,23 @@ Namespace DevComponents.DotNetBar.Layout
             AutoScroll = True
             AddHandler RootGroup.Items.Changed, Sub(s, e) PerformLayout()
         End Sub
+        ' The items' widths scale with the form's font, as their controls do (their heights are the controls').
+        Protected Overrides Sub ScaleControl(factor As SizeF, specified As BoundsSpecified)
+            For Each it In RootGroup.Items
+                it.Width = CInt(it.Width * factor.Width)
+            Next
+            MyBase.ScaleControl(factor, specified)
+        End Sub
         Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
             MyBase.OnLayout(levent)
-            Dim y = AutoScrollPosition.Y
+            Dim x = 0, y = 0, lineHeight = 0
             For Each it In RootGroup.Items.OfType(Of LayoutControlItem)()
                 Dim c = it.Control
                 If c Is Nothing OrElse Not it.Visible Then Continue For
-                c.SetBounds(0, y, ClientSize.Width, c.Height)
-                y += c.Height
+                If x > 0 AndAlso x + it.Width > ClientSize.Width Then y += lineHeight : x = 0 : lineHeight = 0
+                c.SetBounds(AutoScrollPosition.X + x, AutoScrollPosition.Y + y, it.Width, c.Height)
+                x += it.Width
+                lineHeight = Math.Max(lineHeight, c.Height)
             Next
         End Sub
     End Class

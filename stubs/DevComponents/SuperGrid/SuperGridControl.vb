@@ -34,6 +34,9 @@ Namespace DevComponents.DotNetBar.SuperGrid
             _view.AllowUserToDeleteRows = False
             _view.SelectionMode = DataGridViewSelectionMode.FullRowSelect
             _view.EditMode = DataGridViewEditMode.EditOnKeystrokeOrF2
+            ' Mono's combo cell reads the view's binding context as its edit starts; made then, the first time, it rebinds
+            ' the view and so ends that edit. The view gets its own at once.
+            _view.BindingContext = New BindingContext
             Controls.Add(_view)
             Controls.Add(_caption)
             Size = New Size(200, 150)
@@ -328,8 +331,11 @@ Namespace DevComponents.DotNetBar.SuperGrid
                 Next
                 Dim ar = ViewRowOf(_activeRow)
                 If ar IsNot Nothing Then
-                    Dim first = ar.Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)
-                    If first IsNot Nothing AndAlso _view.CurrentCell IsNot first Then _view.CurrentCell = first
+                    ' The active cell is the current one (a rebuilt view keeps the cell the user went to); without one, a current
+                    ' cell in the row stays (a check box clicked in another row is committed there), else the row's first is.
+                    Dim vc = If(_activeCell?.GridRow IsNot _activeRow, Nothing, _view.Columns.Cast(Of DataGridViewColumn).FirstOrDefault(Function(x) x.Tag Is _activeCell.GridColumn))
+                    Dim target = If(vc IsNot Nothing, ar.Cells(vc.Index), If(_view.CurrentCell?.OwningRow Is ar, _view.CurrentCell, ar.Cells.Cast(Of DataGridViewCell).FirstOrDefault(Function(c) c.Visible)))
+                    If target IsNot Nothing AndAlso _view.CurrentCell IsNot target Then _view.CurrentCell = target
                     ar.Selected = True
                 End If
             Catch ex As InvalidOperationException
@@ -404,6 +410,12 @@ Namespace DevComponents.DotNetBar.SuperGrid
 
         Private Sub View_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles _view.CurrentCellDirtyStateChanged
             If (TypeOf _view.CurrentCell Is DataGridViewCheckBoxCell OrElse TypeOf _view.CurrentCell Is DataGridViewComboBoxCell) AndAlso _view.IsCurrentCellDirty Then _view.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ' The suite's combo edit control takes typed text unless it is a drop-down list: the view's combo gets its style.
+        Private Sub View_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles _view.EditingControlShowing
+            Dim edit = TryCast(TryCast(_view.CurrentCell.OwningColumn.Tag, GridColumn)?.EditControl, GridComboBoxExEditControl)
+            If edit IsNot Nothing Then DirectCast(e.Control, ComboBox).DropDownStyle = edit.DropDownStyle
         End Sub
 
         ' Mono's check box cell toggles only its edited value on a content click and reports no dirty state: commit it at once.
