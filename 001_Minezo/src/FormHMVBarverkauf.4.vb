@@ -404,8 +404,10 @@ Partial Public Class FormHMVBarverkauf
             LoadTermineIntoDetail(VerordnungsPrimärSchlüssel)
 
             SuperGridControl1.Enabled = True
-            ' FillGrid with SelectOne shows the newly inserted prescription in the grid.
+            ' FillGrid with SelectOne shows the newly inserted prescription in the grid; activated, it
+            ' is the form's current prescription, whose IDX the print takes as its barcode.
             Dim gridrow As DevComponents.DotNetBar.SuperGrid.GridRow = FillGrid(SelectOne(VerordnungsPrimärSchlüssel), SuperGridControl1)
+            If gridrow IsNot Nothing Then gridrow.SetActive(True)
         Else
             'ORIGINAL Update Datensatz
             UpdateVerordnung(copyVerordnungsdataIntoStruct, __VerordnungIDX)

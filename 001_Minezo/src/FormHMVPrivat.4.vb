@@ -135,7 +135,10 @@ Partial Public Class FormHMVPrivat
 
             SuperGridControl1.Enabled = True
 
+            ' Activated, the new row is the form's current prescription, whose IDX the print takes as
+            ' its barcode.
             Dim firstRow As GridRow = FillGrid(SelectOne(myVOID), SuperGridControl1)
+            If firstRow IsNot Nothing Then firstRow.SetActive(True)
 
         Else
 

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Reflection
 Imports System.Text.RegularExpressions
 Imports Xunit
 
@@ -102,6 +103,62 @@ Public Class PrescriptionTests
             AssertPlace(pdf, f.TextBoxXGesBrutto.Text, 120, 29)
             AssertPlace(pdf, vIdx.ToString, 95, 156)
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' Clicks a text box's button, which shows a selection dialog of type T, and runs the dialog's own double-click
+    ''' handler on the entry that pick selects (pick gives the handler's sender), as a user's double-click does.
+    ''' </summary>
+    Private Shared Sub Choose(Of T As Form)(box As Control, handler As String, pick As Func(Of T, Object))
+        Using tm As New Timer With {.Interval = 200}
+            AddHandler tm.Tick, Sub()
+                                    Dim d As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Modal)
+                                    If d Is Nothing Then Return
+                                    tm.Stop()
+                                    GetType(T).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {pick(d), Nothing})
+                                End Sub
+            tm.Start()
+            DirectCast(box.Controls(0), Button).PerformClick()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Cash sale entered in its form (patient, price list Privat 1, 5 units of a remedy), saved and printed at once:
+    ''' the page holds the total and, as barcode, the number the sale was saved under.
+    ''' </summary>
+    <Fact>
+    Public Sub CashSalePrintsTheTotalAndNumberItWasSavedUnder()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        ' the program reads and writes its amounts in German form (README: it runs under a German locale)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim patient As Integer = sql.SQL.insertIntoSql("Minezo", "[ALGE].[dbo].[Patienten]", {"Nachname", "Vorname", "Kasse", "geboren", "Frei"}, {"'Barth'", "'Ute'", "'108310400'", "CONVERT(DATETIME,'02.05.1961', 104)", "0"})
+            sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Verguetungssaetze_Neu] ([Position],[Leistung],[Selbstbeteiligung],[Privat_1]) VALUES (?,?,?,?)", "X5411", "Ergotherapie bar", "N", 55)
+            Using f As New FormHMVBarverkauf
+                f.Show()
+                f.ToolStripButtonNeueVerordnung1.PerformClick()
+                Choose(Of FormPatientSelectOnly)(f.TextBoxXPatientName, "SuperGridControl1_RowDoubleClick",
+                    Function(d)
+                        ShowAt(d.SuperGridControl1, patient)
+                        Return d.SuperGridControl1
+                    End Function)
+                f.ComboBoxExVergSatz.SelectedValue = 7
+                f.TextBoxHeilmittelMenge1.Text = "5"
+                Choose(Of FormSelectLeistungOnlyNeu)(f.TextBoxLeistung1, "ListViewEx1_DoubleClick",
+                    Function(d)
+                        d.ListViewEx1.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "X5411").Selected = True
+                        Return d.ListViewEx1
+                    End Function)
+                f.ToolStripButtonSpeichern1.PerformClick()
+                Dim vIdx As String = sql.SQL.runSelectAtomicSql("Minezo", "SELECT MAX([IDX]) FROM [ALGE].[dbo].[Behandlungen_ERGO_64]")
+                Assert.Equal("275,00", f.TextBoxXGesBrutto.Text)
+                Dim pdf As String = Printed(Sub() f.ToolStripButtonBedrucken.PerformClick(), "275,00", vIdx)
+                AssertPlace(pdf, "275,00", 120, 29)
+                AssertPlace(pdf, vIdx, 95, 156)
+            End Using
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
     End Sub
 
     ''' <summary>The printer offsets' test print (HMV13): the sample IK lands moved by the offset typed in, 7 mm to the right.</summary>
