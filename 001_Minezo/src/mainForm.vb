@@ -102,7 +102,7 @@ Partial Public Class mainForm
                 Try
                     mHandle = SetWindowsHookExW(WH_KEYBOARD_LL, HookProc, GetModuleHandleW(IntPtr.Zero), 0)
                 Catch ex As Exception
-                    ' No user32/kernel32 (Mono outside Windows): no global hook; the form's own KeyDown gets the keys.
+                    ' No user32/kernel32 (Mono outside Windows): no global hook; the form's own keys: KeyDown (F1), ProcessCmdKey (scanner).
                     KeyPreview = True
                 End Try
             Else
@@ -659,6 +659,15 @@ Partial Public Class mainForm
         preInit()
         KeyHookEnable = True
     End Sub
+
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+        ' Without the hook (Mono) this window's keys take the hook's scanner path before any control sees them (Tab too,
+        ' which never reaches KeyDown); the hook captures F2 and every key but F1 while scanning, so it calls no user32 here.
+        Dim key As Keys = keyData And Keys.KeyCode
+        If KeyHookEnable OrElse key = Keys.F1 OrElse Not (key = Keys.F2 OrElse scannerActive) Then Return MyBase.ProcessCmdKey(msg, keyData)
+        KeyboardHookProc(0, New IntPtr(WM_KEYDOWN), New KBDLLHOOKSTRUCT With {.vkCode = key})
+        Return True
+    End Function
 
     Private Sub mainForm_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' This F1 branch only fires while the hook is off, because the hook consumes F1 before any

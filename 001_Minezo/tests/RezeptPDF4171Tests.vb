@@ -4,7 +4,7 @@ Imports Xunit
 Public Class RezeptPDF4171Tests
 
     ' A prescription code as the scanner hook in mainForm hands it on: upper-case letters, digits, fields split by Tab.
-    Private Shared ReadOnly Code As String = String.Join(Chr(9), {"18", "A", "01", "MUSTERMANN", "ERIKA", "19640812", "", "", "",
+    Friend Shared ReadOnly Code As String = String.Join(Chr(9), {"18", "A", "01", "MUSTERMANN", "ERIKA", "19640812", "", "", "",
         "10115", "BERLIN", "HAUPTSTRASSE 1", "D", "20291231", "109519005", "A123456780", "1", "4", "01", "123456700", "987654321", "20261210"})
 
     <Fact>

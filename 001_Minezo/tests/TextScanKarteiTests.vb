@@ -60,6 +60,25 @@ Public Class TextScanKarteiTests
         Assert.Equal(ziel, Atomic("SELECT [Rezept_Link] FROM [Behandlungen_ERGO_64] WHERE [IDX] = " & idx))
     End Sub
 
+    ''' <summary>A prescription code scanned in the main window's scanner mode (F2, the code with its fields split by Tab,
+    ''' Enter, F2 again; each key handed to the scanner's focus box as the message loop hands it to the focused control)
+    ''' reaches its dialog, which adds the patient.</summary>
+    <Fact>
+    Public Sub ScannerModeAddsThePatientOfAScannedPrescriptionCode()
+        Dim box As TextBox = Global.Minezo.My.MyProject.Forms.mainForm.TextBoxDummy
+        Dim code As String = RezeptPDF4171Tests.Code.Replace("A123456780", "S555555550") ' a patient not yet stored
+        For Each key As Keys In {Keys.F2}.Concat(code.Select(Function(c) CType(AscW(c), Keys))).Concat({Keys.Enter, Keys.F2})
+            box.PreProcessMessage(Message.Create(box.Handle, mainForm.WM_KEYDOWN, New IntPtr(key), IntPtr.Zero))
+        Next
+        Dim f As FormScannCodePDF417 = Global.Minezo.My.MyProject.Forms.FormScannCodePDF417
+        Assert.True(f.Visible)
+        ' The first click after a scan is dropped (ignoreLF).
+        f.ButtonXAction.PerformClick()
+        f.ButtonXAction.PerformClick()
+        f.Close()
+        Assert.Equal("MUSTERMANN", sql.SQL.LoadPatientFromVersNummer("S555555550")(1))
+    End Sub
+
     ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it.</summary>
     <Fact>
     Public Sub AddsAndSavesAnEntryOnThePatientCard()
