@@ -75,6 +75,8 @@ Public Class DBUpdateHandlerPatienten
 
         Try
             FormPatienten.Validate()
+            ' Mono's EndEdit does not write what the Kasse button or the card comparison put into the fields.
+            WriteBoundFields(FormPatienten.PatientenBindingSource)
             FormPatienten.PatientenBindingSource.EndEdit()
             FormPatienten.TableAdapterManager.UpdateAll(FormPatienten.ERGO32_2014DataSet)
             FormPatienten.PatientenTableAdapter.Update(FormPatienten.ERGO32_2014DataSet.Patienten)

@@ -61,7 +61,7 @@ Public Class DBUpdateHandlerUser
             ' last typed value would not be saved. Mono's EndEdit, unlike .NET's, does not write the bound
             ' fields set in code (password hash, rights), so they are written here.
             FormUser.Validate()
-            For Each b As Binding In FormUser.BenutzerBindingSource.CurrencyManager.Bindings : b.WriteValue() : Next
+            WriteBoundFields(FormUser.BenutzerBindingSource)
             FormUser.BenutzerBindingSource.EndEdit()
 
             FormUser.TableAdapterManager.UpdateAll(FormUser.Jalnevan32DataSet)

@@ -52,11 +52,21 @@ Public Class FormGenehmigung
         End If
     End Sub
     Private Sub GenehmigungBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles GenehmigungBindingNavigatorSaveItem.Click
-        ' Validate and EndEdit push pending control edits into the row, so UpdateAll writes them.
+        ' Validate and EndEdit push pending control edits into the row, so UpdateAll writes them. Under Mono
+        ' neither writes the letter's path set in code nor the field typed last: all fields are written.
         Me.Validate()
+        WriteBoundFields(Me.GenehmigungBindingSource)
         Me.GenehmigungBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.DataSetGenehmigung)
         clearDataChangeStatus()
+    End Sub
+
+    ''' <summary>
+    ''' Mono validates every field before a dialog closes and keeps it open while one does not parse (an approval number
+    ''' that is no number); .NET closes a modal dialog without validating and drops what did not parse.
+    ''' </summary>
+    Private Sub FormGenehmigung_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If Modal Then e.Cancel = False
     End Sub
     Private Sub CheckBoxItemGenehmigung_CheckedChanged(sender As Object, e As DevComponents.DotNetBar.CheckBoxChangeEventArgs) Handles CheckBoxItemGenehmigung.CheckedChanged
         If Me.CheckBoxItemGenehmigung.Checked Then

@@ -110,6 +110,17 @@ Partial Public Module Jalnevan
         End Using
     End Function
 
+    ''' <summary>
+    ''' Writes the bound fields into the binding source's current row, as .NET's EndEdit does; Mono's EndEdit writes
+    ''' none, so a value set in code or typed into the field that still has the focus was not saved. A list that shows
+    ''' no row (its value is not among its items) holds no edit and is left out, so it does not empty the value.
+    ''' </summary>
+    Public Sub WriteBoundFields(ByVal source As BindingSource)
+        For Each b As Binding In source.CurrencyManager.Bindings
+            If Not (b.PropertyName = "SelectedValue" AndAlso CType(b.Control, ListControl).SelectedValue Is Nothing) Then b.WriteValue()
+        Next
+    End Sub
+
     Public Function PathWithoutFilename(ByVal FullPath As String) As String
         Return IO.Path.GetDirectoryName(FullPath)
     End Function

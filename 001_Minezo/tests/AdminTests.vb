@@ -118,4 +118,32 @@ Public Class AdminTests
             sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [ALGE].[dbo].[Benutzer] WHERE Vorname = 'Erika'")
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Mail profiles (FormSMTP) with two users: a new profile shows no user until one is chosen, and each save stores
+    ''' the user the box shows (it showed the first user, selected by none, and the profile was stored for nobody).
+    ''' </summary>
+    <Fact>
+    Public Sub MailProfileIsStoredForTheUserShown()
+        DatabaseFixture.Insert("Benutzer", {"BerTyp", "Vorname", "Zusatzoption"}, {"'Therapeut'", "'Bea'", "22"})
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormSMTP = Global.Minezo.My.MyProject.Forms.FormSMTP
+        Dim storedUser = Function() sql.SQL.runSelectAtomicSql("Minezo", "SELECT Vorname FROM [ALGE].[dbo].[Benutzer] WHERE lfdnr = (SELECT User_IDX FROM [ALGE].[dbo].[smtpProfile] WHERE UserName = 'praxis')")
+        Try
+            f.Show()
+            f.BindingNavigatorAddNewItem.PerformClick()
+            f.UserNameTextBoxX.Text = "praxis"
+            f.UserNameTextBoxX.DataBindings(0).WriteValue()
+            f.SmtpProfileBindingNavigatorSaveItem.PerformClick()
+            Assert.Equal(f.User_IDXComboBoxEx.Text, storedUser().Trim())
+
+            f.User_IDXComboBoxEx.Text = "Bea"
+            f.User_IDXComboBoxEx.DataBindings(0).WriteValue()
+            f.SmtpProfileBindingNavigatorSaveItem.PerformClick()
+            Assert.Equal("Bea", storedUser())
+        Finally
+            f.Close()
+            sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [ALGE].[dbo].[Benutzer] WHERE Vorname = 'Bea'")
+        End Try
+    End Sub
 End Class

@@ -30,8 +30,9 @@ Public Class KalenderJobsTests
     End Function
 
     ''' <summary>
-    ''' A booked treatment gets factor 2 from the factor list; deleting it from the calendar clears its time but keeps
-    ''' the prescription's slot.
+    ''' A booked treatment gets factor 2 from the factor list, then the factor the dialog shows as it opens (the list's
+    ''' first, which Mono showed without selecting it, so 0 was stored); deleting it from the calendar clears its time but
+    ''' keeps the prescription's slot.
     ''' </summary>
     <Fact>
     Public Sub ChangesATreatmentsFactorAndDeletesItKeepingItsSlot()
@@ -50,6 +51,11 @@ Public Class KalenderJobsTests
         Assert.Equal(2.0, tools.tools.saveCastToDouble(sql.SQL.GetTerminFromIDX(id)(15)))
         Dim app As Appointment = f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id)
         Assert.StartsWith("Behandlung (Faktor:2", app.Subject)
+        fa = New FormFaktorAendern With {.IDX = id, .appointmentItem = app}
+        fa.Show()
+        fa.ButtonXOK.PerformClick()
+        Assert.Equal(1.0, tools.tools.saveCastToDouble(sql.SQL.GetTerminFromIDX(id)(15)))
+        app = f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id)
 
         f.AppointmentContextMenu.Tag = New AppointmentView(app)
         f.ButtonItemTerminLoeschen.RaiseClick()

@@ -1,3 +1,5 @@
+Imports System.Reflection
+Imports DevComponents.DotNetBar.SuperGrid
 Imports Xunit
 
 ''' <summary>Job 7, the patient list: FormPatienten's save button and DBUpdateHandlerPatienten as the program joins them.</summary>
@@ -43,6 +45,68 @@ Public Class PatientenTests
             f.ERGO32_2014DataSet.Patienten.Single(Function(r) r.Nachname = "Patientin").Delete()
             Assert.Equal(DBUpdateHandlerPatienten.eUpdateResult.OK, f.SaveData())
             Assert.Equal("0", stored("COUNT(*)"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>A stored insured patient, shown in the patient form (the default instance the card comparison uses).</summary>
+    Private Shared Function ShowPatient(nachname As String) As FormPatienten
+        DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Kasse", "Mitgliedsnr", "Status", "Therapeut", "Ost_West", "Geschlecht", "Privatpatient", "Frei"},
+                               {"'" & nachname & "'", "'Karl'", "'1975-06-01'", "'108310400'", "'K123456789'", "'1'", "1", "'1'", "'m'", "0", "0"})
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormPatienten = Global.Minezo.My.MyProject.Forms.FormPatienten
+        f.Show()
+        f.PatientenBindingSource.Position = f.PatientenBindingSource.Find("Nachname", nachname)
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' The Kasse button: the insurer double-clicked in its list puts its IK and its cost bearer's IK into the form, and
+    ''' saving stores both (Mono's EndEdit wrote no value the button set).
+    ''' </summary>
+    <Fact>
+    Public Sub KasseButtonStoresTheChosenInsurer()
+        DatabaseFixture.Insert("Krankenkassen", {"Kurzbez", "Kassennr", "Kassenname", "IKKostentr"}, {"'PIK'", "'108310402'", "'IK-Testkasse'", "'108310419'"})
+        Dim f As FormPatienten = ShowPatient("Kassenwechsel")
+        Dim pick As New Timer With {.Interval = 200}
+        AddHandler pick.Tick, Sub()
+                                  Dim list As FormKasseSelectOnly = Global.Minezo.My.MyProject.Forms.FormKasseSelectOnly
+                                  If Not list.Visible Then Return
+                                  pick.Stop()
+                                  Dim grid = list.SuperGridControl1
+                                  grid.PrimaryGrid.SetActiveRow(grid.PrimaryGrid.Rows.Cast(Of GridRow)().Single(Function(r) CStr(r.Cells(2).Value) = "108310402"))
+                                  GetType(FormKasseSelectOnly).GetMethod("SuperGridControl1_RowDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(list, {grid, Nothing})
+                              End Sub
+        Try
+            pick.Start()
+            DirectCast(f.KasseTextBoxX.Controls(0), Button).PerformClick()
+            f.PatientenBindingNavigatorSaveItem.PerformClick()
+            Dim stored = Function(column As String) sql.SQL.runSelectAtomicSql("Minezo", "SELECT " & column & " FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Kassenwechsel'")
+            Assert.Equal("108310402", stored("Kasse"))
+            Assert.Equal("108310419", stored("IKKostentr"))
+        Finally
+            pick.Dispose()
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The card comparison (FormEGKInkonsistent): the card's name and insurer IK, taken over into the patient with
+    ''' "Übernehmen", are stored (Mono's EndEdit wrote none of the fields the window filled in).
+    ''' </summary>
+    <Fact>
+    Public Sub CardComparisonStoresTheCardsValues()
+        Dim f As FormPatienten = ShowPatient("Kartenvergleich")
+        f.eGK = New egkDialog.FormEGK.eGKDaten With {.Name = "Kartenname", .Vorname = "Karl", .Gebdatum = #6/1/1975#, .Versichertennummer = "K123456789",
+            .Kostentraeger = "108310400", .AbrechnenderKostentraeger = "108310429", .Versichertenart = "1"}
+        Dim compare As FormEGKInkonsistent = Global.Minezo.My.MyProject.Forms.FormEGKInkonsistent
+        Try
+            compare.Show()
+            compare.ButtonName.PerformClick()
+            compare.ButtonIKK.PerformClick()
+            compare.ToolStripButton1.PerformClick()
+            Assert.Equal("108310429", sql.SQL.runSelectAtomicSql("Minezo", "SELECT IKKostentr FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Kartenname'"))
         Finally
             f.Close()
         End Try

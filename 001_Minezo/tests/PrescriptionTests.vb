@@ -73,6 +73,44 @@ Public Class PrescriptionTests
         Assert.Null(tree.FindNodeByName(CStr(vIdx + 1000)))
     End Sub
 
+    ''' <summary>
+    ''' The approval of a prescription, opened as FormHMV18 opens it (modal): a new approval with its letter, the number
+    ''' typed and the note typed last are stored as the dialog shows them (Mono kept the new row's 1s), and an approval
+    ''' number that is no number does not keep the dialog from closing.
+    ''' </summary>
+    <Fact>
+    Public Sub ApprovalIsStoredAsEnteredAndItsDialogCloses()
+        Dim vIdx As Integer = NeueVerordnung(10)
+        Jalnevan.Genehmigung_Path = Path.Combine(Path.GetTempPath(), "minezo_gen_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Jalnevan.Genehmigung_Path)
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles", "Begleitschein.rtf"), Jalnevan.Genehmigung_Path & "\Genehmigung.rtf")
+        Dim f As FormGenehmigung = Global.Minezo.My.MyProject.Forms.FormGenehmigung
+        Dim closed As Boolean
+        AddHandler f.FormClosed, Sub() closed = True
+        Dim enter As New Timer With {.Interval = 200}
+        AddHandler enter.Tick, Sub()
+                                   enter.Stop()
+                                   f.ToolStripButton1.PerformClick()
+                                   f.GenKennzeichenTextBoxX.Text = "4711"
+                                   f.GenKennzeichenTextBoxX.DataBindings(0).WriteValue()
+                                   f.Reserve1TextBoxX.Text = "Eilt"
+                                   f.GenehmigungBindingNavigatorSaveItem.PerformClick()
+                                   f.GenKennzeichenTextBoxX.Text = "A-17"
+                                   f.Close()
+                                   ' a refused close would leave the dialog open
+                                   If f.Visible Then f.Hide()
+                               End Sub
+        enter.Start()
+        f.setVerordnungIDX(vIdx)
+        f.ShowDialog()
+        enter.Dispose()
+        Assert.True(closed)
+        Dim stored = Function(column As String) sql.SQL.runSelectAtomicSql("Minezo", "SELECT " & column & " FROM [ALGE].[dbo].[Genehmigung] WHERE VerordngIDX = " & vIdx)
+        Assert.Equal("4711", stored("GenKennzeichen"))
+        Assert.Equal("Eilt", stored("Reserve1"))
+        Assert.Equal(Jalnevan.Genehmigung_Path & "\Genehmigung_" & vIdx & ".rtf", stored("GenSchreibenFilePath"))
+    End Sub
+
     ''' <summary>The billing centre lists the entered prescription with its patient.</summary>
     <Fact>
     Public Sub BillingCentreFindsTheEnteredPrescription()

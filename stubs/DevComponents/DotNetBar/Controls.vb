@@ -226,6 +226,13 @@ Namespace DevComponents.DotNetBar.Controls
             Set(value As DrawMode)
             End Set
         End Property
+
+        ' Items refilled from the data source (a list filled after the binding): .NET selects the list's current row;
+        ' Mono does so only for a list of one row and otherwise keeps the old text with no row selected (value Nothing).
+        Protected Overrides Sub SetItemsCore(items As IList)
+            MyBase.SetItemsCore(items)
+            If DataManager IsNot Nothing Then SelectedIndex = DataManager.Position
+        End Sub
     End Class
 
     ''' <summary>What changed in a CheckBoxX and how.</summary>
