@@ -294,10 +294,8 @@ Public Class PrescriptionTests
     ''' </summary>
     <Fact>
     Public Sub ApprovalIsStoredAsEnteredAndItsDialogCloses()
+        InMinezoFolder()
         Dim vIdx As Integer = NeueVerordnung(10)
-        Jalnevan.Genehmigung_Path = Path.Combine(Path.GetTempPath(), "minezo_gen_" & Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(Jalnevan.Genehmigung_Path)
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles", "Begleitschein.rtf"), Jalnevan.Genehmigung_Path & "\Genehmigung.rtf")
         Dim f As FormGenehmigung = Global.Minezo.My.MyProject.Forms.FormGenehmigung
         Dim closed As Boolean
         AddHandler f.FormClosed, Sub() closed = True
