@@ -38,6 +38,7 @@ Public Class FormPrivatRechnungTests
 
         Assert.Equal(2, form.SuperGridControl1.PrimaryGrid.Rows.Count)
         Assert.Equal("", multiPrivat.rechng(1).verordnung.Arztnummer)
+        form.Close()
         ' Each patient gets an invoice of his own, numbered one after the other in the EDIFACT file and the Rechnung row.
         Assert.Equal(multiPrivat.rechng(0).Rechng_Nr + 1, multiPrivat.rechng(1).Rechng_Nr)
         For Each r In multiPrivat.rechng
@@ -47,9 +48,13 @@ Public Class FormPrivatRechnungTests
             Assert.Contains("REC+" & r.Rechng_Nr & ":0", edifact)
             Assert.Equal(r.Rechng_Nr.ToString, sql.runSelectAtomicSql("Minezo", "SELECT [Nummer] FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ?", r.Rezept_Nr))
             Assert.True(File.Exists(r.Path & r.empfaenger.Dateiname & "AUF"))
+            ' The invoice itself, filled from the Privatrechnung template, and its Rechnung row of that type.
+            Dim invoice As String = File.ReadAllText(r.Path & "Rechnung_" & r.Rechng_Nr & ".rtf")
+            Assert.Contains(r.Vorname & " " & r.Name, invoice)
+            Assert.Contains("Rechnung " & r.Rechng_Nr, invoice)
+            Assert.Equal("Privatrechnung", sql.runSelectAtomicSql("Minezo", "SELECT [Typ] FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ?", r.Rezept_Nr))
         Next
         Assert.Single(Directory.GetFiles(dir, "Abrechnungsfall.xml", SearchOption.AllDirectories))
-        form.Close()
     End Sub
 
 End Class
