@@ -117,8 +117,11 @@ Public Module HMVSql
         Return insertRow("[Behandlungen_ERGO_64]", VerordnungSet, verordnungValues(v))
     End Function
 
+    ''' <summary>Rezept_Link and Arztbericht_Link stay as stored: the scan and the report store them (the forms pass them empty).</summary>
     Public Sub UpdateVerordnung(ByVal v As sVerordnung, ByVal VerordnungIDX As Integer)
-        updateRow("[Behandlungen_ERGO_64]", VerordnungSet, verordnungValues(v), VerordnungIDX)
+        Dim columns = VerordnungSet.Split(","c)
+        Dim kept = Function(i As Integer) columns(i) <> "[Rezept_Link]" AndAlso columns(i) <> "[Arztbericht_Link]"
+        updateRow("[Behandlungen_ERGO_64]", String.Join(",", columns.Where(Function(c, i) kept(i))), verordnungValues(v).Where(Function(x, i) kept(i)).ToArray(), VerordnungIDX)
     End Sub
 
     ''' <summary>Deletes the prescription with its remedies and every appointment of their series.</summary>

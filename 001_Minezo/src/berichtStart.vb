@@ -1,11 +1,13 @@
 ''' <summary>
 ''' The therapy report of a prescription: the report template filled like the feedback letter (rueckmeldungStart.aa),
-''' stored as Therapiebericht_&lt;ID&gt;.rtf in the report folder; with replace False the stored report is opened again.
+''' stored as Therapiebericht_&lt;ID&gt;.rtf in the report folder and linked to its prescription (Arztbericht_Link); with
+''' replace False the stored report is opened again.
 ''' </summary>
 Public Module berichtStart
 
     Public Function w(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
-        Return rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
+        w = rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
+        If replace Then sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET [Arztbericht_Link] = ? WHERE [IDX] = ?", w, Verordnung_ID)
     End Function
 
     ''' <summary>Opens the editor with an empty document.</summary>
