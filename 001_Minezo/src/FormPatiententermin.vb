@@ -19,8 +19,8 @@ Public Class FormPatiententermin
     Public _button_ok_pressed As Boolean = False
 
     ''' <summary>
-    ''' Call before showing the dialog, because Load reads _datum and _dauer to fill the date and
-    ''' duration fields.
+    ''' Call before showing the dialog, because Load reads _datum, _dauer and _bemerkung to fill the
+    ''' date, duration and remark fields.
     ''' </summary>
     Public Sub SetStartValues(datum As Date, enddate As Date, termin As String, bemerkung As String, mittarbeiter As Integer, gruppe As Boolean,
                               wahrgenommen As Boolean, rezept As Integer, patient As Integer, zugeordnet As Boolean)
@@ -62,6 +62,7 @@ Public Class FormPatiententermin
 
         DateTimeInputDatum.Text = _datum
         TextBoxXDauer.Text = _dauer.ToString()
+        TextBoxXBemerkung.Text = _bemerkung
         ' Reset on every load, so a reused instance does not carry an earlier save into a new
         ' showing.
         _button_ok_pressed = False

@@ -91,7 +91,8 @@ Public Class BillingTests
         Assert.Equal("10", CDec(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Betrag] FROM [ALGE].[dbo].[KasseOffenePosten] WHERE [Bezeichnung] = ?", "Zuzahlung 9103")).ToString)
     End Sub
 
-    ''' <summary>No-show and co-payment invoices of a prescription: filled from their templates, saved from the editor, one row each.</summary>
+    ''' <summary>No-show and co-payment invoices of a prescription: filled from their templates, saved from the editor (the
+    ''' no-show one into a folder named after the IK, which the save makes), one row each.</summary>
     <Fact>
     Public Sub WritesNoShowAndCoPaymentInvoices()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
@@ -100,7 +101,7 @@ Public Class BillingTests
         Dim rezept As Integer = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "HMVTyp", "Eigentuemer"}, {patient.ToString, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "18", user.ToString})
         Dim remedy As Integer = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept.ToString, "2", "'54102'", "'Ergotherapie'", "30.5", "61", "0"})
         DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy.ToString, patient.ToString, "CONVERT(DATETIME,'05.12.2026', 104)", "1"})
-        Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"), "123456783")).Parent.FullName
+        Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"))).FullName
         Jalnevan.Template_Path = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles")
         Jalnevan.Ausfallrechnungen_Path = dir
         Jalnevan.ZuzahlRg_Path = dir

@@ -6,7 +6,7 @@ Imports Xunit
 <Collection("database")>
 Public Class KalenderJobsTests
 
-    Private Shared ReadOnly Property Kalender As FormKalender
+    Friend Shared ReadOnly Property Kalender As FormKalender
         Get
             Jalnevan.currentUser.UserName = "Admin"
             Dim f As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender

@@ -1349,6 +1349,7 @@ Public Module EDI
             ' invoice's number.
             sql.SQL.InsertDTAFile(rechng(indexes(i)).Rezept_Nr, path_tmp & filename, rechng(indexes(0)).Rechng_Nr)
         Next
+        unz = _Fill_UNZ(indexes.Length, rechng(indexes(0)))
         ' The exchange reference for this sender and recipient pair is advanced once per
         ' interchange.
         sz = rechng(indexes(0)).empfaenger.Datenaustauschreferenz + 1
@@ -1360,7 +1361,6 @@ Public Module EDI
         ReDim Preserve edi.Follower(6 + i)
         edi.Follower(6 + i) = slla_unt
 
-        unz = _Fill_UNZ(indexes.Length, rechng(indexes(0)))
         ReDim Preserve edi.Follower(6 + i + 1)
         edi.Follower(6 + i + 1) = unz
 

@@ -63,7 +63,8 @@ Public Class FormMain
         End Try
     End Function
 
-    ''' <summary>Saves as RTF to the file set with SetFileToStore (asks for one if none is set).</summary>
+    ''' <summary>Saves as RTF to the file set with SetFileToStore (asks for one if none is set), making its folder where
+    ''' missing.</summary>
     Public Sub FileSave()
         If fileToStore = "" Then
             Using dlg As New SaveFileDialog() With {.Filter = "Rich Text Format (*.rtf)|*.rtf"}
@@ -72,6 +73,7 @@ Public Class FormMain
             End Using
         End If
         Try
+            IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(IO.Path.GetFullPath(fileToStore.Replace("\", IO.Path.DirectorySeparatorChar))))
             TextControl1.Save(fileToStore, StreamType.RichTextFormat)
         Catch ex As Exception
             MessageBox.Show(My.Resources.strMsgFileHandler02 & fileToStore & vbCrLf & ex.Message, My.Resources.strObjectName)
