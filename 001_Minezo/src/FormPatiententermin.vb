@@ -30,6 +30,7 @@ Public Class FormPatiententermin
         ' end before the start gives a negative span.
         _dauer = enddate - datum
         _termin = termin
+        TextBoxXTermin.Text = termin
         _bemerkung = bemerkung
         _mittarbeiter = mittarbeiter
         _gruppe = gruppe

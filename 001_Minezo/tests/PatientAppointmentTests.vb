@@ -5,7 +5,7 @@ Imports Xunit
 Public Class PatientAppointmentTests
 
     ''' <summary>A patient appointment edited from the calendar's menu shows its stored remark, so saving it unchanged
-    ''' keeps the remark.</summary>
+    ''' keeps the remark; a new one then opens with neither that remark nor that patient.</summary>
     <Fact>
     Public Sub EditingAPatientAppointmentKeepsItsRemark()
         Dim f As FormKalender = KalenderJobsTests.Kalender
@@ -22,6 +22,18 @@ Public Class PatientAppointmentTests
             f.ButtonItemAendern.RaiseClick()
         End Using
         Assert.Equal("Raum 3", sql.SQL.GetTerminFromIDX(id)(10))
+        Dim shown As String = Nothing
+        Using t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   For Each dialog In Application.OpenForms.OfType(Of FormPatiententermin)().Where(Function(x) x.Modal).ToList()
+                                       shown = dialog.TextBoxXTermin.Text & "|" & dialog.TextBoxXBemerkung.Text
+                                       dialog.ToolStripButtonBeenden.PerformClick()
+                                   Next
+                               End Sub
+            t.Start()
+            f.ButtonItemPatiententermin.RaiseClick()
+        End Using
+        Assert.Equal("|", shown)
     End Sub
 
 End Class

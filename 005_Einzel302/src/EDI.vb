@@ -1349,7 +1349,8 @@ Public Module EDI
             ' invoice's number.
             sql.SQL.InsertDTAFile(rechng(indexes(i)).Rezept_Nr, path_tmp & filename, rechng(indexes(0)).Rechng_Nr)
         Next
-        unz = _Fill_UNZ(indexes.Length, rechng(indexes(0)))
+        ' two messages, SLGA and SLLA: every invoice is an INV group of the one SLLA
+        unz = _Fill_UNZ(1, rechng(indexes(0)))
         ' The exchange reference for this sender and recipient pair is advanced once per
         ' interchange.
         sz = rechng(indexes(0)).empfaenger.Datenaustauschreferenz + 1

@@ -49,9 +49,9 @@ Public Class EDITests
         Assert.StartsWith("TSOL0000", file)
         Dim edifact As String = IO.File.ReadAllText(folder & file)
         Assert.Contains("UNB+UNOC:3+123456789+109876543", edifact)
-        ' the interchange's end repeats the reference of its header
+        ' the interchange's end counts its two messages (SLGA, SLLA) and repeats the reference of its header
         Dim ref As String = Text.RegularExpressions.Regex.Match(edifact, "UNB\+(?:[^+']*\+){4}([^+']*)").Groups(1).Value
-        Assert.Matches("UNZ\+\d+\+" & ref & "'", edifact)
+        Assert.Contains("UNZ+000002+" & ref & "'", edifact)
         Assert.Equal(2, edifact.Split({"INV+"}, StringSplitOptions.None).Length - 1)
         Assert.Contains("54102", edifact)
         Assert.Contains("54104", edifact)
