@@ -113,11 +113,16 @@ Partial Public Module Jalnevan
     ''' <summary>
     ''' Writes the bound fields into the binding source's current row, as .NET's EndEdit does; Mono's EndEdit writes
     ''' none, so a value set in code or typed into the field that still has the focus was not saved. A list that shows
-    ''' no row (its value is not among its items) holds no edit and is left out, so it does not empty the value.
+    ''' no row (its value is not among its items) holds no edit and is left out, so it does not empty the value. A value
+    ''' that does not parse (letters in a number field) is not written and left to the form's validation, as .NET's
+    ''' bindings with formatting enabled (the designer's) do; Mono's Binding drops that setting and throws.
     ''' </summary>
     Public Sub WriteBoundFields(ByVal source As BindingSource)
         For Each b As Binding In source.CurrencyManager.Bindings
-            If Not (b.PropertyName = "SelectedValue" AndAlso CType(b.Control, ListControl).SelectedValue Is Nothing) Then b.WriteValue()
+            Try
+                If Not (b.PropertyName = "SelectedValue" AndAlso CType(b.Control, ListControl).SelectedValue Is Nothing) Then b.WriteValue()
+            Catch
+            End Try
         Next
     End Sub
 

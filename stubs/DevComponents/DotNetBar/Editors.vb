@@ -291,11 +291,11 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Set
         End Property
 
-        ''' <summary>The date, or Nothing when empty.</summary>
+        ''' <summary>The date, or Nothing when empty; in the short format the date alone (the picker holds a time of day).</summary>
         <Bindable(True)>
         Public Property ValueObject As Object
             Get
-                Return If(_empty, Nothing, CObj(Value))
+                Return If(_empty, Nothing, CObj(If(_format = eDateTimePickerFormat.Short, Value.Date, Value)))
             End Get
             Set(v As Object)
                 ' A date before the picker's first day (as 01.01.0001) shows empty, as the suite's input does not throw on it.
@@ -305,6 +305,17 @@ Namespace DevComponents.Editors.DateTimeAdv
                     _empty = False
                     Value = CDate(v)
                 End If
+                Invalidate()
+            End Set
+        End Property
+
+        ''' <summary>An empty input shows no date: the date the picker holds is drawn in the colour of its background.</summary>
+        Public Overrides Property ForeColor As Color
+            Get
+                Return If(_empty, SystemColors.Window, MyBase.ForeColor)
+            End Get
+            Set(value As Color)
+                MyBase.ForeColor = value
             End Set
         End Property
 

@@ -523,6 +523,13 @@ Namespace DevComponents.DotNetBar.SuperGrid
             OnKeyDown(e)
         End Sub
 
+        ''' <summary>A drag without data throws, as .NET's does (Mono started its X11 drag with no data, which failed
+        ''' in its drag code).</summary>
+        Public Shadows Function DoDragDrop(data As Object, allowedEffects As DragDropEffects) As DragDropEffects
+            If data Is Nothing Then Throw New ArgumentNullException(NameOf(data))
+            Return MyBase.DoDragDrop(data, allowedEffects)
+        End Function
+
         Private Sub View_DragEnter(sender As Object, e As DragEventArgs) Handles _view.DragEnter
             OnDragEnter(e)
         End Sub

@@ -1,0 +1,98 @@
+Imports System.Reflection
+Imports Xunit
+
+''' <summary>
+''' A drag on the patient card, an approval number with letters and a typed birth date, through their forms (issue 36).
+''' </summary>
+<Collection("database")>
+Public Class Issue36Tests
+
+    ''' <summary>Raises a control's event as the window does (its protected On... method).</summary>
+    Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
+    ''' <summary>
+    ''' A press and a move over a card entry without an attachment start no drag: the card logs the refusal .NET gives
+    ''' (Mono started its own drag with no data, which failed in its X11 code and could end the program).
+    ''' </summary>
+    <Fact>
+    Public Sub CardEntryWithoutAttachmentIsNotDragged()
+        Dim settings = Global.Minezo.My.MySettings.Default
+        settings.ShowDBUpdateHandlerDialogMessages = False
+        settings.LogInDB = True
+        Dim f As FormPKartei = Global.Minezo.My.MyProject.Forms.FormPKartei
+        f.Patient_IDX = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Zieh", .VersNummer = "Z000000001"})
+        f.Show()
+        f.ToolStripButtonNeu.PerformClick()
+        Raise(f.SuperGridControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 200, 30, 0))
+        Raise(f.SuperGridControl1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 210, 35, 0))
+        f.Close()
+        settings.LogInDB = False
+        settings.ShowDBUpdateHandlerDialogMessages = True
+        Dim logged As String = sql.SQL.runSelectAtomicSql("Minezo", "SELECT [LogText] FROM [LogFile] WHERE [LogText] LIKE '%FormPKartei%'")
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [LogFile]")
+        Assert.Contains("System.ArgumentNullException", logged)
+    End Sub
+
+    ''' <summary>
+    ''' An approval number with letters in the box bound to the number column does not stop the save: the approval and
+    ''' its letter are stored, the number is not (as on .NET, where the binding reports it and throws nothing).
+    ''' </summary>
+    <Fact>
+    Public Sub ApprovalWithLettersInItsNumberIsSaved()
+        PrescriptionTests.InMinezoFolder()
+        Dim patient As Integer = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Lang", .Vorname = "Ida", .DT_GebDatum = #3/12/1950#, .VersNummer = "L000000001"})
+        Dim vIdx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = patient, .Rezept_Datum = #12/1/2026#, .Behandlungsbegin = #12/3/2026#, .HMVTyp = 18, .Eigentuemer = 1})
+        Dim f As New FormGenehmigung
+        f.setVerordnungIDX(vIdx)
+        f.Show()
+        f.ToolStripButton1.PerformClick()
+        Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().Close()
+        f.GenKennzeichenTextBoxX.Text = "GA7781X"
+        f.GenehmigungBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        Dim stored = Function(column As String) sql.SQL.runSelectAtomicSql("Minezo", "SELECT " & column & " FROM [ALGE].[dbo].[Genehmigung] WHERE VerordngIDX = " & vIdx)
+        Assert.Equal(Jalnevan.Genehmigung_Path & "\Genehmigung_" & vIdx & ".rtf", stored("GenSchreibenFilePath"))
+        Assert.Equal("1", stored("GenKennzeichen"))
+    End Sub
+
+    ''' <summary>
+    ''' A birth date typed into a new patient is stored as a date, although the input holds the time of day of the row
+    ''' shown before (here a patient whose birth date has one, as the faulty build stored them).
+    ''' </summary>
+    <Fact>
+    Public Sub TypedBirthDateIsStoredWithoutTimeOfDay()
+        ' the program runs under a German locale: day, month, year
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Krankenkassen] (Kurzbez, Kassennr, Kassenname) VALUES (?, ?, ?)", "GEBT", "108310402", "Testkasse")
+        DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Frei"}, {"'Uhr'", "'Ulla'", "CONVERT(DATETIME,'1956-04-03 04:38:43', 120)", "0"})
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormPatienten = Global.Minezo.My.MyProject.Forms.FormPatienten
+        f.Show()
+        Try
+            f.PatientenBindingSource.Position = f.PatientenBindingSource.Find("Nachname", "Uhr")
+            f.BindingNavigatorAddNewItem.PerformClick()
+            f.NachnameTextBoxX.Text = "Geboren"
+            f.VornameTextBoxX.Text = "Greta"
+            f.KasseTextBoxX.Text = "108310402"
+            f.MitgliedsnrTextBoxX.Text = "G123456789"
+            f.ComboBoxExStatus.SelectedIndex = 0
+            f.ComboBoxExRechtskreis.SelectedIndex = 0
+            f.ComboBoxExTherapeut.SelectedIndex = 0
+            ' typed as a user types: day, Right, month, Right, year
+            Raise(f.GeborenDateTimeInput, "OnKeyDown", New KeyEventArgs(Keys.Right))
+            For Each key In "07>09>1961"
+                If key = ">"c Then Raise(f.GeborenDateTimeInput, "OnKeyDown", New KeyEventArgs(Keys.Right)) Else Raise(f.GeborenDateTimeInput, "OnKeyPress", New KeyPressEventArgs(key))
+            Next
+            f.PatientenBindingNavigatorSaveItem.PerformClick()
+        Finally
+            f.Close()
+            Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = True
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geboren'")))
+    End Sub
+
+End Class
