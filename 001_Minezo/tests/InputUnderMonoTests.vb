@@ -2,10 +2,10 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' A drag on the patient card, an approval number with letters and a typed birth date, through their forms (issue 36).
+''' A drag on the patient card, an approval number with letters and a typed birth date, through their forms, as they fared under Mono.
 ''' </summary>
 <Collection("database")>
-Public Class Issue36Tests
+Public Class InputUnderMonoTests
 
     ''' <summary>Raises a control's event as the window does (its protected On... method).</summary>
     Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
