@@ -5,7 +5,8 @@ Namespace My
 
     ''' <summary>
     ''' The application framework: SplashScreen is the startup form (its Load and Shown run the start chain and end
-    ''' with mainForm.Show; mainForm_Load closes the splash), so the program ends when the last form closes.
+    ''' with mainForm.Show; mainForm_Load closes the splash). As the splash closes, mainForm becomes the main form, so
+    ''' the program ends when the main window closes (hidden forms such as FormKalender do not keep it running).
     ''' </summary>
     Partial Friend Class MyApplication
 
@@ -15,12 +16,13 @@ Namespace My
             Me.IsSingleInstance = False
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
-            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterAllFormsClose
+            Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Minezo.SplashScreen
+            AddHandler Global.Minezo.SplashScreen.FormClosing, Sub() Me.MainForm = Global.Minezo.mainForm
         End Sub
     End Class
 End Namespace

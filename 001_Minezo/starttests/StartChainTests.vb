@@ -1,0 +1,64 @@
+Imports System.Reflection
+Imports Xunit
+
+' Part of MinezoTests: the start chain opens the same default forms as its tests and must not run beside them.
+Partial Public Class MinezoTests
+
+    ''' <summary>
+    ''' Minezo as Minezo.exe starts it (MyApplication: the splash, its start chain, the login, the main window). The
+    ''' calendar, shown from its button and closed by the user, only hides itself; closing the main window then ends the
+    ''' program's message loop, so Run returns without being made to.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingTheMainWindowEndsTheProgramAfterTheCalendarWasClosed()
+        DatabaseDir(True)
+        ' The start reads the ICD-10 codes from the hmk database.
+        AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(Bin, "sqlcmd.exe"), {"-S", "localhost", "-i", IO.Path.Combine(Bin, "hmk.sql")})
+        Global.Minezo.My.MySettings.Default.LizenzAkzeptiert = True
+        ' A main window that an earlier test opened on this thread is not the one the start shows.
+        Global.Minezo.My.MyProject.Forms.mainForm = Nothing
+        ' The start keeps the trial's start date in the registry: a key the start made is removed again.
+        Dim hadTrialKey As Boolean = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\JALNEVAN") IsNot Nothing
+        Dim shown, calendarHidden, closed, forced As Boolean, deadline As Date = Date.Now.AddMinutes(3)
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick,
+            Sub()
+                t.Stop()
+                Dim login As FormLogin = Application.OpenForms.OfType(Of FormLogin).FirstOrDefault(Function(f) f.Visible)
+                If login IsNot Nothing Then
+                    ' The login of mainForm_Load.
+                    AddHandler Global.Minezo.My.MyProject.Forms.mainForm.Shown, Sub() shown = True
+                    login.ComboBox1.Text = "Admin"
+                    login.PasswordTextBox.Text = "minezo"
+                    GetType(FormLogin).GetMethod("CheckPW", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(login, Nothing)
+                ElseIf shown AndAlso Not closed Then
+                    Dim main As mainForm = Global.Minezo.My.MyProject.Forms.mainForm
+                    main.ButtonItemKalender.RaiseClick()
+                    Dim kalender As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender
+                    Dim wasShown As Boolean = kalender.Visible
+                    kalender.Close()
+                    calendarHidden = wasShown AndAlso Not kalender.Visible AndAlso Not kalender.IsDisposed
+                    main.Close()
+                    closed = True
+                    deadline = Date.Now.AddSeconds(15)
+                ElseIf Date.Now > deadline Then
+                    forced = True
+                    Application.ExitThread()
+                    Return
+                End If
+                t.Start()
+            End Sub
+        t.Start()
+        Try
+            Dim app As New Global.Minezo.My.MyApplication()
+            app.Run(New String() {})
+        Finally
+            t.Dispose()
+            If Not hadTrialKey Then Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\JALNEVAN", False)
+        End Try
+        Assert.True(closed)
+        Assert.True(calendarHidden)
+        Assert.False(forced, "the message loop went on after the main window had closed")
+    End Sub
+
+End Class
