@@ -14,16 +14,15 @@ Partial Public Class MinezoTests
         DatabaseDir(True)
         ' The start reads the ICD-10 codes from the hmk database.
         AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(Bin, "sqlcmd.exe"), {"-S", "localhost", "-i", IO.Path.Combine(Bin, "hmk.sql")})
-        Global.Minezo.My.MySettings.Default.LizenzAkzeptiert = True
         ' A main window that an earlier test opened on this thread is not the one the start shows.
         Global.Minezo.My.MyProject.Forms.mainForm = Nothing
-        ' The start keeps the trial's start date in the registry: a key the start made is removed again.
-        Dim hadTrialKey As Boolean = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\JALNEVAN") IsNot Nothing
         Dim shown, calendarHidden, closed, forced As Boolean, deadline As Date = Date.Now.AddMinutes(3)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
                 t.Stop()
+                Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
+                If eula IsNot Nothing Then eula.ButtonXAccept.PerformClick()
                 Dim login As FormLogin = Application.OpenForms.OfType(Of FormLogin).FirstOrDefault(Function(f) f.Visible)
                 If login IsNot Nothing Then
                     ' The login of mainForm_Load.
@@ -54,7 +53,6 @@ Partial Public Class MinezoTests
             app.Run(New String() {})
         Finally
             t.Dispose()
-            If Not hadTrialKey Then Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\JALNEVAN", False)
         End Try
         Assert.True(closed)
         Assert.True(calendarHidden)
