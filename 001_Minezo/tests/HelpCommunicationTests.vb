@@ -6,19 +6,26 @@ Imports Xunit
 <Collection("database")>
 Public Class HelpCommunicationTests
 
+    ''' <summary>Runs the action while answer handles each modal dialog of type T that it opens.</summary>
+    Friend Shared Sub Answering(Of T As Form)(answer As Action(Of T), action As Action)
+        Using timer As New Timer With {.Interval = 300}
+            AddHandler timer.Tick, Sub()
+                                       For Each dialog In Application.OpenForms.OfType(Of T)().Where(Function(x) x.Modal).ToList()
+                                           answer(dialog)
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
     ''' <summary>Runs the action while closing each dialog it opens; gives the types of the dialogs closed.</summary>
     Friend Shared Function DialogsOf(action As Action) As List(Of String)
         Dim closed As New List(Of String)
-        Using t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                       closed.Add(f.GetType().FullName)
-                                       f.Close()
-                                   Next
-                               End Sub
-            t.Start()
-            action()
-        End Using
+        Answering(Of Form)(Sub(f)
+                               closed.Add(f.GetType().FullName)
+                               f.Close()
+                           End Sub, action)
         Return closed
     End Function
 

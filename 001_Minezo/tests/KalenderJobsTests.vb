@@ -6,7 +6,7 @@ Imports Xunit
 <Collection("database")>
 Public Class KalenderJobsTests
 
-    Friend Shared ReadOnly Property Kalender As FormKalender
+    Private Shared ReadOnly Property Kalender As FormKalender
         Get
             Jalnevan.currentUser.UserName = "Admin"
             Dim f As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender
@@ -138,19 +138,31 @@ Public Class KalenderJobsTests
         Dim id As Integer = sql.SQL.InsertTermin(1, #12/14/2026 8:00:00 AM#, #12/14/2026 8:30:00 AM#, 0, "", "Teamsitzung", "", _Kalender.ClassFreierTermin, 0, 0)
         _Kalender.reloadTermin(id)
         f.AppointmentContextMenu.Tag = New AppointmentView(f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id))
-        Using t As New Timer With {.Interval = 300}
-            AddHandler t.Tick, Sub()
-                                   For Each dialog In Application.OpenForms.OfType(Of FormNeuerTermin)().Where(Function(x) x.Modal).ToList()
-                                       dialog.TextBoxBemerkung.Text = "Raum 2"
-                                       dialog.ButtonOK.PerformClick()
-                                   Next
-                               End Sub
-            t.Start()
-            f.ButtonItemAendern.RaiseClick()
-        End Using
+        HelpCommunicationTests.Answering(Of FormNeuerTermin)(Sub(dialog)
+                                                                 dialog.TextBoxBemerkung.Text = "Raum 2"
+                                                                 dialog.ButtonOK.PerformClick()
+                                                             End Sub, AddressOf f.ButtonItemAendern.RaiseClick)
         Dim stored As String() = sql.SQL.GetTerminFromIDX(id)
         Assert.Equal("Teamsitzung", stored(9))
         Assert.Equal("Raum 2", stored(10))
+    End Sub
+
+    ''' <summary>A patient appointment edited from the calendar's menu shows its stored remark, so saving it unchanged
+    ''' keeps the remark; a new one then opens with neither that remark nor that patient.</summary>
+    <Fact>
+    Public Sub EditingAPatientAppointmentKeepsItsRemark()
+        Dim f As FormKalender = Kalender
+        Dim id As Integer = sql.SQL.InsertPatientenTermin(1, #12/15/2026 8:00:00 AM#, #12/15/2026 8:30:00 AM#, 0, "", "Eva Berger", "Raum 3", _Kalender.ClassPatiententermin, 0, 0, 1, 1.0)
+        _Kalender.reloadTermin(id)
+        f.AppointmentContextMenu.Tag = New AppointmentView(f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id))
+        HelpCommunicationTests.Answering(Of FormPatiententermin)(Sub(dialog) dialog.ToolStripButtonSpeichern.PerformClick(), AddressOf f.ButtonItemAendern.RaiseClick)
+        Assert.Equal("Raum 3", sql.SQL.GetTerminFromIDX(id)(10))
+        Dim shown As String = Nothing
+        HelpCommunicationTests.Answering(Of FormPatiententermin)(Sub(dialog)
+                                                                     shown = dialog.TextBoxXTermin.Text & "|" & dialog.TextBoxXBemerkung.Text
+                                                                     dialog.ToolStripButtonBeenden.PerformClick()
+                                                                 End Sub, AddressOf f.ButtonItemPatiententermin.RaiseClick)
+        Assert.Equal("|", shown)
     End Sub
 
     ''' <summary>
