@@ -113,6 +113,7 @@ Public MustInherit Class TableAdapterBase
     Private _transaction As OleDbTransaction
     Private ReadOnly _connectionString As String
     Private ReadOnly _selectList As String
+    Private ReadOnly _insertTypes As Type()
     Friend ReadOnly TableName As String
 
     Public Property ClearBeforeFill As Boolean = True
@@ -134,6 +135,7 @@ Public MustInherit Class TableAdapterBase
         _adapter.SelectCommand = NewCommand("SELECT " & _selectList & " FROM [" & table & "]")
         Dim keyCols As String() = If(keys Is Nothing, New String() {}, keys.Split(","c).Select(Function(k) k.Trim()).ToArray())
         Dim insCols As List(Of String) = cols.Where(Function(c) Not (auto AndAlso c = keyCols(0))).ToList()
+        _insertTypes = insCols.Select(Function(c) TypedTable(Of DataRow).ColumnType(types(cols.IndexOf(c)))).ToArray()
         _adapter.InsertCommand = NewCommand("INSERT INTO [" & table & "] (" & String.Join(", ", insCols.Select(Function(c) "[" & c & "]")) &
                                             ") VALUES (" & String.Join(", ", insCols.Select(Function(c) "?")) & ")")
         AddParameters(_adapter.InsertCommand, insCols, DataRowVersion.Current)
@@ -257,9 +259,10 @@ Public MustInherit Class TableAdapterBase
         Return Adapter.Update(dataRows)
     End Function
 
-    ''' <summary>Runs the INSERT with the given values (in column order, the identity key left out).</summary>
+    ''' <summary>Runs the INSERT with the given values (in column order, the identity key left out), each converted to its
+    ''' column's type as Visual Basic converts the arguments of the designer's typed Insert (in the current culture).</summary>
     Protected Function InsertValues(ParamArray values As Object()) As Integer
-        Return Execute(Adapter.InsertCommand, values)
+        Return Execute(Adapter.InsertCommand, values.Select(Function(v, i) If(v Is Nothing, v, CTypeDynamic(v, _insertTypes(i)))).ToArray())
     End Function
 
     ''' <summary>Runs a statement of its own with the given ? values on this adapter's connection.</summary>

@@ -91,8 +91,9 @@ Public Class BillingTests
         Assert.Equal("10", CDec(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Betrag] FROM [ALGE].[dbo].[KasseOffenePosten] WHERE [Bezeichnung] = ?", "Zuzahlung 9103")).ToString)
     End Sub
 
-    ''' <summary>No-show and co-payment invoices of a prescription: filled from their templates, saved from the editor (the
-    ''' no-show one into a folder named after the IK, which the save makes), one row each.</summary>
+    ''' <summary>No-show and co-payment invoices of a prescription: filled from their templates (the no-show one's as the
+    ''' template install copies it, the co-payment one's where the default settings name it in Minezo's folder), saved from
+    ''' the editor (the no-show one into a folder named after the IK, which the save makes), one row each.</summary>
     <Fact>
     Public Sub WritesNoShowAndCoPaymentInvoices()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
@@ -102,14 +103,16 @@ Public Class BillingTests
         Dim remedy As Integer = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept.ToString, "2", "'54102'", "'Ergotherapie'", "30.5", "61", "0"})
         DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum", "Kategorie"}, {remedy.ToString, patient.ToString, "CONVERT(DATETIME,'05.12.2026', 104)", "1"})
         Dim dir As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"))).FullName
-        Jalnevan.Template_Path = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles")
+        PrescriptionTests.InMinezoFolder()
         Jalnevan.Ausfallrechnungen_Path = dir
         Jalnevan.ZuzahlRg_Path = dir
-        For Each c In {(FormAusfallRechngEinzel.eRgTyp.Ausfallrechnung, 0.0, "Ausfallrechnung", "05.12.2026"), (FormAusfallRechngEinzel.eRgTyp.Zuzahlungsrechnung, 16.1, "Zuzahlungsrechnung", "6,10")}
+        For Each c In {(FormAusfallRechngEinzel.eRgTyp.Ausfallrechnung, 0.0, "Ausfallrechnung", "05.12.2026", IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "initFiles")),
+                       (FormAusfallRechngEinzel.eRgTyp.Zuzahlungsrechnung, 16.1, "Zuzahlungsrechnung", "6,10", Global.Minezo.My.MySettings.Default.Path_Templates)}
+            Jalnevan.Template_Path = c.Item5
             Dim f As New FormAusfallRechngEinzel(rezept, 1, c.Item1, c.Item2)
             f.Show()
             f.ComboBoxTemplate.Text = c.Item3
-            f.ToolStripButtonVorschau.PerformClick()
+            Assert.Empty(HelpCommunicationTests.DialogsOf(Sub() f.ToolStripButtonVorschau.PerformClick()))
             Dim editor = Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last()
             editor.FileSave()
             editor.Close()

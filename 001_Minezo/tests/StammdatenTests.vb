@@ -95,14 +95,16 @@ Public Class StammdatenTests
         f.Close()
     End Sub
 
-    ''' <summary>The fee data import as FormVerguetungssaetze runs it: a list file of 23 columns goes into
-    ''' Verguetungssaetze_Neu through its adapter; a position entered twice is refused with the code the save handlers read
+    ''' <summary>The fee data import as FormVerguetungssaetze runs it: a list file of 23 columns, its prices written as in
+    ''' the practice's locale (de-DE, as the README runs Minezo), goes into Verguetungssaetze_Neu through its adapter, the
+    ''' prices as numbers; a position entered twice is refused with the code the save handlers read
     ''' as a duplicate key (DB_E_INTEGRITYVIOLATION, as SQLNCLI reports it); a missing file is reported as such.</summary>
     <Fact>
     Public Sub ImportsFeeSchedulesFromAListFile()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Dim list As String = Path.Combine(Path.GetTempPath(), "vsaetze_" & Guid.NewGuid().ToString("N") & ".csv")
         Dim header = String.Join(";", Enumerable.Range(1, 23).Select(Function(i) "S" & i))
-        File.WriteAllLines(list, {header, "X5410;KG Einzel;;20.5;21;;;;;;;;;;;;;;;;;;"})
+        File.WriteAllLines(list, {header, "X5410;KG Einzel;;30,50;21;;;;;;;;;;;;;;;;;;"})
         Dim ta As New ERGO32_2014DataSetTableAdapters.Verguetungssaetze_NeuTableAdapter()
         Dim errRow As Integer
         Assert.Equal(Global.import.eDataImportError.ok, New Global.import.DataImport(list).read(ta, 23, True, errRow))
@@ -110,7 +112,7 @@ Public Class StammdatenTests
         ta.Fill(ds.Verguetungssaetze_Neu)
         Dim row = ds.Verguetungssaetze_Neu.Select("Position = 'X5410'").Single()
         Assert.Equal("KG Einzel", row("Leistung"))
-        Assert.Equal(20.5F, CSng(row("AOK")))
+        Assert.Equal(30.5F, CSng(row("AOK")))
         Dim ex = Assert.ThrowsAny(Of DbException)(Function() ta.Insert("X5410", "KG doppelt"))
         Assert.Equal(&H80040E2F, ex.ErrorCode)
 
