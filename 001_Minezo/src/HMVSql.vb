@@ -117,10 +117,11 @@ Public Module HMVSql
         Return insertRow("[Behandlungen_ERGO_64]", VerordnungSet, verordnungValues(v))
     End Function
 
-    ''' <summary>Rezept_Link and Arztbericht_Link stay as stored: the scan and the report store them (the forms pass them empty).</summary>
+    ''' <summary>Rezept_Link, Arztbericht_Link, freigegeben, abgerechnet and selbstzahler stay as stored: the scan, the report,
+    ''' the form's check boxes and billing store them (the forms pass them empty and False).</summary>
     Public Sub UpdateVerordnung(ByVal v As sVerordnung, ByVal VerordnungIDX As Integer)
         Dim columns = VerordnungSet.Split(","c)
-        Dim kept = Function(i As Integer) columns(i) <> "[Rezept_Link]" AndAlso columns(i) <> "[Arztbericht_Link]"
+        Dim kept = Function(i As Integer) Not {"[Rezept_Link]", "[Arztbericht_Link]", "[freigegeben]", "[abgerechnet]", "[selbstzahler]"}.Contains(columns(i))
         updateRow("[Behandlungen_ERGO_64]", String.Join(",", columns.Where(Function(c, i) kept(i))), verordnungValues(v).Where(Function(x, i) kept(i)).ToArray(), VerordnungIDX)
     End Sub
 

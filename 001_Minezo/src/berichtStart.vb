@@ -1,12 +1,14 @@
 ''' <summary>
 ''' The therapy report of a prescription: the report template filled like the feedback letter (rueckmeldungStart.aa),
-''' stored as Therapiebericht_&lt;ID&gt;.rtf in the report folder and linked to its prescription (Arztbericht_Link); with
-''' replace False the stored report is opened again.
+''' written as Therapiebericht_&lt;ID&gt;.rtf to the report folder from its editor and linked to its prescription
+''' (Arztbericht_Link), so the link names a file although the editor is closed unsaved; with replace False the stored
+''' report is opened again.
 ''' </summary>
 Public Module berichtStart
 
     Public Function w(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
         w = rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
+        If replace AndAlso w <> "" Then Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().FileSave()
         If replace Then sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET [Arztbericht_Link] = ? WHERE [IDX] = ?", w, Verordnung_ID)
     End Function
 

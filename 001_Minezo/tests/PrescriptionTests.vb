@@ -207,7 +207,8 @@ Public Class PrescriptionTests
         f.Close()
     End Sub
 
-    ''' <summary>HMV18 writes the therapy report of a stored prescription from the shipped template, with patient and doctor.</summary>
+    ''' <summary>HMV18 writes the therapy report of a stored prescription from the shipped template, with patient and doctor:
+    ''' made and closed unsaved, the report is opened again from its prescription.</summary>
     <Fact>
     Public Sub HMV18WritesTheTherapyReport()
         InMinezoFolder()
@@ -216,26 +217,32 @@ Public Class PrescriptionTests
         f.Show()
         Dim grid = f.SuperGridControl1
         grid.PrimaryGrid.GetCell(Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).Single(Function(i) CStr(tools.SuperGrid.getCellContent(grid, i, 0)) = vIdx.ToString), 0).SetActive()
+        Assert.Empty(HelpCommunicationTests.DialogsOf(Sub() f.ButtonArztberichtAnlegen.PerformClick()))
+        Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().Close()
         Letter(Sub() f.ButtonArztberichtAnlegen.PerformClick(), "Berichte", "Therapiebericht_" & vIdx & ".rtf")
         Assert.Equal("Berichte\Therapiebericht_" & vIdx & ".rtf", f.TextBoxArztbericht.Text)
         Assert.Equal(f.TextBoxArztbericht.Text, HMVSql.SelectOne(vIdx)(7, 0))
         f.Close()
     End Sub
 
-    ''' <summary>HMV18 saves a stored prescription with the diagnosis entered and keeps the links its scan and its report stored.</summary>
+    ''' <summary>HMV18 saves a stored prescription with the diagnosis entered and keeps the links its scan and its report stored
+    ''' and its marks released and billed.</summary>
     <Fact>
-    Public Sub HMV18KeepsTheScanAndReportOfASavedPrescription()
+    Public Sub HMV18KeepsTheScanReportAndMarksOfASavedPrescription()
         Dim vIdx As Integer = NeueVerordnung(10)
         Dim links = {"Scann\Verordnung_" & vIdx, "Berichte\Therapiebericht_" & vIdx & ".rtf"}
         sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET [Rezept_Link] = ?, [Arztbericht_Link] = ? WHERE [IDX] = ?", links(0), links(1), vIdx)
         Dim f As New FormHMV18
         ShowAt(f.SuperGridControl1, vIdx)
+        f.CheckBoxFreigeben.Checked = True
+        f.CheckBoxabgerechnet.Checked = True
         f.TextBoxXDiagnose.Text = "Arthrose"
         f.ToolStripButtonSpeichern1.PerformClick()
         f.Close()
         Dim saved(,) As String = HMVSql.SelectOne(vIdx)
         Assert.Equal("Arthrose", saved(10, 0))
         Assert.Equal(links, {saved(4, 0), saved(7, 0)})
+        Assert.Equal({True, True}, {CBool(saved(19, 0)), CBool(saved(20, 0))})
     End Sub
 
     ''' <summary>The approval request of a prescription: a new approval writes its letter from the shipped template.</summary>
