@@ -36,6 +36,59 @@ Public Class InputUnderMonoTests
     End Sub
 
     ''' <summary>
+    ''' A click on a card entry with text (a press, and after the release a move) leaves no drag running: the next click
+    ''' reaches its button, as on .NET (Mono's drag, started with no button down, took it).
+    ''' </summary>
+    <Fact>
+    Public Sub ClickOnCardEntryWithTextLeavesTheNextClickToItsButton()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormPKartei = Global.Minezo.My.MyProject.Forms.FormPKartei
+        f.Patient_IDX = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Klick", .VersNummer = "K000000043"})
+        f.Show()
+        f.ToolStripButtonNeu.PerformClick()
+        f.DataSetPKartei.PKartei(0)("Inhalt") = "Nacken verspannt"
+        Dim clicks As Integer
+        AddHandler f.PKarteiBindingNavigatorSaveItem.Click, Sub() clicks += 1
+        ' the next click, on "Daten speichern", waits in the window queue: the pointer comes, the button goes down and up
+        Dim item = f.PKarteiBindingNavigatorSaveItem
+        Dim msg = GetType(Control).Assembly.GetType("System.Windows.Forms.Msg")
+        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        Dim at As New IntPtr(item.Bounds.Y + item.Height \ 2 << 16 Or item.Bounds.X + item.Width \ 2)
+        For Each m In {&H200, &H201, &H202}
+            post.Invoke(Nothing, {item.Owner.Handle, [Enum].ToObject(msg, m), New IntPtr(If(m = &H201, 1, 0)), at})
+        Next
+        Raise(f.SuperGridControl1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 200, 30, 0))
+        Raise(f.SuperGridControl1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 210, 35, 0))
+        Application.DoEvents()
+        f.Close()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = True
+        Assert.Equal(1, clicks)
+    End Sub
+
+    ''' <summary>
+    ''' Text typed into a card entry and still in its open cell editor is stored by "Daten speichern", as on .NET (the save's
+    ''' Validate, which commits the edit there, is not implemented in Mono).
+    ''' </summary>
+    <Fact>
+    Public Sub EntryTypedIntoTheOpenEditorIsStoredBySave()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        Dim f As FormPKartei = Global.Minezo.My.MyProject.Forms.FormPKartei
+        Dim patient As Integer = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Tipp", .VersNummer = "T000000043"})
+        f.Patient_IDX = patient
+        f.Show()
+        f.ToolStripButtonNeu.PerformClick()
+        Application.DoEvents()
+        Dim view As DataGridView = f.SuperGridControl1.Controls.OfType(Of DataGridView)().Single()
+        view.CurrentCell = view.Rows(0).Cells("Inhalt")
+        view.BeginEdit(True)
+        view.EditingControl.Text = "Knie gebeugt"
+        f.PKarteiBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = True
+        Assert.Equal("Knie gebeugt", sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Inhalt] FROM [PKartei] WHERE [IDX_Patient] = " & patient))
+    End Sub
+
+    ''' <summary>
     ''' An approval number with letters in the box bound to the number column does not stop the save: the approval and
     ''' its letter are stored, the number is not (as on .NET, where the binding reports it and throws nothing).
     ''' </summary>

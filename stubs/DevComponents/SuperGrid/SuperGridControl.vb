@@ -26,6 +26,7 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Private _syncing As Boolean
         Private _viewPending As Boolean
         Private _checkClick As GridCellClickEventArgs
+        Private _typed As GridCell
 
         Public Sub New()
             _panel = New GridPanel With {._superGrid = Me}
@@ -398,14 +399,19 @@ Namespace DevComponents.DotNetBar.SuperGrid
             If _syncing Then Return
             Dim cell = ModelCell(e.ColumnIndex, e.RowIndex)
             If cell Is Nothing Then Return
-            Dim v = cell.GridColumn.ParseValue(_view.Rows(e.RowIndex).Cells(e.ColumnIndex).Value, cell.Value)
-            If Not Object.Equals(v, cell.Value) Then cell.GridRow.RowDirty = True
-            cell.Value = v
+            TakeValue(cell, _view.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
             RaiseEvent EndEdit(Me, New GridEditEventArgs(_panel, cell, cell.EditControl))
             Dim check = TryCast(cell.EditControl, GridCheckBoxXEditControl)
             If check IsNot Nothing Then check.RaiseCheckedChanged(cell)
             Dim combo = TryCast(cell.EditControl, GridComboBoxExEditControl)
             If combo IsNot Nothing Then combo.RaiseSelected(cell)
+        End Sub
+
+        ''' <summary>A value of the view goes into the model cell, parsed for its column; a change marks the row.</summary>
+        Private Shared Sub TakeValue(cell As GridCell, value As Object)
+            Dim v = cell.GridColumn.ParseValue(value, cell.Value)
+            If Not Object.Equals(v, cell.Value) Then cell.GridRow.RowDirty = True
+            cell.Value = v
         End Sub
 
         Private Sub View_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs) Handles _view.CurrentCellDirtyStateChanged
@@ -416,6 +422,27 @@ Namespace DevComponents.DotNetBar.SuperGrid
         Private Sub View_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles _view.EditingControlShowing
             Dim edit = TryCast(TryCast(_view.CurrentCell.OwningColumn.Tag, GridColumn)?.EditControl, GridComboBoxExEditControl)
             If edit IsNot Nothing Then DirectCast(e.Control, ComboBox).DropDownStyle = edit.DropDownStyle
+            If TypeOf e.Control Is TextBox Then AddHandler e.Control.TextChanged, AddressOf View_EditorTextChanged
+        End Sub
+
+        ' The suite's text editor hands its value to the cell and its bound row as it is typed (Mono's view hands it on only
+        ' as the edit ends, and Mono's Validate, with which a save commits the focused editor, does nothing); the view shows
+        ' it already and is not rebuilt under the editor.
+        Private Sub View_EditorTextChanged(sender As Object, e As EventArgs)
+            Dim cell = ModelCell(_view.CurrentCell.ColumnIndex, _view.CurrentCell.RowIndex)
+            If cell Is Nothing Then Return
+            _typed = cell
+            Dim pending = _viewPending
+            _viewPending = True
+            TakeValue(cell, DirectCast(sender, Control).Text)
+            _viewPending = pending
+        End Sub
+
+        ' As the editor closes, the cell typed into takes the value the view keeps: the one committed, or after Escape the one before.
+        Private Sub View_ControlRemoved(sender As Object, e As ControlEventArgs) Handles _view.ControlRemoved
+            Dim current = If(_view.CurrentCell Is Nothing, Nothing, ModelCell(_view.CurrentCell.ColumnIndex, _view.CurrentCell.RowIndex))
+            If Not _syncing AndAlso current IsNot Nothing AndAlso current Is _typed Then TakeValue(current, _view.CurrentCell.Value)
+            _typed = Nothing
         End Sub
 
         ' Mono's check box cell toggles only its edited value on a content click and reports no dirty state: commit it at once.
@@ -524,9 +551,11 @@ Namespace DevComponents.DotNetBar.SuperGrid
         End Sub
 
         ''' <summary>A drag without data throws, as .NET's does (Mono started its X11 drag with no data, which failed
-        ''' in its drag code).</summary>
+        ''' in its drag code); one asked for with no mouse button down ends at once, as .NET's does (Mono's took the next
+        ''' click).</summary>
         Public Shadows Function DoDragDrop(data As Object, allowedEffects As DragDropEffects) As DragDropEffects
             If data Is Nothing Then Throw New ArgumentNullException(NameOf(data))
+            If MouseButtons = MouseButtons.None Then Return DragDropEffects.None
             Return MyBase.DoDragDrop(data, allowedEffects)
         End Function
 
