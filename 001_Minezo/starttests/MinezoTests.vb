@@ -73,6 +73,8 @@ Public Class MinezoTests
     <Fact>
     Public Sub ScannerModeOpensTheScannedPrescription()
         DatabaseDir(True)
+        ' The connection as the splash's start sets it up.
+        CheckDBConnection("")
         Dim idx As Integer = HMVSql.InsertVerordnung(New HMVSql.sVerordnung With {.Patient = 1, .Rezept_Datum = #12/10/2026#, .Behandlungsbegin = #12/14/2026#, .HMVTyp = 18})
         LogIn("minezo")
         Dim settings = Global.Minezo.My.MySettings.Default

@@ -16,13 +16,29 @@ Partial Public Class MinezoTests
         AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(Bin, "sqlcmd.exe"), {"-S", "localhost", "-i", IO.Path.Combine(Bin, "hmk.sql")})
         ' A main window that an earlier test opened on this thread is not the one the start shows.
         Global.Minezo.My.MyProject.Forms.mainForm = Nothing
-        Dim shown, calendarHidden, closed, forced As Boolean, deadline As Date = Date.Now.AddMinutes(3)
+        ' The licence not yet accepted, as on a first start: the start shows the EULA every run.
+        Dim settings = Global.Minezo.My.MySettings.Default, accepted As Boolean = settings.LizenzAkzeptiert
+        settings.LizenzAkzeptiert = False
+        ' The start takes the program's folder (EXEC_PATH, where the EULA's text lies) from the process, here the test host's:
+        ' it becomes Minezo.exe's folder after the splash's Load has set it.
+        AddHandler Global.Minezo.My.MyProject.Forms.SplashScreen.Load, Sub() Jalnevan.EXEC_PATH = Bin
+        Dim shown, calendarHidden, closed, forced, answered As Boolean, deadline As Date = Date.Now.AddMinutes(3)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
                 t.Stop()
                 Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
-                If eula IsNot Nothing Then eula.ButtonXAccept.PerformClick()
+                If eula IsNot Nothing AndAlso Not answered Then
+                    ' Accepted once the dialog waits for the user: Mono's ShowDialog shows it and runs the timers before
+                    ' its modal loop begins, and only a loop waiting for input raises Idle.
+                    answered = True
+                    Dim accept As EventHandler = Nothing
+                    accept = Sub()
+                                 RemoveHandler Application.Idle, accept
+                                 eula.ButtonXAccept.PerformClick()
+                             End Sub
+                    AddHandler Application.Idle, accept
+                End If
                 Dim login As FormLogin = Application.OpenForms.OfType(Of FormLogin).FirstOrDefault(Function(f) f.Visible)
                 If login IsNot Nothing Then
                     ' The login of mainForm_Load.
@@ -53,6 +69,8 @@ Partial Public Class MinezoTests
             app.Run(New String() {})
         Finally
             t.Dispose()
+            settings.LizenzAkzeptiert = accepted
+            settings.Save()
         End Try
         Assert.True(closed)
         Assert.True(calendarHidden)
