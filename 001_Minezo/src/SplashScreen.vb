@@ -127,6 +127,9 @@ Public Class SplashScreen
         ' The EULA dialog is modal and comes before the licence check.
         If Not My.Settings.LizenzAkzeptiert Then
             FormEULA.ShowDialog()
+            ' Declined (or closed) leaves it unaccepted, and the start ends here: under Mono the Application.Exit of
+            ' "Ablehnen" ends only the dialog's loop, this one ends the start's.
+            If Not My.Settings.LizenzAkzeptiert Then Application.Exit() : Return
         End If
 
         lizenzmanager.CheckInitial()

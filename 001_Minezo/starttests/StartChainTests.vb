@@ -5,12 +5,12 @@ Imports Xunit
 Partial Public Class MinezoTests
 
     ''' <summary>
-    ''' Minezo as Minezo.exe starts it (MyApplication: the splash, its start chain, the login, the main window). The
-    ''' calendar, shown from its button and closed by the user, only hides itself; closing the main window then ends the
-    ''' program's message loop, so Run returns without being made to.
+    ''' Minezo as Minezo.exe starts it (MyApplication: the splash, its start chain, the login, the main window), on a new
+    ''' database and with the licence not yet accepted, as on a first start: answer presses a button of the EULA once the
+    ''' dialog waits for the user, the login of mainForm_Load logs in as Admin, and whenShown gets the main window once it
+    ''' has shown. Gives False where the message loop had to be ended (15 s after whenShown, or after 3 minutes).
     ''' </summary>
-    <Fact>
-    Public Sub ClosingTheMainWindowEndsTheProgramAfterTheCalendarWasClosed()
+    Private Shared Function RunMinezo(answer As Action(Of FormEULA), whenShown As Action(Of mainForm)) As Boolean
         DatabaseDir(True)
         ' The start reads the ICD-10 codes from the hmk database.
         AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(Bin, "sqlcmd.exe"), {"-S", "localhost", "-i", IO.Path.Combine(Bin, "hmk.sql")})
@@ -22,22 +22,22 @@ Partial Public Class MinezoTests
         ' The start takes the program's folder (EXEC_PATH, where the EULA's text lies) from the process, here the test host's:
         ' it becomes Minezo.exe's folder after the splash's Load has set it.
         AddHandler Global.Minezo.My.MyProject.Forms.SplashScreen.Load, Sub() Jalnevan.EXEC_PATH = Bin
-        Dim shown, calendarHidden, closed, forced, answered As Boolean, deadline As Date = Date.Now.AddMinutes(3)
+        Dim shown, done, forced, answered As Boolean, deadline As Date = Date.Now.AddMinutes(3)
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
                 t.Stop()
                 Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
                 If eula IsNot Nothing AndAlso Not answered Then
-                    ' Accepted once the dialog waits for the user: Mono's ShowDialog shows it and runs the timers before
+                    ' Answered once the dialog waits for the user: Mono's ShowDialog shows it and runs the timers before
                     ' its modal loop begins, and only a loop waiting for input raises Idle.
                     answered = True
-                    Dim accept As EventHandler = Nothing
-                    accept = Sub()
-                                 RemoveHandler Application.Idle, accept
-                                 eula.ButtonXAccept.PerformClick()
-                             End Sub
-                    AddHandler Application.Idle, accept
+                    Dim press As EventHandler = Nothing
+                    press = Sub()
+                                RemoveHandler Application.Idle, press
+                                answer(eula)
+                            End Sub
+                    AddHandler Application.Idle, press
                 End If
                 Dim login As FormLogin = Application.OpenForms.OfType(Of FormLogin).FirstOrDefault(Function(f) f.Visible)
                 If login IsNot Nothing Then
@@ -46,15 +46,9 @@ Partial Public Class MinezoTests
                     login.ComboBox1.Text = "Admin"
                     login.PasswordTextBox.Text = "minezo"
                     GetType(FormLogin).GetMethod("CheckPW", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(login, Nothing)
-                ElseIf shown AndAlso Not closed Then
-                    Dim main As mainForm = Global.Minezo.My.MyProject.Forms.mainForm
-                    main.ButtonItemKalender.RaiseClick()
-                    Dim kalender As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender
-                    Dim wasShown As Boolean = kalender.Visible
-                    kalender.Close()
-                    calendarHidden = wasShown AndAlso Not kalender.Visible AndAlso Not kalender.IsDisposed
-                    main.Close()
-                    closed = True
+                ElseIf shown AndAlso Not done Then
+                    whenShown(Global.Minezo.My.MyProject.Forms.mainForm)
+                    done = True
                     deadline = Date.Now.AddSeconds(15)
                 ElseIf Date.Now > deadline Then
                     forced = True
@@ -72,9 +66,47 @@ Partial Public Class MinezoTests
             settings.LizenzAkzeptiert = accepted
             settings.Save()
         End Try
+        Return Not forced
+    End Function
+
+    ''' <summary>
+    ''' The EULA accepted. The calendar, shown from its button and closed by the user, only hides itself; closing the main
+    ''' window then ends the program's message loop, so Run returns without being made to.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingTheMainWindowEndsTheProgramAfterTheCalendarWasClosed()
+        Dim calendarHidden, closed As Boolean
+        Dim ended As Boolean = RunMinezo(Sub(eula) eula.ButtonXAccept.PerformClick(),
+            Sub(main)
+                main.ButtonItemKalender.RaiseClick()
+                Dim kalender As FormKalender = Global.Minezo.My.MyProject.Forms.FormKalender
+                Dim wasShown As Boolean = kalender.Visible
+                kalender.Close()
+                calendarHidden = wasShown AndAlso Not kalender.Visible AndAlso Not kalender.IsDisposed
+                main.Close()
+                closed = True
+            End Sub)
         Assert.True(closed)
         Assert.True(calendarHidden)
-        Assert.False(forced, "the message loop went on after the main window had closed")
+        Assert.True(ended, "the message loop went on after the main window had closed")
+    End Sub
+
+    ''' <summary>
+    ''' The EULA declined ("Ablehnen"): the start ends there, Run returns without the main window having shown, and the
+    ''' licence check has not stored the trial's start date (a key an earlier start wrote stays as it was).
+    ''' </summary>
+    <Fact>
+    Public Sub DecliningTheEulaEndsTheStart()
+        Dim trialDate As Object = Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\JALNEVAN", "IDATE", Nothing)
+        Dim shown As Boolean
+        Dim ended As Boolean = RunMinezo(Sub(eula) eula.ButtonXAblehnen.PerformClick(),
+            Sub(main)
+                shown = True
+                main.Close()
+            End Sub)
+        Assert.True(ended, "the message loop went on after the EULA was declined")
+        Assert.False(shown, "the main window showed after the EULA was declined")
+        Assert.Equal(trialDate, Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\JALNEVAN", "IDATE", Nothing))
     End Sub
 
 End Class

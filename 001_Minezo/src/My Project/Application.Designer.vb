@@ -22,7 +22,10 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Minezo.SplashScreen
-            AddHandler Global.Minezo.SplashScreen.FormClosing, Sub() Me.MainForm = Global.Minezo.mainForm
+            ' Closed by Application.Exit (the EULA declined), no form takes over: the quit that the start chain then posts
+            ' ends this loop (under Mono a quit for a main form without a window is lost).
+            AddHandler Global.Minezo.SplashScreen.FormClosing,
+                Sub(sender, e) If e.CloseReason = Global.System.Windows.Forms.CloseReason.ApplicationExitCall Then Me.ApplicationContext.MainForm = Nothing Else Me.MainForm = Global.Minezo.mainForm
         End Sub
     End Class
 End Namespace
