@@ -2,7 +2,8 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' A drag on the patient card, an approval number with letters and a typed birth date, through their forms, as they fared under Mono.
+''' A drag on the patient card, an approval number with letters, a typed birth date and the keys after a selector dialog, through
+''' their forms, as they fared under Mono.
 ''' </summary>
 <Collection("database")>
 Public Class InputUnderMonoTests
@@ -58,8 +59,10 @@ Public Class InputUnderMonoTests
     End Sub
 
     ''' <summary>
-    ''' A birth date typed into a new patient is stored as a date, although the input holds the time of day of the row
-    ''' shown before (here a patient whose birth date has one, as the faulty build stored them).
+    ''' A birth date typed into a new patient as a user types it, 07.09.1961 after Tab, is stored as that date: the entered
+    ''' input selects the day and each separator moves on to the next part (Mono's picker selected none and put every digit
+    ''' into the day); and as a date, although the input holds the time of day of the row shown before (here a patient
+    ''' whose birth date has one, as the faulty build stored them).
     ''' </summary>
     <Fact>
     Public Sub TypedBirthDateIsStoredWithoutTimeOfDay()
@@ -81,10 +84,9 @@ Public Class InputUnderMonoTests
             f.ComboBoxExStatus.SelectedIndex = 0
             f.ComboBoxExRechtskreis.SelectedIndex = 0
             f.ComboBoxExTherapeut.SelectedIndex = 0
-            ' typed as a user types: day, Right, month, Right, year
-            Raise(f.GeborenDateTimeInput, "OnKeyDown", New KeyEventArgs(Keys.Right))
-            For Each key In "07>09>1961"
-                If key = ">"c Then Raise(f.GeborenDateTimeInput, "OnKeyDown", New KeyEventArgs(Keys.Right)) Else Raise(f.GeborenDateTimeInput, "OnKeyPress", New KeyPressEventArgs(key))
+            f.GeborenDateTimeInput.Focus()
+            For Each key In "07.09.1961"
+                Raise(f.GeborenDateTimeInput, "OnKeyPress", New KeyPressEventArgs(key))
             Next
             f.PatientenBindingNavigatorSaveItem.PerformClick()
         Finally
@@ -93,6 +95,30 @@ Public Class InputUnderMonoTests
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
         Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geboren'")))
+    End Sub
+
+    ''' <summary>
+    ''' A patient chosen in HMV 18 with the "..." selector dialog: keys reach the form again, its "..." button holds the
+    ''' focus (Mono left it on no window, so a click on a date or list field did not take the keys).
+    ''' </summary>
+    <Fact>
+    Public Sub KeysReachHMV18AfterThePatientSelector()
+        Dim patient As Integer = RezeptPDF4171.insertPAtient(New RezeptPDF4171.SPdf417 With {.Nachname = "Wahl", .VersNummer = "W000000001"})
+        Dim f As New FormHMV18
+        f.Show()
+        f.ToolStripButtonNeueVerordnung1.PerformClick()
+        Dim button = DirectCast(f.UcPatientSelector1.TextBoxX1.Controls(0), Button)
+        button.Focus()
+        HelpCommunicationTests.Answering(Of FormPatientSelectOnly)(Sub(d)
+                                                                       Dim grid = d.SuperGridControl1
+                                                                       grid.PrimaryGrid.SetActiveRow(grid.PrimaryGrid.Rows.Cast(Of DevComponents.DotNetBar.SuperGrid.GridRow)().Single(Function(r) CInt(r.Cells(0).Value) = patient))
+                                                                       GetType(FormPatientSelectOnly).GetMethod("SuperGridControl1_RowDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(d, {grid, Nothing})
+                                                                   End Sub, Sub() button.PerformClick())
+        Dim focused As Boolean = button.Focused
+        Dim chosen As String = f.UcPatientSelector1.Nachname
+        f.Close()
+        Assert.Equal("Wahl", chosen)
+        Assert.True(focused)
     End Sub
 
 End Class

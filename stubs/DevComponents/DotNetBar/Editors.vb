@@ -341,6 +341,21 @@ Namespace DevComponents.Editors.DateTimeAdv
             MyBase.OnValueChanged(eventargs)
         End Sub
 
+        ''' <summary>
+        ''' Entered, the input selects its first part, as the suite's input does (the picker selects none, so the digits
+        ''' typed after Tab went nowhere).
+        ''' </summary>
+        Protected Overrides Sub OnGotFocus(e As EventArgs)
+            MyBase.OnGotFocus(e)
+            OnKeyDown(New KeyEventArgs(Keys.Right))
+        End Sub
+
+        ''' <summary>The date separator typed moves on to the next part, as the suite's input does (the picker ignores it).</summary>
+        Protected Overrides Sub OnKeyPress(e As KeyPressEventArgs)
+            MyBase.OnKeyPress(e)
+            If CultureInfo.CurrentCulture.DateTimeFormat.DateSeparator = e.KeyChar Then OnKeyDown(New KeyEventArgs(Keys.Right))
+        End Sub
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

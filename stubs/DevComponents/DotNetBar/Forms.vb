@@ -54,6 +54,16 @@ Namespace DevComponents.DotNetBar
             Return MyBase.Validate()
         End Function
 
+        ' When a modal dialog closes, Windows gives the focus back to the control that held it; Mono, with no window
+        ' manager to activate the owner again, leaves it on no window, so keys reach no field until another form is
+        ' activated (a click selects a date or list but does not focus it). The control focused before takes it again.
+        Public Overloads Function ShowDialog() As DialogResult
+            Dim focused As Control = Application.OpenForms.Cast(Of Form)().SelectMany(AddressOf Descendants).FirstOrDefault(Function(c) c.Focused)
+            Dim result As DialogResult = MyBase.ShowDialog()
+            focused?.Focus()
+            Return result
+        End Function
+
         Private Shared Function Descendants(c As Control) As IEnumerable(Of Control)
             Return c.Controls.Cast(Of Control)().SelectMany(Function(k) {k}.Concat(Descendants(k)))
         End Function
