@@ -119,4 +119,25 @@ Public Class StammdatenTests
         Assert.Equal(Global.import.eDataImportError.FileNotExist, New Global.import.DataImport(list & ".fehlt").read(ta, 23, True, errRow))
         File.Delete(list)
     End Sub
+
+    ''' <summary>FormVerguetungssaetze: "Nächster" moves to the second of three fees where the screen's grid is as low as
+    ''' in the main window and shows no whole row, and the grid's active row follows the binding (there Mono's DataGridView
+    ''' scrolled from row -1 to any row but the first and the last, and the exception ended Minezo).</summary>
+    <Fact>
+    Public Sub MovesToTheNextFeeInTheLowGrid()
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [Verguetungssaetze_Neu]")
+        Dim ta As New ERGO32_2014DataSetTableAdapters.Verguetungssaetze_NeuTableAdapter()
+        For Each p In {"X0001", "X0002", "X0003"}
+            ta.Insert(p, "KG")
+        Next
+        DataSetTests.MakeHmk()
+        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
+        f.Show()
+        f.CollapsibleSplitContainer1.SplitterDistance = 20
+        Application.DoEvents()
+        f.BindingNavigatorMoveNextItem.PerformClick()
+        Assert.Equal(1, f.Verguetungssaetze_NeuBindingSource.Position)
+        Assert.Equal("X0002", DirectCast(f.SuperGridControl1.ActiveRow, DevComponents.DotNetBar.SuperGrid.GridRow).Cells("Position").Value)
+        f.Close()
+    End Sub
 End Class

@@ -340,6 +340,8 @@ Namespace DevComponents.DotNetBar.SuperGrid
                     ar.Selected = True
                 End If
             Catch ex As InvalidOperationException
+            Catch ex As ArgumentOutOfRangeException When _view.DisplayedRowCount(False) = 0
+                ' In a view that shows no whole row Mono's DataGridView makes the cell current, then fails to scroll to it (from row -1).
             Finally
                 _syncing = False
             End Try
