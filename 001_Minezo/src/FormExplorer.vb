@@ -190,5 +190,7 @@ Public Class FormExplorer
     Private Sub LabelEULA_Click(sender As Object, e As EventArgs) Handles LabelEULA.Click
         Dim f As New FormEULA
         f.ShowDialog()
+        ' Declined: under Mono the Application.Exit of "Ablehnen" ends only the dialog's loop, this one ends the program's.
+        If Not My.Settings.LizenzAkzeptiert Then Application.Exit()
     End Sub
 End Class

@@ -8,9 +8,10 @@ Partial Public Class MinezoTests
     ''' Minezo as Minezo.exe starts it (MyApplication: the splash, its start chain, the login, the main window), on a new
     ''' database and with the licence not yet accepted, as on a first start: answer presses a button of the EULA once the
     ''' dialog waits for the user, the login of mainForm_Load logs in as Admin, and whenShown gets the main window once it
-    ''' has shown. Gives False where the message loop had to be ended (15 s after whenShown, or after 3 minutes).
+    ''' has shown, whenEnded runs once Run has returned. Gives False where the message loop had to be ended (15 s after
+    ''' whenShown, or after 3 minutes).
     ''' </summary>
-    Private Shared Function RunMinezo(answer As Action(Of FormEULA), whenShown As Action(Of mainForm)) As Boolean
+    Private Shared Function RunMinezo(answer As Action(Of FormEULA), whenShown As Action(Of mainForm), Optional whenEnded As Action = Nothing) As Boolean
         DatabaseDir(True)
         ' The start reads the ICD-10 codes from the hmk database.
         AppDomain.CurrentDomain.ExecuteAssembly(IO.Path.Combine(Bin, "sqlcmd.exe"), {"-S", "localhost", "-i", IO.Path.Combine(Bin, "hmk.sql")})
@@ -23,6 +24,7 @@ Partial Public Class MinezoTests
         ' it becomes Minezo.exe's folder after the splash's Load has set it.
         AddHandler Global.Minezo.My.MyProject.Forms.SplashScreen.Load, Sub() Jalnevan.EXEC_PATH = Bin
         Dim shown, done, forced, answered As Boolean, deadline As Date = Date.Now.AddMinutes(3)
+        Dim app As New Global.Minezo.My.MyApplication()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
@@ -52,6 +54,8 @@ Partial Public Class MinezoTests
                     deadline = Date.Now.AddSeconds(15)
                 ElseIf Date.Now > deadline Then
                     forced = True
+                    ' A main form without a window would lose the quit.
+                    app.ApplicationContext.MainForm = Nothing
                     Application.ExitThread()
                     Return
                 End If
@@ -59,8 +63,8 @@ Partial Public Class MinezoTests
             End Sub
         t.Start()
         Try
-            Dim app As New Global.Minezo.My.MyApplication()
             app.Run(New String() {})
+            whenEnded?.Invoke()
         Finally
             t.Dispose()
             settings.LizenzAkzeptiert = accepted
@@ -107,6 +111,37 @@ Partial Public Class MinezoTests
         Assert.True(ended, "the message loop went on after the EULA was declined")
         Assert.False(shown, "the main window showed after the EULA was declined")
         Assert.Equal(trialDate, Microsoft.Win32.Registry.GetValue("HKEY_CURRENT_USER\Software\JALNEVAN", "IDATE", Nothing))
+    End Sub
+
+    ''' <summary>
+    ''' The EULA accepted, then shown from the start page ("Lizenzvereinbahrungen anzeigen") and declined there: Run
+    ''' returns by itself, and the settings saved at the exit hold the licence as not accepted.
+    ''' </summary>
+    <Fact>
+    Public Sub DecliningTheEulaFromTheStartPageEndsTheProgram()
+        Dim saved As Boolean = True
+        Dim ended As Boolean = RunMinezo(Sub(eula) eula.ButtonXAccept.PerformClick(),
+            Sub(main)
+                ' The acceptance stored, as a start before this one stored it.
+                Global.Minezo.My.MySettings.Default.Save()
+                ' Declined once the dialog's loop waits for the user.
+                Dim decline As EventHandler = Nothing
+                decline = Sub()
+                              Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
+                              If eula Is Nothing Then Return
+                              RemoveHandler Application.Idle, decline
+                              eula.ButtonXAblehnen.PerformClick()
+                          End Sub
+                AddHandler Application.Idle, decline
+                Dim onClick As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
+                onClick.Invoke(Global.Minezo.My.MyProject.Forms.FormExplorer.LabelEULA, {EventArgs.Empty})
+            End Sub,
+            Sub()
+                Global.Minezo.My.MySettings.Default.Reload()
+                saved = Global.Minezo.My.MySettings.Default.LizenzAkzeptiert
+            End Sub)
+        Assert.True(ended, "the message loop went on after the EULA was declined")
+        Assert.False(saved, "the refusal was not saved")
     End Sub
 
 End Class

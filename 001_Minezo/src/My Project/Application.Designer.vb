@@ -17,15 +17,29 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' The settings designer's auto-save, which this project lacks: the settings are saved as the program ends.
+            AddHandler Me.Shutdown, Sub() If Me.SaveMySettingsOnExit Then Global.Minezo.My.MySettings.Default.Save()
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()>
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Minezo.SplashScreen
-            ' Closed by Application.Exit (the EULA declined), no form takes over: the quit that the start chain then posts
-            ' ends this loop (under Mono a quit for a main form without a window is lost).
-            AddHandler Global.Minezo.SplashScreen.FormClosing,
-                Sub(sender, e) If e.CloseReason = Global.System.Windows.Forms.CloseReason.ApplicationExitCall Then Me.ApplicationContext.MainForm = Nothing Else Me.MainForm = Global.Minezo.mainForm
+            AddHandler Global.Minezo.SplashScreen.FormClosing, AddressOf MainFormClosing
+        End Sub
+
+        ''' <summary>
+        ''' The splash, or then mainForm, closed by Application.Exit (the EULA declined in the start chain or from the start
+        ''' page) leaves no main form: the quit that the caller then posts ends this loop (under Mono a quit for a main form
+        ''' without a window is lost, and an Application.Exit in a modal dialog ends only the dialog's loop).
+        ''' The splash closed otherwise hands over to mainForm.
+        ''' </summary>
+        Private Sub MainFormClosing(sender As Object, e As Global.System.Windows.Forms.FormClosingEventArgs)
+            If e.CloseReason = Global.System.Windows.Forms.CloseReason.ApplicationExitCall Then
+                Me.ApplicationContext.MainForm = Nothing
+            ElseIf TypeOf sender Is Global.Minezo.SplashScreen Then
+                Me.MainForm = Global.Minezo.mainForm
+                AddHandler Me.MainForm.FormClosing, AddressOf MainFormClosing
+            End If
         End Sub
     End Class
 End Namespace
