@@ -2,8 +2,8 @@ Imports System.Reflection
 Imports Xunit
 
 ''' <summary>
-''' A drag on the patient card, an approval number with letters, a typed birth date and the keys after a selector dialog, through
-''' their forms, as they fared under Mono.
+''' A drag on the patient card, an approval number with letters, a typed birth date (and a minor's exemption) and the keys after a
+''' selector dialog, through their forms, as they fared under Mono.
 ''' </summary>
 <Collection("database")>
 Public Class InputUnderMonoTests
@@ -112,17 +112,15 @@ Public Class InputUnderMonoTests
     End Sub
 
     ''' <summary>
-    ''' A birth date typed into a new patient as a user types it, 07.09.1961 after Tab, is stored as that date: the entered
-    ''' input selects the day and each separator moves on to the next part (Mono's picker selected none and put every digit
-    ''' into the day); and as a date, although the input holds the time of day of the row shown before (here a patient
-    ''' whose birth date has one, as the faulty build stored them).
+    ''' A new patient entered after the stored patient Uhr, whose birth date has a time of day (as the faulty build stored
+    ''' them), the birth date typed with its separators as a user types it once "entering" has entered the input; saved.
+    ''' Returns whether the form showed the automatic exemption from the co-payment.
     ''' </summary>
-    <Fact>
-    Public Sub TypedBirthDateIsStoredWithoutTimeOfDay()
+    Private Shared Function EnterNewPatient(nachname As String, geboren As String, entering As Action(Of Control)) As Boolean
         ' the program runs under a German locale: day, month, year
         Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Krankenkassen] (Kurzbez, Kassennr, Kassenname) VALUES (?, ?, ?)", "GEBT", "108310402", "Testkasse")
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Krankenkassen] (Kurzbez, Kassennr, Kassenname) VALUES (?, ?, ?)", nachname, "108310402", "Testkasse")
         DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Frei"}, {"'Uhr'", "'Ulla'", "CONVERT(DATETIME,'1956-04-03 04:38:43', 120)", "0"})
         Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
         Dim f As FormPatienten = Global.Minezo.My.MyProject.Forms.FormPatienten
@@ -130,24 +128,61 @@ Public Class InputUnderMonoTests
         Try
             f.PatientenBindingSource.Position = f.PatientenBindingSource.Find("Nachname", "Uhr")
             f.BindingNavigatorAddNewItem.PerformClick()
-            f.NachnameTextBoxX.Text = "Geboren"
+            f.NachnameTextBoxX.Text = nachname
             f.VornameTextBoxX.Text = "Greta"
             f.KasseTextBoxX.Text = "108310402"
             f.MitgliedsnrTextBoxX.Text = "G123456789"
             f.ComboBoxExStatus.SelectedIndex = 0
             f.ComboBoxExRechtskreis.SelectedIndex = 0
             f.ComboBoxExTherapeut.SelectedIndex = 0
-            f.GeborenDateTimeInput.Focus()
-            For Each key In "07.09.1961"
+            entering(f.GeborenDateTimeInput)
+            For Each key In geboren
                 Raise(f.GeborenDateTimeInput, "OnKeyPress", New KeyPressEventArgs(key))
             Next
+            EnterNewPatient = f.ToolStripStatusLabelZuzahlungAutomatisch.Visible
             f.PatientenBindingNavigatorSaveItem.PerformClick()
         Finally
             f.Close()
             Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = True
             Threading.Thread.CurrentThread.CurrentCulture = culture
         End Try
+    End Function
+
+    ''' <summary>
+    ''' A birth date typed into a new patient as a user types it, 07.09.1961 after Tab, is stored as that date: the entered
+    ''' input selects the day and each separator moves on to the next part (Mono's picker selected none and put every digit
+    ''' into the day); and as a date, with no time of day, although the row shown before had one.
+    ''' </summary>
+    <Fact>
+    Public Sub TypedBirthDateIsStoredWithoutTimeOfDay()
+        EnterNewPatient("Geboren", "07.09.1961", Sub(c) c.Focus())
         Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geboren'")))
+    End Sub
+
+    ''' <summary>
+    ''' A birth date typed after a click into the input's empty middle, on none of its parts, is stored as typed: the click
+    ''' leaves the day selected (Mono's picker selected no part: the day typed was lost, the rest went one part too early).
+    ''' </summary>
+    <Fact>
+    Public Sub BirthDateTypedAfterAClickBesideItsPartsIsStoredAsTyped()
+        EnterNewPatient("Geklickt", "07.09.1961", Sub(c)
+                                                      c.Focus()
+                                                      Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, c.Width - 40, c.Height \ 2, 0))
+                                                  End Sub)
+        Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geklickt'")))
+    End Sub
+
+    ''' <summary>
+    ''' A new patient whose typed birth date makes a minor is shown and stored as exempt from the co-payment since 1 January
+    ''' (the form's exemption answers the input's TextChanged, which Mono's picker did not raise).
+    ''' </summary>
+    <Fact>
+    Public Sub MinorTypedAsNewPatientIsExempted()
+        Dim shown As Boolean = EnterNewPatient("Minderjaehrig", "05.06.2015", Sub(c) c.Focus())
+        Dim stored = Function(column As String) sql.SQL.runSelectAtomicSql("Minezo", "SELECT " & column & " FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Minderjaehrig'")
+        Assert.True(shown)
+        Assert.True(CBool(stored("Frei")))
+        Assert.Equal(New Date(Today.Year, 1, 1), CDate(stored("befreit_ab")))
     End Sub
 
     ''' <summary>

@@ -227,6 +227,19 @@ Namespace DevComponents.DotNetBar.Controls
             End Set
         End Property
 
+        ' A number set is looked up as the type of the list's values, as .NET does in a table's list (1 finds the bit True);
+        ' Mono compares it as it is and selects no row. (Bound text is looked up by Office2007Form's Format handler.)
+        Public Shadows Property SelectedValue As Object
+            Get
+                Return MyBase.SelectedValue
+            End Get
+            Set(value As Object)
+                Dim column As PropertyDescriptor = DataManager?.GetItemProperties().Find(ValueMember, True)
+                If column IsNot Nothing AndAlso TypeOf value Is IConvertible AndAlso Not TypeOf value Is String AndAlso Not IsDBNull(value) Then value = Convert.ChangeType(value, column.PropertyType)
+                MyBase.SelectedValue = value
+            End Set
+        End Property
+
         ' Items refilled from the data source (a list filled after the binding): .NET selects the list's current row;
         ' Mono does so only for a list of one row and otherwise keeps the old text with no row selected (value Nothing).
         Protected Overrides Sub SetItemsCore(items As IList)

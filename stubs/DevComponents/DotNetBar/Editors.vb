@@ -300,6 +300,9 @@ Namespace DevComponents.Editors.DateTimeAdv
             Set(v As Object)
                 ' A date before the picker's first day (as 01.01.0001) shows empty, as the suite's input does not throw on it.
                 If v Is Nothing OrElse TypeOf v Is DBNull OrElse CDate(v) < MinDate Then
+                    ' Empty, the input holds the picker's first day, not the row shown before: the parts typed into it
+                    ' make no date of that row's year on the way (a new patient's birth day alone made a minor).
+                    Value = MinDate
                     _empty = True
                 Else
                     _empty = False
@@ -336,9 +339,11 @@ Namespace DevComponents.Editors.DateTimeAdv
             End Get
         End Property
 
+        ''' <summary>A new value is a new text: TextChanged follows, as the suite's input raises it (the picker does not).</summary>
         Protected Overrides Sub OnValueChanged(eventargs As EventArgs)
             _empty = False
             MyBase.OnValueChanged(eventargs)
+            OnTextChanged(eventargs)
         End Sub
 
         ''' <summary>
@@ -347,6 +352,16 @@ Namespace DevComponents.Editors.DateTimeAdv
         ''' </summary>
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
+            OnKeyDown(New KeyEventArgs(Keys.Right))
+        End Sub
+
+        ''' <summary>
+        ''' A click beside the parts selects the first part, as entering does (the picker selected none, so the digits typed
+        ''' went nowhere); a part selected stays selected, as Left and then Right come back to it.
+        ''' </summary>
+        Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
+            MyBase.OnMouseDown(e)
+            OnKeyDown(New KeyEventArgs(Keys.Left))
             OnKeyDown(New KeyEventArgs(Keys.Right))
         End Sub
 
