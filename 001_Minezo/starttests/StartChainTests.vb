@@ -6,8 +6,8 @@ Partial Public Class MinezoTests
 
     ''' <summary>
     ''' Minezo as Minezo.exe starts it (MyApplication: the splash, its start chain, the login, the main window), on a new
-    ''' database and with the licence not yet accepted, as on a first start: answer presses a button of the EULA once the
-    ''' dialog waits for the user, the login of mainForm_Load logs in as Admin, and whenShown gets the main window once it
+    ''' database and with the licence not yet accepted, as on a first start: answer presses a button of each EULA shown once
+    ''' its dialog waits for the user, the login of mainForm_Load logs in as Admin, and whenShown gets the main window once it
     ''' has shown, whenEnded runs once Run has returned. Gives False where the message loop had to be ended (15 s after
     ''' whenShown, or after 3 minutes).
     ''' </summary>
@@ -23,17 +23,17 @@ Partial Public Class MinezoTests
         ' The start takes the program's folder (EXEC_PATH, where the EULA's text lies) from the process, here the test host's:
         ' it becomes Minezo.exe's folder after the splash's Load has set it.
         AddHandler Global.Minezo.My.MyProject.Forms.SplashScreen.Load, Sub() Jalnevan.EXEC_PATH = Bin
-        Dim shown, done, forced, answered As Boolean, deadline As Date = Date.Now.AddMinutes(3)
+        Dim shown, done, forced As Boolean, answered As FormEULA = Nothing, deadline As Date = Date.Now.AddMinutes(3)
         Dim app As New Global.Minezo.My.MyApplication()
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick,
             Sub()
                 t.Stop()
                 Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
-                If eula IsNot Nothing AndAlso Not answered Then
+                If eula IsNot Nothing AndAlso eula IsNot answered Then
                     ' Answered once the dialog waits for the user: Mono's ShowDialog shows it and runs the timers before
                     ' its modal loop begins, and only a loop waiting for input raises Idle.
-                    answered = True
+                    answered = eula
                     Dim press As EventHandler = Nothing
                     press = Sub()
                                 RemoveHandler Application.Idle, press
@@ -120,21 +120,15 @@ Partial Public Class MinezoTests
     <Fact>
     Public Sub DecliningTheEulaFromTheStartPageEndsTheProgram()
         Dim saved As Boolean = True
-        Dim ended As Boolean = RunMinezo(Sub(eula) eula.ButtonXAccept.PerformClick(),
+        ' Accepted at the start, declined from the start page.
+        Dim ended As Boolean = RunMinezo(
+            Sub(eula) If Global.Minezo.My.MySettings.Default.LizenzAkzeptiert Then eula.ButtonXAblehnen.PerformClick() Else eula.ButtonXAccept.PerformClick(),
             Sub(main)
                 ' The acceptance stored, as a start before this one stored it.
                 Global.Minezo.My.MySettings.Default.Save()
-                ' Declined once the dialog's loop waits for the user.
-                Dim decline As EventHandler = Nothing
-                decline = Sub()
-                              Dim eula As FormEULA = Application.OpenForms.OfType(Of FormEULA).FirstOrDefault(Function(f) f.Visible)
-                              If eula Is Nothing Then Return
-                              RemoveHandler Application.Idle, decline
-                              eula.ButtonXAblehnen.PerformClick()
-                          End Sub
-                AddHandler Application.Idle, decline
+                ' Clicked once this tick has ended, so that the start's timer answers the dialog.
                 Dim onClick As MethodInfo = GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance)
-                onClick.Invoke(Global.Minezo.My.MyProject.Forms.FormExplorer.LabelEULA, {EventArgs.Empty})
+                main.BeginInvoke(Sub() onClick.Invoke(Global.Minezo.My.MyProject.Forms.FormExplorer.LabelEULA, {EventArgs.Empty}))
             End Sub,
             Sub()
                 Global.Minezo.My.MySettings.Default.Reload()
