@@ -61,4 +61,28 @@ Public Class EDITests
         Assert.Equal(rechng(0).Rechng_Nr.ToString, sql.runSelectAtomicSql("ERGO_32", "SELECT [Rechnungsnummer] FROM [ALGE].[dbo].[Begleitschein] WHERE [DTAFile] = ?", file))
     End Sub
 
+    <Fact>
+    Public Sub WritesTheTransferOrderForAReceiverWithNoIK()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim rechng() As PrivRechng = {NewInvoice(13, "Lange", "54102", 30.5)}
+        rechng(0).empfaenger.DateiEmpfaenger = Nothing
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "edi_" & Guid.NewGuid().ToString("N")) & "/"
+        Dim folder As String = ""
+        ' EDI shows its database message for each field left as Nothing; each is answered with OK
+        Using timer As New Timer With {.Interval = 200}
+            AddHandler timer.Tick, Sub()
+                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+            timer.Start()
+            folder = createEDIFile(rechng, {0}, dir, "", "")
+        End Using
+
+        Dim auf = adat.FormMain.readFile(folder & rechng(0).empfaenger.Dateiname & "AUF").ToDictionary(Function(f) f.Key, Function(f) f.Value)
+        Assert.Equal(New String(" "c, 15), auf("Empfaenger_Nutzer"))
+        Assert.Equal(New String(" "c, 15), auf("Empfaenger_Physikalisch"))
+        Assert.Equal("123456789      ", auf("Absender_Eigner"))
+    End Sub
+
 End Class

@@ -44,8 +44,9 @@ Public Class FormMain
         Return (CInt(Val(referenz)) Mod 1000).ToString("D3")
     End Function
 
+    ''' <summary>An IK padded to its 15 places; an IK left as Nothing gives an empty field.</summary>
     Public Function reformatIK(ByVal ik As String) As String
-        Return ik.Trim().PadRight(15)
+        Return If(ik, "").Trim().PadRight(15)
     End Function
 
     Public Function reformatDateigroesse(ByVal groesse As Long) As String
