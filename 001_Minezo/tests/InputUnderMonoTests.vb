@@ -160,16 +160,20 @@ Public Class InputUnderMonoTests
     End Sub
 
     ''' <summary>
-    ''' A birth date typed after a click into the input's empty middle, on none of its parts, is stored as typed: the click
-    ''' leaves the day selected (Mono's picker selected no part: the day typed was lost, the rest went one part too early).
+    ''' A birth date typed after a click into the empty input (drawn, as a user sees it), beside its parts or where its
+    ''' hidden year lies, is stored as typed: the click leaves the day selected (Mono's picker selected no part: the day
+    ''' typed was lost, the rest went one part too early; on the year it kept the year, unseen, and the day went into it).
     ''' </summary>
     <Fact>
-    Public Sub BirthDateTypedAfterAClickBesideItsPartsIsStoredAsTyped()
-        EnterNewPatient("Geklickt", "07.09.1961", Sub(c)
-                                                      c.Focus()
-                                                      Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, c.Width - 40, c.Height \ 2, 0))
-                                                  End Sub)
-        Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geklickt'")))
+    Public Sub BirthDateTypedAfterAClickIntoTheEmptyInputIsStoredAsTyped()
+        For Each x In {233, 50}
+            EnterNewPatient("Geklickt" & x, "07.09.1961", Sub(c)
+                                                              c.Focus()
+                                                              c.Refresh()
+                                                              Raise(c, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, x, c.Height \ 2, 0))
+                                                          End Sub)
+            Assert.Equal(#9/7/1961#, CDate(sql.SQL.runSelectAtomicSql("Minezo", "SELECT geboren FROM [ALGE].[dbo].[Patienten] WHERE Nachname = 'Geklickt" & x & "'")))
+        Next
     End Sub
 
     ''' <summary>

@@ -357,10 +357,12 @@ Namespace DevComponents.Editors.DateTimeAdv
 
         ''' <summary>
         ''' A click beside the parts selects the first part, as entering does (the picker selected none, so the digits typed
-        ''' went nowhere); a part selected stays selected, as Left and then Right come back to it.
+        ''' went nowhere); a part selected stays selected, as Left and then Right come back to it. Empty, the input shows no
+        ''' part to click: the click selects the first part wherever it falls (the picker's LostFocus drops the part clicked).
         ''' </summary>
         Protected Overrides Sub OnMouseDown(e As MouseEventArgs)
             MyBase.OnMouseDown(e)
+            If _empty Then MyBase.OnLostFocus(e)
             OnKeyDown(New KeyEventArgs(Keys.Left))
             OnKeyDown(New KeyEventArgs(Keys.Right))
         End Sub
