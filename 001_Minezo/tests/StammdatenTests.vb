@@ -83,6 +83,22 @@ Public Class StammdatenTests
         f.Close()
     End Sub
 
+    ''' <summary>FormKrankenkassen: the empty Datenstelle box (a number column) of an insurer without one can be left for
+    ''' "Zu Händen", and the form closes (Mono's binding turned "" into no number and kept the focus and the form).</summary>
+    <Fact>
+    Public Sub EmptyDatenstelleCanBeLeftAndTheFormClosed()
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Krankenkassen] (Kurzbez, Kassennr, Kassenname) VALUES (?, ?, ?)", "Ohne", "108877001", "Ohne Datenstelle")
+        Dim f As FormKrankenkassen = Global.Minezo.My.MyProject.Forms.FormKrankenkassen
+        f.Show()
+        f.presetGrid("108877001")
+        f.DatenstelleTextBoxX.Focus()
+        f.ZuhdTextBoxX.Focus()
+        Dim left As Boolean = f.ZuhdTextBoxX.Focused
+        f.Close()
+        Assert.True(left)
+        Assert.True(f.IsDisposed)
+    End Sub
+
     ''' <summary>FormVerguetungssaetze: each fee group's co-payment box shows its stored flag (a bit column; the
     ''' template stores 1 for group 1, 0 for group 7).</summary>
     <Fact>

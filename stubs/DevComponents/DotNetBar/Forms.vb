@@ -14,13 +14,16 @@ Namespace DevComponents.DotNetBar
         ' validate: as on .NET, a navigator's new item becomes current and Validate writes the focused field's value.
         ' Mono's binding throws on an empty (DBNull) value for a date, check box or list selection, which cuts the list off
         ' from its table; .NET keeps the control's value (no selection), so that is the binding's NullValue; .NET also
-        ' turns a Boolean into a CheckState and back, which Mono does not.
+        ' turns a Boolean into a CheckState and back, which Mono does not. A formatted binding (the forms make every Text
+        ' binding so; Mono's constructor drops the flag) parses an empty text as the empty (DBNull) value of a number or
+        ' date column on .NET; Mono converts "" and fails, so the field keeps the focus.
         Protected Overrides Sub OnLoad(e As EventArgs)
             For Each c In Descendants(Me)
                 Dim nav = TryCast(c, BindingNavigator)
                 If nav?.AddNewItem IsNot Nothing Then AddHandler nav.AddNewItem.Click, Sub() nav.BindingSource?.MoveLast()
                 For Each b As Binding In c.DataBindings
                     Dim pd = TypeDescriptor.GetProperties(c)(b.PropertyName)
+                    If b.PropertyName = "Text" Then AddHandler b.Parse, Sub(s, a) If "".Equals(a.Value) AndAlso a.DesiredType.IsValueType Then a.Value = DBNull.Value
                     If b.NullValue Is Nothing AndAlso pd IsNot Nothing AndAlso pd.PropertyType.IsValueType Then b.NullValue = pd.GetValue(c)
                     If b.NullValue Is Nothing AndAlso TypeOf c Is ListControl AndAlso b.PropertyName = "SelectedValue" Then b.NullValue = DBNull.Value
                     ' .NET finds a list value as the list's own type (the text "1000" selects the Integer 1000); Mono compares as is.
