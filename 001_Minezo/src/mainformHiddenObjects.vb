@@ -330,6 +330,7 @@ Partial Public Class mainForm
                 Dim Tab As TabItem = TabStrip1.Tabs(i)
                 If Tab.IsSelected Then
                     TryCast(Tab.AttachedControl, Form).Close()
+                    Exit For
                 End If
             Next
         ElseIf menu_typ = "2" Then

@@ -138,4 +138,23 @@ Partial Public Class MinezoTests
         Assert.False(saved, "the refusal was not saved")
     End Sub
 
+    ''' <summary>
+    ''' With the start page, the fee schedule and the insurers open, the tab menu's "Dieses Formular schließen" closes the
+    ''' selected tab (the insurers) only; the tab active after it and the start page stay open.
+    ''' </summary>
+    <Fact>
+    Public Sub ClosingTheSelectedTabLeavesTheOtherTabsOpen()
+        Dim open As New List(Of Boolean)
+        RunMinezo(Sub(eula) eula.ButtonXAccept.PerformClick(),
+            Sub(main)
+                main.ButtonItemVergSaetze.RaiseClick()
+                main.ButtonItemKK.RaiseClick()
+                main.DiesesFormularSchließenToolStripMenuItem.PerformClick()
+                Dim forms = Global.Minezo.My.MyProject.Forms
+                open.AddRange({forms.FormExplorer.Visible, forms.FormVerguetungssaetze.Visible, forms.FormKrankenkassen.Visible})
+                main.Close()
+            End Sub)
+        Assert.Equal({True, True, False}, open)
+    End Sub
+
 End Class

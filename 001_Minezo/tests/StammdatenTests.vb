@@ -136,6 +136,24 @@ Public Class StammdatenTests
         File.Delete(list)
     End Sub
 
+    ''' <summary>FormVerguetungssaetze: a price typed into the AOK input and saved with the focus still in it is stored
+    ''' (the save's Validate wrote the input's inner text box, which holds no binding, and the price was lost).</summary>
+    <Fact>
+    Public Sub SavesAPriceTypedIntoTheFocusedInput()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Global.Minezo.My.MySettings.Default.ShowDBUpdateHandlerDialogMessages = False
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [Verguetungssaetze_Neu]")
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [Verguetungssaetze_Neu] (Position, Leistung, AOK) VALUES (?, ?, ?)", "54105", "KG", 40.5)
+        DataSetTests.MakeHmk()
+        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
+        f.Show()
+        f.AOKDoubleInput.Focus()
+        f.AOKDoubleInput.Controls.OfType(Of TextBox)().Single().Text = "41,75"
+        f.Verguetungssaetze_NeuBindingNavigatorSaveItem.PerformClick()
+        f.Close()
+        Assert.Equal(41.75, CDbl(sql.SQL.runSelectAtomicSql("Minezo", "SELECT AOK FROM [Verguetungssaetze_Neu] WHERE Position = ?", "54105")))
+    End Sub
+
     ''' <summary>FormVerguetungssaetze: "Nächster" moves to the second of three fees where the screen's grid is as low as
     ''' in the main window and shows no whole row, and the grid's active row follows the binding (there Mono's DataGridView
     ''' scrolled from row -1 to any row but the first and the last, and the exception ended Minezo).</summary>

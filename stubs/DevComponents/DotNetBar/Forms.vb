@@ -11,7 +11,8 @@ Namespace DevComponents.DotNetBar
         Public Property TitleText As String = ""
 
         ' Mono's BindingSource.AddNew leaves the position on the old item and its ContainerControl.Validate does not
-        ' validate: as on .NET, a navigator's new item becomes current and Validate writes the focused field's value.
+        ' validate: as on .NET, a navigator's new item becomes current and Validate writes the value of the focused field
+        ' and of the controls that hold it (a number input's inner text box holds no binding).
         ' Mono's binding throws on an empty (DBNull) value for a date, check box or list selection, which cuts the list off
         ' from its table; .NET keeps the control's value (no selection), so that is the binding's NullValue; .NET also
         ' turns a Boolean into a CheckState and back, which Mono does not. A formatted binding (the forms make every Text
@@ -49,11 +50,12 @@ Namespace DevComponents.DotNetBar
             While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
                 c = DirectCast(c, ContainerControl).ActiveControl
             End While
-            If c IsNot Nothing Then
+            While c IsNot Nothing
                 For Each b As Binding In c.DataBindings
                     b.WriteValue()
                 Next
-            End If
+                c = c.Parent
+            End While
             Return MyBase.Validate()
         End Function
 
