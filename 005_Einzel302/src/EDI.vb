@@ -1152,9 +1152,9 @@ Public Module EDI
 
     End Sub
     ''' <summary>
-    ''' Builds path\IK\sd\IK_DS_Kasse_Kostelle\email\ and creates it. path must end with a
-    ''' separator. An empty sd is filled with the current time stamp and returned ByRef, so later
-    ''' calls with that sd use the same folder.
+    ''' Builds path\IK\sd\IK_DS_Kasse_Kostelle\email\, creates it and returns it as created, with
+    ''' the platform's separator. path must end with a separator. An empty sd is filled with the
+    ''' current time stamp and returned ByRef, so later calls with that sd use the same folder.
     ''' </summary>
     Private Function checkPath(ByVal path As String, ByVal IK As String, ByVal IK_DS_Kasse_Kostelle As String, _
         ByVal email As String, ByRef pathAbrechnung As String, ByRef sd As String) As String
@@ -1175,7 +1175,7 @@ Public Module EDI
         ' levels.
         pathAbrechnung = path & IK & "\" & sd & "\"
 
-        Return path & IK & "\" & sd & "\" & IK_DS_Kasse_Kostelle & "\" & email & "\"
+        Return (path & IK & "\" & sd & "\" & IK_DS_Kasse_Kostelle & "\" & email & "\").Replace("\", IO.Path.DirectorySeparatorChar)
     End Function
     Private Sub CreateAuftragsdatei(ByRef rechng As PrivRechng, ByVal path As String, ByVal file As String)
         Dim adatForm As New adat.FormMain

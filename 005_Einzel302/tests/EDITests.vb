@@ -61,28 +61,38 @@ Public Class EDITests
         Assert.Equal(rechng(0).Rechng_Nr.ToString, sql.runSelectAtomicSql("ERGO_32", "SELECT [Rechnungsnummer] FROM [ALGE].[dbo].[Begleitschein] WHERE [DTAFile] = ?", file))
     End Sub
 
+    ''' <summary>No receiver IK, so no receiver e-mail level; written into a relative DTA folder as the default setting passes it.</summary>
     <Fact>
     Public Sub WritesTheTransferOrderForAReceiverWithNoIK()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Dim rechng() As PrivRechng = {NewInvoice(13, "Lange", "54102", 30.5)}
         rechng(0).empfaenger.DateiEmpfaenger = Nothing
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "edi_" & Guid.NewGuid().ToString("N")) & "/"
-        Dim folder As String = ""
-        ' EDI shows its database message for each field left as Nothing; each is answered with OK
-        Using timer As New Timer With {.Interval = 200}
-            AddHandler timer.Tick, Sub()
-                                       For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
-                                           f.Close()
-                                       Next
-                                   End Sub
-            timer.Start()
-            folder = createEDIFile(rechng, {0}, dir, "", "")
-        End Using
+        Dim dirName As String = "DTA_" & Guid.NewGuid().ToString("N")
+        Dim folder As String = "", ohneEmail As String = "", stamp As String = ""
+        Try
+            ' EDI shows its database message for each field left as Nothing; each is answered with OK
+            Using timer As New Timer With {.Interval = 200}
+                AddHandler timer.Tick, Sub()
+                                           For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                               f.Close()
+                                           Next
+                                       End Sub
+                timer.Start()
+                folder = createEDIFile(rechng, {0}, dirName & "\", ohneEmail, stamp)
+            End Using
 
-        Dim auf = adat.FormMain.readFile(folder & rechng(0).empfaenger.Dateiname & "AUF").ToDictionary(Function(f) f.Key, Function(f) f.Value)
-        Assert.Equal(New String(" "c, 15), auf("Empfaenger_Nutzer"))
-        Assert.Equal(New String(" "c, 15), auf("Empfaenger_Physikalisch"))
-        Assert.Equal("123456789      ", auf("Absender_Eigner"))
+            ' the EDI file and its order file lie in the folder checkPath created
+            Dim file As String = rechng(0).empfaenger.Dateiname
+            Dim created As String = Path.Combine(dirName, "123456789", stamp, "109876543_101234567_101234567")
+            Assert.True(IO.File.Exists(Path.Combine(created, file)))
+            Assert.True(IO.File.Exists(Path.Combine(created, file & "AUF")))
+            Dim auf = adat.FormMain.readFile(folder & file & "AUF").ToDictionary(Function(f) f.Key, Function(f) f.Value)
+            Assert.Equal(New String(" "c, 15), auf("Empfaenger_Nutzer"))
+            Assert.Equal(New String(" "c, 15), auf("Empfaenger_Physikalisch"))
+            Assert.Equal("123456789      ", auf("Absender_Eigner"))
+        Finally
+            If Directory.Exists(dirName) Then Directory.Delete(dirName, True)
+        End Try
     End Sub
 
 End Class
