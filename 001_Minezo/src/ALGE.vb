@@ -83,10 +83,11 @@ Public Class DBUpdateHandlerPKartei
                     DialogUpdateHandler.setText(Text)
                     DialogUpdateHandler.ShowDialog()
                     Dim Response As FormDBUpdateHandler.eResult = DialogUpdateHandler.getResult
+                    DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
                     ' Only this HResult leads to the delete notice and Refresh. Any other
-                    ' exception while building or showing the dialog falls through and ends in
+                    ' exception while building or showing the dialog is reported and ends in
                     ' Failed.
                     If ex2.HResult = -2146232031 Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine &
@@ -98,6 +99,7 @@ Public Class DBUpdateHandlerPKartei
                         ' is closed.
                         Return eUpdateResult.Refresh
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                 End Try
             End If
         Catch ex As Exception
@@ -127,7 +129,7 @@ Public Class DBUpdateHandlerPKartei
                 ' take the stored ones. The retried update's concurrency check then matches the
                 ' database, and the edits overwrite it.
                 FormPKartei.DataSetPKartei.PKartei.Merge(TempDataTable, True)
-                ' A second conflict during the retry shows no message and leads to the final
+                ' A second conflict during the retry shows a message and leads to the final
                 ' Return, giving Failed.
                 Try
                     FormPKartei.Validate()
@@ -140,12 +142,13 @@ Public Class DBUpdateHandlerPKartei
 
                     Return (eUpdateResult.OK)
                 Catch ex As DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
                 End Try
         End Select
-        ' Reached only after that swallowed conflict or an unhandled dialog result, and then holds
+        ' Reached only after that reported conflict or an unhandled dialog result, and then holds
         ' Failed.
         Return result
     End Function
@@ -217,6 +220,7 @@ Public Class DBUpdateHandlerResourcen
                     DialogUpdateHandler.setText(Text)
                     DialogUpdateHandler.ShowDialog()
                     Dim Response As FormDBUpdateHandler.eResult = DialogUpdateHandler.getResult
+                    DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
                     If ex2.HResult = -2146232031 Then
@@ -227,6 +231,7 @@ Public Class DBUpdateHandlerResourcen
                                     "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                 End Try
             End If
         Catch ex As Exception
@@ -259,9 +264,10 @@ Public Class DBUpdateHandlerResourcen
                         UserMessage("Datensatz gespeichert", "Hinweis")
                     End If
 
-                    ' A second conflict on this retry is swallowed and the method returns Failed.
+                    ' A second conflict on this retry is reported and the method returns Failed.
                     Return (eUpdateResult.OK)
                 Catch ex As DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
@@ -337,6 +343,7 @@ Public Class DBUpdateHandlerSMTP
                     DialogUpdateHandler.setText(Text)
                     DialogUpdateHandler.ShowDialog()
                     Dim Response As FormDBUpdateHandler.eResult = DialogUpdateHandler.getResult
+                    DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
                     If ex2.HResult = -2146232031 Then
@@ -347,6 +354,7 @@ Public Class DBUpdateHandlerSMTP
                                     "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                 End Try
             End If
         Catch ex As Exception
@@ -379,9 +387,10 @@ Public Class DBUpdateHandlerSMTP
                         UserMessage("Datensatz gespeichert", "Hinweis")
                     End If
 
-                    ' A second conflict on this retry is swallowed and the method returns Failed.
+                    ' A second conflict on this retry is reported and the method returns Failed.
                     Return (eUpdateResult.OK)
                 Catch ex As DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
@@ -457,6 +466,7 @@ Public Class DBUpdateHandlerStandorte
                     DialogUpdateHandler.setText(Text)
                     DialogUpdateHandler.ShowDialog()
                     Dim Response As FormDBUpdateHandler.eResult = DialogUpdateHandler.getResult
+                    DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
                     If ex2.HResult = -2146232031 Then
@@ -467,6 +477,7 @@ Public Class DBUpdateHandlerStandorte
                                     "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                 End Try
             End If
         Catch ex As Exception
@@ -499,9 +510,10 @@ Public Class DBUpdateHandlerStandorte
                         UserMessage("Datensatz gespeichert", "Hinweis")
                     End If
 
-                    ' A second conflict on this retry is swallowed and the method returns Failed.
+                    ' A second conflict on this retry is reported and the method returns Failed.
                     Return (eUpdateResult.OK)
                 Catch ex As DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
