@@ -71,8 +71,8 @@ Public Class DBUpdateHandlerDatenstellen
 
         Catch ex As System.Data.DBConcurrencyException
 
-            ' With no rows, or an HResult other than the one below, the function ends without
-            ' Return and yields 0, that is, eUpdateResult.Failed.
+            ' With no rows, the function ends without Return and yields 0, that is,
+            ' eUpdateResult.Failed.
             If (ex.RowCount <> 0) Then
 
                 Try
@@ -88,6 +88,7 @@ Public Class DBUpdateHandlerDatenstellen
                     Dim response As FormDBUpdateHandler.eResult
 
                     response = Dialog.getResult()
+                    Dialog.Dispose()
 
                     Return ProcessDialogResult(response)
 
@@ -104,6 +105,8 @@ Public Class DBUpdateHandlerDatenstellen
                         Return eUpdateResult.Refresh
 
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 End Try
 
             End If
@@ -139,8 +142,7 @@ Public Class DBUpdateHandlerDatenstellen
                 ' database, so the retried save checks against what is stored now.
                 FormDatenannahmestellen.Jalnevan32DataSet.Datenannahmestellen.Merge(TempDataTable, True)
 
-                ' A second conflict is caught by the empty handler and yields Failed with no
-                ' message.
+                ' A second conflict is reported to the user and yields Failed.
                 Try
                     FormDatenannahmestellen.Validate()
                     FormDatenannahmestellen.DatenannahmestellenBindingSource.EndEdit()
@@ -153,6 +155,8 @@ Public Class DBUpdateHandlerDatenstellen
                     Return eUpdateResult.OK
 
                 Catch exUpdateDB As System.Data.DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 Catch exceptUpdateDB As System.Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
