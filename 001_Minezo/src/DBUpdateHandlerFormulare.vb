@@ -72,12 +72,16 @@ Public Class DBUpdateHandlerFormulare
                     ' the final choice.
                     fdb.ShowDialog()
                     Dim response As FormDBUpdateHandler.eResult = fdb.getResult()
+                    fdb.Dispose()
                     Return ProcessDialogResult(response)
                 Catch ex2 As Exception
                     ' Only this one HResult gets the reload message and the Refresh result.
                     If ex2.HResult = -2146232031 Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbCrLf & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbCrLf & "bearbeitet" & vbCrLf & "Wenn Sie diesen Hinweis schliessen werden die Datensätze aktualisiert." & vbCrLf & "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
+                    Else
+                        UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                        Return eUpdateResult.Failed
                     End If
                 End Try
             End If
@@ -103,7 +107,9 @@ Public Class DBUpdateHandlerFormulare
                     End If
                     Return eUpdateResult.OK
                 Catch ex2 As Data.DBConcurrencyException
-                    'Do Nothing just being cheecky
+                    'Datensatz wurde erneut geändert oder gelöscht
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
 
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
@@ -175,11 +181,15 @@ Public Class DBUpdateHandlerProperty
                     fdb.setText(message)
                     fdb.ShowDialog()
                     Dim response As FormDBUpdateHandler.eResult = fdb.getResult()
+                    fdb.Dispose()
                     Return ProcessDialogResult(response)
                 Catch ex2 As Exception
                     If ex2.HResult = -2146232031 Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbCrLf & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbCrLf & "bearbeitet" & vbCrLf & "Wenn Sie diesen Hinweis schliessen werden die Datensätze aktualisiert." & vbCrLf & "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
+                    Else
+                        UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                        Return eUpdateResult.Failed
                     End If
                 End Try
             End If
@@ -205,7 +215,9 @@ Public Class DBUpdateHandlerProperty
                     End If
                     Return eUpdateResult.OK
                 Catch ex2 As Data.DBConcurrencyException
-                    'Do Nothing just being cheecky
+                    'Datensatz wurde erneut geändert oder gelöscht
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
 
                 Catch ex As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
