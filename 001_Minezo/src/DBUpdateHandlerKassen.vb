@@ -68,8 +68,8 @@ Public Class DBUpdateHandlerKassen
 
         Catch ex As System.Data.DBConcurrencyException
 
-            ' With no rows, or an HResult other than the one below, the function ends without
-            ' Return and yields 0, that is, eUpdateResult.Failed.
+            ' With no rows, the function ends without Return and yields 0, that is,
+            ' eUpdateResult.Failed.
             If (ex.RowCount <> 0) Then
 
                 Try
@@ -85,6 +85,7 @@ Public Class DBUpdateHandlerKassen
                     Dim response As FormDBUpdateHandler.eResult
 
                     response = Dialog.getResult()
+                    Dialog.Dispose()
 
                     Return ProcessDialogResult(response)
 
@@ -101,6 +102,8 @@ Public Class DBUpdateHandlerKassen
                         Return eUpdateResult.Refresh
 
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 End Try
 
             End If
@@ -135,8 +138,7 @@ Public Class DBUpdateHandlerKassen
                 ' database, so the retry checks against the current stored row.
                 FormKrankenkassen.ERGO32_2014DataSet.Krankenkassen.Merge(TempDataTable, True)
 
-                ' A repeated conflict is caught by the empty handler and yields Failed with no
-                ' message.
+                ' A repeated conflict is reported to the user and yields Failed.
                 Try
                     FormKrankenkassen.Validate()
                     FormKrankenkassen.KrankenkassenBindingSource.EndEdit()
@@ -148,6 +150,8 @@ Public Class DBUpdateHandlerKassen
                     Return eUpdateResult.OK
 
                 Catch exUpdateDB As System.Data.DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert und nicht gespeichert.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 Catch exceptUpdateDB As System.Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
