@@ -87,8 +87,8 @@ Public Class DBUpdateHandlerPatienten
 
         Catch ex As System.Data.DBConcurrencyException
 
-            ' With no rows, or an HResult other than the one below, the function ends without
-            ' Return and yields 0, that is, eUpdateResult.Failed.
+            ' With no rows, the function ends without Return and yields 0, that is,
+            ' eUpdateResult.Failed.
             If (ex.RowCount <> 0) Then
 
                 Try
@@ -104,6 +104,7 @@ Public Class DBUpdateHandlerPatienten
                     Dim response As FormDBUpdateHandler.eResult
 
                     response = Dialog.getResult()
+                    Dialog.Dispose()
 
                     Return ProcessDialogResult(response)
 
@@ -119,14 +120,17 @@ Public Class DBUpdateHandlerPatienten
 
                         Return eUpdateResult.Refresh
 
+                    Else
+                        UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                        Return eUpdateResult.Failed
                     End If
                 End Try
 
             End If
 
         Catch exceptUpdateDB As System.Exception
-            ' Non-OleDb errors get the generic message. OleDb errors with another code show
-            ' nothing and yield 0, that is, Failed.
+            ' Non-OleDb errors and OleDb errors with another code get the generic message and
+            ' yield Failed.
             Dim oleDbEx As System.Data.OleDb.OleDbException = TryCast(exceptUpdateDB, System.Data.OleDb.OleDbException)
             If oleDbEx Is Nothing Then
                 UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
@@ -136,6 +140,9 @@ Public Class DBUpdateHandlerPatienten
                 ' the error text.
                 Dim err = getSQLError(oleDbEx.Message)
                 UserErr("Fehler beim Updaten der Datenbank!" & vbNewLine & "Es ist ein doppelter Schlüsselwert vorhanden. " & vbNewLine & "Der doppelte Wert lautet: " & vbNewLine & err, "Datenbankfehler")
+                Return eUpdateResult.Failed
+            Else
+                UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                 Return eUpdateResult.Failed
             End If
 
@@ -167,8 +174,7 @@ Public Class DBUpdateHandlerPatienten
                 ' database, so the retry checks against what is stored now.
                 FormPatienten.ERGO32_2014DataSet.Patienten.Merge(TempDataTable, True)
 
-                ' A second conflict is caught by the empty handler and yields Failed with no
-                ' message.
+                ' A second conflict is reported to the user and yields Failed.
                 Try
                     FormPatienten.Validate()
                     FormPatienten.PatientenBindingSource.EndEdit()
@@ -180,6 +186,8 @@ Public Class DBUpdateHandlerPatienten
                     Return eUpdateResult.OK
 
                 Catch exUpdateDB As System.Data.DBConcurrencyException
+                    UserErr("Der Datensatz konnte nicht gespeichert werden!" & vbNewLine & "Der Datensatz wurde inzwischen erneut von einem anderen Benutzer bearbeitet.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 Catch exceptUpdateDB As System.Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
