@@ -85,6 +85,7 @@ Public Class DBUpdateHandlerUser
                     Dlg.ShowDialog()
 
                     Dim dlr As FormDBUpdateHandler.eResult = Dlg.getResult
+                    Dlg.Dispose()
 
                     Return (ProcessDialogResult(dlr))
 
@@ -97,6 +98,8 @@ Public Class DBUpdateHandlerUser
                                         "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                    Return eUpdateResult.Failed
 
                 End Try
             End If
@@ -141,6 +144,8 @@ Public Class DBUpdateHandlerUser
                     Return eUpdateResult.OK
 
                 Catch ex As DBConcurrencyException
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 Catch ex2 As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
