@@ -85,12 +85,13 @@ Public Class DBUpdateHandlerVSaetze
                     Dlg.ShowDialog()
 
                     Dim dlr As FormDBUpdateHandler.eResult = Dlg.getResult
+                    Dlg.Dispose()
 
                     Return (ProcessDialogResult(dlr))
 
                 Catch ex2 As Exception
                     ' Only this error code gets the message and Refresh. Any other failure here
-                    ' leaves the Try without a return.
+                    ' is reported as a database error.
                     If ex2.HResult = -2146232031 Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" + vbCrLf +
                                         "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" + vbCrLf +
@@ -100,6 +101,8 @@ Public Class DBUpdateHandlerVSaetze
                         Return eUpdateResult.Refresh
 
                     End If
+                    UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
+                    Return eUpdateResult.Failed
 
                 End Try
             End If
@@ -146,6 +149,8 @@ Public Class DBUpdateHandlerVSaetze
                     Return eUpdateResult.OK
 
                 Catch ex As DBConcurrencyException
+                    UserErr("Der Datensatz wurde inzwischen erneut geändert oder gelöscht und konnte nicht gespeichert werden.", "Datenbankfehler")
+                    Return eUpdateResult.Failed
                 Catch ex2 As Exception
                     UserErr("Fehler beim Updaten der Datenbank", "Datenbankfehler")
                     Return eUpdateResult.Failed
