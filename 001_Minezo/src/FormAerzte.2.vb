@@ -51,11 +51,13 @@ Partial Public Class FormAerzte
     Public Function saveData() As DBUpdateHandlerAerzte.eUpdateResult
         Dim returnValue As DBUpdateHandlerAerzte.eUpdateResult
         Try
-            ' An exception here is logged and not rethrown. The Catch in the save button handler
-            ' therefore does not see database errors from UpdateDatabase.
+            ' An exception here is logged, shown to the user and not rethrown. The Catch in the save
+            ' button handler therefore does not see database errors from UpdateDatabase.
             returnValue = updateManager.UpdateDatabase()
         Catch ex As Exception
             logfile.log("FormAerzte:" & errorCodes.GetExecutingMethodName(ex) & "::", ex.ToString)
+            Jalnevan.UserErr(ex.ToString, "Datenbankfehler")
+            returnValue = DBUpdateHandlerAerzte.eUpdateResult.Failed
         End Try
 
         If returnValue = DBUpdateHandlerAerzte.eUpdateResult.OK Then
@@ -75,6 +77,7 @@ Partial Public Class FormAerzte
             loadData()
             clearDataChangeStatus()
         End If
+        Return returnValue
     End Function
 
 
@@ -133,12 +136,13 @@ Partial Public Class FormAerzte
                 rowToDelete.Delete()
             Else
                 Jalnevan.UserMessage("Es ist kein Datensatz zum Löschen ausgewählt." & vbCrLf + "Bitte markieren Sie zunächst einen Datensatz in der Tabelle", "Kein Datensatz ausgewählt")
+                Exit Sub
             End If
             ' The deletion is only marked on the DataSet. saveData writes it to the database.
             saveData()
+            ' This reload runs only when the dialog was confirmed.
+            loadData()
         End If
-        ' This reload runs whether or not the dialog was confirmed.
-        loadData()
     End Sub
 
     Sub setTableTextLength() Implements ALGEForm.setTableTextLength
@@ -232,13 +236,13 @@ Partial Public Class FormAerzte
     Private Sub showDataChangeStatus()
         StatusStrip1.BackColor = System.Drawing.Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        setRowsClean(Me.SuperGridControl1)
 
     End Sub
 
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = System.Drawing.Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
+        setRowsClean(Me.SuperGridControl1)
 
     End Sub
 
