@@ -1716,7 +1716,7 @@ Partial Class FormAerzte
         '
         Me.RegularExpressionValidator1.ErrorMessage = "Achtung! Bitte entfernen Sie die Leerzeichen am Anfang bzw. Ende des Namens"
         Me.RegularExpressionValidator1.HighlightColor = DevComponents.DotNetBar.Validator.eHighlightColor.Orange
-        Me.RegularExpressionValidator1.ValidationExpression = "^[^\s](.+)[^\s]$"
+        Me.RegularExpressionValidator1.ValidationExpression = "^[^\s](.*[^\s])?$"
         '
         'FormAerzte
         '
