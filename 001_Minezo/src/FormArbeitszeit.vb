@@ -18,7 +18,7 @@ Public Class FormArbeitszeit
             month += 12
             year -= 1
         End If
-        Return ((13 * month + 3) / 5 + day + year + year / 4 - year / 100 + year / 400) Mod 7
+        Return ((13 * month + 3) \ 5 + day + year + year \ 4 - year \ 100 + year \ 400) Mod 7
     End Function
 
     ''' <summary>
