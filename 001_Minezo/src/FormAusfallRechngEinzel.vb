@@ -33,6 +33,7 @@ Public Class FormAusfallRechngEinzel
     Private __target_file_prefix As String = ""
     Private __therapeut As Integer
     Private __RgTyp As String = ""
+    Private __rechngIDX As Integer = 0
     Private Function getCollumn(col As Integer) As Object
         Dim i As Integer
         Dim Str() As String = {}
@@ -332,8 +333,16 @@ Public Class FormAusfallRechngEinzel
         ContentR(6) = __verordnungID.ToString
 
 
+        ' A later preview of the same invoice updates the row the first one wrote instead of adding another.
+        If __rechngIDX <> 0 Then
+            runUpdateAtomicSql("Minezo", "UPDATE [DALDEMEX].[dbo].[Rechnung] SET [Nummer] = ?, [Brutto] = ?, [Netto] = ?, [FilePath] = ? WHERE [IDX] = ?",
+                               nummer, saveCastToDouble(data.R_GesamtBrutto), saveCastToDouble(data.R_GesamtNetto), target_file, __rechngIDX)
+            Exit Sub
+        End If
+
         'Feldinhalte umwandeln 
-        If insertIntoSql("Minezo", "[DALDEMEX].[dbo].[Rechnung]", FieldsR, ContentR) = 0 Then
+        __rechngIDX = insertIntoSql("Minezo", "[DALDEMEX].[dbo].[Rechnung]", FieldsR, ContentR)
+        If __rechngIDX = 0 Then
             UserErr("Die Rechnung konnte nicht in der Datenbank gespeichert werden.", "Datenbankfehler")
             Exit Sub
         End If
