@@ -47,14 +47,19 @@ Public Class FormChat
         Dim ds(,) As String = sql.SQL.runSelectMultiColSql("Minezo", sqlText, 4)
 
         Dim zeile As Integer = 0
+        Dim maxReadIDX As Integer = lastMessageIDX
         For zeile = 0 To sql.SQL.getAnzahlDatensaetze(ds) - 1
             Dim DS1() = sql.SQL.getDatensatz(ds, zeile)
             If Not DS1 Is Nothing Then
                 addBubble(tools.tools.saveCastToInteger(DS1(1)), DS1(3), DS1(2))
+                Dim rowIDX As Integer = tools.tools.saveCastToInteger(DS1(0))
+                If rowIDX > maxReadIDX Then
+                    maxReadIDX = rowIDX
+                End If
             End If
         Next
 
-        lastMessageIDX = loadMaxIDX()
+        lastMessageIDX = maxReadIDX
     End Sub
 
     Private Sub chat_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -62,7 +67,6 @@ Public Class FormChat
         chat_reload(0, Chat_Read_Head)
 
 
-        lastMessageIDX = loadMaxIDX()
         Timer1.Interval = Chat_Update_Intervall
         Timer1.Enabled = True
     End Sub
@@ -100,7 +104,9 @@ Public Class FormChat
 
         Dim ds As Integer = sql.SQL.runUpdateAtomicSqlGetIDentity("Minezo", sqlText)
 
-        lastMessageIDX = ds
+        flp.Controls.Remove(b)
+        b.Dispose()
+        chat_reload(lastMessageIDX, Chat_Read_Head)
 
         TextBoxX1.Clear()
     End Sub
