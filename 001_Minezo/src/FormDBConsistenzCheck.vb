@@ -63,7 +63,7 @@ Public Class FormDBConsistenzCheck
                 Dim selResTemp As String = SQL.SQL.runSelectAtomicSql("Minezo", cmd)
                 ' Nothing, an empty string and a single space count as "no matching Formulare
                 ' row"; only IDs that fall through to this branch are collected.
-                If selResTemp = " " And selResTemp IsNot Nothing Then
+                If selResTemp Is Nothing Or selResTemp = "" Or selResTemp = " " Then
                     ' Grows the array by one: at length 2, ReDim gives upper bound 2 (length 3),
                     ' and the new ID lands at index 2.
                     ReDim Preserve IdxArray(IdxArray.Length)
