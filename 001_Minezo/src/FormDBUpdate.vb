@@ -92,23 +92,30 @@ Public Class FormDBUpdate
 
         ' Make a string for holding the output
         Dim program_output As [String] = ""
+        Dim exit_code As Integer = 0
 
         ' Try to start the SQLCMD utility
         Try
             ParseIT.Start()
 
+            ' Standard error is read alongside, so a full error pipe cannot stall sqlcmd while
+            ' standard output is read.
+            Dim errorTask As System.Threading.Tasks.Task(Of String) = ParseIT.StandardError.ReadToEndAsync()
             ' Read the output stream first and then wait.
             program_output = ParseIT.StandardOutput.ReadToEnd()
-            ' Standard error is read only after standard output has reached its end.
-            program_output += ParseIT.StandardError.ReadToEnd()
+            program_output += errorTask.Result
 
             ParseIT.WaitForExit()
+            exit_code = ParseIT.ExitCode
             ParseIT.Close()
         Catch ex As Exception
+            Throw
         End Try
 
-        ' If sqlcmd.exe cannot be started, the exception is dropped and an empty string is
-        ' returned.
+        ' If sqlcmd.exe cannot be started or ends with an error code, an exception is thrown.
+        If exit_code <> 0 Then
+            Throw New Exception(program_output)
+        End If
         Return program_output
     End Function
 
@@ -123,7 +130,13 @@ Public Class FormDBUpdate
         ' Ausgabe aller Updates von dem Level bis zur aktuell installierten Version
         ' ----------------------------------------------------------------------------------
         For index = datenbank_version + 1 To programm_version
-            Dim result As String = Execute("-U sa -P <PASSWORD> -S sqlhost.example\JALNEVAN -H JALNEVAN -Q """ + patch(index).command + """ -o output.txt")
+            Dim result As String
+            Try
+                result = Execute("-U sa -P <PASSWORD> -S sqlhost.example\JALNEVAN -H JALNEVAN -b -Q """ + patch(index).command + """")
+            Catch ex As Exception
+                RichTextBoxExProtokoll.AppendText(ex.Message + vbCrLf)
+                Exit For
+            End Try
 
             ' Grid rows were added in the same order by the load loop, so row n is the patch at
             ' index datenbank_version + 1 + n.
