@@ -50,9 +50,10 @@ Public Class FormDebug
     End Sub
 
     Private Sub ButtonX5_Click(sender As Object, e As EventArgs) Handles ButtonX5.Click
-        Dim selector As New FormPatientSelectOnly
-        ' Set before ShowDialog so the dialog opens with multi-selection.
-        selector.multiselect = True
-        selector.ShowDialog()
+        Using selector As New FormPatientSelectOnly
+            ' Set before ShowDialog so the dialog opens with multi-selection.
+            selector.multiselect = True
+            selector.ShowDialog()
+        End Using
     End Sub
 End Class
