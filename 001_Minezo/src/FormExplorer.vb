@@ -12,6 +12,7 @@ Public Class FormExplorer
         Dim senderBox As PictureBox = TryCast(sender, PictureBox)
 
         If senderBox.Name = "PictureBox7" Then ' RSA-Key kopieren
+            If rsa IsNot Nothing Then rsa.Dispose()
             rsa = New RSAEncryption.FormMain
             rsa.ShowDialog()
         End If
@@ -188,8 +189,9 @@ Public Class FormExplorer
     End Sub
 
     Private Sub LabelEULA_Click(sender As Object, e As EventArgs) Handles LabelEULA.Click
-        Dim f As New FormEULA
-        f.ShowDialog()
+        Using f As New FormEULA
+            f.ShowDialog()
+        End Using
         ' Declined: under Mono the Application.Exit of "Ablehnen" ends only the dialog's loop, this one ends the program's.
         If Not My.Settings.LizenzAkzeptiert Then Application.Exit()
     End Sub
