@@ -14,14 +14,15 @@ Public Class FormFaktorAendern
     End Sub
 
     Private Sub ButtonXOK_Click(sender As System.Object, e As System.EventArgs) Handles ButtonXOK.Click
-        ' Errors in any step are swallowed and the dialog still closes.
+        ' Errors in any step are reported and the dialog stays open.
         Try
             ' SelectedValue holds the Faktor column, set as ValueMember.
             sql.UpdateTerminFaktor(IDX, tools.saveCastToDouble(CStr(Me.ComboBoxEx1.SelectedValue)))
             FormKalender.CalendarView1.CalendarModel.Appointments.Remove(appointmentItem)
             _Kalender.reloadTermin(IDX)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
         End Try
         Me.Close()
     End Sub
