@@ -16,8 +16,9 @@ Public Class FormFeedback
             MsgBox("Ihr Feedback wurde erfolgreich versendet!" & vbCrLf & "Vielen Dank für Ihre Unterstützung!", MsgBoxStyle.Information, "Information")
         Else
             MsgBox("Fehler beim Senden der E-Mail.", MsgBoxStyle.Information, "Information")
+            Return
         End If
-    ' Runs after either outcome, so text from a failed send is not kept.
+    ' Runs only after a successful send, so text from a failed send is kept.
     Me.Close()
     End Sub
 End Class
