@@ -116,14 +116,16 @@ Public Class FormFormulare
 
         If resF = DBUpdateHandlerFormulare.eUpdateResult.Failed Or resP = DBUpdateHandlerProperty.eUpdateResult.Failed Then
             showDataChangeStatus()
+            Return
         End If
 
         If resF = DBUpdateHandlerFormulare.eUpdateResult.Abgebrochen Or resP = DBUpdateHandlerProperty.eUpdateResult.Abgebrochen Then
             showDataChangeStatus()
+            Return
         End If
 
-        ' This refill runs after every outcome. With ClearBeforeFill set, the Formulare table is
-        ' emptied and reloaded from the database.
+        ' This refill runs only when no save failed or was cancelled, so unsaved edits stay. With
+        ' ClearBeforeFill set, the Formulare table is emptied and reloaded from the database.
         Me.FormulareTableAdapter.Fill(FormulareDataSet.Formulare)
     End Sub
 
@@ -220,12 +222,12 @@ Public Class FormFormulare
 
         StatusStrip1.BackColor = Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
+        SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
     Private Sub SuperGridControl1_CellValueChanged(sender As System.Object, e As DevComponents.DotNetBar.SuperGrid.GridCellValueChangedEventArgs) _
@@ -314,6 +316,8 @@ Public Class FormFormulare
 
         Catch ex As Exception
             UserErr("Beim Laden der Datei " & vbCrLf & path & vbCrLf & "ist ein Fehler aufgetreten." & vbCrLf & "Möglicherweise ist die Datei von einem anderen Programm geöffnet oder sie ist beschädigt!", "Dateifehler")
+        Finally
+            rtbb.Dispose()
         End Try
 
         ' Reached only after a load error has been shown; callers treat Nothing as "no bookmarks".
