@@ -125,6 +125,7 @@ Public Class FormGenehmigung
         ' The row exists only in the DataSet until "Daten speichern" is clicked. Its date defaults
         ' to today.
         Me.DataSetGenehmigung.Genehmigung.AddGenehmigungRow(__VerordngIDX, 1, genDatum, 1, 1, 1, 1)
+        Me.ToolStripButton1.Enabled = False
         Dim fileName As String = genehmigungStart.z(__VerordngIDX, Jalnevan.Genehmigung_Path + "\Genehmigung.rtf", True)
         Me.GenSchreibenFilePathTextBoxX.Text = fileName
         enableInput()
