@@ -18,7 +18,8 @@ Public Class FormGetCertIDvb
 
         proc.Start()
         ' The result is all standard output followed by all error output, not interleaved.
-        Dim output As String = proc.StandardOutput.ReadToEnd() + proc.StandardError.ReadToEnd()
+        Dim errorTask As System.Threading.Tasks.Task(Of String) = proc.StandardError.ReadToEndAsync()
+        Dim output As String = proc.StandardOutput.ReadToEnd() + errorTask.Result
         proc.WaitForExit()
         proc.Close()
 
