@@ -201,6 +201,7 @@ Partial Public Class FormHMV13
         End If
 
         If (n = 2) Then
+            myHeilmittel.HMType = 1
             Try
                 myHeilmittel.Anzahl = Convert.ToInt32(TextBoxHeilmittelMenge2.Text)
                 myHeilmittel.Leistung = TextBoxLeistung2.Text
@@ -216,6 +217,7 @@ Partial Public Class FormHMV13
         End If
 
         If (n = 3) Then
+            myHeilmittel.HMType = 2
             Try
                 myHeilmittel.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch.Text)
                 myHeilmittel.Leistung = TextBoxLeistungHausbesuch.Text
@@ -231,6 +233,7 @@ Partial Public Class FormHMV13
         End If
 
         If (n = 4) Then
+            myHeilmittel.HMType = 3
             Try
                 myHeilmittel.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch2.Text)
                 myHeilmittel.Leistung = TextBoxLeistungHausbesuch2.Text
@@ -246,6 +249,7 @@ Partial Public Class FormHMV13
         End If
 
         If (n = 5) Then
+            myHeilmittel.HMType = 4
             Try
                 myHeilmittel.Anzahl = Convert.ToInt32(TextBoxMengeVerwaltung.Text)
                 myHeilmittel.Leistung = TextBoxLeistungVerwaltung.Text
@@ -363,7 +367,9 @@ Partial Public Class FormHMV13
         FormArtztSelectOnly.ShowDialog()
         ArztID = FormArtztSelectOnly.GetResult()
 
-        LoadArztDataIntoDetail(ArztID)
+        If FormArtztSelectOnly.resultValid Then
+            LoadArztDataIntoDetail(ArztID)
+        End If
     End Sub
 
     Private Sub GridButtonEventW()
@@ -529,6 +535,7 @@ Partial Public Class FormHMV13
         End If
 
         TextBoxXPatientName.Text = record(2)
+        TextBoxXPatientName.ResetForeColor()
         TextBoxPatientVorname.Text = record(3)
         ' Keeps only the date part, e.g. "01.02.1980 00:00:00" becomes "01.02.1980"; a value
         ' shorter than ten characters throws.
