@@ -447,11 +447,12 @@ Partial Public Class FormHMV13
 
         ' Picks a service, looks up its rate for the patient, and fills in unit price, total and
         ' co-payment for this slot.
-        Dim oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
+        Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         ' If the patient has no VSatz entries for this insurer, the selection dialog is not shown
         ' and no price is set.
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
         oSelectLeistung.ShowDialog()
+        If String.IsNullOrEmpty(oSelectLeistung.ResultLeistung) Then Exit Sub
 
         aktEintrag = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
@@ -488,6 +489,7 @@ Partial Public Class FormHMV13
         TextBoxEPreisVerwaltung.Text = ReformatDoubleDE(einzelpreis)
         TextBoxGPreisVerwaltung.Text = ReformatDoubleDE(gesamtpreis)
         TextBoxZuzahlgVerwaltung.Text = ReformatDoubleDE(selbstBeteiligung)
+        End Using
 
 
     End Sub
@@ -507,9 +509,10 @@ Partial Public Class FormHMV13
         Else
             StaticText.RemoveHinweisText(5)
         End If
-        Dim oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
+        Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
         oSelectLeistung.ShowDialog()
+        If String.IsNullOrEmpty(oSelectLeistung.ResultLeistung) Then Exit Sub
 
         aktEintrag = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
@@ -537,6 +540,7 @@ Partial Public Class FormHMV13
         TextBoxEPreisHausbesuch2.Text = ReformatDoubleDE(einzelpreis)
         TextBoxGPreisHausbesuch2.Text = ReformatDoubleDE(gesamtpreis)
         TextBoxZuzahlHausbesuch2.Text = ReformatDoubleDE(selbstBeteiligung)
+        End Using
 
     End Sub
 
@@ -556,9 +560,10 @@ Partial Public Class FormHMV13
             StaticText.RemoveHinweisText(5)
         End If
 
-        Dim oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
+        Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
         oSelectLeistung.ShowDialog()
+        If String.IsNullOrEmpty(oSelectLeistung.ResultLeistung) Then Exit Sub
 
         aktEintrag = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
@@ -586,6 +591,7 @@ Partial Public Class FormHMV13
         TextBoxEPreisHausbesuch.Text = ReformatDoubleDE(einzelpreis)
         TextBoxGPreisHausbesuch.Text = ReformatDoubleDE(gesamtpreis)
         TextBoxZuzahlHausbesuch.Text = ReformatDoubleDE(selbstBeteiligung)
+        End Using
 
     End Sub
 
@@ -604,9 +610,10 @@ Partial Public Class FormHMV13
             StaticText.RemoveHinweisText(6)
         End If
 
-        Dim oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
+        Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
         oSelectLeistung.ShowDialog()
+        If String.IsNullOrEmpty(oSelectLeistung.ResultLeistung) Then Exit Sub
 
         aktEintrag = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
@@ -638,6 +645,7 @@ Partial Public Class FormHMV13
         TextBoxGPreis1.Invalidate()
         TextBoxZuzahlg1.Text = ReformatDoubleDE(selbstBeteiligung)
         TextBoxZuzahlg1.Invalidate()
+        End Using
 
     End Sub
 
@@ -656,9 +664,10 @@ Partial Public Class FormHMV13
             StaticText.RemoveHinweisText(7)
         End If
 
-        Dim oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
+        Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
         oSelectLeistung.ShowDialog()
+        If String.IsNullOrEmpty(oSelectLeistung.ResultLeistung) Then Exit Sub
 
         aktEintrag = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
@@ -686,6 +695,7 @@ Partial Public Class FormHMV13
         TextBoxEPreis2.Text = ReformatDoubleDE(einzelpreis)
         TextBoxGPreis2.Text = ReformatDoubleDE(gesamtpreis)
         TextBoxZuzahlg2.Text = ReformatDoubleDE(selbstBeteiligung)
+        End Using
 
     End Sub
 
