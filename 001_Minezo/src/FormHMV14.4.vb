@@ -54,7 +54,7 @@ Partial Public Class FormHMV14
             taxierung(__PatientIDX, __VerordnungIDX, __Eigentuemr)
             ToolStripButtonSpeichern1.Enabled = True
             Dim cnt As Integer = SuperGridControl1.PrimaryGrid.Rows.Count
-            ToolStripLabelGesamt.Text = "von {" & cnt.ToString & "}"
+            ToolStripLabelGesamt.Text = "von " & cnt.ToString
             ' The counter is 1-based: the third row has Index 2 and shows "3".
             Dim l As Integer = SuperGridControl1.ActiveRow.Index + 1
             ToolStripTextBoxCount.Text = l.ToString
@@ -210,20 +210,21 @@ Partial Public Class FormHMV14
         End If
         If n = 2 Then
 
+            heilmittel.HMType = 1
+            heilmittel.Leistung = TextBoxLeistung2.Text
+            heilmittel.Beschreibung = TextBoxHeilmittelBeschreibung2.Text
             Try
                 heilmittel.Anzahl = Convert.ToInt32(TextBoxHeilmittelMenge2.Text)
-                heilmittel.Leistung = TextBoxLeistung2.Text
-                heilmittel.Beschreibung = TextBoxHeilmittelBeschreibung2.Text
                 heilmittel.EPreis = Convert.ToDouble(TextBoxEPreis2.Text)
                 heilmittel.GPreis = Convert.ToDouble(TextBoxGPreis2.Text)
                 heilmittel.Zuzahlg = Convert.ToDouble(TextBoxZuzahlg2.Text)
-                heilmittel.HMType = 1
             Catch ex As Exception
 
             End Try
         End If
         If n = 3 Then
 
+            heilmittel.HMType = 2
             Try
                 heilmittel.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch.Text)
                 heilmittel.Leistung = TextBoxLeistungHausbesuch.Text
@@ -231,13 +232,13 @@ Partial Public Class FormHMV14
                 heilmittel.EPreis = Convert.ToDouble(TextBoxEPreisHausbesuch.Text)
                 heilmittel.GPreis = Convert.ToDouble(TextBoxGPreisHausbesuch.Text)
                 heilmittel.Zuzahlg = Convert.ToDouble(TextBoxZuzahlHausbesuch.Text)
-                heilmittel.HMType = 2
             Catch ex As Exception
 
             End Try
         End If
         If n = 4 Then
 
+            heilmittel.HMType = 3
             Try
                 heilmittel.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch2.Text)
                 heilmittel.Leistung = TextBoxLeistungHausbesuch2.Text
@@ -245,13 +246,13 @@ Partial Public Class FormHMV14
                 heilmittel.EPreis = Convert.ToDouble(TextBoxEPreisHausbesuch2.Text)
                 heilmittel.GPreis = Convert.ToDouble(TextBoxGPreisHausbesuch2.Text)
                 heilmittel.Zuzahlg = Convert.ToDouble(TextBoxZuzahlHausbesuch2.Text)
-                heilmittel.HMType = 3
             Catch ex As Exception
 
             End Try
         End If
         If n = 5 Then
 
+            heilmittel.HMType = 4
             Try
                 heilmittel.Anzahl = Convert.ToInt32(TextBoxMengeVerwaltung.Text)
                 heilmittel.Leistung = TextBoxLeistungVerwaltung.Text
@@ -259,12 +260,12 @@ Partial Public Class FormHMV14
                 heilmittel.EPreis = Convert.ToDouble(TextBoxEPreisVerwaltung.Text)
                 heilmittel.GPreis = Convert.ToDouble(TextBoxGPreisVerwaltung.Text)
                 heilmittel.Zuzahlg = Convert.ToDouble(TextBoxZuzahlgVerwaltung.Text)
-                heilmittel.HMType = 4
             Catch ex As Exception
 
             End Try
         End If
         If n = 6 Then
+            heilmittel.HMType = 5
             Try
                 heilmittel.Anzahl = Convert.ToInt32(TextBoxHeilmittelMenge3.Text)
                 heilmittel.Leistung = TextBoxLeistung3.Text
@@ -272,7 +273,6 @@ Partial Public Class FormHMV14
                 heilmittel.EPreis = Convert.ToDouble(TextBoxEPreis3.Text)
                 heilmittel.GPreis = Convert.ToDouble(TextBoxGPreis3.Text)
                 heilmittel.Zuzahlg = Convert.ToDouble(TextBoxZuzahlg3.Text)
-                heilmittel.HMType = 5
             Catch ex As Exception
 
             End Try
@@ -368,7 +368,9 @@ Partial Public Class FormHMV14
         FormArtztSelectOnly.ShowDialog()
         Dim idx As Integer = FormArtztSelectOnly.GetResult()
 
-        LoadArztDataIntoDetail(idx)
+        If FormArtztSelectOnly.resultValid Then
+            LoadArztDataIntoDetail(idx)
+        End If
 
     End Sub
 
@@ -498,6 +500,7 @@ Partial Public Class FormHMV14
             End If
 
             TextBoxXPatientName.Text = field(2)
+            TextBoxXPatientName.ResetForeColor()
             TextBoxPatientVorname.Text = field(3)
             ' The first 10 characters of the birth date are shown. A shorter value throws here.
             TextBox_GebDatum.Text = field(4).Substring(0, 10)
