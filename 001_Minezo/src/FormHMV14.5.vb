@@ -425,11 +425,12 @@ Partial Public Class FormHMV14
             Dim tmpSelbstbeteilung As Double
             Dim tmpMengeDouble As Double
 
-            Dim formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
+            Using formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
             ' The selection dialog opens only when the patient has rates for the insurer IK in
             ' TextBoxKasseIK. Otherwise no field changes.
             If formSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = True Then
                 formSelectLeistung.ShowDialog()
+                If String.IsNullOrEmpty(formSelectLeistung.ResultLeistung) Then Return
                 vsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
                 abratzarray = sql.SQL.LoadAbrechnungssatz(formSelectLeistung.ResultLeistung)
                 selbstbeteuligung = sql.SQL.LoadSelbstbeteiligung(formSelectLeistung.ResultLeistung)
@@ -475,6 +476,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlgVerwaltung.Text = tools.ReformatDoubleDE(tmpSelbstbeteilung)
 
             End If
+            End Using
         End If
     End Sub
 
@@ -499,9 +501,10 @@ Partial Public Class FormHMV14
             Dim tmpSelbstbeteilung As Double
             Dim tmpMengeDouble As Double
 
-            Dim formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
+            Using formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
             If formSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = True Then
                 formSelectLeistung.ShowDialog()
+                If String.IsNullOrEmpty(formSelectLeistung.ResultLeistung) Then Return
                 vsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
                 abratzarray = sql.SQL.LoadAbrechnungssatz(formSelectLeistung.ResultLeistung)
                 selbstbeteuligung = sql.SQL.LoadSelbstbeteiligung(formSelectLeistung.ResultLeistung)
@@ -537,6 +540,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlHausbesuch2.Text = tools.ReformatDoubleDE(tmpSelbstbeteilung)
 
             End If
+            End Using
         End If
     End Sub
 
@@ -562,9 +566,10 @@ Partial Public Class FormHMV14
             Dim tmpSelbstbeteilung As Double
             Dim tmpMengeDouble As Double
 
-            Dim formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
+            Using formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
             If formSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = True Then
                 formSelectLeistung.ShowDialog()
+                If String.IsNullOrEmpty(formSelectLeistung.ResultLeistung) Then Return
                 vsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
                 abratzarray = sql.SQL.LoadAbrechnungssatz(formSelectLeistung.ResultLeistung)
                 selbstbeteuligung = sql.SQL.LoadSelbstbeteiligung(formSelectLeistung.ResultLeistung)
@@ -600,6 +605,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlHausbesuch.Text = tools.ReformatDoubleDE(tmpSelbstbeteilung)
 
             End If
+            End Using
         End If
     End Sub
 
@@ -624,9 +630,10 @@ Partial Public Class FormHMV14
             Dim tmpSelbstbeteilung As Double
             Dim tmpMengeDouble As Double
 
-            Dim formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
+            Using formSelectLeistung As New FormSelectLeistungOnlyNeu("LOGO")
             If formSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = True Then
                 formSelectLeistung.ShowDialog()
+                If String.IsNullOrEmpty(formSelectLeistung.ResultLeistung) Then Return
                 vsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
                 abratzarray = sql.SQL.LoadAbrechnungssatz(formSelectLeistung.ResultLeistung)
                 selbstbeteuligung = sql.SQL.LoadSelbstbeteiligung(formSelectLeistung.ResultLeistung)
@@ -666,6 +673,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlg1.Invalidate()
 
             End If
+            End Using
         End If
     End Sub
 
