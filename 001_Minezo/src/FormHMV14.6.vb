@@ -36,6 +36,9 @@ Partial Public Class FormHMV14
         End If
 
         f.ShowDialog()
+        If String.IsNullOrEmpty(f.ResultLeistung) Then
+            Exit Sub
+        End If
 
 
         Dim nVsatz As Integer = SQL.LoadVSatzForPatientNo(__PatientIDX)
@@ -102,6 +105,9 @@ Partial Public Class FormHMV14
         End If
 
         f.ShowDialog()
+        If String.IsNullOrEmpty(f.ResultLeistung) Then
+            Exit Sub
+        End If
         Dim nVsatz As Integer = SQL.LoadVSatzForPatientNo(__PatientIDX)
         Dim heilmittelKurzBezeichnung As String = f.ResultLeistung
         Dim werte() As String = SQL.LoadAbrechnungssatz(heilmittelKurzBezeichnung)
@@ -239,10 +245,14 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            ' This is the same 10 percent per unit as in the service selection. For example, a
-            ' unit price of 12.00 and a quantity of 3 give 36.00 and 3.60.
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            ' This is the same 10 percent per unit as in the service selection, under the same
+            ' conditions. For example, a unit price of 12.00 and a quantity of 3 give 36.00 and 3.60.
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreis1.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlg1.Text = ReformatDoubleDE(zuzahlg_d)
         ElseIf wort = 1 Then
@@ -252,8 +262,12 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreis2.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlg2.Text = ReformatDoubleDE(zuzahlg_d)
         ElseIf wort = 5 Then
@@ -263,8 +277,12 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung3.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreis3.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlg3.Text = ReformatDoubleDE(zuzahlg_d)
         ElseIf wort = 2 Then
@@ -274,8 +292,12 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreisHausbesuch.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlHausbesuch.Text = ReformatDoubleDE(zuzahlg_d)
         ElseIf wort = 3 Then
@@ -285,8 +307,12 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreisHausbesuch2.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlHausbesuch2.Text = ReformatDoubleDE(zuzahlg_d)
         ElseIf wort = 4 Then
@@ -296,15 +322,19 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            zuzahlg_d = ePreis_d * 10 / 100
-            zuzahlg_d = zuzahlg_d * menge_i
+            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+                zuzahlg_d = ePreis_d * 10 / 100
+                zuzahlg_d = zuzahlg_d * menge_i
+            Else
+                zuzahlg_d = 0.0
+            End If
             TextBoxGPreisVerwaltung.Text = ReformatDoubleDE(gPreis_d)
             TextBoxZuzahlgVerwaltung.Text = ReformatDoubleDE(zuzahlg_d)
         End If
     End Sub
 
     Private Sub PictureBoxHMDelete1_Click(sender As Object, e As System.EventArgs) Handles PictureBoxHMDelete2.Click,
-        PictureBoxHMDelete3.Click, PictureBoxHMDelete4.Click, PictureBoxHMDelete5.Click
+        PictureBoxHMDelete3.Click, PictureBoxHMDelete4.Click, PictureBoxHMDelete5.Click, PictureBoxHMDelete6.Click
 
         Dim strSql As String
         strSql = "DELETE FROM [ALGE].[dbo].[Heilmittel] WHERE IDX = "
@@ -314,6 +344,7 @@ Partial Public Class FormHMV14
         Select Case sender.tag
             Case "0"
                 strSql += __HeilmittelIDX_1.ToString
+                __HeilmittelIDX_1 = 0
                 TextBoxHeilmittelMenge1.Text = ""
                 TextBoxLeistung1.Text = ""
                 TextBoxHeilmittelBeschreibung1.Text = ""
@@ -322,6 +353,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlg1.Text = ""
             Case "1"
                 strSql += __HeilmittelIDX_2.ToString
+                __HeilmittelIDX_2 = 0
                 TextBoxHeilmittelMenge2.Text = ""
                 TextBoxLeistung2.Text = ""
                 TextBoxHeilmittelBeschreibung2.Text = ""
@@ -330,6 +362,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlg2.Text = ""
             Case "5"
                 strSql += __HeilmittelIDX_3.ToString
+                __HeilmittelIDX_3 = 0
                 TextBoxHeilmittelMenge3.Text = ""
                 TextBoxLeistung3.Text = ""
                 TextBoxHeilmittelBeschreibung3.Text = ""
@@ -338,6 +371,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlg3.Text = ""
             Case "2"
                 strSql += __HeilmittelIDX_Hausbesuch.ToString
+                __HeilmittelIDX_Hausbesuch = 0
                 TextBoxMengeHausbesuch.Text = ""
                 TextBoxLeistungHausbesuch.Text = ""
                 TextBoxBeschrHausbesuch.Text = ""
@@ -346,6 +380,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlHausbesuch.Text = ""
             Case "3"
                 strSql += __HeilmittelIDX_Hausbesuch2.ToString
+                __HeilmittelIDX_Hausbesuch2 = 0
                 TextBoxMengeHausbesuch2.Text = ""
                 TextBoxLeistungHausbesuch2.Text = ""
                 TextBoxBeschrHausbesuch2.Text = ""
@@ -354,6 +389,7 @@ Partial Public Class FormHMV14
                 TextBoxZuzahlHausbesuch2.Text = ""
             Case "4"
                 strSql += __HeilmittelIDX_Verwaltung.ToString
+                __HeilmittelIDX_Verwaltung = 0
                 TextBoxMengeVerwaltung.Text = ""
                 TextBoxLeistungVerwaltung.Text = ""
                 TextBoxBeschrVerwaltung.Text = ""
