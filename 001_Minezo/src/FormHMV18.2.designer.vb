@@ -407,7 +407,7 @@ Partial Class FormHMV18
         '
         Me.GridColumn31.DisplayIndex = 4
         Me.GridColumn31.HeaderText = "Mittarbeiter"
-        Me.GridColumn31.Name = "Patient_Vorname"
+        Me.GridColumn31.Name = "Therapeut"
         '
         'GridColumn32
         '
