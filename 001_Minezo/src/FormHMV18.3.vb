@@ -156,6 +156,7 @@ Partial Public Class FormHMV18
             End Try
         End If
         If (n = 2) Then
+            Heilmittel.HMType = 1
             Try
                 Heilmittel.Anzahl = Convert.ToInt32(Me.TextBoxHeilmittelMenge2.Text)
                 Heilmittel.Leistung = Me.TextBoxLeistung2.Text
@@ -170,6 +171,7 @@ Partial Public Class FormHMV18
         End If
 
         If (n = 3) Then
+            Heilmittel.HMType = 2
             Try
                 Heilmittel.Anzahl = Convert.ToInt32(Me.TextBoxMengeHausbesuch.Text)
                 Heilmittel.Leistung = Me.TextBoxLeistungHausbesuch.Text
@@ -183,6 +185,7 @@ Partial Public Class FormHMV18
             End Try
         End If
         If (n = 4) Then
+            Heilmittel.HMType = 3
             Try
                 Heilmittel.Anzahl = Convert.ToInt32(Me.TextBoxMengeHausbesuch2.Text)
                 Heilmittel.Leistung = Me.TextBoxLeistungHausbesuch2.Text
@@ -196,6 +199,7 @@ Partial Public Class FormHMV18
             End Try
         End If
         If (n = 5) Then
+            Heilmittel.HMType = 4
             Try
                 Heilmittel.Anzahl = Convert.ToInt32(Me.TextBoxMengeVerwaltung.Text)
                 Heilmittel.Leistung = Me.TextBoxLeistungVerwaltung.Text
@@ -335,7 +339,9 @@ Partial Public Class FormHMV18
         Dim arztID As Integer
         FormArtztSelectOnly.ShowDialog()
         arztID = FormArtztSelectOnly.GetResult()
-        LoadArztDataIntoDetail(arztID)
+        If (CBool(FormArtztSelectOnly.resultValid)) Then
+            LoadArztDataIntoDetail(arztID)
+        End If
     End Sub
 
     Private Sub GridButtonEventW()
