@@ -404,13 +404,13 @@ Partial Public Class FormHMV18
         Dim dMenge As Double
         Dim sHeilmittelSelbstb = ""
 
-        Dim fmSelectLeistung As FormSelectLeistungOnlyNeu
-        fmSelectLeistung = New FormSelectLeistungOnlyNeu("ERGO")
+        Using fmSelectLeistung As New FormSelectLeistungOnlyNeu("ERGO")
 
         ' Without any rate groups for this insurer and patient, the dialog is not shown and the
         ' fields stay unchanged, with no message.
         If fmSelectLeistung.checkIfPatientHasVsaetze(Me.TextBoxKasseIK.Text, __PatientIDX) = True Then
             fmSelectLeistung.ShowDialog()
+            If String.IsNullOrEmpty(fmSelectLeistung.ResultLeistung) Then Exit Sub
             iVsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
             Dim leistung As String
@@ -445,6 +445,7 @@ Partial Public Class FormHMV18
             Me.TextBoxGPreisVerwaltung.Text = ReformatDoubleDE(dGesamtpreis)
             Me.TextBoxZuzahlgVerwaltung.Text = ReformatDoubleDE(dZuzahlg)
         End If
+        End Using
 
 
     End Sub
@@ -470,11 +471,11 @@ Partial Public Class FormHMV18
         Dim dMenge As Double
         Dim sHeilmittelSelbstb = ""
 
-        Dim fmSelectLeistung As FormSelectLeistungOnlyNeu
-        fmSelectLeistung = New FormSelectLeistungOnlyNeu("ERGO")
+        Using fmSelectLeistung As New FormSelectLeistungOnlyNeu("ERGO")
 
         If fmSelectLeistung.checkIfPatientHasVsaetze(Me.TextBoxKasseIK.Text, __PatientIDX) = True Then
             fmSelectLeistung.ShowDialog()
+            If String.IsNullOrEmpty(fmSelectLeistung.ResultLeistung) Then Exit Sub
             iVsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
             Dim leistung As String
@@ -504,6 +505,7 @@ Partial Public Class FormHMV18
             Me.TextBoxGPreisHausbesuch2.Text = ReformatDoubleDE(dGesamtpreis)
             Me.TextBoxZuzahlHausbesuch2.Text = ReformatDoubleDE(dZuzahlg)
         End If
+        End Using
     End Sub
 
     Private Sub TextBoxLeistungHausbesuch_ButtonCustomClick(sender As Object, e As EventArgs) Handles TextBoxLeistungHausbesuch.ButtonCustomClick
@@ -524,11 +526,11 @@ Partial Public Class FormHMV18
         Dim dMenge As Double
         Dim sHeilmittelSelbstb = ""
 
-        Dim fmSelectLeistung As FormSelectLeistungOnlyNeu
-        fmSelectLeistung = New FormSelectLeistungOnlyNeu("ERGO")
+        Using fmSelectLeistung As New FormSelectLeistungOnlyNeu("ERGO")
 
         If fmSelectLeistung.checkIfPatientHasVsaetze(Me.TextBoxKasseIK.Text, __PatientIDX) = True Then
             fmSelectLeistung.ShowDialog()
+            If String.IsNullOrEmpty(fmSelectLeistung.ResultLeistung) Then Exit Sub
             iVsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
             Dim leistung As String
@@ -558,6 +560,7 @@ Partial Public Class FormHMV18
             Me.TextBoxGPreisHausbesuch.Text = ReformatDoubleDE(dGesamtpreis)
             Me.TextBoxZuzahlHausbesuch.Text = ReformatDoubleDE(dZuzahlg)
         End If
+        End Using
     End Sub
 
     Private Sub TextBoxLeistung1_ButtonCustomClick(sender As Object, e As EventArgs) Handles TextBoxLeistung1.ButtonCustomClick
@@ -578,11 +581,11 @@ Partial Public Class FormHMV18
         Dim dMenge As Double
         Dim sHeilmittelSelbstb = ""
 
-        Dim fmSelectLeistung As FormSelectLeistungOnlyNeu
-        fmSelectLeistung = New FormSelectLeistungOnlyNeu("ERGO")
+        Using fmSelectLeistung As New FormSelectLeistungOnlyNeu("ERGO")
 
         If fmSelectLeistung.checkIfPatientHasVsaetze(Me.TextBoxKasseIK.Text, __PatientIDX) = True Then
             fmSelectLeistung.ShowDialog()
+            If String.IsNullOrEmpty(fmSelectLeistung.ResultLeistung) Then Exit Sub
             iVsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
             Dim leistung As String
@@ -616,6 +619,7 @@ Partial Public Class FormHMV18
             Me.TextBoxZuzahlg1.Text = ReformatDoubleDE(dZuzahlg)
             TextBoxZuzahlg1.Invalidate()
         End If
+        End Using
     End Sub
 
     Private Sub TextBoxLeistung2_ButtonCustomClick(sender As Object, e As EventArgs) Handles TextBoxLeistung2.ButtonCustomClick
@@ -636,11 +640,11 @@ Partial Public Class FormHMV18
         Dim dMenge As Double
         Dim sHeilmittelSelbstb = ""
 
-        Dim fmSelectLeistung As FormSelectLeistungOnlyNeu
-        fmSelectLeistung = New FormSelectLeistungOnlyNeu("ERGO")
+        Using fmSelectLeistung As New FormSelectLeistungOnlyNeu("ERGO")
 
         If fmSelectLeistung.checkIfPatientHasVsaetze(Me.TextBoxKasseIK.Text, __PatientIDX) = True Then
             fmSelectLeistung.ShowDialog()
+            If String.IsNullOrEmpty(fmSelectLeistung.ResultLeistung) Then Exit Sub
             iVsatz = sql.SQL.LoadVSatzForPatientNo(__PatientIDX)
 
             Dim leistung As String
@@ -670,5 +674,6 @@ Partial Public Class FormHMV18
             Me.TextBoxGPreis2.Text = ReformatDoubleDE(dGesamtpreis)
             Me.TextBoxZuzahlg2.Text = ReformatDoubleDE(dZuzahlg)
         End If
+        End Using
     End Sub
 End Class
