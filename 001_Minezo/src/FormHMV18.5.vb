@@ -113,11 +113,14 @@ Partial Public Class FormHMV18
             End Try
 
             ' Total is quantity times unit price; the co-payment is 10 percent of the unit price
-            ' per unit. Example: price 25.50, quantity 10 gives total 255.00 and co-payment 2.55 ×
-            ' 10 = 25.50.
+            ' per unit, as in the service selection only for a service marked "J" and a liable
+            ' patient (otherwise 0). Example: price 25.50, quantity 10 gives total 255.00 and
+            ' co-payment 2.55 × 10 = 25.50.
             gp = m * ep
-            zz = ((ep * 10 / 100))
-            zz *= m
+            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                zz = ((ep * 10 / 100))
+                zz *= m
+            End If
 
             TextBoxGPreis1.Text = tools.tools.ReformatDoubleDE(gp)
             TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(zz)
@@ -133,8 +136,10 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            zz = ((ep * 10 / 100))
-            zz *= m
+            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                zz = ((ep * 10 / 100))
+                zz *= m
+            End If
 
             TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(gp)
             TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(zz)
@@ -150,8 +155,10 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            zz = ((ep * 10 / 100))
-            zz *= m
+            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                zz = ((ep * 10 / 100))
+                zz *= m
+            End If
 
             TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(gp)
             TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(zz)
@@ -167,8 +174,10 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            zz = ((ep * 10 / 100))
-            zz *= m
+            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                zz = ((ep * 10 / 100))
+                zz *= m
+            End If
 
             TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(gp)
             TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(zz)
@@ -184,8 +193,10 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            zz = ((ep * 10 / 100))
-            zz *= m
+            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                zz = ((ep * 10 / 100))
+                zz *= m
+            End If
 
             TextBoxGPreisVerwaltung.Text = tools.tools.ReformatDoubleDE(gp)
             TextBoxZuzahlgVerwaltung.Text = tools.tools.ReformatDoubleDE(zz)
@@ -205,6 +216,7 @@ Partial Public Class FormHMV18
 
         If v = "0" Then
             sSQLCmdDeleteHM &= __HeilmittelIDX_1.ToString
+            __HeilmittelIDX_1 = 0
 
             ' Clearing the quantity fires TextChanged; the empty text fails to parse there, so no
             ' totals are recomputed while the line is emptied.
@@ -216,6 +228,7 @@ Partial Public Class FormHMV18
             TextBoxZuzahlg1.Text = ""
         ElseIf v = "1" Then
             sSQLCmdDeleteHM &= __HeilmittelIDX_2.ToString
+            __HeilmittelIDX_2 = 0
 
             TextBoxHeilmittelMenge2.Text = ""
             TextBoxLeistung2.Text = ""
@@ -225,6 +238,7 @@ Partial Public Class FormHMV18
             TextBoxZuzahlg2.Text = ""
         ElseIf v = "2" Then
             sSQLCmdDeleteHM &= __HeilmittelIDX_Hausbesuch.ToString
+            __HeilmittelIDX_Hausbesuch = 0
 
             TextBoxMengeHausbesuch.Text = ""
             TextBoxLeistungHausbesuch.Text = ""
@@ -234,6 +248,7 @@ Partial Public Class FormHMV18
             TextBoxZuzahlHausbesuch.Text = ""
         ElseIf v = "3" Then
             sSQLCmdDeleteHM &= __HeilmittelIDX_Hausbesuch2.ToString
+            __HeilmittelIDX_Hausbesuch2 = 0
 
             TextBoxMengeHausbesuch2.Text = ""
             TextBoxLeistungHausbesuch2.Text = ""
@@ -243,6 +258,7 @@ Partial Public Class FormHMV18
             TextBoxZuzahlHausbesuch2.Text = ""
         ElseIf v = "4" Then
             sSQLCmdDeleteHM &= __HeilmittelIDX_Verwaltung.ToString
+            __HeilmittelIDX_Verwaltung = 0
 
             TextBoxMengeVerwaltung.Text = ""
             TextBoxLeistungVerwaltung.Text = ""
@@ -488,7 +504,12 @@ Partial Public Class FormHMV18
     End Sub
 
     Private Sub TextBoxXICD10_ButtonCustomClick(sender As System.Object, e As System.EventArgs) Handles TextBoxXICD10.ButtonCustomClick
-        FormICD10Codes.Show()
+        ' The code list is the window the ICD-10 menu item keeps, loaded at start. Shown here as a
+        ' dialog, it must not be visible or minimized from that use, and its last pick is cleared.
+        FormICD10Codes.result.valid = False
+        FormICD10Codes.Hide()
+        FormICD10Codes.WindowState = FormWindowState.Normal
+        FormICD10Codes.ShowDialog()
         Dim c As FormICD10Codes.sResult = FormICD10Codes.GetResult()
         If c.valid Then
             TextBoxXICD10.Text = c.txtICD

@@ -28,6 +28,10 @@ Public Class FormICD10Codes
 
     Private Sub FormICD10Codes_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
+        ' A dialog (the ICD-10 button of FormHMV18) closes as dialogs do: it is only hidden and
+        ' keeps its data.
+        If Me.Modal Then Return
+
         ' Das Ausblenden des Fensters setzen, das der Benutzer das Fenster nur ausblenden kann
         Me.WindowState = FormWindowState.Minimized
         Me.ShowInTaskbar = False
@@ -46,8 +50,8 @@ Public Class FormICD10Codes
         ' in Variable 'result' das Resultat des Dialoges bereitstellen
         result.txtICD = rs
         result.valid = True
-        ' FormClosing cancels this close, so the window is only minimized and taken out of the
-        ' taskbar.
+        ' Shown from the menu, FormClosing cancels this close, so the window is only minimized and
+        ' taken out of the taskbar; shown as a dialog, it is hidden.
         Me.Close()
 
     End Sub
