@@ -163,8 +163,8 @@ Partial Public Class FormHMVBVG
             ToolStripButtonSpeichern1.Enabled = True
 
             Dim countTotal As Integer = SuperGridControl1.PrimaryGrid.Rows.Count
-            ' The braces are literal text, so with 12 rows the label reads "von {12}".
-            ToolStripLabelGesamt.Text = "von {" + countTotal.ToString + "}"
+            ' With 12 rows the label reads "von 12".
+            ToolStripLabelGesamt.Text = "von " + countTotal.ToString
             ' The counter box is 1-based: the third row shows "3".
             Dim rowIdx1Based As Integer = SuperGridControl1.ActiveRow.Index + 1
             ToolStripTextBoxCount.Text = rowIdx1Based.ToString
