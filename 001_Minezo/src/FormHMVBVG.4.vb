@@ -271,6 +271,7 @@ Partial Public Class FormHMVBVG
         ' fields stay unchanged.
         If FormNeu.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, PatientIDX) Then
             FormNeu.ShowDialog()
+            If String.IsNullOrEmpty(FormNeu.ResultLeistung) Then FormNeu.Dispose() : Exit Sub
             ' The patient's rate-set index picks which column of the billing set is the unit
             ' price. The string element is converted implicitly to Double.
             idx = sql.SQL.LoadVSatzForPatientNo(PatientIDX)
@@ -303,6 +304,7 @@ Partial Public Class FormHMVBVG
             TextBoxEPreisHausbesuch2.Text = tools.ReformatDoubleDE(ePreis)
             TextBoxGPreisHausbesuch2.Text = tools.ReformatDoubleDE(gPreis)
             TextBoxZuzahlHausbesuch2.Text = tools.ReformatDoubleDE(Zuzahl)
+            FormNeu.Dispose()
         End If
     End Sub
 
@@ -336,6 +338,7 @@ Partial Public Class FormHMVBVG
         If FormNeu.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, PatientIDX) Then
 
             FormNeu.ShowDialog()
+            If String.IsNullOrEmpty(FormNeu.ResultLeistung) Then FormNeu.Dispose() : Exit Sub
             idx = sql.SQL.LoadVSatzForPatientNo(PatientIDX)
             ergebnis = FormNeu.ResultLeistung
             Dim aps As String() = sql.SQL.LoadAbrechnungssatz(ergebnis)
@@ -360,6 +363,7 @@ Partial Public Class FormHMVBVG
             TextBoxEPreisHausbesuch.Text = tools.ReformatDoubleDE(ePreis)
             TextBoxGPreisHausbesuch.Text = tools.ReformatDoubleDE(gPreis)
             TextBoxZuzahlHausbesuch.Text = tools.ReformatDoubleDE(Zuzahl)
+            FormNeu.Dispose()
         End If
 
     End Sub
@@ -390,6 +394,7 @@ Partial Public Class FormHMVBVG
 
         If FormNeu.checkIfPatientHasVsaetze(TextBoxXSelectBG.Text, PatientIDX) Then
             FormNeu.ShowDialog()
+            If String.IsNullOrEmpty(FormNeu.ResultLeistung) Then FormNeu.Dispose() : Exit Sub
             idx = sql.SQL.LoadVSatzForPatientNo(PatientIDX)
             ergebnis = FormNeu.ResultLeistung
             Dim aps As String() = sql.SQL.LoadAbrechnungssatz(ergebnis)
@@ -419,6 +424,7 @@ Partial Public Class FormHMVBVG
             TextBoxGPreis1.Invalidate()
             TextBoxZuzahlg1.Text = tools.ReformatDoubleDE(Zuzahl)
             TextBoxZuzahlg1.Invalidate()
+            FormNeu.Dispose()
         End If
 
     End Sub
@@ -448,6 +454,7 @@ Partial Public Class FormHMVBVG
 
         If FormNeu.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, PatientIDX) Then
             FormNeu.ShowDialog()
+            If String.IsNullOrEmpty(FormNeu.ResultLeistung) Then FormNeu.Dispose() : Exit Sub
             idx = sql.SQL.LoadVSatzForPatientNo(PatientIDX)
             ergebnis = FormNeu.ResultLeistung
             Dim aps As String() = sql.SQL.LoadAbrechnungssatz(ergebnis)
@@ -472,6 +479,7 @@ Partial Public Class FormHMVBVG
             TextBoxEPreis2.Text = tools.ReformatDoubleDE(ePreis)
             TextBoxGPreis2.Text = tools.ReformatDoubleDE(gPreis)
             TextBoxZuzahlg2.Text = tools.ReformatDoubleDE(Zuzahl)
+            FormNeu.Dispose()
         End If
     End Sub
 
@@ -575,10 +583,13 @@ Partial Public Class FormHMVBVG
                     Exit Sub
                 End Try
                 ' Example: quantity 10 and unit price 30 give a total of 300 and a co-payment of 3
-                ' × 10 = 30. Here the 10 % is applied without checking self-payment or liability.
+                ' × 10 = 30. The 10 % applies only when the service allows self-payment and the patient is liable.
                 Dim g As Double = anz * ep
 
-                Dim zu As Double = ep * 10 / 100
+                Dim zu As Double = 0.0
+                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" ") = "J" Then
+                    zu = ep * 10 / 100
+                End If
                 zu = zu * anz
                 TextBoxGPreis1.Text = tools.ReformatDoubleDE(g)
                 TextBoxZuzahlg1.Text = tools.ReformatDoubleDE(zu)
@@ -592,7 +603,10 @@ Partial Public Class FormHMVBVG
                 End Try
                 Dim g As Double = anz * ep
 
-                Dim zu As Double = ep * 10 / 100
+                Dim zu As Double = 0.0
+                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" ") = "J" Then
+                    zu = ep * 10 / 100
+                End If
                 zu = zu * anz
                 TextBoxGPreis2.Text = tools.ReformatDoubleDE(g)
                 TextBoxZuzahlg2.Text = tools.ReformatDoubleDE(zu)
@@ -608,7 +622,10 @@ Partial Public Class FormHMVBVG
 
                 Dim g As Double = anz * ep
 
-                Dim zu As Double = ep * 10 / 100
+                Dim zu As Double = 0.0
+                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" ") = "J" Then
+                    zu = ep * 10 / 100
+                End If
                 zu = zu * anz
                 TextBoxGPreisHausbesuch.Text = tools.ReformatDoubleDE(g)
                 TextBoxZuzahlHausbesuch.Text = tools.ReformatDoubleDE(zu)
@@ -623,7 +640,10 @@ Partial Public Class FormHMVBVG
 
                 Dim g As Double = anz * ep
 
-                Dim zu As Double = ep * 10 / 100
+                Dim zu As Double = 0.0
+                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" ") = "J" Then
+                    zu = ep * 10 / 100
+                End If
                 zu = zu * anz
                 TextBoxGPreisHausbesuch2.Text = tools.ReformatDoubleDE(g)
                 TextBoxZuzahlHausbesuch2.Text = tools.ReformatDoubleDE(zu)
@@ -640,6 +660,7 @@ Partial Public Class FormHMVBVG
         Select Case sender.tag
             Case "0"
                 sqlStr &= HeilmittelIDX_1.ToString
+                HeilmittelIDX_1 = 0
                 ' Clearing the quantity box keeps this line out of hms on the next save. The empty
                 ' text makes the TextChanged handler exit without recalculating.
                 TextBoxHeilmittelMenge1.Text = ""
@@ -650,6 +671,7 @@ Partial Public Class FormHMVBVG
                 TextBoxZuzahlg1.Text = ""
             Case "1"
                 sqlStr &= HeilmittelIDX_2.ToString
+                HeilmittelIDX_2 = 0
                 TextBoxHeilmittelMenge2.Text = ""
                 TextBoxLeistung2.Text = ""
                 TextBoxHeilmittelBeschreibung2.Text = ""
@@ -658,6 +680,7 @@ Partial Public Class FormHMVBVG
                 TextBoxZuzahlg2.Text = ""
             Case "2"
                 sqlStr &= HeilmittelIDX_Hausbesuch.ToString
+                HeilmittelIDX_Hausbesuch = 0
                 TextBoxMengeHausbesuch.Text = ""
                 TextBoxLeistungHausbesuch.Text = ""
                 TextBoxBeschrHausbesuch.Text = ""
@@ -666,6 +689,7 @@ Partial Public Class FormHMVBVG
                 TextBoxZuzahlHausbesuch.Text = ""
             Case "3"
                 sqlStr &= HeilmittelIDX_Hausbesuch2.ToString
+                HeilmittelIDX_Hausbesuch2 = 0
                 TextBoxMengeHausbesuch2.Text = ""
                 TextBoxLeistungHausbesuch2.Text = ""
                 TextBoxBeschrHausbesuch2.Text = ""
