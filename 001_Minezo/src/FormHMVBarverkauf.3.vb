@@ -202,6 +202,10 @@ Partial Public Class FormHMVBarverkauf
         TextBoxHeilmittelPos2.Text = ""
         TextBoxFaktorH2.Text = ""
         TextBoxHeilmittelPos3.Text = ""
+        TextBoxXHausbesuch1.Text = ""
+        TextBoxXFaktorHausbesuch1.Text = ""
+        TextBoxXHausbesuch2.Text = ""
+        TextBoxXfaktorHausbesuch2.Text = ""
         TextBoxXGesBrutto.Text = "" 'Brutto 
         TextBoxGesZuzahlg.Text = ""
     End Sub
@@ -255,9 +259,9 @@ Partial Public Class FormHMVBarverkauf
         ToolStripButtonSpeichern1.Enabled = True
 
         Dim numRows As Integer = Me.SuperGridControl1.PrimaryGrid.Rows.Count
-        ToolStripLabelGesamt.Text = "von {" + numRows.ToString + "}"
+        ToolStripLabelGesamt.Text = "von " + numRows.ToString
         ' ActiveRow.Index is zero-based. With 3 rows and the second one active, the toolbar shows
-        ' "2" and "von {3}".
+        ' "2" and "von 3".
         Dim activeRow As Integer = Me.SuperGridControl1.ActiveRow.Index + 1
         ToolStripTextBoxCount.Text = activeRow.ToString
 
@@ -392,8 +396,8 @@ Partial Public Class FormHMVBarverkauf
         HeilmittelOne.Behandlung_IDX = Behandlung_IDX
         If n = 1 Then
             ' A failed parse stops the block at that field. Fields assigned before it keep their
-            ' values; the rest, including HMType, stay at their defaults. An empty unit price, for
-            ' example, leaves both prices, the co-payment and HMType unset.
+            ' values; the rest stay at their defaults. An empty unit price, for example, leaves
+            ' both prices and the co-payment unset.
             Try
                 HeilmittelOne.Anzahl = System.Convert.ToInt32(TextBoxHeilmittelMenge1.Text)
                 HeilmittelOne.Leistung = TextBoxLeistung1.Text
@@ -407,6 +411,7 @@ Partial Public Class FormHMVBarverkauf
             End Try
         End If
         If n = 2 Then
+            HeilmittelOne.HMType = 1
             Try
                 HeilmittelOne.Anzahl = System.Convert.ToInt32(TextBoxHeilmittelMenge2.Text)
                 HeilmittelOne.Leistung = TextBoxLeistung2.Text
@@ -414,12 +419,12 @@ Partial Public Class FormHMVBarverkauf
                 HeilmittelOne.EPreis = System.Convert.ToDouble(TextBoxEPreis2.Text)
                 HeilmittelOne.GPreis = System.Convert.ToDouble(TextBoxGPreis2.Text)
                 HeilmittelOne.Zuzahlg = System.Convert.ToDouble(TextBoxZuzahlg2.Text)
-                HeilmittelOne.HMType = 1
             Catch ex As Exception
 
             End Try
         End If
         If n = 3 Then
+            HeilmittelOne.HMType = 2
             Try
                 HeilmittelOne.Anzahl = System.Convert.ToInt32(TextBoxMengeHausbesuch.Text)
                 HeilmittelOne.Leistung = TextBoxLeistungHausbesuch.Text
@@ -427,11 +432,11 @@ Partial Public Class FormHMVBarverkauf
                 HeilmittelOne.EPreis = System.Convert.ToDouble(TextBoxEPreisHausbesuch.Text)
                 HeilmittelOne.GPreis = System.Convert.ToDouble(TextBoxGPreisHausbesuch.Text)
                 HeilmittelOne.Zuzahlg = System.Convert.ToDouble(TextBoxZuzahlHausbesuch.Text)
-                HeilmittelOne.HMType = 2
             Catch ex As Exception
             End Try
         End If
         If n = 4 Then
+            HeilmittelOne.HMType = 3
             Try
                 HeilmittelOne.Anzahl = System.Convert.ToInt32(TextBoxMengeHausbesuch2.Text)
                 HeilmittelOne.Leistung = TextBoxLeistungHausbesuch2.Text
@@ -439,12 +444,12 @@ Partial Public Class FormHMVBarverkauf
                 HeilmittelOne.EPreis = System.Convert.ToDouble(TextBoxEPreisHausbesuch2.Text)
                 HeilmittelOne.GPreis = System.Convert.ToDouble(TextBoxGPreisHausbesuch2.Text)
                 HeilmittelOne.Zuzahlg = System.Convert.ToDouble(TextBoxZuzahlHausbesuch2.Text)
-                HeilmittelOne.HMType = 3
             Catch ex As Exception
 
             End Try
         End If
         If n = 5 Then
+            HeilmittelOne.HMType = 4
             Try
                 HeilmittelOne.Anzahl = System.Convert.ToInt32(TextBoxMengeVerwaltung.Text)
                 HeilmittelOne.Leistung = TextBoxLeistungVerwaltung.Text
@@ -452,7 +457,6 @@ Partial Public Class FormHMVBarverkauf
                 HeilmittelOne.EPreis = System.Convert.ToDouble(TextBoxEPreisVerwaltung.Text)
                 HeilmittelOne.GPreis = System.Convert.ToDouble(TextBoxGPreisVerwaltung.Text)
                 HeilmittelOne.Zuzahlg = System.Convert.ToDouble(TextBoxZuzahlgVerwaltung.Text)
-                HeilmittelOne.HMType = 4
             Catch ex As Exception
 
             End Try
