@@ -543,9 +543,10 @@ Partial Public Class FormHMVBarverkauf
             RemoveHinweisText(3)
 
             With Me
-                Dim auswahl As FormSelectLeistungOnlyNeu = New FormSelectLeistungOnlyNeu
+                Using auswahl As FormSelectLeistungOnlyNeu = New FormSelectLeistungOnlyNeu
                 If auswahl.checkIfPatientHasVsaetze(ComboBoxExVergSatz.SelectedValue) = True Then
                     auswahl.ShowDialog()
+                    If String.IsNullOrEmpty(auswahl.ResultLeistung) Then Exit Sub
                     Dim index As Integer
                     Dim Abrechnungssatz As Double
                     Dim Zuzahlung As Double
@@ -585,6 +586,7 @@ Partial Public Class FormHMVBarverkauf
                     .TextBoxGPreisVerwaltung.Text = tools.ReformatDoubleDE(Gesamtpreis)
                     .TextBoxZuzahlgVerwaltung.Text = tools.ReformatDoubleDE(Zuzahlung)
                 End If
+                End Using
             End With
         End If
 
