@@ -26,6 +26,7 @@ Partial Public Class FormHMVBarverkauf
                 Exit Sub
             End If
             frmS115.ShowDialog()
+            If String.IsNullOrEmpty(frmS115.ResultLeistung) Then frmS115.Dispose() : Exit Sub
             ' The combo's selected value counts from 1 and the rate array counts from 0. A value
             ' of 3 reads abrechnungsSatz(2), and a value of 0 would index -1.
             Dim VSatzIDX As Integer = tools.tools.saveCastToInteger(ComboBoxExVergSatz.SelectedValue) - 1
@@ -60,6 +61,7 @@ Partial Public Class FormHMVBarverkauf
             TextBoxEPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(EinzelPreis)
             TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(GesamtPreis)
             TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
+            frmS115.Dispose()
 
         End If
     End Sub
@@ -81,6 +83,7 @@ Partial Public Class FormHMVBarverkauf
                 Exit Sub
             End If
             frmS115.ShowDialog()
+            If String.IsNullOrEmpty(frmS115.ResultLeistung) Then frmS115.Dispose() : Exit Sub
             Dim VSatzIDX As Integer = tools.tools.saveCastToInteger(ComboBoxExVergSatz.SelectedValue) - 1
             Dim ABKey As String = frmS115.ResultLeistung
             Dim abrechnungsSatz() As String = sql.SQL.LoadAbrechnungssatz(ABKey)
@@ -108,6 +111,7 @@ Partial Public Class FormHMVBarverkauf
             TextBoxEPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(EinzelPreis)
             TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(GesamtPreis)
             TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
+            frmS115.Dispose()
 
         End If
     End Sub
@@ -131,6 +135,7 @@ Partial Public Class FormHMVBarverkauf
                 Exit Sub
             End If
             frmS115.ShowDialog()
+            If String.IsNullOrEmpty(frmS115.ResultLeistung) Then frmS115.Dispose() : Exit Sub
             Dim VSatzIDX As Integer = tools.tools.saveCastToInteger(ComboBoxExVergSatz.SelectedValue) - 1
             Dim ABKey As String = frmS115.ResultLeistung
             Dim abrechnungsSatz() As String = sql.SQL.LoadAbrechnungssatz(ABKey)
@@ -163,6 +168,7 @@ Partial Public Class FormHMVBarverkauf
             TextBoxGPreis1.Invalidate()
             TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
             TextBoxZuzahlg1.Invalidate()
+            frmS115.Dispose()
 
         End If
 
@@ -185,6 +191,7 @@ Partial Public Class FormHMVBarverkauf
                 Exit Sub
             End If
             frmS115.ShowDialog()
+            If String.IsNullOrEmpty(frmS115.ResultLeistung) Then frmS115.Dispose() : Exit Sub
             Dim VSatzIDX As Integer = tools.tools.saveCastToInteger(ComboBoxExVergSatz.SelectedValue) - 1
             Dim ABKey As String = frmS115.ResultLeistung
             Dim abrechnungsSatz() As String = sql.SQL.LoadAbrechnungssatz(ABKey)
@@ -212,6 +219,7 @@ Partial Public Class FormHMVBarverkauf
             TextBoxEPreis2.Text = tools.tools.ReformatDoubleDE(EinzelPreis)
             TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(GesamtPreis)
             TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
+            frmS115.Dispose()
 
         End If
     End Sub
@@ -284,6 +292,11 @@ Partial Public Class FormHMVBarverkauf
         UpdateVerwaltungInfo("selbstzahler", Me.CheckBoxselbstzahler.Checked)
     End Sub
 
+    Private Function ZuzahlungPflichtig(leistung As String) As Boolean
+        Dim s As String = sql.SQL.LoadSelbstbeteiligung(leistung)
+        Return s IsNot Nothing AndAlso s.Trim(" ") = "J" AndAlso CheckBoxGebPflichtig.Checked = True
+    End Function
+
 
     ''' <summary>
     ''' One handler serves all five quantity boxes, and each box's Tag (0 to 4) picks the line to
@@ -317,10 +330,11 @@ Partial Public Class FormHMVBarverkauf
                     Exit Sub
                 End Try
                 gp1 = i * ep1
-                ' Here the co-payment is always 10 % of the unit price per unit. Example: 3 ×
+                ' Here the co-payment, when it applies, is 10 % of the unit price per unit. Example: 3 ×
                 ' 12.40 gives a total of 37.20 and a co-payment of 3.72.
                 zuzahlg1 = ep1 * 10 / 100
                 zuzahlg1 = zuzahlg1 * i
+                If Not ZuzahlungPflichtig(TextBoxLeistung1.Text) Then zuzahlg1 = 0
                 TextBoxGPreis1.Text = tools.tools.ReformatDoubleDE(gp1)
                 TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(zuzahlg1)
             Case 1
@@ -335,6 +349,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahlg2 = ep2 * 10 / 100
                 zuzahlg2 = zuzahlg2 * i
+                If Not ZuzahlungPflichtig(TextBoxLeistung2.Text) Then zuzahlg2 = 0
                 TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(zuzahlg2)
 
@@ -350,6 +365,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
+                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text) Then zuzahl = 0
                 TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(zuzahl)
             Case 3
@@ -364,6 +380,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
+                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text) Then zuzahl = 0
                 TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(zuzahl)
 
@@ -379,6 +396,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
+                If Not ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text) Then zuzahl = 0
                 TextBoxGPreisVerwaltung.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlgVerwaltung.Text = tools.tools.ReformatDoubleDE(zuzahl)
         End Select
@@ -394,6 +412,7 @@ Partial Public Class FormHMVBarverkauf
         Select Case sender.tag
             Case "0"
                 sqlS = sqlS & __HeilmittelIDX_1.ToString
+                __HeilmittelIDX_1 = 0
                 ' Clearing the quantity raises the quantity TextChanged handler. The empty text
                 ' fails conversion there, so no recalculation interferes.
                 Me.TextBoxHeilmittelMenge1.Text = ""
@@ -404,6 +423,7 @@ Partial Public Class FormHMVBarverkauf
                 Me.TextBoxZuzahlg1.Text = ""
             Case "1"
                 sqlS = sqlS & __HeilmittelIDX_2.ToString
+                __HeilmittelIDX_2 = 0
                 Me.TextBoxHeilmittelMenge2.Text = ""
                 Me.TextBoxLeistung2.Text = ""
                 Me.TextBoxHeilmittelBeschreibung2.Text = ""
@@ -412,6 +432,7 @@ Partial Public Class FormHMVBarverkauf
                 Me.TextBoxZuzahlg2.Text = ""
             Case "2"
                 sqlS = sqlS & __HeilmittelIDX_Hausbesuch.ToString
+                __HeilmittelIDX_Hausbesuch = 0
                 Me.TextBoxMengeHausbesuch.Text = ""
                 Me.TextBoxLeistungHausbesuch.Text = ""
                 Me.TextBoxBeschrHausbesuch.Text = ""
@@ -420,6 +441,7 @@ Partial Public Class FormHMVBarverkauf
                 Me.TextBoxZuzahlHausbesuch.Text = ""
             Case "3"
                 sqlS = sqlS & __HeilmittelIDX_Hausbesuch2.ToString
+                __HeilmittelIDX_Hausbesuch2 = 0
                 Me.TextBoxMengeHausbesuch2.Text = ""
                 Me.TextBoxLeistungHausbesuch2.Text = ""
                 Me.TextBoxBeschrHausbesuch2.Text = ""
@@ -428,6 +450,7 @@ Partial Public Class FormHMVBarverkauf
                 Me.TextBoxZuzahlHausbesuch2.Text = ""
             Case "4"
                 sqlS = sqlS & __HeilmittelIDX_Verwaltung.ToString
+                __HeilmittelIDX_Verwaltung = 0
                 Me.TextBoxMengeVerwaltung.Text = ""
                 Me.TextBoxLeistungVerwaltung.Text = ""
                 Me.TextBoxBeschrVerwaltung.Text = ""
@@ -435,8 +458,8 @@ Partial Public Class FormHMVBarverkauf
                 Me.TextBoxGPreisVerwaltung.Text = ""
                 Me.TextBoxZuzahlgVerwaltung.Text = ""
         End Select
-        ' The row is deleted after the fields are cleared. The IDX field itself keeps its old
-        ' value.
+        ' The row is deleted after the fields are cleared. The IDX field is reset to 0, so the next
+        ' save inserts the line again if it is filled in anew.
         sql.SQL.runUpdateAtomicSql("Minezo", sqlS)
     End Sub
 
