@@ -317,6 +317,7 @@ Partial Public Class FormHMVPrivat
             If form.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) Then
 
                 form.ShowDialog()
+                If String.IsNullOrEmpty(form.ResultLeistung) Then form.Dispose() : Exit Sub
 
                 Dim myVSatz As Integer = LoadVSatzForPatientNo(__PatientIDX)
 
@@ -361,6 +362,8 @@ Partial Public Class FormHMVPrivat
 
             End If
 
+            form.Dispose()
+
         End If
 
     End Sub
@@ -382,6 +385,7 @@ Partial Public Class FormHMVPrivat
             If form.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) Then
 
                 form.ShowDialog()
+                If String.IsNullOrEmpty(form.ResultLeistung) Then form.Dispose() : Exit Sub
 
                 Dim myVSatz As Integer = LoadVSatzForPatientNo(__PatientIDX)
 
@@ -418,6 +422,8 @@ Partial Public Class FormHMVPrivat
 
             End If
 
+            form.Dispose()
+
         End If
 
     End Sub
@@ -440,6 +446,7 @@ Partial Public Class FormHMVPrivat
             If form.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) Then
 
                 form.ShowDialog()
+                If String.IsNullOrEmpty(form.ResultLeistung) Then form.Dispose() : Exit Sub
 
                 Dim myVSatz As Integer = LoadVSatzForPatientNo(__PatientIDX)
 
@@ -476,6 +483,8 @@ Partial Public Class FormHMVPrivat
 
             End If
 
+            form.Dispose()
+
         End If
 
     End Sub
@@ -497,6 +506,7 @@ Partial Public Class FormHMVPrivat
             If form.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) Then
 
                 form.ShowDialog()
+                If String.IsNullOrEmpty(form.ResultLeistung) Then form.Dispose() : Exit Sub
 
                 Dim myVSatz As Integer = LoadVSatzForPatientNo(__PatientIDX)
 
@@ -535,6 +545,8 @@ Partial Public Class FormHMVPrivat
 
             End If
 
+            form.Dispose()
+
         End If
 
     End Sub
@@ -556,6 +568,7 @@ Partial Public Class FormHMVPrivat
             If form.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) Then
 
                 form.ShowDialog()
+                If String.IsNullOrEmpty(form.ResultLeistung) Then form.Dispose() : Exit Sub
 
                 Dim myVSatz As Integer = LoadVSatzForPatientNo(__PatientIDX)
 
@@ -591,6 +604,8 @@ Partial Public Class FormHMVPrivat
                 TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
 
             End If
+
+            form.Dispose()
 
         End If
 
@@ -723,11 +738,15 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreis1
-            ' Here the co-payment is always 10 % of the unit price times the quantity, with no
-            ' check of the "J" flag or the liability box as in the lookup handlers. Example: 15.50
+            ' Here the co-payment is 10 % of the unit price times the quantity, with the same
+            ' check of the "J" flag and the liability box as in the lookup handlers. Example: 15.50
             ' × 4 gives a total of 62.00 and a co-payment of 6.20.
-            myZuzahlung = myEPreis1 * 10 / 100
-            myZuzahlung = myZuzahlung * val
+            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" Then
+                myZuzahlung = myEPreis1 * 10 / 100
+                myZuzahlung = myZuzahlung * val
+            Else
+                myZuzahlung = 0
+            End If
 
             TextBoxGPreis1.Text = tools.tools.ReformatDoubleDE(myGesamtpreis)
             TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
@@ -744,8 +763,12 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreis2
-            myZuzahlung = myEPreis2 * 10 / 100
-            myZuzahlung = myZuzahlung * val
+            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" Then
+                myZuzahlung = myEPreis2 * 10 / 100
+                myZuzahlung = myZuzahlung * val
+            Else
+                myZuzahlung = 0
+            End If
 
             TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(myGesamtpreis)
             TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
@@ -762,8 +785,12 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreisHB
-            myZuzahlung = myEPreisHB * 10 / 100
-            myZuzahlung = myZuzahlung * val
+            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" Then
+                myZuzahlung = myEPreisHB * 10 / 100
+                myZuzahlung = myZuzahlung * val
+            Else
+                myZuzahlung = 0
+            End If
 
             TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(myGesamtpreis)
             TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
@@ -780,8 +807,12 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreisHB
-            myZuzahlung = myEPreisHB * 10 / 100
-            myZuzahlung = myZuzahlung * val
+            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" Then
+                myZuzahlung = myEPreisHB * 10 / 100
+                myZuzahlung = myZuzahlung * val
+            Else
+                myZuzahlung = 0
+            End If
 
             TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(myGesamtpreis)
             TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
@@ -798,8 +829,12 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreis
-            myZuzahlung = myEPreis * 10 / 100
-            myZuzahlung = myZuzahlung * val
+            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" Then
+                myZuzahlung = myEPreis * 10 / 100
+                myZuzahlung = myZuzahlung * val
+            Else
+                myZuzahlung = 0
+            End If
 
             TextBoxGPreisVerwaltung.Text = tools.tools.ReformatDoubleDE(myGesamtpreis)
             TextBoxZuzahlgVerwaltung.Text = tools.tools.ReformatDoubleDE(myZuzahlung)
@@ -821,6 +856,7 @@ Partial Public Class FormHMVPrivat
         If tag = "0" Then
             id = __HeilmittelIDX_1
             mySQL &= id.ToString()
+            __HeilmittelIDX_1 = 0
 
             ' With the quantity box cleared, save() leaves this row out. The TextChanged handler
             ' exits on the empty text.
@@ -833,6 +869,7 @@ Partial Public Class FormHMVPrivat
         ElseIf tag = "1" Then
             id = __HeilmittelIDX_2
             mySQL &= id.ToString()
+            __HeilmittelIDX_2 = 0
 
             TextBoxHeilmittelMenge2.Text = ""
             TextBoxLeistung2.Text = ""
@@ -843,6 +880,7 @@ Partial Public Class FormHMVPrivat
         ElseIf tag = "2" Then
             id = __HeilmittelIDX_Hausbesuch
             mySQL &= id.ToString()
+            __HeilmittelIDX_Hausbesuch = 0
 
             TextBoxMengeHausbesuch.Text = ""
             TextBoxLeistungHausbesuch.Text = ""
@@ -853,6 +891,7 @@ Partial Public Class FormHMVPrivat
         ElseIf tag = "3" Then
             id = __HeilmittelIDX_Hausbesuch2
             mySQL &= id.ToString()
+            __HeilmittelIDX_Hausbesuch2 = 0
 
             TextBoxMengeHausbesuch2.Text = ""
             TextBoxLeistungHausbesuch2.Text = ""
@@ -863,6 +902,7 @@ Partial Public Class FormHMVPrivat
         ElseIf tag = "4" Then
             id = __HeilmittelIDX_Verwaltung
             mySQL &= id.ToString()
+            __HeilmittelIDX_Verwaltung = 0
 
             TextBoxMengeVerwaltung.Text = ""
             TextBoxLeistungVerwaltung.Text = ""
