@@ -66,8 +66,6 @@ Public Class FormInstallTemplates
 
     Private Sub install()
 
-        ' The files are already copied when this runs, so a failed validation here skips only the
-        ' database rows.
         If Me.SuperValidator1.Validate Then 'only run if everything is correct...
 
 
@@ -215,9 +213,7 @@ Public Class FormInstallTemplates
     End Sub
 
     ''' <summary>
-    ''' Returns False at the first missing directory. Files copied before that point stay in place.
-    ''' Only DirectoryNotFoundException becomes False; any other copy error leaves this method as an
-    ''' exception.
+    ''' Returns False at the first copy that fails. Files copied before that point stay in place.
     ''' </summary>
     Private Function copyTemplates() As Boolean
 
@@ -234,7 +230,7 @@ Public Class FormInstallTemplates
         Dim copyDst As String = installLocation & "\Ausfallrechnung.rtf"
         Try
             FileCopy(copySrc, copyDst)
-        Catch ex As IO.DirectoryNotFoundException
+        Catch ex As Exception
             Return False
         End Try
 
@@ -242,7 +238,7 @@ Public Class FormInstallTemplates
         copyDst = installLocation & "\Begleitschein.rtf"
         Try
             FileCopy(copySrc, copyDst)
-        Catch ex As IO.DirectoryNotFoundException
+        Catch ex As Exception
             Return False
         End Try
 
@@ -250,7 +246,7 @@ Public Class FormInstallTemplates
         copyDst = installLocation & "\Privatrechnung.rtf"
         Try
             FileCopy(copySrc, copyDst)
-        Catch ex As IO.DirectoryNotFoundException
+        Catch ex As Exception
             Return False
         End Try
 
@@ -258,7 +254,7 @@ Public Class FormInstallTemplates
         copyDst = installLocation & "\Kassenrechnung2.rtf"
         Try
             FileCopy(copySrc, copyDst)
-        Catch ex As IO.DirectoryNotFoundException
+        Catch ex As Exception
             Return False
         End Try
 
@@ -271,6 +267,7 @@ Public Class FormInstallTemplates
         ' Files are copied before any database row is written, so a failed copy leaves the
         ' database untouched. Each click inserts a new Formulare row and its properties; nothing
         ' here checks for an entry that already exists.
+        If Not Me.SuperValidator1.Validate Then Return
         If copyTemplates() Then
             'now insert the current Properties:
 
