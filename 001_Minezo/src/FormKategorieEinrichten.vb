@@ -10,6 +10,7 @@ Public Class FormKategorieEinrichten
             tools.SuperGrid.setRowsClean(Me.SuperGridControl1)
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
