@@ -131,7 +131,6 @@ Public Class FormKrankenkassen
     Private Sub showDataChangeStatus()
         StatusStrip1.BackColor = Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        tools.SuperGrid.setRowsClean(Me.SuperGridControl1)
 
     End Sub
     ''' <summary>
@@ -142,6 +141,7 @@ Public Class FormKrankenkassen
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
+        tools.SuperGrid.setRowsClean(Me.SuperGridControl1)
     End Sub
 
     ''' <summary>
