@@ -120,16 +120,15 @@ Partial Public Class FormPKartei
                         End Select
 
                         locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(0)))
-                        ' Substring(0, 10) keeps the first ten characters of the date text. A
-                        ' shorter value throws, and the Catch then skips the remaining
-                        ' prescriptions and the whole appointment tree.
-                        locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(3).Substring(0, 10)))
+                        ' Left keeps the first ten characters of the date text. A
+                        ' shorter value is shown as it is.
+                        locNode.Cells.Add(New DevComponents.AdvTree.Cell(Microsoft.VisualBasic.Strings.Left(data1(3), 10)))
                         locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(4)))
                         locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(5)))
                         locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(6)))
                         locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(7)))
 
-                        locNode.Cells.Add(New DevComponents.AdvTree.Cell(data1(8).Substring(0, 10)))
+                        locNode.Cells.Add(New DevComponents.AdvTree.Cell(Microsoft.VisualBasic.Strings.Left(data1(8), 10)))
                         AdvTreeVerordnungen.Nodes.Add(locNode)
                     End If
                 Next
@@ -308,12 +307,16 @@ Partial Public Class FormPKartei
             Dim newFileName As Guid = Guid.NewGuid()
             myFileName = newFileName.ToString & "." & extension.ToLower
 
+            If SuperGridControl1.ActiveRow Is Nothing Then
+                UserMessage("Es ist kein Eintrag ausgewählt!", "Fehler")
+                Return
+            End If
+
             Dim path As Object = sql.SQL.GetBLOBPath
             ' The folder and the file name are joined without a separator, so the stored path must
             ' already end with one. File.Copy does not overwrite an existing file.
             System.IO.File.Copy(filepath, path + myFileName)
 
-            ' This needs an active row, and the file has already been copied by this point.
             tools.SuperGrid.setCellContent(SuperGridControl1, Me.SuperGridControl1.ActiveRow.Index, "Reserve_1", myFileName)
 
             ' Only jpg, pdf and rtf get an icon; "jpeg" and every other extension are stored
@@ -396,12 +399,11 @@ Partial Public Class FormPKartei
     Private Sub showDataChangeStatus()
         StatusStrip1.BackColor = System.Drawing.Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = System.Drawing.Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
-
+        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
     Private Sub SuperGridControl1_CellValueChanged(sender As Object, e As DevComponents.DotNetBar.SuperGrid.GridCellValueChangedEventArgs) Handles SuperGridControl1.CellValueChanged
