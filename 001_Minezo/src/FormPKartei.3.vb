@@ -217,7 +217,7 @@ Partial Public Class FormPKartei
         Dim y As Integer = CType(e, MouseEventArgs).Y
 
         If dgv IsNot Nothing Then
-            Dim where = dgv.PointToClient(New Point(x, y))
+            Dim where = New Point(x, y)
             Dim element As GridElement = dgv.GetElementAt(where.X, where.Y)
 
             If TypeOf element Is GridPanel Then
