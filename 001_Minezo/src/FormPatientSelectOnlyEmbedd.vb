@@ -66,8 +66,8 @@ Public Class FormPatientSelectOnlyEmbedd
         If (cellCount = 8) Then
             selectedRowIndex = PatientenDataGridViewX.SelectedCells(0).RowIndex
 
-            ' Cell 0 is the Satz_Nr column; Convert.ToInt16 throws for numbers above 32767.
-            patientnum = Convert.ToInt16(PatientenDataGridViewX.Rows(selectedRowIndex).Cells(0).Value)
+            ' Cell 0 is the Satz_Nr column.
+            patientnum = Convert.ToInt32(PatientenDataGridViewX.Rows(selectedRowIndex).Cells(0).Value)
 
 
             Me.result = patientnum
