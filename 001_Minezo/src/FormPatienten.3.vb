@@ -127,6 +127,7 @@ Partial Public Class FormPatienten
             Else
                 UserMessage("Es ist kein Datensatz zum Löschen ausgewählt." & vbCrLf &
                             "Bitte markieren Sie zunächst einen Patienten in der Tabelle", "Kein Datensatz ausgewählt")
+                Exit Sub
             End If
 
             ' The dependent rows are removed only when the patient deletion has been saved with
@@ -429,10 +430,11 @@ Partial Public Class FormPatienten
             FormPKartei.Patient_IDX = tools.tools.saveCastToInteger(Satz_NrTextBox.Text)
             FormPKartei.reload()
         End If
-        SetZuzahlungDialog()
-        ' This runs after SetZuzahlungDialog, so for a non-private patient it enables Befreit_ab
-        ' again whatever SetZuzahlungDialog decided from ComboBoxExFrei.
         EnableDisableBefreiung()
+        ' For a non-private patient, Befreit_ab then follows ComboBoxExFrei.
+        If Not PrivatpatientCheckBox.Checked Then
+            SetZuzahlungDialog()
+        End If
         SetCheckBoxRgEmpf()
     End Sub
     Public Function getEGK() As egkDialog.FormEGK.eGKDaten
