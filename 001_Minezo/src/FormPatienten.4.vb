@@ -17,7 +17,7 @@ Partial Public Class FormPatienten
 
         Dim myres As Object
 
-        Dim eGKForm As New egkDialog.FormEGK
+        Using eGKForm As New egkDialog.FormEGK
 
         AddHandler eGKForm.logEvent, AddressOf main.logMain
 
@@ -30,6 +30,7 @@ Partial Public Class FormPatienten
                 Dim FormKVKDaten As New egkDialog.FormKVKDaten
                 FormKVKDaten.RichTextBox2.AppendText(eGK.kvkData)
                 FormKVKDaten.ShowDialog()
+                FormKVKDaten.Dispose()
                 Exit Sub
             End If
 
@@ -69,6 +70,8 @@ Partial Public Class FormPatienten
 
                     Catch ex As Exception
                         logfile.log(Me.ToString, ex.ToString)
+                        UserMessage("Der Patient konnte nicht angelegt werden.", "Fehler beim Anlegen")
+                        Exit Sub
                     End Try
                     Try
                         ' The table is reloaded so the new row is in the binding source before it
@@ -92,6 +95,7 @@ Partial Public Class FormPatienten
                             KoDatForm.setStartBundesland(My.Settings.Bundesland)
                             KoDatForm.setStartLEGruppe(currentUser.LEGruppe)
                             KoDatForm.ShowDialog()
+                            KoDatForm.Dispose()
                         End If
 
                     End If
@@ -148,6 +152,7 @@ Partial Public Class FormPatienten
                 End If
             End If
         End If
+        End Using
 
     End Sub
 
@@ -190,6 +195,7 @@ Partial Public Class FormPatienten
 
                 ' Fields are split on every comma with no quoting, so a comma inside a value
                 ' shifts the column count.
+                Dim fehlerAnzahl As Integer = 0
                 While datensatz.Peek <> -1
                     words = datensatz.ReadLine.Split(CChar(","))
                     ' A line with the wrong column count stops the import. Lines already inserted
@@ -227,6 +233,7 @@ Partial Public Class FormPatienten
                                                             Convert.ToBoolean(words(36).Trim(Chr(32))), 0)
                     Catch ex As Exception
                         logfile.log(Me.ToString, ex.ToString)
+                        fehlerAnzahl += 1
                     End Try
                 End While
                 Try
@@ -241,6 +248,9 @@ Partial Public Class FormPatienten
                     logfile.log(Me.ToString, ex.ToString)
                 End Try
                 datensatz.Close()
+                If fehlerAnzahl > 0 Then
+                    UserMessage(fehlerAnzahl.ToString & " Datensätze konnten nicht importiert werden.", "Import unvollständig")
+                End If
             Else
                 UserMessage("Die Datei konnte nicht geöffnet werden", "Dateifehler")
             End If
@@ -305,12 +315,12 @@ Partial Public Class FormPatienten
 
 
     Private Sub ToolStripButtonPatientenKartei_Click(sender As Object, e As EventArgs) Handles ToolStripButtonPatientenKartei.Click
-        ' -1 marks a row that has not been saved yet, so it has no record to open.
-        If (Convert.ToInt16(Satz_NrTextBox.Text) = -1) Then
+        ' A Satz_Nr of -1 or lower marks a row that has not been saved yet, so it has no record to open.
+        If (Convert.ToInt32(Satz_NrTextBox.Text) <= -1) Then
             UserMessage("Für den neu angelegten Patienten existiert noch keine Patientenakte. Speichern Sie zuerst den Datensatz!", "Patientenakte nicht vorhanden")
             Exit Sub
         End If
-        FormPKartei.Patient_IDX = Convert.ToInt16(Satz_NrTextBox.Text)
+        FormPKartei.Patient_IDX = Convert.ToInt32(Satz_NrTextBox.Text)
         mainForm.openMdiChildForm(FormPKartei)
     End Sub
 
