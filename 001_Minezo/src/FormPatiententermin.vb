@@ -17,6 +17,7 @@ Public Class FormPatiententermin
     Public _resource As Integer
     Public _canceled As Boolean
     Public _button_ok_pressed As Boolean = False
+    Private _patientNotFound As Boolean = False
 
     ''' <summary>
     ''' Call before showing the dialog, because Load reads _datum, _dauer and _bemerkung to fill the
@@ -31,6 +32,8 @@ Public Class FormPatiententermin
         _dauer = enddate - datum
         _termin = termin
         TextBoxXTermin.Text = termin
+        _patientNotFound = False
+        TextBoxXTermin.ResetForeColor()
         _bemerkung = bemerkung
         _mittarbeiter = mittarbeiter
         _gruppe = gruppe
@@ -78,7 +81,10 @@ Public Class FormPatiententermin
         ' Validierung durchführen. Wenn Felder fehlerhaft sind, nicht schließen sondern Fehler zeigen
         If SuperValidator1.Validate() Then
 
-            _button_ok_pressed = True
+            If _patientNotFound Then
+                UserErr("Der gewählte Patient wurde nicht gefunden!", "Eingabefehler")
+                Exit Sub
+            End If
             oT2 = False
 
             _datum = (tools.tools.saveCastToDateTime(DateTimeInputDatum.Text, oT2))
@@ -96,7 +102,12 @@ Public Class FormPatiententermin
                     _standort = ComboBoxExStandort.SelectedValue
                     _resource = ComboBoxExResourcen.SelectedValue
                     _patient = IntegerInputIDX.Value
+                    _button_ok_pressed = True
                     Me.Close()
+
+                Else
+
+                    UserErr("Die eingegebene Dauer ist ungültig!", "Eingabefehler")
 
                 End If
             Else
@@ -132,11 +143,14 @@ Public Class FormPatiententermin
 
                 TextBoxXTermin.Text = "Patient nicht gefunden!"
                 TextBoxXTermin.ForeColor = Color.Red
+                _patientNotFound = True
                 Exit Sub
 
             End If
             TextBoxXTermin.Text = s_result(3) & " " & s_result(2)
             IntegerInputIDX.Value = id
+            _patientNotFound = False
+            TextBoxXTermin.ResetForeColor()
 
         End If
 
