@@ -19,12 +19,14 @@ Public Class FormRechngDatenpruefung
 
     ''' <summary>
     ''' The text box is bound to the current invoice's Rechng_Nr, so moving to another invoice
-    ''' reloads its line items here. When the text is empty, the previous items stay.
+    ''' reloads its line items here. When the text is empty or not a number, the previous items stay.
     ''' </summary>
     Private Sub Rechng_NrTextBox_TextChanged(sender As Object, e As EventArgs) Handles Rechng_NrTextBox.TextChanged
         If Rechng_NrTextBox.Text <> "" Then
-            Dim rnr As Integer = Convert.ToInt32(Rechng_NrTextBox.Text)
-            Me.PrivRechngLeistungTableAdapter.FillByRgNummer(Me.DataSetRechnung.PrivRechngLeistung, rnr)
+            Dim rnr As Integer
+            If Integer.TryParse(Rechng_NrTextBox.Text, rnr) Then
+                Me.PrivRechngLeistungTableAdapter.FillByRgNummer(Me.DataSetRechnung.PrivRechngLeistung, rnr)
+            End If
         End If
 
     End Sub
