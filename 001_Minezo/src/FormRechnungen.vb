@@ -27,7 +27,11 @@ Public Class FormRechnungen
 
         ' Index 4 is the FilePath column, fifth in column order; reordering the columns changes
         ' which value is opened.
-        System.Diagnostics.Process.Start(cells.Item(4).Value.ToString())
+        Try
+            System.Diagnostics.Process.Start(cells.Item(4).Value.ToString())
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        End Try
     End Sub
 
     Private Sub FormRechnungen_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
