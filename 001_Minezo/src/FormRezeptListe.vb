@@ -445,7 +445,7 @@ Public Class FormRezeptListe
         Dim NotCorrupt As Boolean = True
         For recCounter = 0 To SuperGridControl1.PrimaryGrid.Rows.Count - 1
             ' Each grid row costs several database queries, since every row is recomputed here.
-            NotCorrupt = loadPatientenDetailsSG(recCounter)
+            NotCorrupt = loadPatientenDetailsSG(recCounter) And NotCorrupt
         Next
         If Not NotCorrupt Then
             Jalnevan.UserMessage("Achtung, mindestens ein fehlerhafter Datensatz gefunden" + vbCrLf + "Bitte führen Sie eine Integritätsprüfung der Datenbank durch!", "Datenbankfehler")
@@ -475,6 +475,7 @@ Public Class FormRezeptListe
             Dim aufAusfRechng As Form = New FormAusfallRechngEinzel(UID, versaeumtTage, FormAusfallRechngEinzel.eRgTyp.Ausfallrechnung, 0)
             aufAusfRechng.Text = "Ausfallrechnung erzeugen"
             aufAusfRechng.ShowDialog()
+            aufAusfRechng.Dispose()
         Else
             Jalnevan.UserMessage("Für diese Verordnung sind keine Termine als 'versäumt' gekennzeichnet", "Hinweis")
         End If
@@ -502,6 +503,7 @@ Public Class FormRezeptListe
             Dim zuzahlRechng As Form = New FormAusfallRechngEinzel(UID, 1, FormAusfallRechngEinzel.eRgTyp.Zuzahlungsrechnung, verbleibendeZuzahlung)
             zuzahlRechng.Text = "Zuzahlungsrechnung erzeugen"
             zuzahlRechng.ShowDialog()
+            zuzahlRechng.Dispose()
         Else
             Jalnevan.UserMessage("Für diese Verordnung ist keine Zuzahlung vorgesehen", "Hinweis")
         End If
