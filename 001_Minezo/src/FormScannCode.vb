@@ -132,15 +132,15 @@ Public Class FormScannCode
             Exit Sub
         End If
 
-        ' If Patient is not an integer, the exception is caught and nothing opens, without a
-        ' message.
+        ' If Patient is not an integer, the exception is caught, nothing opens and an error
+        ' message is shown.
         Try
             xpIDX = Convert.ToInt32(xPatient_IDX)
 
             mainForm.openMdiChildForm(FormPatienten)
             FormPatienten.presetGrid(xpIDX)
         Catch ex As Exception
-
+            UserErr(ex.Message, "Fehler")
         End Try
 
     End Sub
@@ -165,7 +165,7 @@ Public Class FormScannCode
             mainForm.openMdiChildForm(FormAerzte)
             FormAerzte.presetGrid(xaIDX)
         Catch ex As Exception
-
+            UserErr(ex.Message, "Fehler")
         End Try
 
     End Sub
@@ -198,7 +198,7 @@ Public Class FormScannCode
             ' presetGrid receives Kasse as the returned string, not as an integer ID.
             FormKrankenkassen.presetGrid(xKasse)
         Catch ex As Exception
-
+            UserErr(ex.Message, "Fehler")
         End Try
     End Sub
 
@@ -227,7 +227,7 @@ Public Class FormScannCode
             mainForm.openMdiChildForm(FormPKartei)
 
         Catch ex As Exception
-
+            UserErr(ex.Message, "Fehler")
         End Try
     End Sub
 
@@ -307,6 +307,7 @@ Public Class FormScannCode
             Exit Sub
         End If
 
+        TextBoxX1.Text = code.ToString
         Me.ShowDialog()
     End Sub
 
