@@ -359,7 +359,7 @@ Partial Class FormScannCodePDF417
         Me.Label7.AutoSize = True
         Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.Label7.Location = New System.Drawing.Point(9, 454)
+        Me.Label7.Location = New System.Drawing.Point(9, 480)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(74, 16)
         Me.Label7.TabIndex = 37
@@ -370,7 +370,7 @@ Partial Class FormScannCodePDF417
         Me.Label8.AutoSize = True
         Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label8.ForeColor = System.Drawing.Color.WhiteSmoke
-        Me.Label8.Location = New System.Drawing.Point(9, 480)
+        Me.Label8.Location = New System.Drawing.Point(9, 454)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(53, 16)
         Me.Label8.TabIndex = 38
