@@ -47,11 +47,11 @@ Public Class FormSelectLeistungOnlyNeu
         End Try
         ' Kasse only ever comes from the fixed table, so the column name is one of eight known
         ' names. A non-zero value in that column marks the position as billable for this insurer.
-        sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 "
+        sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 " & If(KategorieIDX <> 0, "and Kategorie = " & KategorieIDX.ToString & " ", "") & "ORDER BY [Position], Leistung"
         saetze = sql.SQL.runSelectSql("ERGO_32", sqlString)
         ' Load pairs saetze(i) with leistung(i), so this query must use the same filter as the one
         ' above.
-        sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 "
+        sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 " & If(KategorieIDX <> 0, "and Kategorie = " & KategorieIDX.ToString & " ", "") & "ORDER BY [Position], Leistung"
         leistung = sql.SQL.runSelectSql("ERGO_32", sqlString)
         Return True
     End Function
@@ -92,14 +92,14 @@ Public Class FormSelectLeistungOnlyNeu
         ' KategorieIDX 0 means no category filter, which is what the parameterless constructor
         ' sets.
         If KategorieIDX <> 0 Then
-            sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 and Kategorie = " & KategorieIDX.ToString
+            sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 and Kategorie = " & KategorieIDX.ToString & " ORDER BY [Position], Leistung"
             saetze = sql.SQL.runSelectSql("ERGO_32", sqlString)
-            sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 and Kategorie = " & KategorieIDX.ToString
+            sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 and Kategorie = " & KategorieIDX.ToString & " ORDER BY [Position], Leistung"
             leistung = sql.SQL.runSelectSql("ERGO_32", sqlString)
         Else
-            sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 "
+            sqlString = "SELECT [Position] FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 ORDER BY [Position], Leistung"
             saetze = sql.SQL.runSelectSql("ERGO_32", sqlString)
-            sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 "
+            sqlString = "SELECT Leistung FROM Verguetungssaetze_Neu WHERE " & Kasse & " <> 0 ORDER BY [Position], Leistung"
             leistung = sql.SQL.runSelectSql("ERGO_32", sqlString)
         End If
 
