@@ -46,6 +46,8 @@ Public Class FormTelefontermin
 
         DateTimeInputDatum.Text = _datum
         TextBoxXDauer.Text = _dauer.ToString
+        TextBoxXTermin.Text = _termin
+        TextBoxXBemerkung.Text = _bemerkung
         ' Reset on every load, so closing by any other route leaves it False.
         _button_ok_pressed = False
 
@@ -54,7 +56,6 @@ Public Class FormTelefontermin
     Private Sub ButtonXEintragen_Click(sender As Object, e As EventArgs) Handles ToolStripButtonSpeichern.Click
         Dim dateok As Boolean
         Dim timespan As TimeSpan
-        _button_ok_pressed = True
         _datum = tools.tools.saveCastToDateTime(DateTimeInputDatum.Text, dateok)
         If dateok Then
             ' If the duration does not parse, nothing is reported and the form stays open.
@@ -67,6 +68,7 @@ Public Class FormTelefontermin
                 ' Integer.
                 _standort = ComboBoxExStandort.SelectedValue
                 _resource = ComboBoxExResourcen.SelectedValue
+                _button_ok_pressed = True
                 Me.Close()
             End If
         Else
