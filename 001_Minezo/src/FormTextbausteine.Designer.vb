@@ -108,7 +108,6 @@ Partial Class FormTextbausteine
         '
         'GridColumn7
         '
-        Me.GridColumn7.DataPropertyName = "Text"
         Me.GridColumn7.EditorType = GetType(DevComponents.DotNetBar.SuperGrid.GridComboBoxExEditControl)
         Me.GridColumn7.HeaderText = "Kategorie"
         Me.GridColumn7.Name = "Kategorie"
@@ -116,6 +115,7 @@ Partial Class FormTextbausteine
         'GridColumn8
         '
         Me.GridColumn8.AutoSizeMode = DevComponents.DotNetBar.SuperGrid.ColumnAutoSizeMode.AllCells
+        Me.GridColumn8.DataPropertyName = "Text"
         Me.GridColumn8.HeaderText = "Textbaustein"
         Me.GridColumn8.Name = "Text"
         '
