@@ -123,9 +123,9 @@ Public Class FormTextbausteine
         tools.SuperGrid.defaultInit(SuperGridControl1, My.Settings.Tabelle_Alternierend, My.Settings.Tabelle_Alternierend_Color)
         loadKategorien()
         If filter Then
-            ' The expression is built as "<column> = <value>", e.g. ("Kategorie", "Befund") gives
-            ' "Kategorie = Befund". It is set before the rows are added.
-            SuperGridControl1.PrimaryGrid.FilterExpr = filterExpr1 & " = " & filterExpr2
+            ' The expression is built as "<column> = ""<value>""", e.g. ("Kategorie", "Befund") gives
+            ' Kategorie = "Befund". It is set before the rows are added.
+            SuperGridControl1.PrimaryGrid.FilterExpr = filterExpr1 & " = """ & filterExpr2 & """"
         End If
         Dim gridData = loadAll()
         FillGrid(gridData)
