@@ -230,6 +230,7 @@ Partial Public Class FormUser
         Dim berecht As String
         Dim skonto As String
 
+        If String.IsNullOrEmpty(Me.LfdnrTextBox.Text) Then Return
         Dim currentUserrow As Jalnevan32DataSet.BenutzerRow = Jalnevan32DataSet.Benutzer.FindBylfdnr(CShort(Me.LfdnrTextBox.Text))
         If Not (currentUserrow Is Nothing) Then
 
