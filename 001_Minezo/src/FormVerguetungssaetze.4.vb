@@ -134,28 +134,28 @@ Partial Public Class FormVerguetungssaetze
         ' A label O'Neil is sent as 'O''Neil'.
         Dim s As String = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg1.Text, "'", "''") & "' Where (Idx = 1)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg1, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg1, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg2.Text, "'", "''") & "' Where (Idx = 2)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg2, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg2, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg3.Text, "'", "''") & "' Where (Idx = 3)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg3, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg3, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg4.Text, "'", "''") & "' Where (Idx = 4)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg4, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg4, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg5.Text, "'", "''") & "' Where (Idx = 5)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg5, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg5, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg6.Text, "'", "''") & "' Where (Idx = 6)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg6, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg6, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg7.Text, "'", "''") & "' Where (Idx = 7)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg7, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg7, Drawing.Color.White)
         s = "UPDATE Verguetungssaetze_Fuer SET Txt = '" & Replace(TextBoxVerg8.Text, "'", "''") & "' Where (Idx = 8)"
         SQL.runUpdateAtomicSql("Minezo", s)
-        setTextBoxColor(TextBoxVerg8, Drawing.Color.DarkOrange)
+        setTextBoxColor(TextBoxVerg8, Drawing.Color.White)
 
         ' The flag is stored as 1 when checked and 0 otherwise, matching the values loadEiganteil
         ' reads back.
@@ -293,7 +293,7 @@ Partial Public Class FormVerguetungssaetze
     ''' Marks a label or check box pale yellow and flags the window as changed. This is guarded by
     ''' initDone for the same reason as the date handler.
     ''' </summary>
-    Private Sub TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxVerg1.TextChanged, TextBoxVerg2.TextChanged, TextBoxVerg3.TextChanged, TextBoxVerg4.TextChanged, TextBoxVerg5.TextChanged, TextBoxVerg6.TextChanged, TextBoxVerg7.TextChanged, TextBoxVerg8.TextChanged, CheckBox1.TextChanged, CheckBox2.TextChanged, CheckBox3.TextChanged, CheckBox4.TextChanged, CheckBox5.TextChanged, CheckBox6.TextChanged, CheckBox7.TextChanged, CheckBox8.TextChanged
+    Private Sub TextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxVerg1.TextChanged, TextBoxVerg2.TextChanged, TextBoxVerg3.TextChanged, TextBoxVerg4.TextChanged, TextBoxVerg5.TextChanged, TextBoxVerg6.TextChanged, TextBoxVerg7.TextChanged, TextBoxVerg8.TextChanged, CheckBox1.CheckedChanged, CheckBox2.CheckedChanged, CheckBox3.CheckedChanged, CheckBox4.CheckedChanged, CheckBox5.CheckedChanged, CheckBox6.CheckedChanged, CheckBox7.CheckedChanged, CheckBox8.CheckedChanged
         If initDone Then
             setTextBoxColor(sender, Drawing.Color.LightYellow)
             ListenPropertyChanged = True
