@@ -40,9 +40,10 @@ Public Class DataImport
     ''' <summary>
     ''' Inserts every row (cols fields; an empty field is inserted as NULL) with tableAdapter.Insert. All rows are checked
     ''' first: a row with another number of fields gives ErrorFileFormat, a first field seen before ErrorDuplicateRecords,
-    ''' a failed insert TableAdapterError; errRow is then that row's line number in the file.
+    ''' a failed insert TableAdapterError; errRow is then that row's line number in the file. beforeInsert (e.g. clearing the
+    ''' table) runs only once all rows have passed these checks, before the first insert.
     ''' </summary>
-    Public Function read(tableAdapter As Object, cols As Integer, header As Boolean, ByRef errRow As Integer) As eDataImportError
+    Public Function read(tableAdapter As Object, cols As Integer, header As Boolean, ByRef errRow As Integer, Optional beforeInsert As Action = Nothing) As eDataImportError
         Dim lines As String() = Nothing, separator As String = Nothing
         Dim result As eDataImportError = readLines(lines, separator)
         If result <> eDataImportError.ok Then Return result
@@ -55,6 +56,7 @@ Public Class DataImport
             If fields.Length <> cols Then Return eDataImportError.ErrorFileFormat
             If Not keys.Add(fields(0)) Then Return eDataImportError.ErrorDuplicateRecords
         Next
+        If beforeInsert IsNot Nothing Then beforeInsert()
 
         For i As Integer = first To lines.Length - 1
             Dim values As Object() = lines(i).Split({separator}, StringSplitOptions.None).Select(Function(f) If(f = "", Nothing, CObj(f))).ToArray()
