@@ -30,11 +30,6 @@ Partial Public Class FormVerguetungssaetze
             ' Answering No ends the whole import, so the stored rates and names stay as they are.
             result = Jalnevan.UserMessageYesNo("Wollen Sie die bestehenden Preislisten durch die importierten ersetzen?" + vbCrLf + "Wenn Sie mit 'Nein' antworten wird der Vorgang abgebrochen!", "Überschreiben bestätigen")
             If result = True Then
-                ' This delete runs as soon as the user confirms, before the file header or any row
-                ' is read.
-                Dim strSqlCommand As String = "DELETE  FROM [ALGE].[dbo].[Verguetungssaetze_Neu]"
-                sql.SQL.runUpdateAtomicSql("Minezo", strSqlCommand)
-
                 myDataImport = New DataImport(myString)
                 Dim preislistenNames() As String
 
@@ -69,12 +64,18 @@ Partial Public Class FormVerguetungssaetze
                 ElseIf errFormat = eDataImportError.ErrorFileOpen Then
                     Jalnevan.UserErr("Die Datei konnte nicht geöffnet werden, da sie von einem anderen Programm benutzt wird. " + vbCrLf + "Bitte beenden Sie das andere Programm um die Datei freizugeben!", "Importfehler")
                     Exit Sub
+                ElseIf errFormat = eDataImportError.ErrorFileFormat Then
+                    Jalnevan.UserErr("Der Datenimport wurde abgebrochen weil die Importdatei ein falsches Format hat!. " + vbCrLf + "Bitte prüfen Sie die Importdatei!", "Importfehler")
+                    Exit Sub
                 End If
+
+                ' The stored rates are deleted only once every row of the file has passed the checks.
+                Dim strSqlCommand As String = "DELETE  FROM [ALGE].[dbo].[Verguetungssaetze_Neu]"
 
                 Dim errRow As Integer = 0
                 ' On failure, errRow receives the row reported in the messages below. Error values
                 ' other than the three handled here show no message.
-                errFormat = myDataImport.read(tableAdapter, cols, True, errRow)
+                errFormat = myDataImport.read(tableAdapter, cols, True, errRow, Sub() sql.SQL.runUpdateAtomicSql("Minezo", strSqlCommand))
                 If errFormat = eDataImportError.ok Then
                     Jalnevan.UserMessage("Der Datenimport wurde erfolgreich abgeschlossen!", "Hinweis")
                 ElseIf errFormat = eDataImportError.ErrorDuplicateRecords Then
@@ -136,14 +137,11 @@ Partial Public Class FormVerguetungssaetze
     Private Sub showDataChangeStatus()
         StatusStrip1.BackColor = Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        ' This clears every row's dirty mark. Callers must call setRowDirty afterwards, or the
-        ' active row's mark is lost.
-        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
-
+        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
 #End Region
