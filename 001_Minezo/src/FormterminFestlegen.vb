@@ -193,6 +193,7 @@ Public Class FormterminFestlegen
                 d.BackgroundStyle.BackColor2 = Color.Coral
                 d.Image = My.Resources.tick_button
                 d.ImageAlign = eLabelPartAlignment.BottomRight
+                d.Tag = i
             End If
         Next
     End Sub
