@@ -62,7 +62,7 @@ Public Class HMKCheckvb
         warnung = False
     End Sub
     Sub InitErrorProvider()
-        ' Called before every message, so the three styles are always in place before AddError
+        ' Called by AddError until the styles are registered, so they are in place before AddError
         ' looks them up by name. The names "InfoStyle", "ErrorStyle" and "WarningStyle" must match
         ' those lookups. Text width is the tree width less 60 pixels, so a 400-pixel tree wraps at
         ' 340.
@@ -92,7 +92,7 @@ Public Class HMKCheckvb
     Sub AddError(ByVal tag As Integer, ByVal e As Integer, ByVal txt1 As String, ByVal txt2 As String, ByVal txt3 As String)
         Dim n As New Node
 
-        InitErrorProvider()
+        If mainForm.AdvTreeErrorProvider.Styles("WarningStyle") Is Nothing Then InitErrorProvider()
         ' The tag becomes the node name. A message is added only when the lookup by that name
         ' returns nothing.
         n = mainForm.AdvTreeErrorProvider.FindNodeByName(tag.ToString)
@@ -166,6 +166,8 @@ Public Class HMKCheckvb
             dataQueryCon.Close()
         Catch ex As Exception
             logfile.log("sql", ex.ToString)
+        Finally
+            dataQueryCon.Close()
         End Try
 
         Return s
@@ -204,6 +206,8 @@ Public Class HMKCheckvb
             dataQueryCon.Close()
         Catch ex As Exception
             logfile.log("sql", ex.ToString)
+        Finally
+            dataQueryCon.Close()
         End Try
 
         Return s
@@ -257,6 +261,11 @@ Public Class HMKCheckvb
 
         Dim s As String = data.indikationsschluessel.Substring(0, 3)
 
+        If gruppen Is Nothing Then
+            gruppe = ""
+            Return False
+        End If
+
         For cnt = 0 To gruppen.Length - 1
             If s = gruppen(cnt) Then
                 gruppe = s
@@ -290,9 +299,9 @@ Public Class HMKCheckvb
             RichTextBoxIndikationsschluessel.AppendText(vbCrLf)
             RichTextBoxIndikationsschluessel.AppendText(hmkinfo(1))
             If Not LSympt = "" Then
-                ' LSympt is put into the query unquoted. No matching row and a failing query both
+                ' LSympt is put into the query as a quoted string. No matching row and a failing query both
                 ' return Nothing, and either case shows the "falsch angegeben" text.
-                Dim leitsymp As String() = hmkCheckvb.runSelectSql("SELECT leitsymptomatik_text FROM  hmk WHERE leitsymptomatik = " & LSympt & " and gruppe = """ & gruppe & """")
+                Dim leitsymp As String() = hmkCheckvb.runSelectSql("SELECT leitsymptomatik_text FROM  hmk WHERE leitsymptomatik = """ & LSympt & """ and gruppe = """ & gruppe & """")
                 If Not leitsymp Is Nothing Then
                     RichTextBoxLeitsymptomatik.AppendText(leitsymp(0))
                 Else
@@ -355,6 +364,7 @@ Public Class HMKCheckvb
                         'Zuordnung HMK prüfen
                         If Not checkZuordnungPrimaer(hmName(0)) Then
                             AddError(101, 0, "Fehler", "Das verordnete primaere Heilmittel entspricht nicht dem Heilmittelkatalog", "")
+                            fehler = True
                         End If
                     Else
                         SuperGridControlHeilmittel.PrimaryGrid.Rows.Add(New GridRow(data.Menge_1.ToString, data.Leistung_1, data.Leistung_1_Text, "Zuordnung nicht vorhanden"))
@@ -386,15 +396,16 @@ Public Class HMKCheckvb
                         'Zuordnung HMK prüfen
                         If Not checkZuordnungErgaenzend(hmName(0)) Then
                             AddError(102, 0, "Fehler", "Das verordnete ergänzende Heilmittel entspricht nicht dem Heilmittelkatalog", "")
+                            fehler = True
                         End If
                     Else
                         SuperGridControlHeilmittel.PrimaryGrid.Rows.Add(New GridRow(data.Menge_2.ToString, data.Leistung_2, data.Leistung_2_Text, "Zuordnung nicht vorhanden"))
-                        tools.SuperGrid.setCellColor(SuperGridControlHeilmittel, 0, "Heilmittel_HMK", Color.Orange)
+                        tools.SuperGrid.setCellColor(SuperGridControlHeilmittel, SuperGridControlHeilmittel.PrimaryGrid.Rows.Count - 1, "Heilmittel_HMK", Color.Orange)
                         status.zuordnungFehlt = True
                     End If
                 Else
                     SuperGridControlHeilmittel.PrimaryGrid.Rows.Add(New GridRow(data.Menge_2.ToString, data.Leistung_2, data.Leistung_2_Text, "Zuordnung nicht vorhanden"))
-                    tools.SuperGrid.setCellColor(SuperGridControlHeilmittel, 0, "Heilmittel_HMK", Color.Orange)
+                    tools.SuperGrid.setCellColor(SuperGridControlHeilmittel, SuperGridControlHeilmittel.PrimaryGrid.Rows.Count - 1, "Heilmittel_HMK", Color.Orange)
                     status.zuordnungFehlt = True
                 End If
             End If
@@ -550,13 +561,15 @@ Public Class HMKCheckvb
     ''' </summary>
     Private Function checkZuordnungPrimaer(ByVal zuordnung As String) As Boolean
         Dim i As Integer
-        For i = 0 To data.hmVorrangig.Length - 1
+        If Not data.hmVorrangig Is Nothing Then
+            For i = 0 To data.hmVorrangig.Length - 1
 
-            If data.hmVorrangig(i) = zuordnung Then
-                Return True
-            End If
+                If data.hmVorrangig(i) = zuordnung Then
+                    Return True
+                End If
 
-        Next
+            Next
+        End If
         If data.hmOptional = zuordnung Then
             Return True
         End If
