@@ -29,6 +29,7 @@ Public Class HMKTabelle
             If File.Exists(FileName) Then
                 Dim mFile As StreamReader
                 Dim zeile As String()
+                Dim fehler As Integer = 0
                 Try
                     ' Encoding.Default is the system ANSI code page, so umlauts only come through
                     ' if the file uses that encoding.
@@ -53,7 +54,7 @@ Public Class HMKTabelle
                     Try
                         ' Insert writes straight to the database, not the DataSet. If a conversion
                         ' fails (an empty numeric field, or kategorie above 255 for CByte) or the
-                        ' database rejects the row, it is only logged and the loop goes on.
+                        ' database rejects the row, it is logged and counted and the loop goes on.
                         HmkTableAdapter.Insert(CInt(zeile(0).Trim(" "c)),    'IDX integer NOT NULL,
                                                CByte(zeile(1).Trim(" "c)),   'kategorie tinyint  NOT NULL,
                                                zeile(2).Trim(" "c),          'kapitel                  varchar(5),    NOT NULL,
@@ -74,8 +75,12 @@ Public Class HMKTabelle
                                                CInt(zeile(17).Trim(" "c)))   'freq_max                 smallint)       
                     Catch ex As Exception
                         logfile.log(ToString, ex.ToString)
+                        fehler += 1
                     End Try
                 Loop
+                If fehler > 0 Then
+                    Jalnevan.UserMessage(fehler.ToString() & " Zeile(n) konnten nicht importiert werden. Der Import ist unvollständig.", "Import unvollständig")
+                End If
 
                 Try
                     ' Reload so the grid shows the imported rows. ClearBeforeFill is True, so
