@@ -64,6 +64,7 @@ Module HMVTools
             FormKalender.CalendarView1.EnsureVisible(app)
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
