@@ -55,6 +55,7 @@ Module Jalnevan
      ''' </remarks>
     Public Sub AlgeMain()
         If Not ExistDirectory(AppDataPath) Then
+            Directory.CreateDirectory(AppDataPath)
             FileOpen(1, AppDataPath + "\sql.log", OpenMode.Output)
             WriteLine(1, "Installationsfehler setup log")
             FileClose(1)
@@ -101,8 +102,8 @@ DeleteSockFile:
         End If
 
         sqlSelectKoKeys()
-        ' Errors after this point are not caught here, and SystemPara is reset only if the sub
-        ' runs to its end.
+        ' Errors after this point are not caught here; SystemPara is reset before they leave
+        ' the sub.
         On Error GoTo 0
         GoTo SkippErrShowMsg
 
@@ -110,6 +111,8 @@ errShowMsg:
         MsgBox(Err.Description)
 
 SkippErrShowMsg:
+        On Error GoTo -1
+        On Error GoTo resetSystemPara
 
         If sql.SQL.sqlSelectBooleanFromPraxis("sicherungOk") = False Then
 
@@ -132,6 +135,11 @@ SkippErrShowMsg:
 
          End If
          sql.SQL.SystemPara = False
+        Exit Sub
+
+resetSystemPara:
+        sql.SQL.SystemPara = False
+        Throw Err.GetException()
     End Sub
 
 #End If
