@@ -289,10 +289,10 @@ Public Class KalenderProperties
         Dim workDay As DevComponents.Schedule.Model.WorkDay
         Dim fehlerText As String = "In der Arbeitszeiteinstellung ist das Zeitformat falsch!" + vbCrLf + "Bitte geben Sie die Zeiten im Format " + vbCrLf + "HH:MM" + vbCrLf + "ein. z.B. 12:00 oder 08:30 oder 04:15"
         Try
-            ' The pattern is not anchored and does not check ranges. It only needs h:mm or hh:mm
-            ' somewhere in the text, so "25:99" also passes. Hour and minute are then taken from
+            ' The pattern is anchored and checks ranges. The whole text must be h:mm or hh:mm with
+            ' hour 0-23 and minute 00-59, so "25:99" is rejected. Hour and minute are then taken from
             ' splitting the whole string at ':'.
-            Dim zeitFormat As New System.Text.RegularExpressions.Regex("([0-9]{1,2}):([0-9]{2})")
+            Dim zeitFormat As New System.Text.RegularExpressions.Regex("^([01]?[0-9]|2[0-3]):([0-5][0-9])$")
             If Not zeitFormat.Match(wt_start).Success Then
                 Jalnevan.UserErr(fehlerText, "Falsches Format")
                 Exit Sub
