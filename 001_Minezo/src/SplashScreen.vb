@@ -3,10 +3,11 @@ Imports System.Drawing.Drawing2D
 
 Public Class SplashScreen
     ''' <summary>
-    ''' Copies the log text on every assembly load, so StartProtokoll holds the log up to the latest
-    ''' load.
+    ''' Copies the log text on every assembly load made on the form's thread during startup, so
+    ''' StartProtokoll holds the log up to the latest such load.
     ''' </summary>
     Private Sub MyAssemblyLoadEventHandler(ByVal sender As Object, ByVal args As System.AssemblyLoadEventArgs)
+        If IsDisposed OrElse RichTextBox2.InvokeRequired Then Return
         StartProtokoll = RichTextBox2.Text.ToString
     End Sub
     ''' <summary>
@@ -142,6 +143,7 @@ Public Class SplashScreen
 
         ' Final log snapshot, taken before the main window opens.
         StartProtokoll = RichTextBox2.Text.ToString
+        RemoveHandler AppDomain.CurrentDomain.AssemblyLoad, AddressOf MyAssemblyLoadEventHandler
 
         mainForm.Show()
 
