@@ -51,7 +51,7 @@ Public Class UCArztSelector
 
     Private Sub TextBoxXName_TextChanged(sender As Object, e As EventArgs) Handles TextBoxXName.TextChanged
         ' Only edits made while the box has focus run the lookup, so text set from code or from
-        ' the grid while focus is elsewhere neither filters nor raises NameValid.
+        ' the grid while focus is elsewhere neither filters nor raises NameValid here.
         If TextBoxXName.Focused = True Then
             Dim val As String = TextBoxXName.Text
             Dim vorname, arztNachname, idx As String
@@ -97,6 +97,7 @@ Public Class UCArztSelector
                         ' surname, ignoring case, so "Mei" with only "Meier" left does not fire
                         ' but "meier" does.
                         If arztNachname.ToLower = TextBoxXName.Text.ToLower Then
+                            TextBoxXName.BackColor = SystemColors.Window
                             BetrstaettenNr = betrnr
                             hideDropDopwn()
                             Dim args As New UCAerzteSelectorEventArgs
@@ -130,8 +131,18 @@ Public Class UCArztSelector
         End If
         ' Column 0 is bound to Nachname.
         Dim nn As String = AerzteverzeichnisDataGridView.Item(0, (e.RowIndex)).Value.ToString
+        Dim betrnr As String = AerzteverzeichnisBindingSource(e.RowIndex).Row.BetrNr
         TextBoxXName.Text = nn
+        BetrstaettenNr = betrnr
         hideDropDopwn()
+        Dim args As New UCAerzteSelectorEventArgs
+        args.msg = "Name gültig"
+        args.name = nn
+        args.vorname = AerzteverzeichnisBindingSource(e.RowIndex).Row.Vorname
+        args.idx = tools.tools.saveCastToInteger(AerzteverzeichnisBindingSource(e.RowIndex).Row.satzzaehler)
+        args.betr_nr = betrnr
+        args.ik = AerzteverzeichnisBindingSource(e.RowIndex).Row.IKArzt
+        RaiseEvent NameValid(Me, args)
     End Sub
 
 
@@ -140,12 +151,14 @@ Public Class UCArztSelector
     End Sub
 
     Private Sub TextBoxXName_Enter(sender As Object, e As EventArgs) Handles TextBoxXName.Enter
+        Dim previousRows As System.Data.DataTable = Me.ERGO32_2014DataSet.Aerzteverzeichnis.Copy()
         Try
             ' Refills on every entry so directory changes made elsewhere appear. ClearBeforeFill
             ' prevents duplicate rows. Failures are ignored and leave the previous rows.
             Me.AerzteverzeichnisTableAdapter.Fill(Me.ERGO32_2014DataSet.Aerzteverzeichnis)
         Catch ex As Exception
-
+            Me.ERGO32_2014DataSet.Aerzteverzeichnis.Clear()
+            Me.ERGO32_2014DataSet.Aerzteverzeichnis.Merge(previousRows)
         End Try
 
     End Sub
