@@ -44,7 +44,7 @@ Public Class UCPatientSelector
 
     Private Sub TextBoxX1_TextChanged(sender As Object, e As System.EventArgs) Handles TextBoxX1.TextChanged
         ' Only typing in the focused box filters the list. Text set through Nachname or by
-        ' double-clicking a row skips the filter and never raises NameValid.
+        ' double-clicking a row skips the filter; a double-click raises NameValid itself.
         If TextBoxX1.Focused Then
             Dim soll As String = TextBoxX1.Text
             Select Case soll
@@ -72,6 +72,7 @@ Public Class UCPatientSelector
                     ' case. Typing "Mei" with one patient "Meier" leaves the event unraised.
                     If name.ToLower = TextBoxX1.Text.ToLower Then
                         hideDropDopwn()
+                        TextBoxX1.BackColor = System.Drawing.SystemColors.Window
                         Dim ev As New UCPatientSelectorEventArgs
                         ev.msg = "Name gültig"
                         ev.name = name
@@ -99,7 +100,14 @@ Public Class UCPatientSelector
         Dim name As String = PatientenDataGridView.Item(1, e.RowIndex).Value.ToString
         Dim idx As Integer = PatientenDataGridView.Item(0, e.RowIndex).Value
         TextBoxX1.Text = name
+        TextBoxX1.BackColor = System.Drawing.SystemColors.Window
         hideDropDopwn()
+        Dim ev As New UCPatientSelectorEventArgs
+        ev.msg = "Name gültig"
+        ev.name = name
+        ev.vorname = PatientenDataGridView.Rows(e.RowIndex).DataBoundItem.Row.Vorname
+        ev.idx = idx
+        RaiseEvent NameValid(Me, ev)
     End Sub
 
     Private Sub TextBoxX1_ButtonCustomClick(sender As Object, e As System.EventArgs) Handles TextBoxX1.ButtonCustomClick
@@ -108,11 +116,11 @@ Public Class UCPatientSelector
 
     Private Sub TextBoxX1_Enter(sender As Object, e As System.EventArgs) Handles TextBoxX1.Enter
         Try
-            ' ClearBeforeFill replaces the rows on each entry. A failed fill keeps the previous
-            ' list.
+            ' ClearBeforeFill replaces the rows on each entry. A failed fill may leave the list
+            ' empty and is reported.
             Me.PatientenTableAdapter.Fill(Me.ERGO32_2014DataSet.Patienten)
         Catch ex As Exception
-
+            Jalnevan.UserMessageDataSetFillException(ex)
         End Try
     End Sub
 End Class
