@@ -249,7 +249,7 @@ Public Module _kalenderUpdate
         Else
             If Not syncIssynced(s, fromDate, toDate) Then
                 syncUpdate(s, fromDate, toDate)
-                updateTermineFromDatabaseFromTo(user, CalendarView, fromDate, toDate, False)
+                updateTermineFromDatabaseFromTo(user, CalendarView, s.startSync, s.endSync, False)
             End If
         End If
     End Sub
@@ -298,9 +298,14 @@ Public Module _kalenderUpdate
         Next
     End Sub
 
+    Private Sub refreshKalenderInvoke(ByVal calendarView As Object)
+        Dim view As CalendarView = DirectCast(calendarView, CalendarView)
+        view.Invoke(New Action(Of CalendarView)(AddressOf refreshKalender), view)
+    End Sub
+
     Public Sub threadrefreshStart()
         Dim t As System.Threading.Thread = New System.Threading.Thread(
-                   AddressOf refreshKalender)
+                   AddressOf refreshKalenderInvoke)
         t.Priority = Threading.ThreadPriority.Lowest
         t.Start(FormKalender.CalendarView1)
     End Sub
