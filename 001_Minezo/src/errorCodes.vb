@@ -2,8 +2,8 @@ Module errorCodes
 
 
     Function GetExecutingMethodName(ByVal exception As Exception) As String
-        ' The result depends only on the method this line runs in, never on the argument.
-        Return System.Reflection.MethodBase.GetCurrentMethod.ToString()
+        ' The result is the method that threw the argument, or empty when it has none.
+        Return If(exception.TargetSite Is Nothing, String.Empty, exception.TargetSite.ToString())
     End Function
 
     Enum g
