@@ -22,8 +22,8 @@ Public Module errorProvider
 
 
     ''' <summary>
-    ''' Every style wraps at the tree width minus 60, for example 300 gives 240. Runs again on each
-    ''' AddError call.
+    ''' Every style wraps at the tree width minus 60, for example 300 gives 240. AddError runs it
+    ''' only while the styles are not yet registered.
     ''' </summary>
     Public Sub InitErrorProvider()
         Dim advSize As Integer = mainForm.AdvTreeErrorProvider.Size.Width
@@ -70,7 +70,7 @@ Public Module errorProvider
         Dim toDeleteNode As Node
 
         toDeleteNode = New Node
-        InitErrorProvider()
+        If mainForm.AdvTreeErrorProvider.Styles("WarningHMVGenehmigungStyle") Is Nothing Then InitErrorProvider()
         ' Nodes are keyed by name as text; an existing name leaves its node unchanged, so a
         ' repeated call keeps the first text and kind.
         toDeleteNode = mainForm.AdvTreeErrorProvider.FindNodeByName(name.ToString())
@@ -150,10 +150,10 @@ Public Module errorProvider
             errorProvider.RemoveError(intNames(Li))
             StaticText.SetHinweisText(intNames(Li))
             Dim toDeleteNode As New Node
-            ' FindNodeByName can return Nothing for a name, and Expand would then fail; the Try
-            ' drops that failure.
+            ' FindNodeByName can return Nothing for a name, and setting Expanded would then fail;
+            ' the Try drops that failure.
             Try
-                mainForm.AdvTreeErrorProvider.FindNodeByName(intNames(Li)).Expand()
+                mainForm.AdvTreeErrorProvider.FindNodeByName(intNames(Li)).Expanded = boolExpanded(Li)
             Catch ex As Exception
 
             End Try
