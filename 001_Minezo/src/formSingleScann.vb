@@ -64,13 +64,14 @@ Public Class FormSingleScann
                     loadCompleted = False
                     ToolStripStatusLabelLoad.Text = "Lade Verordnung " & (i + 1).ToString & "von " & imagecount.ToString
                     Application.DoEvents()
-                    SuperGridControl1.PrimaryGrid.Rows.Add(New DevComponents.DotNetBar.SuperGrid.GridRow("", ""))
-                    Application.DoEvents()
                     LoadImage(choosedFile, i)
+                    Application.DoEvents()
+                    SuperGridControl1.PrimaryGrid.Rows.Add(New DevComponents.DotNetBar.SuperGrid.GridRow("", ""))
                     Application.DoEvents()
                     ' Waits until PictureBox1_LoadCompleted sets the flag for the LoadAsync call
                     ' made by LoadImage for this file.
                     Do
+                        Application.DoEvents()
                     Loop While Not loadCompleted
                     Call tools.SuperGrid.setCellContent(SuperGridControl1, i, 0, (choosedFile))
                     i = i + 1
@@ -79,6 +80,7 @@ Public Class FormSingleScann
                 End Try
             Next
         End If
+        [OF].Dispose()
         ToolStripStatusLabelLoad.Text = "Laden Beendet"
         SuperGridControl1.Enabled = True
         AddHandler SuperGridControl1.RowActivated, AddressOf SuperGridControl1_RowActivated
@@ -150,10 +152,10 @@ Public Class FormSingleScann
                 Try
                     ' Overwrite is on, so saving the same number again replaces the archived copy.
                     System.IO.File.Copy(Pfad, ZielPfad, True)
+                    Call UpdateVerordnung(VerordnungsID, ZielPfad)
                 Catch ex As Exception
                     UserErr(ex.ToString, "Es ist ein Fehler aufgetreten")
                 End Try
-                Call UpdateVerordnung(VerordnungsID, ZielPfad)
                 ToolStripProgressBar1.Value += 1
             End If
         Next
@@ -181,6 +183,10 @@ Public Class FormSingleScann
 
     Private Sub clearAll()
         Call tools.SuperGrid.deleteAllVisibleRows(SuperGridControl1)
+        PictureBox1.Image = Nothing
+        For Each img As Image In images
+            If img IsNot Nothing Then img.Dispose()
+        Next
         ReDim images(-1)
         ' The handler stays detached until a scan or import attaches it again.
         RemoveHandler SuperGridControl1.RowActivated, AddressOf SuperGridControl1_RowActivated
