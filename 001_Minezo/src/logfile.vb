@@ -22,20 +22,19 @@ Public Module logfile
         sqlCMD = "INSERT INTO [dbo].[LogFile]([Datum],[LogText],[Client])VALUES ( CONVERT(DATETIME,?, 120),?,?)"
 
         Try
-            Dim conn As New System.Data.OleDb.OleDbConnection
-            Dim cmd As New System.Data.OleDb.OleDbCommand
-            conn.ConnectionString = sql.SQL.getConnectionString("Minezo")
-            cmd.Connection = conn
-            conn.Open()
-            cmd.CommandText = sqlCMD
-            cmd.Parameters.AddWithValue("@Datum", nowDate.ToString("yyyy-MM-dd HH:mm:ss"))
-            cmd.Parameters.AddWithValue("@LogText", LogText)
-            cmd.Parameters.AddWithValue("@Client", Client)
-            cmd.ExecuteReader()
-            conn.Close()
+            Using conn As New System.Data.OleDb.OleDbConnection, cmd As New System.Data.OleDb.OleDbCommand
+                conn.ConnectionString = sql.SQL.getConnectionString("Minezo")
+                cmd.Connection = conn
+                conn.Open()
+                cmd.CommandText = sqlCMD
+                cmd.Parameters.AddWithValue("@Datum", nowDate.ToString("yyyy-MM-dd HH:mm:ss"))
+                cmd.Parameters.AddWithValue("@LogText", LogText)
+                cmd.Parameters.AddWithValue("@Client", Client)
+                cmd.ExecuteNonQuery()
+                conn.Close()
+            End Using
         Catch ex As Exception
-            'Logging in der Datei, wenn keine Datanbankverbindung aktiv ist!
-            LogIntoFile(msg, msg1)
+            ' Without a database connection the entry is only in the file, which log writes in any case.
         End Try
     End Sub
 
