@@ -409,6 +409,9 @@ Partial Public Class mainForm
         Else
             UserMessage("Die Karte ist beschädigt, oder es handelt sich nicht um eine Krankenversichertenkarte", "Kartenfehler")
         End If
+        egk.Dispose()
+        egkData.Dispose()
+        kvkData.Dispose()
 
 
     End Sub
