@@ -219,9 +219,15 @@ Partial Public Class mainForm
                             ' This uses the virtual-key code directly as a character. It matches
                             ' for digits and capital letters, because VK 0x30-0x39 and 0x41-0x5A
                             ' equal their ASCII codes: VK 0x41 gives "A". Other keys give other
-                            ' characters. Tab (VK 9) becomes Chr(9).
-                            Dim newChar As Char = Convert.ToChar(CInt(lParam.vkCode))
-                            s = s + newChar
+                            ' characters. Tab (VK 9) becomes Chr(9). Keypad digits are mapped to
+                            ' the digit codes, and Shift, Ctrl and Alt add nothing.
+                            Dim code As Integer = CInt(lParam.vkCode)
+                            If code >= Keys.NumPad0 AndAlso code <= Keys.NumPad9 Then code = code - Keys.NumPad0 + Keys.D0
+                            Dim isModifier As Boolean = (code = Keys.ShiftKey OrElse code = Keys.LShiftKey OrElse code = Keys.RShiftKey OrElse code = Keys.ControlKey OrElse code = Keys.LControlKey OrElse code = Keys.RControlKey OrElse code = Keys.Menu OrElse code = Keys.LMenu OrElse code = Keys.RMenu)
+                            If Not isModifier Then
+                                Dim newChar As Char = Convert.ToChar(code)
+                                s = s + newChar
+                            End If
                             ToolStripStatusLabelScann.Text = s
                         End If
                         CaptureKey = True
@@ -261,6 +267,7 @@ Partial Public Class mainForm
 
 
         End If
+        Return CallNextHookEx(mHandle, nCode, wParam, lParam)
 
     End Function
 
