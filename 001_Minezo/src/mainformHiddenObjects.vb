@@ -245,6 +245,7 @@ Partial Public Class mainForm
             TextControlBericht.Save(ToolStripStatusLabelBerichteSaveAs.Text, TXTextControl.StreamType.RichTextFormat)
         Catch ex As Exception
             UserErr("Beim Speichern ist ein Fehler aufgetreten:" + vbCrLf + ex.ToString, "Fehler")
+            Exit Sub
         End Try
 
         file = ToolStripStatusLabelBerichteSaveAs.Text
@@ -256,8 +257,7 @@ Partial Public Class mainForm
             ' Single quotes in the path are doubled so the path stays one SQL string literal. For
             ' example, C:\Berichte\O'Neil.rtf becomes 'C:\Berichte\O''Neil.rtf'.
             sqlStatement = "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET Arztbericht_Link = '" + Replace(file, "'", "''") + "'  Where IDX = " + idValue.ToString()
-            ' This runs whether or not the save above succeeded, since the Catch only reports the
-            ' error.
+            ' This runs only when the save above succeeded, since the Catch leaves the method.
             sql.SQL.runUpdateAtomicSql("Minezo", sqlStatement)
         End If
     End Sub
