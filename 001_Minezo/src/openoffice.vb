@@ -48,7 +48,7 @@ Module openoffice
     End Sub
     Public Sub StoreAndCloseDocument(ByVal filename As String)
         Dim cURL As String
-        Dim args(1)
+        Dim args(0)
         ' ".pdf" is appended to the name as given, so "out.odt" yields "out.odt.pdf".
         cURL = ConvertToUrl(filename.Trim + ".pdf")
         args(0) = MakePropertyValue("FilterName", "writer_pdf_Export")
@@ -150,7 +150,7 @@ Module openoffice
     ''' </summary>
     Private Function sucheSpalte(ByVal zeile As Object, ByVal search As String) As Integer
         For index As Integer = 0 To zeile.Length - 1
-            If TryCast(zeile(index), String).Contains(search) Then
+            If Convert.ToString(zeile(index)).Contains(search) Then
                 Return index
             End If
         Next
