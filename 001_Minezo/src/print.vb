@@ -15,11 +15,14 @@ Public Module print
         ' image is returned.
         Graphics.ReleaseHdc(hDC)
         TempGraphics.ReleaseHdc(hDC2)
+        TempGraphics.Dispose()
         Return TempImage
     End Function
 
     Public Function DrawControlToBitmap(ByVal c As Control) As Bitmap
-        Return CreateImageFromGraphics(c.CreateGraphics, New Rectangle(0, 0, c.Width, c.Height))
+        Using g As Graphics = c.CreateGraphics
+            Return CreateImageFromGraphics(g, New Rectangle(0, 0, c.Width, c.Height))
+        End Using
     End Function
 
     'image of control stretch/fill to aspect ration across the x and y axis
