@@ -24,10 +24,10 @@ Module rueckmeldungStart
 
         ' Date columns are formatted here once, so the placeholders below receive date strings
         ' rather than raw column values.
-        Dim arztGebDatumStrg As String = saveCastToDateString(vdsd(17))
+        Dim arztGebDatumStrg As String = saveCastToDateString(arztdat(17))
         Dim RezeptDatumStrg As String = saveCastToDateString(vdsd(3))
         Dim PatGebDatumStrg As String = saveCastToDateString(patdat(4))
-        Dim behandelnDatum As String = saveCastToDateString(patdat(23))
+        Dim behandelnDatum As String = saveCastToDateString(vdsd(23))
 
         Dim sqlstrg As String = "SELECT  [IDX] FROM [DALDEMEX].[dbo].[Heilmittel] where Behandlung_IDX = " & Verordnung_ID.ToString
         Dim Heilmittel_ID As Integer = saveCastToInteger(sql.SQL.runSelectAtomicSql("Minezo", sqlstrg))
