@@ -6,6 +6,7 @@ Module starter
         _formKodat.setStartBundesland(My.Settings.Bundesland)
         _formKodat.setStartLEGruppe("5")
         _formKodat.ShowDialog()
+        _formKodat.Dispose()
         ' Refreshes both lists after the dialog closes so catalogue changes show up at once.
         FormKrankenkassen.refreshData()
         FormDatenannahmestellen.refreshData()
