@@ -51,12 +51,12 @@ Public Module terminDetail
                 Dim verordnung_idx As Integer = saveCastToInteger(TDATA(4))
                 Dim kategorie As Integer = saveCastToInteger(TDATA(11))
 
-                ' This expects at least two space-separated words. The first goes to row 1 and the
-                ' second to row 2; further words are not shown.
+                ' The first space-separated word goes to row 1 and the second, if any, to row 2;
+                ' further words are not shown.
                 Dim therapeut() As String = TDATA(2).Split(" ")
                 If Not therapeut Is Nothing Then
                     ListViewPatient.Items(1).SubItems(1).Text = therapeut(0)
-                    ListViewPatient.Items(2).SubItems(1).Text = therapeut(1)
+                    ListViewPatient.Items(2).SubItems(1).Text = If(therapeut.Length > 1, therapeut(1), "")
                 End If
                 If Not patientDaten Is Nothing Then
                     ListViewPatient.Items(0).SubItems(1).Text = patientDaten(3) + " " + patientDaten(2)
@@ -145,10 +145,9 @@ Public Module terminDetail
                     Dim arztDaten() As String = SQL.LoadArztFromID(saveCastToInteger(verordnungsDaten(1)))
 
                     ListViewVerordnung.Items(0).SubItems(1).Text = afspr_idx
-                    ' This takes the first 10 characters. A shorter value throws, and the
-                    ' remaining rows keep their old text.
-                    ListViewVerordnung.Items(1).SubItems(1).Text = verordnungsDaten(2).Substring(0, 10)
-                    ListViewVerordnung.Items(2).SubItems(1).Text = verordnungsDaten(7).Substring(0, 10)
+                    ' This takes the first 10 characters. A shorter value is shown as it is.
+                    ListViewVerordnung.Items(1).SubItems(1).Text = Left(verordnungsDaten(2), 10)
+                    ListViewVerordnung.Items(2).SubItems(1).Text = Left(verordnungsDaten(7), 10)
                     ListViewVerordnung.Items(3).SubItems(1).Text = arztDaten(1) + " " + arztDaten(2) + "," + arztDaten(3)
                     ListViewVerordnung.Items(4).SubItems(1).Text = verordnungsDaten(3) 'Behandlungsart
                     ListViewVerordnung.Items(5).SubItems(1).Text = verordnungsDaten(4) ' "HMv Mitverordnet"
