@@ -3,15 +3,17 @@ Public Class wait
     Dim trd As Threading.Thread
     Dim _stop As Boolean = False
     Private WithEvents tim As System.Threading.Timer
-    Dim fw As New FormWait
+    Dim fw As FormWait
 
     ''' <summary>
     ''' Shows the form on this thread and loops until hide sets _stop, then closes it.
     ''' </summary>
     Private Sub ThreadTask()
+        fw = New FormWait
         fw.Show()
         Do
-        Loop Until _stop = True
+            Application.DoEvents()
+        Loop Until Threading.Volatile.Read(_stop) = True
         fw.Close()
     End Sub
 
@@ -22,6 +24,6 @@ Public Class wait
     End Sub
 
     Public Sub hide()
-        _stop = True
+        Threading.Volatile.Write(_stop, True)
     End Sub
 End Class
