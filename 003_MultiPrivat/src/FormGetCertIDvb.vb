@@ -59,7 +59,7 @@ Public Class FormGetCertIDvb
                 ' Lines of a block are joined with "|", so a "|" inside a line would split it into
                 ' extra fields.
                 mContent(posMContent) += "|"
-            Else
+            ElseIf posMContent < mContent.Length Then
                 posMContent += 1
             End If
 
@@ -71,6 +71,7 @@ Public Class FormGetCertIDvb
             Node1 = New Node()
 
             Dim zeilen() As String = mContent(i).Split("|")
+            If zeilen.Length < 4 Then Continue For
             ' Each block needs at least four lines; the fourth is shown as the node caption.
             Node1.Text = zeilen(3)
             ' The text after the first colon of a block's first line becomes the node Name, which
@@ -99,8 +100,9 @@ Public Class FormGetCertIDvb
         p.StartInfo.CreateNoWindow = True
         p.Start()
         ' Error output is appended after standard output, so it ends up in the parsed text too.
+        Dim errTask As System.Threading.Tasks.Task(Of String) = p.StandardError.ReadToEndAsync()
         Dim s As String = p.StandardOutput.ReadToEnd() _
-        + p.StandardError.ReadToEnd()
+        + errTask.Result
         p.WaitForExit()
         p.Close()
         Return s
