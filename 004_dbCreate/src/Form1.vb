@@ -116,8 +116,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Runs sqlcmd.exe with the given arguments and returns standard output followed by standard
-    ''' error. If the process cannot be started, the empty string is returned and nothing is shown
-    ''' to the user.
+    ''' error. If the process cannot be started, the error message is returned instead.
     ''' </summary>
     Private Function Execute(ByVal args As String) As String
 
@@ -136,12 +135,13 @@ Public Class Form1
         Dim output As String = ""
         Try
             p.Start()
+            Dim errTask As System.Threading.Tasks.Task(Of String) = p.StandardError.ReadToEndAsync()
             output = p.StandardOutput.ReadToEnd()
-            output += p.StandardError.ReadToEnd()
+            output += errTask.Result
             p.WaitForExit()
             p.Close()
         Catch ex As Exception
-
+            output += ex.Message & vbCrLf
         End Try
 
         Return output
@@ -190,31 +190,40 @@ Public Class Form1
         ' names the physical files.
         NewName = "CREATE DATABASE [ALGE]"
 
-        Dim fstemplate As FileStream = New FileStream(path & "\" & templateFile, FileMode.Open, FileAccess.Read)
-        Dim fsout As FileStream = New FileStream(createfile, FileMode.OpenOrCreate, FileAccess.Write)
-        Dim srtemplate As StreamReader = New StreamReader(fstemplate)
-        Dim sw As StreamWriter = New StreamWriter(fsout)
-        Dim s As String
+        Dim fstemplate As FileStream = Nothing
+        Dim fsout As FileStream = Nothing
 
-        srtemplate.BaseStream.Seek(0, SeekOrigin.Begin)
+        Try
+            fstemplate = New FileStream(path & "\" & templateFile, FileMode.Open, FileAccess.Read)
+            fsout = New FileStream(createfile, FileMode.OpenOrCreate, FileAccess.Write)
+            Dim srtemplate As StreamReader = New StreamReader(fstemplate)
+            Dim sw As StreamWriter = New StreamWriter(fsout)
+            Dim s As String
 
-        ' A marker is replaced only when the whole line equals it exactly; a marker with
-        ' surrounding spaces or other text on the line is copied unchanged.
-        While srtemplate.Peek() > -1
-            s = srtemplate.ReadLine()
-            If s = "###ERGODB###" Then s = NewDB
-            If s = "###ERGOLOG###" Then s = NewLog
-            If s = "###NAME###" Then s = NewName
-            sw.WriteLine(s)
-        End While
+            srtemplate.BaseStream.Seek(0, SeekOrigin.Begin)
 
-        ' Closing the writer flushes buffered text before its stream closes; the two FileStream
-        ' closes after that find their streams already closed.
-        srtemplate.Close()
-        sw.Close()
+            ' A marker is replaced only when the whole line equals it exactly; a marker with
+            ' surrounding spaces or other text on the line is copied unchanged.
+            While srtemplate.Peek() > -1
+                s = srtemplate.ReadLine()
+                If s = "###ERGODB###" Then s = NewDB
+                If s = "###ERGOLOG###" Then s = NewLog
+                If s = "###NAME###" Then s = NewName
+                sw.WriteLine(s)
+            End While
 
-        fstemplate.Close()
-        fsout.Close()
+            ' Closing the writer flushes buffered text before its stream closes; the two FileStream
+            ' closes after that find their streams already closed.
+            srtemplate.Close()
+            sw.Close()
+
+            fstemplate.Close()
+            fsout.Close()
+        Catch ex As Exception
+            If fstemplate IsNot Nothing Then fstemplate.Close()
+            If fsout IsNot Nothing Then fsout.Close()
+            Return False
+        End Try
 
         ' Reports only that a file exists at that path, not that this run wrote it.
         If (File.Exists(createfile)) Then
@@ -227,7 +236,6 @@ Public Class Form1
 
     Private Sub ButtonXErzeugen_Click(sender As Object, e As EventArgs) Handles ButtonXErzeugen.Click
 
-        ' If anything below throws, the wait cursor is not reset.
         Me.UseWaitCursor = True
 
         ' The database script runs only when a script file exists at the expected path.
@@ -287,6 +295,7 @@ Public Class Form1
 
         Catch ex As Exception
 
+            OleDBCon.Close()
             UserMessage(ex.ToString, "Datenbank Fehler")
             ' The test button overwrites this box right after the call returns.
             TextBoxX4Msg.Text = ex.ToString
@@ -301,7 +310,7 @@ Public Class Form1
 
         Dim connectionString As String
 
-        connectionString = "connectionString= ""Provider=SQLNCLI11;Data Source=" & TextBoxX1Host.Text & ";Persist Security Info=True;Password=" & TextBoxXPass.Text & ";User ID=" & TextBoxXUser.Text & ";Initial Catalog=" & TextBoxX3DB.Text & """"
+        connectionString = "connectionString= ""Provider=SQLNCLI11;Data Source=" & System.Security.SecurityElement.Escape(TextBoxX1Host.Text) & ";Persist Security Info=True;Password=" & System.Security.SecurityElement.Escape(TextBoxXPass.Text) & ";User ID=" & System.Security.SecurityElement.Escape(TextBoxX1UserID.Text) & ";Initial Catalog=" & System.Security.SecurityElement.Escape(TextBoxX3DB.Text) & """"
 
         Dim xml As New XmlDocument
         ' No external resources are resolved while the config file loads.
@@ -541,7 +550,7 @@ Public Class Form1
 
         If result = True Then
 
-            conString = "Provider=SQLNCLI11;Data Source=" & TextBoxX1Host.Text & ";Persist Security Info=True;Password=" & TextBoxXPass.Text & ";User ID=" & TextBoxXUser.Text & ";Initial Catalog=" & TextBoxX3DB.Text
+            conString = "Provider=SQLNCLI11;Data Source=" & TextBoxX1Host.Text & ";Persist Security Info=True;Password=" & TextBoxXPass.Text & ";User ID=" & TextBoxX1UserID.Text & ";Initial Catalog=" & TextBoxX3DB.Text
 
             ' The sql library is initialised and its version read before any insert, because
             ' insertIntoSql uses that initialised state.
@@ -714,25 +723,29 @@ Public Class Form1
 
             Dim src As String
 
-            src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Ausfallrechnung.rtf"
-            Dest = TextBoxXAblageTemplates.Text + "\Ausfallrechnung.rtf"
+            Try
+                src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Ausfallrechnung.rtf"
+                Dest = TextBoxXAblageTemplates.Text + "\Ausfallrechnung.rtf"
 
-            FileCopy(src, Dest)
+                FileCopy(src, Dest)
 
-            src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Begleitschein.rtf"
-            Dest = TextBoxXAblageTemplates.Text + "\Begleitschein.rtf"
+                src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Begleitschein.rtf"
+                Dest = TextBoxXAblageTemplates.Text + "\Begleitschein.rtf"
 
-            FileCopy(src, Dest)
+                FileCopy(src, Dest)
 
-            src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Privatrechnung.rtf"
-            Dest = TextBoxXAblageTemplates.Text + "\Privatrechnung.rtf"
+                src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Privatrechnung.rtf"
+                Dest = TextBoxXAblageTemplates.Text + "\Privatrechnung.rtf"
 
-            FileCopy(src, Dest)
+                FileCopy(src, Dest)
 
-            src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Kassenrechnung2.rtf"
-            Dest = TextBoxXAblageTemplates.Text + "\Kassenrechnung2.rtf"
+                src = TextBoxXDrabenorInstallpath.Text + "\initFiles\Kassenrechnung2.rtf"
+                Dest = TextBoxXAblageTemplates.Text + "\Kassenrechnung2.rtf"
 
-            FileCopy(src, Dest)
+                FileCopy(src, Dest)
+            Catch ex As Exception
+                UserMessage("Die Templates konnten nicht kopiert werden.", "Dateifehler")
+            End Try
 
         End If
 
