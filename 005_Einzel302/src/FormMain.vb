@@ -291,6 +291,7 @@ Public Class FormMain
         If columIndex = 5 AndAlso rowIndex >= 0 Then
             ' Only the string "True" counts as checked. Any other value sets the row's VAT to
             ' 0,00.
+            Me.DataGridViewX1.CommitEdit(DataGridViewDataErrorContexts.Commit)
             If CStr(Me.DataGridViewX1.Rows(rowIndex).Cells(5).Value) = "True" Then
                 ' 19 % of the unit price: 600 × 0.19 = 114.
                 betrag = Convert.ToDouble(Me.DataGridViewX1.Rows(rowIndex).Cells("ColumnEinzelbetrag").Value) * 0.19
