@@ -33,6 +33,7 @@ Public Class Form1
     End Structure
 
     Private Sub serialize(ByVal path As String, ByVal filename As String, ByVal keystore() As sKeystore)
+        If keystore Is Nothing Then keystore = New sKeystore() {}
         Dim fs As New System.IO.FileStream(path & filename, IO.FileMode.OpenOrCreate)
         Dim serializer As New System.Xml.Serialization.XmlSerializer(keystore.GetType)
         serializer.Serialize(fs, keystore)
@@ -118,11 +119,19 @@ Public Class Form1
 
             ' This makes a 2048-bit key with exponent 65537; the private key file is encrypted
             ' with the password at 2000 iterations.
-            Rsa.MakeKeys(path & pub1File, path & pri8File, 2048, Rsa.PublicExponent.Exp_EQ_65537, 2000, _passwort, Rsa.PbeOptions.Default, True)
+            nResult = Rsa.MakeKeys(path & pub1File, path & pri8File, 2048, Rsa.PublicExponent.Exp_EQ_65537, 2000, _passwort, Rsa.PbeOptions.Default, True)
+            If nResult <> 0 Then
+                MsgBox(General.LastError(), MsgBoxStyle.Critical)
+                Exit Sub
+            End If
 
             ' The request is signed with the private key just written, so it needs the same
             ' password.
             nResult = CryptoSysPKI.X509.CertRequest(path & reqFile, path & pri8File, subjectFinal, _passwort, CryptoSysPKI.X509.Options.SigAlg_Sha256WithRSAEncryption)
+            If nResult <> 0 Then
+                MsgBox(General.LastError(), MsgBoxStyle.Critical)
+                Exit Sub
+            End If
 
             ' This is SHA-256 over the bytes of the public key file, as hex. It is shown to the
             ' user and stored in the .sha256 file.
@@ -208,8 +217,9 @@ Public Class Form1
                         ' Keeps an alias taken from the certificate subject, such as "..\x", from
                         ' placing the file outside keystorePath.
                         If isWithinFolder(keystorePath, certFile) Then
-                            ' A failed rename, e.g. when the target exists, is caught silently,
-                            ' and the entry is still recorded as <alias>.cer.
+                            ' An existing <alias>.cer is replaced first. A failed rename is
+                            ' caught silently, and the entry is still recorded as <alias>.cer.
+                            If File.Exists(certFile) Then File.Delete(certFile)
                             Rename(targetFile, certFile)
                         End If
                     Catch ex As Exception
@@ -289,6 +299,7 @@ Public Class Form1
 
         Dim strData As String
         Dim nFile As Integer = 0
+        Dim nName As Integer = 0
         strB64 = ""
         Dim read As StreamReader = New StreamReader(strFileIn)
 
@@ -301,10 +312,12 @@ Public Class Form1
 
                 If Len(Trim$(strData)) = 0 Then
                     nFile += 1
-                    ' nFile restarts at 0 on each call, so names begin at cert01.cer on every
-                    ' import. The third block gives cert03.cer, and past 99 the number has three
-                    ' digits.
-                    strFileOut = strOutPath & "cert" & Format(nFile, "00") & ".cer"
+                    ' Numbers already used by files in strOutPath are skipped, so an earlier
+                    ' import keeps its files. Past 99 the number has three digits.
+                    Do
+                        nName += 1
+                        strFileOut = strOutPath & "cert" & Format(nName, "00") & ".cer"
+                    Loop While File.Exists(strFileOut)
                     ret = CryptoSysPKI.X509.SaveFileFromString(strFileOut, strB64, False)
 
                     ' Every block is written as a file, but only non-CA certificates enter the
@@ -322,7 +335,12 @@ Public Class Form1
 
         If Len(strB64) > 0 Then
             nFile += 1
-            strFileOut = strOutPath & "cert" & Format(nFile, "00")
+            Do
+                nName += 1
+                strFileOut = strOutPath & "cert" & Format(nName, "00") & ".cer"
+            Loop While File.Exists(strFileOut)
+            ret = CryptoSysPKI.X509.SaveFileFromString(strFileOut, strB64, False)
+            ShowCertDetailsFromString(strB64, strFileOut)
             strB64 = ""
         End If
         Return nFile
