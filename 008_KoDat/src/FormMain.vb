@@ -340,12 +340,13 @@ Public Class FormMain
         seek(XMLReader, "Institutskennzeichen", IK, "UNA")
         Dim s As String
         ' Protocol and channel are read in pairs; the loop keeps the channel that follows protocol
-        ' "070" and stops there or at the end of the file. Without a "070" entry, EMail holds the
-        ' last value read.
+        ' "070" and stops there, at the end of the record or at the end of the file. Without a
+        ' "070" entry, EMail is left empty.
         Do
-            s = getXMLValue("Uebertragungsprotokoll", XMLReader, "UNB")
-            ikDaten.EMail = getXMLValue("Kommunikationskanal", XMLReader, "UNB")
-        Loop Until s = "070" Or s = "__EOF__"
+            s = getXMLValue("Uebertragungsprotokoll", XMLReader, "UNH")
+            ikDaten.EMail = getXMLValue("Kommunikationskanal", XMLReader, "UNH")
+        Loop Until s = "070" Or s = "__EOF__" Or s = "__EOI__"
+        If s <> "070" Then ikDaten.EMail = Nothing
         XMLReader.Close()
     End Sub
     ' Hole IK
@@ -366,15 +367,16 @@ Public Class FormMain
             UserErr(ex.ToString(), "Kostenträgeerdatei")
         End Try
 
-        ' Substring(0, 2) needs at least two characters in each combo box, otherwise it throws;
-        ' the first two characters are taken as the code. Button1 runs the validator first, while
-        ' the card scan and Button2 do not.
-        xmlKV = ComboBoxKVBezirk.Text.Substring(0, 2)
-        bl = ComboBoxBundesland.Text.Substring(0, 2)
+        ' At most the first two characters of each combo box are taken as the code; a shorter or
+        ' empty text is taken as it is. Button1 runs the validator first, while the card scan and
+        ' Button2 do not.
+        xmlKV = Strings.Left(ComboBoxKVBezirk.Text, 2)
+        bl = Strings.Left(ComboBoxBundesland.Text, 2)
         legruppe = TextBoxXLEGruppe.Text
         ' Two slots because GetVKGDaten writes the first link into vkg(0) and only resizes from
-        ' the second link on. ikDatenannahme is not reset here, so a search that finds no
-        ' acceptance point keeps the one from the previous search.
+        ' the second link on. ikDatenannahme is reset here, so a search that finds no
+        ' acceptance point leaves it empty.
+        ikDatenannahme = New IDK()
         ReDim vkg(0 To 1)
         ' Suche Kostenträger ,  die eingelesene IK
         GetIKDaten(ikKostentraeger, IKKarte)
@@ -422,10 +424,10 @@ Public Class FormMain
                     ' With several matching paper points, the first in file order is taken.
                     If (i.Length >= 1) Then
                         InsertIKDatenIntoPapierannahmeForm(i(0))
-                        ' This also replaces ikDatenannahme, so whenever a paper acceptance point
-                        ' is found, it is the one the save button stores, not the data acceptance
-                        ' point shown on the first tab.
-                        ikDatenannahme = i(0)
+                        ' It is taken as ikDatenannahme only when no data acceptance point was
+                        ' found, so the save button stores the data acceptance point shown on the
+                        ' first tab whenever there is one.
+                        If ikDatenannahme.IK Is Nothing Then ikDatenannahme = i(0)
                     End If
                 End If
             End If
@@ -468,6 +470,7 @@ Public Class FormMain
         Dialog = New egkDialog.FormEGK
         Dialog.ShowDialog()
         scanerg = Dialog.getEGK
+        Dialog.Dispose()
         ' Only cards that are neither "KVK" nor "Other" reach the lookup, and it runs without the
         ' validator that Button1 uses.
         If (scanerg.cardType = "KVK") Then
