@@ -192,10 +192,15 @@ Public Class silent
 				seek(XMLReader,"Institutskennzeichen",IK,"UNA")
 				
 				' Reads protocol/channel pairs until the protocol is "070", so EMail holds the
-				' channel of that pair. The loop ends only on "070" or end of file.
+				' channel of that pair. The loop ends on "070", the end of the record or end of
+				' file; without "070" EMail is left empty.
 				Do
-						Protokoll = getXMLValue("Uebertragungsprotokoll",XMLReader,"UNB")
-						ikDaten.EMail = getXMLValue("Kommunikationskanal",XMLReader,"UNB")
+						Protokoll = getXMLValue("Uebertragungsprotokoll",XMLReader,"UNH")
+						If Protokoll = "__EOI__" Or Protokoll = "__EOF__" Then
+								ikDaten.EMail = ""
+								Exit Do
+						End If
+						ikDaten.EMail = getXMLValue("Kommunikationskanal",XMLReader,"UNH")
 				Loop Until Protokoll = "070" Or Protokoll = "__EOF__"
 				
 				XMLReader.Close()
@@ -321,18 +326,22 @@ Public Class silent
 				Dim Tmp() As VKG
 				Dim Anz As Integer
 				
-				' KoDatXMLNotFound is returned only if creating the reader throws.
+				' KoDatXMLNotFound is returned only if opening and reading the file throws.
 				Try
 						Dim XMLReader As System.Xml.XmlReader = New _
 						System.Xml.XmlTextReader(xmlFile)
+						XMLReader.Read()
+						XMLReader.Close()
 				Catch err As Exception
 						Return eParserResult.KoDatXMLNotFound
 				End Try
 				
 		
-				' ikKostentraeger and ikDatenannahme are fields. If no data office is chosen,
-				' ikDatenannahme keeps the value from an earlier call.
+				' ikKostentraeger and ikDatenannahme are fields. Both are reset here, so a search
+				' that finds no data office leaves ikDatenannahme empty.
 				GetIKDaten(ikKostentraeger, IKKarte)
+				ikKostentraeger.kostentraeger = ""
+				ikDatenannahme = New IDK()
 				
 				If ikKostentraeger.IK <> "__EOI__" Then
 						Anz = GetVKGDaten(VKGTabelle,ikKostentraeger.IK)
@@ -355,13 +364,13 @@ Public Class silent
 												If ikt.Length = 1 Then ikDatenannahme = ikt(0)
 										End If
 								End If
-								' Runs after the "02"/"03" step and takes the first match, so a
-								' "09" link overrides the data office chosen there.
+								' Runs after the "02"/"03" step and takes the first match, but only
+								' when that step chose no data office.
 								Tmp = GetVerknuepfungByArt(VKGTabelle, "09")
 								If Tmp.Length >= 1 Then
 										ChosenVKG = SelectVKGByStandortLEGruppe(Tmp,LEGruppe, BLand, kvBezirk)
 										ikt = GetIKDatenArray(ChosenVKG)
-										If ikt.Length >= 1 Then ikDatenannahme = ikt(0)
+										If ikt.Length >= 1 And ikDatenannahme.IK Is Nothing Then ikDatenannahme = ikt(0)
 								End If
 						End If
 				Else
