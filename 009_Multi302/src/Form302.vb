@@ -150,7 +150,8 @@ Public Class Form302
         p.StartInfo.RedirectStandardError = True
         p.StartInfo.CreateNoWindow = True
         p.Start()
-        Dim s As String = p.StandardOutput.ReadToEnd() & p.StandardError.ReadToEnd()  'read the output 
+        Dim errTask As System.Threading.Tasks.Task(Of String) = p.StandardError.ReadToEndAsync()
+        Dim s As String = p.StandardOutput.ReadToEnd() & errTask.Result  'read the output 
         p.WaitForExit()
         p.Close()
         Return s
@@ -317,7 +318,7 @@ Public Class Form302
             SuperGridControl1.PrimaryGrid.Rows.Clear()
             multi302.ShowRezepte()
             ReInitPanel()
-            ToolStripProgressBar1.Value = ToolStripProgressBar1.Value + stepSize
+            ToolStripProgressBar1.Value = Math.Min(ToolStripProgressBar1.Maximum, ToolStripProgressBar1.Value + stepSize)
         Next
         'fertiges Rezeptobjekt serialisieren
         Einzel302.EDI.serialize(serialPath, "Abrechnungsfall.xml", rechng)
@@ -413,8 +414,11 @@ Public Class Form302
         ' path must end with a separator, because the file name is appended directly. The file
         ' must already exist (FileMode.Open).
         Dim reader As New FileStream(path & filename, FileMode.Open)
-        rechng = CType(x.Deserialize(reader), Einzel302.EDI.PrivRechng())
-        reader.Close()
+        Try
+            rechng = CType(x.Deserialize(reader), Einzel302.EDI.PrivRechng())
+        Finally
+            reader.Close()
+        End Try
         Return rechng
     End Function
 
@@ -687,7 +691,7 @@ Public Class Form302
 
         For i = 0 To rechng.Length - 1
             If rechng(i).empfaenger.Dateiname <> "" Then
-                If rechng(i).empfaenger.EMail <> "__Sammelrechnung__" Then
+                If rechng(i).empfaenger.EMail <> "__Sammelrechnung__" And Not rechng(i).verarbeitung.DTAsent Then
                     Dim mailBody As String = ""
                     Dim s As New smtp(rechng(i).sender.userID)
                     If Not s.isValid Then
@@ -712,16 +716,17 @@ Public Class Form302
 
                     ' Mail goes to the receiver address only when dta.alf exists in the assembly
                     ' directory; otherwise every mail goes to the fixed test address.
-                    If File.Exists(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().CodeBase) & "\dta.alf") Then
+                    If File.Exists(Path.GetDirectoryName(System.Reflection.Assembly.GetExecutingAssembly().Location) & "\dta.alf") Then
                         res = s.send(rechng(i).empfaenger.EMail, mailBody, rechng(i).PathP7m, plainPath)
                     Else
                         res = s.send("info@dta-test.example", mailBody, rechng(i).PathP7m, plainPath)
                     End If
-                    ' send returns 1 on success. Any other result ends the loop, but the step
-                    ' still moves to Print below.
+                    ' send returns 1 on success. Any other result ends sending and the step
+                    ' stays at Send; sending again skips the entries already sent.
                     If res <> 1 Then
                         UserErr("Beim Senden der Dateien ist ein Fehler aufgetreten!", "Sendefehler")
-                        Exit For
+                        Me.Timer1.Enabled = True
+                        Exit Sub
                     End If
                     rechng(i).verarbeitung.DTAsent = True
                     reInitGrid()
@@ -1015,10 +1020,13 @@ Public Class Form302
 
     ''' <summary>
     ''' Runs the first five steps in order without sending or printing. The steps return nothing, so
-    ''' each one runs even when the step before it stopped early.
+    ''' each later one runs even when the step before it stopped early; saving needs a created list.
     ''' </summary>
     Private Sub ButtonAuto_Click(sender As Object, e As EventArgs) Handles ButtonAuto.Click
         CreateList()
+        If Not ToolStripButtonDTA.Enabled Then
+            Exit Sub
+        End If
         saveDTA()
         createBegleitschein()
         createUrbeleg()
