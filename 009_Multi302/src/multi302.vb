@@ -592,8 +592,9 @@ Class smtp
     ''' </summary>
     Public Function send(an As String, body As String, f1 As String, f2 As String) As Integer
 
-        ' Msg lives as long as the instance, and recipients and attachments are only added, so a
-        ' second call also addresses earlier recipients and carries earlier attachments.
+        ' Each call builds a new message, so recipients and attachments of earlier calls are not
+        ' carried over.
+        Me.Msg = New MailMessage
         Me.Msg.IsBodyHtml = False
 
         Try
@@ -631,6 +632,8 @@ Class smtp
         Catch ex As Exception
             MsgBox(Err.Number & ex.Message() & ex.StackTrace.ToString())
             Return 0
+        Finally
+            Me.Msg.Dispose()
         End Try
         Return 1
 
