@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Text
+Imports System.Collections.Generic
 
 Module main
 
@@ -203,7 +204,7 @@ Module main
         outputWriter.Write(idk(index).kurzbezeichnung)
         outputWriter.WriteLine("</Kurzbezeichnung>")
 
-        outputWriter.WriteLine("<VKNR>")
+        outputWriter.Write("<VKNR>")
         outputWriter.Write(idk(index).vknr)
         outputWriter.WriteLine("</VKNR>")
 
@@ -569,6 +570,30 @@ Module main
 
     End Sub
 
+    Private Function splitSegment(line As String) As String()
+        Dim fields As New List(Of String)
+        Dim field As New StringBuilder()
+        Dim i As Integer = 0
+        While i < line.Length
+            Dim ch As Char = line(i)
+            If ch = "?"c AndAlso i + 1 < line.Length Then
+                field.Append(line(i + 1))
+                i += 2
+                Continue While
+            End If
+            If ch = "'"c Then Exit While
+            If ch = "+"c Then
+                fields.Add(field.ToString())
+                field.Length = 0
+            Else
+                field.Append(ch)
+            End If
+            i += 1
+        End While
+        fields.Add(field.ToString())
+        Return fields.ToArray()
+    End Function
+
     Public Sub Main(args As String())
 
         Dim inputFile As String = ""
@@ -590,11 +615,11 @@ Module main
         End If
 
         For i As Integer = 0 To args.Length - 1
-            If args(i) = "-i" Then
+            If args(i) = "-i" AndAlso i + 1 < args.Length Then
                 inputFile = args(i + 1)
             End If
 
-            If args(i) = "-o" Then
+            If args(i) = "-o" AndAlso i + 1 < args.Length Then
                 outputFile = args(i + 1)
             End If
         Next
@@ -622,7 +647,7 @@ Module main
 
         Dim line As String = ""
 
-        outputWriter.WriteLine("<?xml version=""1.0"" encoding=""ISO-8859-15"" standalone=""yes""?>")
+        outputWriter.WriteLine("<?xml version=""1.0"" encoding=""ISO-8859-1"" standalone=""yes""?>")
         outputWriter.WriteLine("<UNA>")
 
         Dim progressIndicator As Integer = 0
@@ -630,7 +655,7 @@ Module main
             line = binReader.ReadLine()
             If line IsNot Nothing Then
                 Dim tokens() As String
-                tokens = line.TrimEnd(CChar("'")).Split(CChar("+"))
+                tokens = splitSegment(line.Replace("&", "&amp;").Replace("<", "&lt;"))
                 parse(tokens)
 
                 progressIndicator += 1
