@@ -97,7 +97,7 @@ Partial Class Form1
         '
         'GridColumn3
         '
-        Me.GridColumn3.DisplayIndex = 4
+        Me.GridColumn3.DisplayIndex = 0
         Me.GridColumn3.EditorType = GetType(DevComponents.DotNetBar.SuperGrid.GridButtonXEditControl)
         Me.GridColumn3.HeaderText = "Aktivieren"
         Me.GridColumn3.Name = "GridColumn3"
