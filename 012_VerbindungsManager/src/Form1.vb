@@ -12,7 +12,7 @@ Public Class Form1
 
         SuperGridControl1.PrimaryGrid.Rows.Clear()
         If File.Exists(path) Then
-            Dim reader As New StreamReader(path)
+            Using reader As New StreamReader(path)
             Do While reader.Peek() <> -1
                 Dim CsvarrayOriginal As String() = reader.ReadLine().Split(New Char() {"/"c})
                 ' Fields split on "/", so a name or description containing "/" shifts the columns,
@@ -29,6 +29,7 @@ Public Class Form1
                 counter = counter + 1
             Loop
             reader.Close()
+            End Using
             Return True
         Else
             Return False
@@ -61,19 +62,15 @@ Public Class Form1
         Dim desc As String = tools.SuperGrid.getCellContent(SuperGridControl1, activeRowIdx, 1)
 
         'check for cipherText.txt
-        If File.Exists(TextBoxX1.Text & "\cipherText.txt") Then
-            ' File.Copy without overwrite throws if the target exists, so the old active file must
-            ' go first.
-            File.Delete(TextBoxX1.Text & "\cipherText.txt")
-        End If
+        ' File.Copy with overwrite replaces an existing active file, and leaves it in place if the
+        ' copy fails.
+        File.Copy(TextBoxX1.Text & "\" & filename, TextBoxX1.Text & "\cipherText.txt", True)
         ' Reset every row before marking the clicked one, so only one row is ever "+" in the saved
         ' file.
         For counter = 0 To (SuperGridControl1.PrimaryGrid.Rows.Count - 1)
             tools.SuperGrid.setRowColor(SuperGridControl1, counter, Color.Orange)
             tools.SuperGrid.setCellContent(SuperGridControl1, counter, 3, "-")
         Next
-        'copy file
-        File.Copy(TextBoxX1.Text & "\" & filename, TextBoxX1.Text & "\cipherText.txt")
         tools.SuperGrid.setCellContent(SuperGridControl1, activeRowIdx, 3, "+")
         tools.SuperGrid.setRowColor(SuperGridControl1, activeRowIdx, Color.Green)
         ' The "+" marks are saved so the next load colours the same row green.
@@ -127,6 +124,8 @@ Public Class Form1
             ' Waits at most 3000 ms.
             pingable = My.Computer.Network.Ping(connectionParam(0), 3000)
         Catch ex As InvalidOperationException
+            Return False
+        Catch ex As Net.Sockets.SocketException
             Return False
         End Try
 
