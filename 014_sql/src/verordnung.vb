@@ -59,7 +59,7 @@ Public Module verordnung
         ' ToShortDateString follows the current culture, so the database must accept that date
         ' format.
         sqlString = "SELECT TOP 1000 [IDX]  FROM [DALDEMEX].[dbo].[Behandlungen_ERGO_64] where Arzt = " + ArztID.ToString + " and Patient = " + Patientid.ToString + " and HMVTyp = " + tools.saveCastToInteger(HMVType).ToString + " and Rezept_Datum = '" + Datum.ToShortDateString + "'"
-        Return SQL.runSelectMultiColSql("Minezo", sqlString, 11)
+        Return SQL.runSelectMultiColSql("Minezo", sqlString, 1)
     End Function
 
     ''' <summary>
