@@ -110,8 +110,8 @@ Public Class Form1
                 Dim datum As Date
                 datum = DateTimeInputBehandlung_Von.Value
                 ' The dd.MM.yyyy format must match style 104 in CONVERT. The time part is dropped,
-                ' so each bound is midnight of the chosen day. An upper bound of 05.03.2020
-                ' therefore excludes 05.03.2020 14:00.
+                ' so each bound is midnight of a day. The Behandlungsbegin upper bound is midnight
+                ' of the day after the chosen one, so 05.03.2020 includes 05.03.2020 14:00.
                 sqlText = sqlText & " and  [ALGE].[dbo].[Behandlungen_ERGO_64].Behandlungsbegin >= CONVERT(DATETIME,'" +
                         datum.ToString("dd.MM.yyyy") + "', 104) "
             End If
@@ -120,8 +120,8 @@ Public Class Form1
             If SuperValidatorBehandlung_Bis.Validate() Then
                 Dim datum As Date
                 datum = DateTimeInputBehandlung_Bis.Value
-                sqlText = sqlText & " and  [ALGE].[dbo].[Behandlungen_ERGO_64].Behandlungsbegin <= CONVERT(DATETIME,'" +
-                        datum.ToString("dd.MM.yyyy") + "', 104) "
+                sqlText = sqlText & " and  [ALGE].[dbo].[Behandlungen_ERGO_64].Behandlungsbegin < CONVERT(DATETIME,'" +
+                        datum.Date.AddDays(1).ToString("dd.MM.yyyy") + "', 104) "
             End If
         End If
         If CheckBoxXRezeptdatum_Von.Checked = True Then
@@ -157,8 +157,8 @@ Public Class Form1
             tools.SuperGrid.setCellContent(SuperGridControl1, i, 1, DBDatensatz(32)) 'Name
             tools.SuperGrid.setCellContent(SuperGridControl1, i, 2, DBDatensatz(33)) ' "Vorname"
             ' Keeps the first 10 characters, the date part. A value shorter than 10 characters
-            ' throws ArgumentOutOfRangeException.
-            tools.SuperGrid.setCellContent(SuperGridControl1, i, 3, DBDatensatz(3).Substring(0, 10)) ' "Verordnungsdatum"
+            ' is shown as it is.
+            tools.SuperGrid.setCellContent(SuperGridControl1, i, 3, Strings.Left(DBDatensatz(3), 10)) ' "Verordnungsdatum"
             tools.SuperGrid.setCellContent(SuperGridControl1, i, 4, DBDatensatz(10)) '"Diagnose"
             tools.SuperGrid.setCellContent(SuperGridControl1, i, 5, DBDatensatz(15)) '"Befund"
             tools.SuperGrid.setCellContent(SuperGridControl1, i, 6, DBDatensatz(35)) '"Therapeut"
