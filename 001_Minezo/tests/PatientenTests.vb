@@ -149,4 +149,34 @@ Public Class PatientenTests
             f.Close()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' A patient another user changed is overwritten with "Ja" in the conflict dialog, but a third user changes him
+    ''' again before the retry: the save fails, and a message says so (the second conflict was dropped without a word).
+    ''' </summary>
+    <Fact>
+    Public Sub OverwriteThatMeetsAnotherConflictIsReported()
+        Dim f As FormPatienten = ShowPatient("Doppelkonflikt")
+        Dim storeVorname = Sub(v As String) sql.SQL.runUpdateAtomicSql("Minezo", "UPDATE [ALGE].[dbo].[Patienten] SET Vorname = ? WHERE Nachname = 'Doppelkonflikt'", v)
+        Dim result As DBUpdateHandlerPatienten.eUpdateResult
+        Dim shown As New List(Of String)
+        Try
+            f.VornameTextBoxX.Text = "Eigene"
+            f.VornameTextBoxX.DataBindings(0).WriteValue()
+            storeVorname("Zweite")
+            HelpCommunicationTests.Answering(Of Form)(Sub(d)
+                                                          shown.Add(d.GetType().Name)
+                                                          If TypeOf d Is FormDBUpdateHandler Then
+                                                              storeVorname("Dritte")
+                                                              DirectCast(d, FormDBUpdateHandler).ButtonXYes.PerformClick()
+                                                          Else
+                                                              d.Close()
+                                                          End If
+                                                      End Sub, Sub() result = f.SaveData())
+        Finally
+            f.Close()
+        End Try
+        Assert.Equal(DBUpdateHandlerPatienten.eUpdateResult.Failed, result)
+        Assert.Equal({"FormDBUpdateHandler", "MessageBoxForm"}, shown)
+    End Sub
 End Class
