@@ -123,13 +123,13 @@ Public Class FormSMTP
     Private Sub showDataChangeStatus()
         StatusStrip1.BackColor = Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
 
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
+        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
     Private Sub SuperGridControl1_CellValueChanged(sender As Object, e As DevComponents.DotNetBar.SuperGrid.GridCellValueChangedEventArgs) Handles SuperGridControl1.CellValueChanged
