@@ -143,12 +143,12 @@ Public Class FormDatenannahmestellen
 
         StatusStrip1.BackColor = System.Drawing.Color.Coral
         ToolStripStatusLabel1.Text = txtChangesMade
-        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
     ' zeigt die Statuszeile mit dem Hinweis auf keine ungespeicherte Änderungen an
     Private Sub clearDataChangeStatus()
         StatusStrip1.BackColor = System.Drawing.Color.Green
         ToolStripStatusLabel1.Text = txtNoChanges
+        tools.SuperGrid.setRowsClean(SuperGridControl1)
     End Sub
 
     Private Sub SuperGridControl1_CellValueChanged(sender As Object, e As DevComponents.DotNetBar.SuperGrid.GridCellValueChangedEventArgs) Handles SuperGridControl1.CellValueChanged
