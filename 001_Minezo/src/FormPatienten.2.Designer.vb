@@ -2633,7 +2633,7 @@ Partial Class FormPatienten
         '
         Me.RegularExpressionValidator1.ErrorMessage = "Achtung! Bitte entfernen Sie die Leerzeichen am Anfang des Namens"
         Me.RegularExpressionValidator1.HighlightColor = DevComponents.DotNetBar.Validator.eHighlightColor.Orange
-        Me.RegularExpressionValidator1.ValidationExpression = "^[\S+].+"
+        Me.RegularExpressionValidator1.ValidationExpression = "^[\S+].*"
         '
         'ErrorProvider5
         '
@@ -2657,7 +2657,7 @@ Partial Class FormPatienten
         '
         Me.RegularExpressionValidator2.ErrorMessage = "Achtung! Bitte entfernen Sie die Leerzeichen am Ende des Namens"
         Me.RegularExpressionValidator2.HighlightColor = DevComponents.DotNetBar.Validator.eHighlightColor.Orange
-        Me.RegularExpressionValidator2.ValidationExpression = "^.+\S$"
+        Me.RegularExpressionValidator2.ValidationExpression = "^.*\S$"
         '
         'ErrorProvider6
         '
