@@ -124,4 +124,29 @@ Public Class BillingTests
         Next
     End Sub
 
+    ''' <summary>A co-payment invoice previewed twice, its quantity changed in between, is stored once, with the last amount.</summary>
+    <Fact>
+    Public Sub PreviewingAnInvoiceTwiceStoresItOnceWithTheLastAmount()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim user As Integer = DatabaseFixture.Insert("Benutzer", {"BerName1", "BerName2", "BerIK", "Strasse", "PLZ", "Ort", "Zusatzoption"}, {"'Praxis Stern'", "'Stern Lea'", "'123456783'", "'Weg 3'", "'10115'", "'Berlin'", "0"})
+        Dim patient As Integer = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"}, {"'Zweimal'", "'Zora'", "'Gasse 4'", "'10117'", "'Berlin'", "0", "0"})
+        Dim rezept As Integer = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "HMVTyp", "Eigentuemer"}, {patient.ToString, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "18", user.ToString})
+        PrescriptionTests.InMinezoFolder()
+        Jalnevan.ZuzahlRg_Path = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "rg_" & Guid.NewGuid().ToString("N"))).FullName
+        Jalnevan.Template_Path = Global.Minezo.My.MySettings.Default.Path_Templates
+        Dim f As New FormAusfallRechngEinzel(rezept, 1, FormAusfallRechngEinzel.eRgTyp.Zuzahlungsrechnung, 16.1)
+        f.Show()
+        f.ComboBoxTemplate.Text = "Zuzahlungsrechnung"
+        For Each menge In {"1", "2"}
+            tools.SuperGrid.setCellContent(f.SuperGridControl1, 1, 1, menge)
+            GetType(FormAusfallRechngEinzel).GetMethod("berechnen", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+            Assert.Empty(HelpCommunicationTests.DialogsOf(Sub() f.ToolStripButtonVorschau.PerformClick()))
+            Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().Close()
+        Next
+        f.Close()
+        Assert.Equal("1", sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ?", rezept))
+        ' 10 + 2 × 6.10 net, with 19 % VAT
+        Assert.Equal(26.42, tools.tools.saveCastToDouble(sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Brutto] FROM [ALGE].[dbo].[Rechnung] WHERE [Verordng_IDX] = ?", rezept)), 2)
+    End Sub
+
 End Class
