@@ -73,6 +73,27 @@ Public Class HelpCommunicationTests
         Assert.Equal("0", sql.SQL.runSelectAtomicSql("Minezo", "SELECT COUNT(*) FROM [DALDEMEX].[dbo].[Chat]"))
     End Sub
 
+    ''' <summary>A message another user posted after the last poll shows when the user sends one before the next poll.</summary>
+    <Fact>
+    Public Sub MessengerShowsAMessagePostedJustBeforeTheUsersOwn()
+        Jalnevan.currentUser.UserName = "Admin"
+        Jalnevan.currentUser.UserIDX = 1
+        Jalnevan.Chat_Read_Head = 10
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [DALDEMEX].[dbo].[Chat]")
+        Using chat As New FormChat
+            chat.Show()
+            sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [DALDEMEX].[dbo].[Chat] (Absender,Message,AbsenderName) VALUES (2,'Vorher','Bea')")
+            chat.TextBoxX1.Text = "Hallo Bea"
+            chat.ButtonXSenden.PerformClick()
+            GetType(FormChat).GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(chat, {Nothing, EventArgs.Empty})
+            Try
+                Assert.Equal({"Bea", "Admin"}, chat.flp.Controls.Cast(Of bubbleChat)().Select(Function(b) b.sender))
+            Finally
+                chat.ToolStripButtonDelete.PerformClick()
+            End Try
+        End Using
+    End Sub
+
     ''' <summary>
     ''' Job 69: the plug-ins built into Minezo's plugins folder become the plug-in menu (reloading keeps one button each) and
     ''' start page buttons; each opens its form, as the start page's key button opens 002's key management.
