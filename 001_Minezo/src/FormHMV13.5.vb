@@ -95,9 +95,12 @@ Partial Public Class FormHMV13
                     End Try
                     pu = x * pr
                     ' The co-payment is 10 percent of the unit price per unit, then multiplied by
-                    ' the quantity.
-                    zpr = (pr * 10 / 100)
-                    zpr *= x
+                    ' the quantity, as in the service selection: only for a service marked "J" and
+                    ' a patient liable for it; otherwise it is 0.
+                    If SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                        zpr = (pr * 10 / 100)
+                        zpr *= x
+                    End If
                     TextBoxGPreis1.Text = tools.tools.ReformatDoubleDE(pu)
                     TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(zpr)
                 Case 1
@@ -107,8 +110,10 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    zpr = (pr * 10 / 100)
-                    zpr *= x
+                    If SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                        zpr = (pr * 10 / 100)
+                        zpr *= x
+                    End If
                     TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(pu)
                     TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(zpr)
                 Case 2
@@ -118,8 +123,10 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    zpr = (pr * 10 / 100)
-                    zpr *= x
+                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                        zpr = (pr * 10 / 100)
+                        zpr *= x
+                    End If
                     TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(pu)
                     TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(zpr)
                 Case 3
@@ -129,8 +136,10 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    zpr = (pr * 10 / 100)
-                    zpr *= x
+                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                        zpr = (pr * 10 / 100)
+                        zpr *= x
+                    End If
                     TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(pu)
                     TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(zpr)
                 Case 4
@@ -140,8 +149,10 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    zpr = (pr * 10 / 100)
-                    zpr *= x
+                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                        zpr = (pr * 10 / 100)
+                        zpr *= x
+                    End If
                     TextBoxGPreisVerwaltung.Text = tools.tools.ReformatDoubleDE(pu)
                     TextBoxZuzahlgVerwaltung.Text = tools.tools.ReformatDoubleDE(zpr)
             End Select
@@ -157,6 +168,7 @@ Partial Public Class FormHMV13
         Select Case sender.tag
             Case "0"
                 sqlText += __HeilmittelIDX_1.ToString
+                __HeilmittelIDX_1 = 0
                 ' Clearing the quantity raises TextChanged, but the empty text fails the Int16
                 ' conversion, so no totals are recalculated while the fields are being emptied.
                 TextBoxHeilmittelMenge1.Text = ""
@@ -167,6 +179,7 @@ Partial Public Class FormHMV13
                 TextBoxZuzahlg1.Text = ""
             Case "1"
                 sqlText += __HeilmittelIDX_2.ToString
+                __HeilmittelIDX_2 = 0
                 TextBoxHeilmittelMenge2.Text = ""
                 TextBoxLeistung2.Text = ""
                 TextBoxHeilmittelBeschreibung2.Text = ""
@@ -175,6 +188,7 @@ Partial Public Class FormHMV13
                 TextBoxZuzahlg2.Text = ""
             Case "2"
                 sqlText += __HeilmittelIDX_Hausbesuch.ToString
+                __HeilmittelIDX_Hausbesuch = 0
                 TextBoxMengeHausbesuch.Text = ""
                 TextBoxLeistungHausbesuch.Text = ""
                 TextBoxBeschrHausbesuch.Text = ""
@@ -183,6 +197,7 @@ Partial Public Class FormHMV13
                 TextBoxZuzahlHausbesuch.Text = ""
             Case "3"
                 sqlText += __HeilmittelIDX_Hausbesuch2.ToString
+                __HeilmittelIDX_Hausbesuch2 = 0
                 TextBoxMengeHausbesuch2.Text = ""
                 TextBoxLeistungHausbesuch2.Text = ""
                 TextBoxBeschrHausbesuch2.Text = ""
@@ -191,6 +206,7 @@ Partial Public Class FormHMV13
                 TextBoxZuzahlHausbesuch2.Text = ""
             Case "4"
                 sqlText += __HeilmittelIDX_Verwaltung.ToString
+                __HeilmittelIDX_Verwaltung = 0
                 TextBoxMengeVerwaltung.Text = ""
                 TextBoxLeistungVerwaltung.Text = ""
                 TextBoxBeschrVerwaltung.Text = ""
