@@ -315,7 +315,7 @@ Partial Public Class FormHMV18
             Call taxierung(__PatientIDX, __VerordnungIDX, __Eigentuemr)
             Me.ToolStripButtonSpeichern1.Enabled = True
             Dim UpperBound As Integer = Me.SuperGridControl1.PrimaryGrid.Rows.Count
-            Me.ToolStripLabelGesamt.Text = "von {" & UpperBound.ToString & "}"
+            Me.ToolStripLabelGesamt.Text = "von " & UpperBound.ToString
             ' The row index is zero-based; the displayed position is one-based.
             Me.ToolStripTextBoxCount.Text = (Me.SuperGridControl1.ActiveRow.Index + 1).ToString
 
