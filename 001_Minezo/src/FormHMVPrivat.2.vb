@@ -341,8 +341,8 @@ Partial Public Class FormHMVPrivat
         ' Saving stays disabled from Load until a row has been shown here.
         ToolStripButtonSpeichern1.Enabled = True
         Count = SuperGridControl1.PrimaryGrid.Rows.Count
-        ' The braces are literal text, so with 12 rows the label reads "von {12}".
-        ToolStripLabelGesamt.Text = "von {" + Count.ToString + "}"
+        ' With 12 rows the label reads "von 12".
+        ToolStripLabelGesamt.Text = "von " + Count.ToString
         ' The row index is 0-based; 1 is added so the counter shows 1 for the first row.
         Dim activeRow As Integer = SuperGridControl1.ActiveRow.Index + 1
         ToolStripTextBoxCount.Text = activeRow.ToString()
