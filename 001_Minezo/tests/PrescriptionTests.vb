@@ -245,6 +245,43 @@ Public Class PrescriptionTests
         Assert.Equal({True, True}, {CBool(saved(19, 0)), CBool(saved(20, 0))})
     End Sub
 
+    ''' <summary>HMV18 saves a second remedy typed without a price as the second remedy: the first stays as stored.</summary>
+    <Fact>
+    Public Sub HMV18SavesASecondRemedyWithoutPriceApartFromTheFirst()
+        Dim vIdx As Integer = NeueVerordnung(10)
+        Dim f As New FormHMV18
+        ShowAt(f.SuperGridControl1, vIdx)
+        f.TextBoxXDiagnose.Text = "Arthrose"
+        f.TextBoxHeilmittelMenge2.Text = "2"
+        f.ToolStripButtonSpeichern1.PerformClick()
+        f.Close()
+        Dim hm(,) As String = sql.SQL.runSelectMultiColSql("Minezo", "SELECT [HMType],[Anzahl],[Leistung] FROM [ALGE].[dbo].[Heilmittel] WHERE [Behandlung_IDX] = " & vIdx & " ORDER BY [HMType]", 3)
+        Assert.Equal({"0", "10", "54102"}, {hm(0, 0), hm(1, 0), hm(2, 0)})
+        Assert.Equal({"1", "2"}, {hm(0, 1), hm(1, 1)})
+    End Sub
+
+    ''' <summary>HMV18's ICD-10 button shows the code list loaded at start, also after its menu window was opened and
+    ''' closed: the code double-clicked in the list is the prescription's.</summary>
+    <Fact>
+    Public Sub HMV18TakesTheICD10CodeChosenInTheList()
+        DataSetTests.MakeHmk()
+        Dim codes As FormICD10Codes = Global.Minezo.My.MyProject.Forms.FormICD10Codes
+        codes.ICD10NTableAdapter.Fill(codes.HmkDataSet.ICD10N)
+        codes.Show()
+        codes.Close()
+        Dim f As New FormHMV18
+        f.Show()
+        f.ToolStripButtonNeueVerordnung1.PerformClick()
+        Choose(Of FormICD10Codes)(f.TextBoxXICD10, "SuperGridControl1_CellDoubleClick",
+            Function(d)
+                Dim grid = d.SuperGridControl1
+                grid.PrimaryGrid.GetCell(Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).Single(Function(i) CStr(tools.SuperGrid.getCellContent(grid, i, "Param7")) = "M17.1"), 0).SetActive()
+                Return grid
+            End Function)
+        Assert.Equal("M17.1", f.TextBoxXICD10.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>The approval request of a prescription: a new approval writes its letter from the shipped template.</summary>
     <Fact>
     Public Sub ApprovalRequestWritesItsLetter()
