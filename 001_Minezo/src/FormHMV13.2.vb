@@ -103,8 +103,8 @@ Partial Public Class FormHMV13
 
             Dim t As Integer = Me.SuperGridControl1.PrimaryGrid.Rows.Count
             ' Shows the row total and the 1-based position of the active row, e.g. row index 4 of
-            ' 12 shows "5" and "von {12}".
-            Me.ToolStripLabelGesamt.Text = "von {" & t.ToString & "}"
+            ' 12 shows "5" and "von 12".
+            Me.ToolStripLabelGesamt.Text = "von " & t.ToString
 
             Dim t2 As Integer = Me.SuperGridControl1.ActiveRow.Index + 1
             Me.ToolStripTextBoxCount.Text = t2.ToString
