@@ -161,6 +161,38 @@ Public Class PrescriptionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Private prescription in edit: its second remedy, deleted with its icon and entered again, is stored again on saving
+    ''' (the row was updated under the deleted number and lost); a quantity typed for a patient not liable to pay gives no
+    ''' co-payment.
+    ''' </summary>
+    <Fact>
+    Public Sub PrivatePrescriptionStoresARemedyEnteredAgainAfterItsDeletion()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim vIdx As Integer = NeueVerordnung(10, 3)
+            HMVSql.InsertHeilmittel(New HMVSql.sHeilmittel With {.Behandlung_IDX = vIdx, .Anzahl = 2, .Leistung = "54102", .HMType = 1})
+            Using f As New FormHMVPrivat
+                ShowAt(f.SuperGridControl1, vIdx)
+                f.ToolStripButtonBearbeiten1.PerformClick()
+                GetType(FormHMVPrivat).GetMethod("PictureBoxHMDelete1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.PictureBoxHMDelete2, EventArgs.Empty})
+                f.CheckBoxGebPflichtig.Checked = False
+                f.TextBoxLeistung2.Text = "54102"
+                f.TextBoxEPreis2.Text = "30,00"
+                f.TextBoxHeilmittelMenge2.Text = "3"
+                Assert.Equal({"90,00", "0,00"}, {f.TextBoxGPreis2.Text, f.TextBoxZuzahlg2.Text})
+                f.TextBoxICD10.Text = "M17.1"
+                f.TextBoxDiagnose.Text = "Arthrose"
+                f.TextBoxBefund.Text = "Schmerz"
+                f.ToolStripButtonSpeichern1.PerformClick()
+            End Using
+            Assert.Equal("3", sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Anzahl] FROM [ALGE].[dbo].[Heilmittel] WHERE [Behandlung_IDX] = ? AND [HMType] = 1", vIdx))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>The printer offsets' test print (HMV13): the sample IK lands moved by the offset typed in, 7 mm to the right.</summary>
     <Fact>
     Public Sub PrinterOffsetsTestPrintMovesTheTaxation()
