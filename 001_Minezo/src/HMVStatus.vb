@@ -205,10 +205,10 @@ Public Module HMVStatus
         newIdx = idx + 1000
         bez = "Fehlerhafte Verordnung Nr.: " & idx.ToString()
         ' sData(1) holds the doctor ID and sData(2) a date whose first ten characters are shown. A
-        ' shorter date value throws.
+        ' shorter date value is shown as it is.
         sData = sql.verordnung.LoadVerordnungDataFromID(newIdx - 1000)
         sDataArzt = sql.SQL.LoadArztFromID(tools.tools.saveCastToInteger(sData(1)))
-        pat = sDataArzt(1) & " " & sDataArzt(3) & " " & sDataArzt(2) & ", Datum: " & sData(2).Substring(0, 10)
+        pat = sDataArzt(1) & " " & sDataArzt(3) & " " & sDataArzt(2) & ", Datum: " & Left(sData(2), 10)
         text2 = ""
         errorProvider.AddError(newIdx, eErrorKind.HMVError, bez, text2, pat, idx)
     End Sub
@@ -259,7 +259,7 @@ Public Module HMVStatus
         bez = "Genehmigungspflichtige Verordnung Nr.: " & idx.ToString()
         sData = sql.verordnung.LoadVerordnungDataFromID(newIdx - 2000)
         sDataArzt = sql.SQL.LoadArztFromID(tools.tools.saveCastToInteger(sData(1)))
-        pat = sDataArzt(1) & " " & sDataArzt(3) & " " & sDataArzt(2) & ", Datum: " & sData(2).Substring(0, 10)
+        pat = sDataArzt(1) & " " & sDataArzt(3) & " " & sDataArzt(2) & ", Datum: " & Left(sData(2), 10)
         text2 = ""
         errorProvider.AddError(newIdx, eErrorKind.HMVGenehmigungspflichtig, bez, text2, pat, idx)
     End Sub
