@@ -1400,7 +1400,7 @@ Partial Module _Kalender
 
             FormPatiententermin.ShowDialog()
 
-            If FormPatiententermin._canceled Then
+            If Not FormPatiententermin._button_ok_pressed Then
                 Return
             End If
 
