@@ -118,6 +118,24 @@ Public Class TextScanKarteiTests
         Assert.Equal("MUSTERMANN", sql.SQL.LoadPatientFromVersNummer("S555555550")(1))
     End Sub
 
+    ''' <summary>A doctor not yet stored, added from a scanned prescription code with the names typed into the boxes beside
+    ''' the labels "Name:" and "Vorname:", is stored under that surname and first name.</summary>
+    <Fact>
+    Public Sub ScannedCodeAddsTheDoctorUnderTheNamesTypedBesideTheirLabels()
+        Using f As New FormScannCodePDF417
+            f.Show()
+            f.setText(RezeptPDF4171Tests.Code.Replace("987654321", "987654388")) ' a doctor not yet stored
+            Dim beside = Function(label As String) f.Controls.OfType(Of TextBox)().Single(Function(b) b.Top = f.Controls.OfType(Of Label)().Single(Function(l) l.Text = label).Top)
+            beside("Name:").Text = "Doktor"
+            beside("Vorname:").Text = "Hans"
+            ' The first click after a scan is dropped (ignoreLF).
+            f.ButtonXArzt.PerformClick()
+            f.ButtonXArzt.PerformClick()
+        End Using
+        Dim arzt As String() = sql.SQL.LoadArztFromLANR("987654388")
+        Assert.Equal({"Doktor", "Hans"}, {arzt(2), arzt(3)})
+    End Sub
+
     ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it and the PDF attached
     ''' to it, which is copied into the BLOB folder the build makes.</summary>
     <Fact>
