@@ -165,6 +165,27 @@ Public Class KalenderJobsTests
         Assert.Equal("|", shown)
     End Sub
 
+    ''' <summary>A patient appointment whose new duration cannot be read is reported by "Speichern"; closed then with the
+    ''' window's close box, the dialog leaves the stored appointment as it was.</summary>
+    <Fact>
+    Public Sub AppointmentClosedAfterAnUnreadableDurationStaysAsStored()
+        Dim f As FormKalender = Kalender
+        Dim id As Integer = sql.SQL.InsertPatientenTermin(1, #12/16/2026 10:00:00 AM#, #12/16/2026 10:45:00 AM#, 0, "", "Eva Berger", "", _Kalender.ClassPatiententermin, 0, 0, 1, 1.0)
+        _Kalender.reloadTermin(id)
+        f.AppointmentContextMenu.Tag = New AppointmentView(f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = id))
+        Dim stored = Function() sql.SQL.runSelectAtomicSql("Minezo", "SELECT Uhrzeit FROM [ALGE].[dbo].[Termin] WHERE IDX = " & id)
+        Dim before As String = stored()
+        Dim answered As Boolean
+        HelpCommunicationTests.Answering(Of FormPatiententermin)(Sub(dialog)
+                                                                     If answered Then Return
+                                                                     answered = True
+                                                                     dialog.TextBoxXDauer.Text = "dreiviertel Stunde"
+                                                                     HelpCommunicationTests.Answering(Of Form)(Sub(box) If box IsNot dialog Then box.Close(), AddressOf dialog.ToolStripButtonSpeichern.PerformClick)
+                                                                     dialog.Close()
+                                                                 End Sub, AddressOf f.ButtonItemAendern.RaiseClick)
+        Assert.Equal(before, stored())
+    End Sub
+
     ''' <summary>
     ''' The calendar's minute tick re-reads the range it shows: a row another workstation wrote appears, a row it
     ''' deleted goes.
