@@ -156,6 +156,8 @@ Public Module SQL
             log("sql", ex.ToString)
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runSelectAtomicSql")
+        Finally
+            conn.Close()
         End Try
         runSelectAtomicSql = res
 
@@ -182,6 +184,8 @@ Public Module SQL
 
         Catch ex As Exception
             Return False
+        Finally
+            conn.Close()
         End Try
         Return True
 
@@ -219,6 +223,8 @@ Public Module SQL
             log("sql", ex.ToString)
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runSelectSql")
+        Finally
+            conn.Close()
         End Try
 
 
@@ -251,6 +257,8 @@ Public Module SQL
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runUpdateAtomicSql")
             Return False
+        Finally
+            conn.Close()
         End Try
         Return True
 
@@ -283,6 +291,8 @@ Public Module SQL
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runUpdateAtomicSqlGetIDentity")
 
+        Finally
+            conn.Close()
         End Try
 
 
@@ -328,6 +338,8 @@ Public Module SQL
             log("sql", ex.ToString)
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runSelectMultiColSql")
+        Finally
+            conn.Close()
         End Try
 
         Return res
@@ -370,6 +382,8 @@ Public Module SQL
             log("sql", ex.ToString)
             log("sql-Information sqlCommand:", Sqlcmd)
             DBErrorMessage(ex, Sqlcmd, "runSelectMultiColSql")
+        Finally
+            conn.Close()
         End Try
 
         Return res
