@@ -381,6 +381,26 @@ Public Class PrescriptionTests
     End Sub
 
     ''' <summary>
+    ''' The catalogue check of an SB1 prescription whose remedy (Hirnleistungstraining) is not one the catalogue gives for
+    ''' SB1: the check shows the error, offers the feedback letter, and closing it marks the prescription faulty.
+    ''' </summary>
+    <Fact>
+    Public Sub MarksAPrescriptionFaultyWhoseRemedyTheCatalogueDoesNotGiveForItsGroup()
+        InMinezoFolder()
+        DataSetTests.MakeHmk()
+        Dim vIdx As Integer = NeueVerordnung(10)
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Verguetungssaetze_Neu] ([Position],[Leistung],[Zuordnung_HMK]) VALUES (?,?,?)", "X5412", "Hirnleistungstraining", 3)
+        Dim check As New HMKCheckvb
+        check.setHMVData(New HMKCheckvb.HMVData With {.HMVIdx = vIdx, .hmvTyp = 18, .indikationsschluessel = "SB1", .hmvArt = "Folgeverordnung",
+            .rezeptDatum = #12/1/2026#, .behandlStart = #12/3/2026#, .Menge_1 = 10, .Leistung_1 = "X5412"})
+        check.Show()
+        Assert.Equal("Fehler vorhanden", check.LabelResultat.Text)
+        Assert.True(check.ButtonXRueckmeldung.Visible)
+        check.Close()
+        Assert.True(HMVStatus.getHMVStatus(vIdx, HMVStatus.eStatusBit.Fehlerstatus))
+    End Sub
+
+    ''' <summary>
     ''' The approval of a prescription, opened as FormHMV18 opens it (modal): a new approval with its letter, the number
     ''' typed and the note typed last are stored as the dialog shows them (Mono kept the new row's 1s), and an approval
     ''' number that is no number does not keep the dialog from closing.
