@@ -136,6 +136,30 @@ Public Class StammdatenTests
         File.Delete(list)
     End Sub
 
+    ''' <summary>FormVerguetungssaetze: an import confirmed by the user whose list file has a row with too few fields is
+    ''' refused, and the fees stored before stay (they were deleted before the rows were read).</summary>
+    <Fact>
+    Public Sub KeepsTheStoredFeesWhenTheImportFileHasAWrongRow()
+        sql.SQL.runUpdateAtomicSql("Minezo", "DELETE FROM [Verguetungssaetze_Neu]")
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [Verguetungssaetze_Neu] (Position, Leistung, AOK) VALUES (?, ?, ?)", "54105", "KG", 40.5)
+        Dim list As String = Path.Combine(Path.GetTempPath(), "vsaetze_" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllLines(list, {String.Join(";", Enumerable.Range(1, 23).Select(Function(i) "S" & i)), "X5410;KG Einzel;;30,50"})
+        DataSetTests.MakeHmk()
+        Dim f As FormVerguetungssaetze = Global.Minezo.My.MyProject.Forms.FormVerguetungssaetze
+        f.Show()
+        TextScanKarteiTests.PickFile(list)
+        ' "replace the price lists?" Yes; the header's names, and the error message: No
+        Dim answers As Integer = 0
+        HelpCommunicationTests.Answering(Of Form)(Sub(d)
+                                                      If d.GetType.Name = "DialogForm" Then Return
+                                                      answers += 1
+                                                      d.DialogResult = If(answers = 1, DialogResult.Yes, DialogResult.No)
+                                                  End Sub, AddressOf f.ToolStripButtonDataImport.PerformClick)
+        f.Close()
+        File.Delete(list)
+        Assert.Equal("KG", sql.SQL.runSelectAtomicSql("Minezo", "SELECT Leistung FROM [Verguetungssaetze_Neu] WHERE Position = ?", "54105"))
+    End Sub
+
     ''' <summary>FormVerguetungssaetze: a price typed into the AOK input and saved with the focus still in it is stored
     ''' (the save's Validate wrote the input's inner text box, which holds no binding, and the price was lost).</summary>
     <Fact>

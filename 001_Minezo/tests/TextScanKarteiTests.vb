@@ -11,7 +11,7 @@ Public Class TextScanKarteiTests
     End Function
 
     ''' <summary>Picks the file in the next file dialog (Mono's dialog form: its file name box and open button).</summary>
-    Private Shared Sub PickFile(file As String)
+    Friend Shared Sub PickFile(file As String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType.Name = "DialogForm")
