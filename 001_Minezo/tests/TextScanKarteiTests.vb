@@ -136,6 +136,24 @@ Public Class TextScanKarteiTests
         Assert.Equal({"Doktor", "Hans"}, {arzt(2), arzt(3)})
     End Sub
 
+    ''' <summary>The same code from a scanner that presses Shift before each capital letter, as keyboard scanners do: the
+    ''' Shift keys add nothing to the code, whose patient is added.</summary>
+    <Fact>
+    Public Sub ScannerModeIgnoresTheShiftKeyOfCapitalLetters()
+        Dim box As TextBox = Global.Minezo.My.MyProject.Forms.mainForm.TextBoxDummy
+        Dim code As String = RezeptPDF4171Tests.Code.Replace("A123456780", "S555555551") ' a patient not yet stored
+        Dim typed = code.SelectMany(Function(c) If(Char.IsUpper(c), {Keys.ShiftKey, CType(AscW(c), Keys)}, {CType(AscW(c), Keys)}))
+        For Each key As Keys In {Keys.F2}.Concat(typed).Concat({Keys.Enter, Keys.F2})
+            box.PreProcessMessage(Message.Create(box.Handle, mainForm.WM_KEYDOWN, New IntPtr(key), IntPtr.Zero))
+        Next
+        Dim f As FormScannCodePDF417 = Global.Minezo.My.MyProject.Forms.FormScannCodePDF417
+        ' The first click after a scan is dropped (ignoreLF).
+        f.ButtonXAction.PerformClick()
+        f.ButtonXAction.PerformClick()
+        f.Close()
+        Assert.Equal("MUSTERMANN", sql.SQL.LoadPatientFromVersNummer("S555555551")(1))
+    End Sub
+
     ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it and the PDF attached
     ''' to it, which is copied into the BLOB folder the build makes.</summary>
     <Fact>
