@@ -205,6 +205,25 @@ Public Class KalenderJobsTests
     End Sub
 
     ''' <summary>
+    ''' Weeks shown one, three, then two: the second week's appointments are loaded, although the range synced before
+    ''' already spans that week.
+    ''' </summary>
+    <Fact>
+    Public Sub AWeekSkippedWhileBrowsingIsLoadedWhenShown()
+        Dim cv As CalendarView = Kalender.CalendarView1
+        cv.SelectedView = eCalendarView.Week
+        Dim week1 As Date = #3/3/2031#
+        Dim id As Integer = sql.SQL.InsertTermin(1, week1.AddDays(8).AddHours(9), week1.AddDays(8).AddHours(10), 0, "", "Teamsitzung", "", _Kalender.ClassFreierTermin, 0, 0)
+        For Each monday As Date In {week1, week1.AddDays(14), week1.AddDays(7)}
+            cv.EnsureVisible(monday)
+            _kalenderUpdate.updateKalender(cv)
+        Next
+        Dim loaded As Boolean = cv.CalendarModel.Appointments.Any(Function(a) a.Id = id)
+        sql.SQL.RemoveTermin(id)
+        Assert.True(loaded)
+    End Sub
+
+    ''' <summary>
     ''' The working-time report of a month: each appointment under its weekday with its hours, absences left out, the
     ''' week and month totals. The program runs under German settings (month names, dates in its SQL).
     ''' </summary>
