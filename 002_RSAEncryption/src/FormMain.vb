@@ -65,7 +65,8 @@ Public Class FormMain
         myProcess.Start()
 
         ' Returns stdout followed by stderr so that OpenSSL error text also reaches the log box.
-        Dim res As String = myProcess.StandardOutput.ReadToEnd & myProcess.StandardError.ReadToEnd
+        Dim errTask As System.Threading.Tasks.Task(Of String) = myProcess.StandardError.ReadToEndAsync()
+        Dim res As String = myProcess.StandardOutput.ReadToEnd & errTask.Result
         myProcess.WaitForExit()
         myProcess.Close()
         Return res
