@@ -99,7 +99,8 @@ Public Class FormPrivatRechnung
 
         ' Standard output is read to the end before WaitForExit, so the process cannot stall on a
         ' full output pipe while we wait.
-        Dim retval As String = p.StandardOutput.ReadToEnd() + p.StandardError.ReadToEnd() ' Get the output and the error messages
+        Dim errTask As System.Threading.Tasks.Task(Of String) = p.StandardError.ReadToEndAsync()
+        Dim retval As String = p.StandardOutput.ReadToEnd() + errTask.Result ' Get the output and the error messages
 
         p.WaitForExit() ' Wait for the process to be done.
 
