@@ -40,6 +40,21 @@ Public Class Ko2XMLTests
     End Sub
 
     <Fact>
+    Public Sub NameWithAmpersandStaysReadableXml()
+        Dim ke0 As String = String.Join(vbCrLf, {
+            "UNA:+.? '",
+            "UNB+UNOC:3+109905003+999999999+20240101:1200+00001++KE0'",
+            "UNH+00001+KOTR:02:001:KV'",
+            "IDK+101575519+99+BKK Test+01'",
+            "NAM+01+BKK Mueller & Soehne+Geschaeftsstelle'",
+            "UNT+000004+00001'",
+            "UNZ+000001+00001'"})
+        Dim doc As New XmlDocument()
+        doc.Load(Convert(ke0))
+        Assert.Equal("BKK Mueller & Soehne", doc.SelectSingleNode("//Name-1").InnerText)
+    End Sub
+
+    <Fact>
     Public Sub MissingInputFileWritesNoOutput()
         Dim dir As String = Path.Combine(Path.GetTempPath(), "ko2xml_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
