@@ -4,7 +4,8 @@ Imports Xunit
 Public Class KoDatTests
 
     ' A small insurers' catalogue: insurer 101575519 with a referring insurer (01), a data acceptance
-    ' office for LE group 50 in Bundesland 05 / KV district 20 (02), a paper acceptance office (09).
+    ' office for LE group 50 in Bundesland 05 / KV district 20 (02), a paper acceptance office (09) without an e-mail
+    ' channel, and after it another institution with one.
     Private Shared Function MakeKoDatXml() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), "kodat_" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(dir)
@@ -21,7 +22,9 @@ Public Class KoDatTests
             "ANS+1+54321+Datenstadt+Datenweg 2'", "ASP+01+0211 123+0211 124+Frau Muster+Annahme'",
             "DFU+01+070+++++annahme@example.org'", "UNT+000006+00002'",
             "UNH+00003+KOTR:02:001:KV'", "IDK+109999993+99+Papier+01'", "NAM+01+Papierannahme Test'",
-            "ANS+1+65432+Papierstadt+Papierweg 3'", "UNT+000004+00003'", "UNZ+000003+00001'"})
+            "ANS+1+65432+Papierstadt+Papierweg 3'", "UNT+000004+00003'",
+            "UNH+00004+KOTR:02:001:KV'", "IDK+109999994+99+Andere+01'", "NAM+01+Andere Stelle'",
+            "DFU+01+070+++++andere@example.org'", "UNT+000005+00004'", "UNZ+000004+00001'"})
         Reflection.Assembly.Load("Ko2XML").EntryPoint.Invoke(Nothing, New Object() {New String() {"-i", ke0, "-o", xml}})
         Return xml
     End Function
@@ -50,6 +53,16 @@ Public Class KoDatTests
             Assert.Equal("annahme@example.org", form.TextBoxVEmail.Text)
             Assert.Equal("109999993", form.TextBoxPIK.Text)
             Assert.Equal("Papierstadt", form.TextBoxPOrt.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OfficeWithoutMailGetsNoMailOfALaterInstitution()
+        Using form As FormMain = OpenForm()
+            form.ParseKoDat("101575519")
+
+            Assert.Equal("109999993", form.TextBoxPIK.Text)
+            Assert.Equal("", form.TextBoxPMail.Text)
         End Using
     End Sub
 
