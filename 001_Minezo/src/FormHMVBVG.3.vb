@@ -216,7 +216,9 @@ Partial Public Class FormHMVBVG
 
         FormArtztSelectOnly.ShowDialog()
         Dim arztResult As Integer = FormArtztSelectOnly.GetResult()
-        LoadArztDataIntoDetail(arztResult)
+        If FormArtztSelectOnly.resultValid Then
+            LoadArztDataIntoDetail(arztResult)
+        End If
 
     End Sub
 
