@@ -183,7 +183,9 @@ Partial Public Class FormHMVPrivat
         Dim ID As Int32 = FormArtztSelectOnly.GetResult()
 
 
-        LoadArztDataIntoDetail(ID)
+        If (FormArtztSelectOnly.resultValid) Then
+            LoadArztDataIntoDetail(ID)
+        End If
     End Sub
 
     Private Sub GridButtonEventW()
