@@ -67,6 +67,7 @@ Partial Public Class FormHMVBVG
             End If
 
             If n = 2 Then
+                .HMType = 1
                 Try
                     .Anzahl = Convert.ToInt32(Me.TextBoxHeilmittelMenge2.Text)
                     .Leistung = TextBoxLeistung2.Text
@@ -74,13 +75,13 @@ Partial Public Class FormHMVBVG
                     .EPreis = Convert.ToDouble(Me.TextBoxEPreis2.Text)
                     .GPreis = Convert.ToDouble(Me.TextBoxGPreis2.Text)
                     .Zuzahlg = Convert.ToDouble(Me.TextBoxZuzahlg2.Text)
-                    .HMType = 1
                 Catch ex As Exception
 
                 End Try
             End If
 
             If n = 3 Then
+                .HMType = 2
                 Try
                     .Anzahl = Convert.ToInt32(Me.TextBoxMengeHausbesuch.Text)
                     .Leistung = TextBoxLeistungHausbesuch.Text
@@ -88,13 +89,13 @@ Partial Public Class FormHMVBVG
                     .EPreis = Convert.ToDouble(Me.TextBoxEPreisHausbesuch.Text)
                     .GPreis = Convert.ToDouble(Me.TextBoxGPreisHausbesuch.Text)
                     .Zuzahlg = Convert.ToDouble(Me.TextBoxZuzahlHausbesuch.Text)
-                    .HMType = 2
                 Catch ex As Exception
 
                 End Try
             End If
 
             If n = 4 Then
+                .HMType = 3
                 Try
                     .Anzahl = Convert.ToInt32(Me.TextBoxMengeHausbesuch2.Text)
                     .Leistung = TextBoxLeistungHausbesuch2.Text
@@ -102,7 +103,6 @@ Partial Public Class FormHMVBVG
                     .EPreis = Convert.ToDouble(Me.TextBoxEPreisHausbesuch2.Text)
                     .GPreis = Convert.ToDouble(Me.TextBoxGPreisHausbesuch2.Text)
                     .Zuzahlg = Convert.ToDouble(Me.TextBoxZuzahlHausbesuch2.Text)
-                    .HMType = 3
                 Catch ex As Exception
 
                 End Try
