@@ -38,6 +38,7 @@ Partial Public Class FormHMVPrivat
 
         If (n = 2) Then
             'heilmittel 2
+            s.HMType = 1
             Try
                 s.Anzahl = Convert.ToInt32(TextBoxHeilmittelMenge2.Text)
                 s.Leistung = TextBoxLeistung2.Text
@@ -45,7 +46,6 @@ Partial Public Class FormHMVPrivat
                 s.EPreis = Convert.ToDouble(TextBoxEPreis2.Text)
                 s.GPreis = Convert.ToDouble(TextBoxGPreis2.Text)
                 s.Zuzahlg = Convert.ToDouble(TextBoxZuzahlg2.Text)
-                s.HMType = 1
             Catch ex As Exception
 
             End Try
@@ -54,6 +54,7 @@ Partial Public Class FormHMVPrivat
 
         If (n = 3) Then
             'Hausbesuch 1
+            s.HMType = 2
             Try
                 s.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch.Text)
                 s.Leistung = TextBoxLeistungHausbesuch.Text
@@ -61,7 +62,6 @@ Partial Public Class FormHMVPrivat
                 s.EPreis = Convert.ToDouble(TextBoxEPreisHausbesuch.Text)
                 s.GPreis = Convert.ToDouble(TextBoxGPreisHausbesuch.Text)
                 s.Zuzahlg = Convert.ToDouble(TextBoxZuzahlHausbesuch.Text)
-                s.HMType = 2
             Catch ex As Exception
 
             End Try
@@ -70,6 +70,7 @@ Partial Public Class FormHMVPrivat
 
         If (n = 4) Then
             'Hausbesuch 2
+            s.HMType = 3
             Try
                 s.Anzahl = Convert.ToInt32(TextBoxMengeHausbesuch2.Text)
                 s.Leistung = TextBoxLeistungHausbesuch2.Text
@@ -77,7 +78,6 @@ Partial Public Class FormHMVPrivat
                 s.EPreis = Convert.ToDouble(TextBoxEPreisHausbesuch2.Text)
                 s.GPreis = Convert.ToDouble(TextBoxGPreisHausbesuch2.Text)
                 s.Zuzahlg = Convert.ToDouble(TextBoxZuzahlHausbesuch2.Text)
-                s.HMType = 3
             Catch ex As Exception
 
             End Try
@@ -86,6 +86,7 @@ Partial Public Class FormHMVPrivat
 
         If (n = 5) Then
             'Verwaltungspauschale
+            s.HMType = 4
             Try
                 s.Anzahl = Convert.ToInt32(TextBoxMengeVerwaltung.Text)
                 s.Leistung = TextBoxLeistungVerwaltung.Text
@@ -93,7 +94,6 @@ Partial Public Class FormHMVPrivat
                 s.EPreis = Convert.ToDouble(TextBoxEPreisVerwaltung.Text)
                 s.GPreis = Convert.ToDouble(TextBoxGPreisVerwaltung.Text)
                 s.Zuzahlg = Convert.ToDouble(TextBoxZuzahlgVerwaltung.Text)
-                s.HMType = 4
             Catch ex As Exception
 
             End Try
