@@ -161,6 +161,38 @@ Public Class PrescriptionTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Private prescription in edit: its second remedy, deleted with its icon and entered again, is stored again on saving
+    ''' (the row was updated under the deleted number and lost); a quantity typed for a patient not liable to pay gives no
+    ''' co-payment.
+    ''' </summary>
+    <Fact>
+    Public Sub PrivatePrescriptionStoresARemedyEnteredAgainAfterItsDeletion()
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Try
+            Dim vIdx As Integer = NeueVerordnung(10, 3)
+            HMVSql.InsertHeilmittel(New HMVSql.sHeilmittel With {.Behandlung_IDX = vIdx, .Anzahl = 2, .Leistung = "54102", .HMType = 1})
+            Using f As New FormHMVPrivat
+                ShowAt(f.SuperGridControl1, vIdx)
+                f.ToolStripButtonBearbeiten1.PerformClick()
+                GetType(FormHMVPrivat).GetMethod("PictureBoxHMDelete1_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.PictureBoxHMDelete2, EventArgs.Empty})
+                f.CheckBoxGebPflichtig.Checked = False
+                f.TextBoxLeistung2.Text = "54102"
+                f.TextBoxEPreis2.Text = "30,00"
+                f.TextBoxHeilmittelMenge2.Text = "3"
+                Assert.Equal({"90,00", "0,00"}, {f.TextBoxGPreis2.Text, f.TextBoxZuzahlg2.Text})
+                f.TextBoxICD10.Text = "M17.1"
+                f.TextBoxDiagnose.Text = "Arthrose"
+                f.TextBoxBefund.Text = "Schmerz"
+                f.ToolStripButtonSpeichern1.PerformClick()
+            End Using
+            Assert.Equal("3", sql.SQL.runSelectAtomicSql("Minezo", "SELECT [Anzahl] FROM [ALGE].[dbo].[Heilmittel] WHERE [Behandlung_IDX] = ? AND [HMType] = 1", vIdx))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+    End Sub
+
     ''' <summary>The printer offsets' test print (HMV13): the sample IK lands moved by the offset typed in, 7 mm to the right.</summary>
     <Fact>
     Public Sub PrinterOffsetsTestPrintMovesTheTaxation()
@@ -245,6 +277,43 @@ Public Class PrescriptionTests
         Assert.Equal({True, True}, {CBool(saved(19, 0)), CBool(saved(20, 0))})
     End Sub
 
+    ''' <summary>HMV18 saves a second remedy typed without a price as the second remedy: the first stays as stored.</summary>
+    <Fact>
+    Public Sub HMV18SavesASecondRemedyWithoutPriceApartFromTheFirst()
+        Dim vIdx As Integer = NeueVerordnung(10)
+        Dim f As New FormHMV18
+        ShowAt(f.SuperGridControl1, vIdx)
+        f.TextBoxXDiagnose.Text = "Arthrose"
+        f.TextBoxHeilmittelMenge2.Text = "2"
+        f.ToolStripButtonSpeichern1.PerformClick()
+        f.Close()
+        Dim hm(,) As String = sql.SQL.runSelectMultiColSql("Minezo", "SELECT [HMType],[Anzahl],[Leistung] FROM [ALGE].[dbo].[Heilmittel] WHERE [Behandlung_IDX] = " & vIdx & " ORDER BY [HMType]", 3)
+        Assert.Equal({"0", "10", "54102"}, {hm(0, 0), hm(1, 0), hm(2, 0)})
+        Assert.Equal({"1", "2"}, {hm(0, 1), hm(1, 1)})
+    End Sub
+
+    ''' <summary>HMV18's ICD-10 button shows the code list loaded at start, also after its menu window was opened and
+    ''' closed: the code double-clicked in the list is the prescription's.</summary>
+    <Fact>
+    Public Sub HMV18TakesTheICD10CodeChosenInTheList()
+        DataSetTests.MakeHmk()
+        Dim codes As FormICD10Codes = Global.Minezo.My.MyProject.Forms.FormICD10Codes
+        codes.ICD10NTableAdapter.Fill(codes.HmkDataSet.ICD10N)
+        codes.Show()
+        codes.Close()
+        Dim f As New FormHMV18
+        f.Show()
+        f.ToolStripButtonNeueVerordnung1.PerformClick()
+        Choose(Of FormICD10Codes)(f.TextBoxXICD10, "SuperGridControl1_CellDoubleClick",
+            Function(d)
+                Dim grid = d.SuperGridControl1
+                grid.PrimaryGrid.GetCell(Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).Single(Function(i) CStr(tools.SuperGrid.getCellContent(grid, i, "Param7")) = "M17.1"), 0).SetActive()
+                Return grid
+            End Function)
+        Assert.Equal("M17.1", f.TextBoxXICD10.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>The approval request of a prescription: a new approval writes its letter from the shipped template.</summary>
     <Fact>
     Public Sub ApprovalRequestWritesItsLetter()
@@ -309,6 +378,26 @@ Public Class PrescriptionTests
         check.Close()
         Assert.False(HMVStatus.getHMVStatus(vIdx, HMVStatus.eStatusBit.Fehlerstatus))
         Assert.Null(tree.FindNodeByName(CStr(vIdx + 1000)))
+    End Sub
+
+    ''' <summary>
+    ''' The catalogue check of an SB1 prescription whose remedy (Hirnleistungstraining) is not one the catalogue gives for
+    ''' SB1: the check shows the error, offers the feedback letter, and closing it marks the prescription faulty.
+    ''' </summary>
+    <Fact>
+    Public Sub MarksAPrescriptionFaultyWhoseRemedyTheCatalogueDoesNotGiveForItsGroup()
+        InMinezoFolder()
+        DataSetTests.MakeHmk()
+        Dim vIdx As Integer = NeueVerordnung(10)
+        sql.SQL.runUpdateAtomicSql("Minezo", "INSERT INTO [ALGE].[dbo].[Verguetungssaetze_Neu] ([Position],[Leistung],[Zuordnung_HMK]) VALUES (?,?,?)", "X5412", "Hirnleistungstraining", 3)
+        Dim check As New HMKCheckvb
+        check.setHMVData(New HMKCheckvb.HMVData With {.HMVIdx = vIdx, .hmvTyp = 18, .indikationsschluessel = "SB1", .hmvArt = "Folgeverordnung",
+            .rezeptDatum = #12/1/2026#, .behandlStart = #12/3/2026#, .Menge_1 = 10, .Leistung_1 = "X5412"})
+        check.Show()
+        Assert.Equal("Fehler vorhanden", check.LabelResultat.Text)
+        Assert.True(check.ButtonXRueckmeldung.Visible)
+        check.Close()
+        Assert.True(HMVStatus.getHMVStatus(vIdx, HMVStatus.eStatusBit.Fehlerstatus))
     End Sub
 
     ''' <summary>

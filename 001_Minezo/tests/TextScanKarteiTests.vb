@@ -11,7 +11,7 @@ Public Class TextScanKarteiTests
     End Function
 
     ''' <summary>Picks the file in the next file dialog (Mono's dialog form: its file name box and open button).</summary>
-    Private Shared Sub PickFile(file As String)
+    Friend Shared Sub PickFile(file As String)
         Dim t As New Timer With {.Interval = 100}
         AddHandler t.Tick, Sub()
                                Dim dialog As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType.Name = "DialogForm")
@@ -116,6 +116,42 @@ Public Class TextScanKarteiTests
         f.ButtonXAction.PerformClick()
         f.Close()
         Assert.Equal("MUSTERMANN", sql.SQL.LoadPatientFromVersNummer("S555555550")(1))
+    End Sub
+
+    ''' <summary>A doctor not yet stored, added from a scanned prescription code with the names typed into the boxes beside
+    ''' the labels "Name:" and "Vorname:", is stored under that surname and first name.</summary>
+    <Fact>
+    Public Sub ScannedCodeAddsTheDoctorUnderTheNamesTypedBesideTheirLabels()
+        Using f As New FormScannCodePDF417
+            f.Show()
+            f.setText(RezeptPDF4171Tests.Code.Replace("987654321", "987654388")) ' a doctor not yet stored
+            Dim beside = Function(label As String) f.Controls.OfType(Of TextBox)().Single(Function(b) b.Top = f.Controls.OfType(Of Label)().Single(Function(l) l.Text = label).Top)
+            beside("Name:").Text = "Doktor"
+            beside("Vorname:").Text = "Hans"
+            ' The first click after a scan is dropped (ignoreLF).
+            f.ButtonXArzt.PerformClick()
+            f.ButtonXArzt.PerformClick()
+        End Using
+        Dim arzt As String() = sql.SQL.LoadArztFromLANR("987654388")
+        Assert.Equal({"Doktor", "Hans"}, {arzt(2), arzt(3)})
+    End Sub
+
+    ''' <summary>The same code from a scanner that presses Shift before each capital letter, as keyboard scanners do: the
+    ''' Shift keys add nothing to the code, whose patient is added.</summary>
+    <Fact>
+    Public Sub ScannerModeIgnoresTheShiftKeyOfCapitalLetters()
+        Dim box As TextBox = Global.Minezo.My.MyProject.Forms.mainForm.TextBoxDummy
+        Dim code As String = RezeptPDF4171Tests.Code.Replace("A123456780", "S555555551") ' a patient not yet stored
+        Dim typed = code.SelectMany(Function(c) If(Char.IsUpper(c), {Keys.ShiftKey, CType(AscW(c), Keys)}, {CType(AscW(c), Keys)}))
+        For Each key As Keys In {Keys.F2}.Concat(typed).Concat({Keys.Enter, Keys.F2})
+            box.PreProcessMessage(Message.Create(box.Handle, mainForm.WM_KEYDOWN, New IntPtr(key), IntPtr.Zero))
+        Next
+        Dim f As FormScannCodePDF417 = Global.Minezo.My.MyProject.Forms.FormScannCodePDF417
+        ' The first click after a scan is dropped (ignoreLF).
+        f.ButtonXAction.PerformClick()
+        f.ButtonXAction.PerformClick()
+        f.Close()
+        Assert.Equal("MUSTERMANN", sql.SQL.LoadPatientFromVersNummer("S555555551")(1))
     End Sub
 
     ''' <summary>The patient card adds a dated entry for its patient and saves what is written into it and the PDF attached
