@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-''' <summary>The parts of ERGO32_2014DataSet that its pieces (ERGO32_2014DataSet.2 ... .Designer.vb) lack: the DataSet itself, the rest of
+''' <summary>The parts of ERGO32_2014DataSet that its pieces (the other ERGO32_2014DataSet.*.Designer.vb files) lack: the DataSet itself, the rest of
 ''' the tables and rows, the row events, and the table adapters.</summary>
 Partial Public Class ERGO32_2014DataSet
 

@@ -1,6 +1,6 @@
 Imports System.ComponentModel
 
-''' <summary>The parts of Jalnevan32DataSet that its pieces (Jalnevan32DataSet.2 ... .Designer.vb) lack: the DataSet itself, the rest of
+''' <summary>The parts of Jalnevan32DataSet that its pieces (the other Jalnevan32DataSet.*.Designer.vb files) lack: the DataSet itself, the rest of
 ''' the tables and rows, the row events, and the table adapters.</summary>
 Partial Public Class Jalnevan32DataSet
 
