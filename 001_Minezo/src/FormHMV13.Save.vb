@@ -183,10 +183,10 @@ Partial Public Class FormHMV13
         ' If validation fails, nothing is written and the edit state stays as it was, including
         ' the enabled cancel button.
         If SuperValidatorSave.Validate = False Then
-            StaticText.SetHinweisText(0)
+            StaticText.SetHinweisText(StaticText.Idx_DatenUnvollstaendig)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(0)
+            StaticText.RemoveHinweisText(StaticText.Idx_DatenUnvollstaendig)
         End If
 
         ToolStripButtonBearbeitenAbbrechen1.Enabled = False
@@ -399,18 +399,18 @@ Partial Public Class FormHMV13
         Dim _check As Boolean = False
 
         If SuperValidatorCheckPatient.Validate = False Then
-            StaticText.SetHinweisText(1)
+            StaticText.SetHinweisText(StaticText.Idx_PatientAuswaehlen)
             anyError = anyError + 1
         Else
-            StaticText.RemoveHinweisText(1)
+            StaticText.RemoveHinweisText(StaticText.Idx_PatientAuswaehlen)
             anyError = anyError - 1
         End If
 
         If SuperValidatorCheckArzt.Validate = False Then
-            StaticText.SetHinweisText(2)
+            StaticText.SetHinweisText(StaticText.Idx_ArztAuswaehlen)
             anyError = anyError + 1
         Else
-            StaticText.RemoveHinweisText(2)
+            StaticText.RemoveHinweisText(StaticText.Idx_ArztAuswaehlen)
             anyError = anyError - 1
         End If
 
@@ -439,10 +439,10 @@ Partial Public Class FormHMV13
 
         If CheckDataForHeilmittel() = False Then Exit Sub
         If SuperValidatorVerwAufwand.Validate = False Then
-            StaticText.SetHinweisText(3)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(3)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
         End If
 
         ' Picks a service, looks up its rate for the patient, and fills in unit price, total and
@@ -504,10 +504,10 @@ Partial Public Class FormHMV13
 
         If CheckDataForHeilmittel() = False Then Exit Sub
         If SuperValidatorCheckMengeHausbesuch2.Validate = False Then
-            StaticText.SetHinweisText(5)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
         End If
         Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
         If oSelectLeistung.checkIfPatientHasVsaetze(TextBoxKasseIK.Text, __PatientIDX) = False Then Exit Sub
@@ -554,10 +554,10 @@ Partial Public Class FormHMV13
 
         If CheckDataForHeilmittel() = False Then Exit Sub
         If SuperValidatorCheckMengeHausbesuch.Validate = False Then
-            StaticText.SetHinweisText(5)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
         End If
 
         Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
@@ -604,10 +604,10 @@ Partial Public Class FormHMV13
 
         If CheckDataForHeilmittel() = False Then Exit Sub
         If SuperValidatorCheckHMMenge1.Validate = False Then
-            StaticText.SetHinweisText(6)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlPrimaereHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(6)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlPrimaereHM)
         End If
 
         Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")
@@ -658,10 +658,10 @@ Partial Public Class FormHMV13
 
         If CheckDataForHeilmittel() = False Then Exit Sub
         If SuperValidatorCheckHMMenge2.Validate = False Then
-            StaticText.SetHinweisText(7)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlSekundaereHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(7)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlSekundaereHM)
         End If
 
         Using oSelectLeistung As New FormSelectLeistungOnlyNeu("PHYSIO")

@@ -512,9 +512,9 @@ Partial Public Class FormHMV14
             ' Hint 103 is shown while the patient's exemption differs from the prescription's
             ' (__FreiVerordnung).
             If saveCastToBoolean(field(11)) <> __FreiVerordnung Then
-                SetHinweisText(103)
+                SetHinweisText(Idx_ZuzahlungsstatusGeaendert)
             Else
-                RemoveHinweisText(103)
+                RemoveHinweisText(Idx_ZuzahlungsstatusGeaendert)
             End If
             ' Returns the patient's exemption flag, which the caller uses to set the co-payment
             ' check boxes.

@@ -169,16 +169,16 @@ Partial Public Class FormHMV14
 
             If allesAbgerechnet Then
                 TextBoxGesZuzahlg.BackColor = System.Drawing.Color.White
-                StaticText.RemoveHinweisText(100)
+                StaticText.RemoveHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
             Else
                 TextBoxGesZuzahlg.BackColor = System.Drawing.Color.DarkOrange
-                StaticText.SetHinweisText(100)
+                StaticText.SetHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
             End If
         Else
             Call sql.zuzahlung.calcZuzahlungVerordnung(PatientIDX, VerordnungIDX, GesamtZuzahlung)
             TextBoxGesZuzahlg.Text = tools.tools.ReformatDoubleDE(GesamtZuzahlung)
             TextBoxGesZuzahlg.BackColor = System.Drawing.Color.White
-            StaticText.RemoveHinweisText(100)
+            StaticText.RemoveHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
         End If
 
 

@@ -157,10 +157,10 @@ Partial Public Class FormHMV14
         ' On validation failure the method returns before the flags are reset, so the form stays
         ' in edit mode with hint 0 shown.
         If (SuperValidatorSave.Validate() = False) Then
-            StaticText.SetHinweisText(0)
+            StaticText.SetHinweisText(StaticText.Idx_DatenUnvollstaendig)
             Return
         Else
-            StaticText.RemoveHinweisText(0)
+            StaticText.RemoveHinweisText(StaticText.Idx_DatenUnvollstaendig)
             ToolStripButtonBearbeitenAbbrechen1.Enabled = False
 
             If _NeueVerordnung Then
@@ -379,17 +379,17 @@ Partial Public Class FormHMV14
         Dim isValid As Boolean = False
 
         If Not SuperValidatorCheckPatient.Validate Then
-            StaticText.SetHinweisText(1)
+            StaticText.SetHinweisText(StaticText.Idx_PatientAuswaehlen)
             counterInvalid += 1
         Else
-            StaticText.RemoveHinweisText(1)
+            StaticText.RemoveHinweisText(StaticText.Idx_PatientAuswaehlen)
             counterInvalid -= 1
         End If
         If Not SuperValidatorCheckArzt.Validate Then
-            StaticText.SetHinweisText(2)
+            StaticText.SetHinweisText(StaticText.Idx_ArztAuswaehlen)
             counterInvalid += 1
         Else
-            StaticText.RemoveHinweisText(2)
+            StaticText.RemoveHinweisText(StaticText.Idx_ArztAuswaehlen)
             counterInvalid -= 1
         End If
 
@@ -411,10 +411,10 @@ Partial Public Class FormHMV14
             ' The quantity has to validate before pricing because the total and co-payment are
             ' computed from it.
             If SuperValidatorVerwAufwand.Validate = False Then
-                StaticText.SetHinweisText(3)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
                 Return
             Else
-                StaticText.RemoveHinweisText(3)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
             End If
             Dim vsatz As Integer
             Dim abratzarray() As String
@@ -487,10 +487,10 @@ Partial Public Class FormHMV14
     Private Sub TextBoxLeistungHausbesuch2_ButtonCustomClick(sender As Object, e As EventArgs) Handles TextBoxLeistungHausbesuch2.ButtonCustomClick
         If CheckDataForHeilmittel() Then
             If SuperValidatorCheckMengeHausbesuch2.Validate = False Then
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Return
             Else
-                StaticText.RemoveHinweisText(5)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
             End If
             Dim vsatz As Integer
             Dim abratzarray() As String
@@ -552,10 +552,10 @@ Partial Public Class FormHMV14
         If CheckDataForHeilmittel() Then
 
             If SuperValidatorCheckMengeHausbesuch.Validate = False Then
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Return
             Else
-                StaticText.RemoveHinweisText(5)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
             End If
             Dim vsatz As Integer
             Dim abratzarray() As String
@@ -615,10 +615,10 @@ Partial Public Class FormHMV14
     Private Sub TextBoxLeistung1_ButtonCustomClick(sender As Object, e As EventArgs) Handles TextBoxLeistung1.ButtonCustomClick
         If CheckDataForHeilmittel() Then
             If SuperValidatorCheckHMMenge1.Validate = False Then
-                StaticText.SetHinweisText(6)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlPrimaereHM)
                 Return
             Else
-                StaticText.RemoveHinweisText(6)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlPrimaereHM)
             End If
 
             Dim vsatz As Integer

@@ -175,16 +175,16 @@ Partial Public Class FormHMV18
             Me.TextBoxGesZuzahlg.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
             If state Then
                 Me.TextBoxGesZuzahlg.BackColor = Color.White
-                Call StaticText.RemoveHinweisText(100)
+                Call StaticText.RemoveHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
             Else
                 Me.TextBoxGesZuzahlg.BackColor = Color.DarkOrange
-                Call StaticText.SetHinweisText(100)
+                Call StaticText.SetHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
             End If
         Else
             sql.zuzahlung.calcZuzahlungVerordnung(PatientIDX, VerordnungIDX, Zuzahlung)
             Me.TextBoxGesZuzahlg.Text = tools.tools.ReformatDoubleDE(Zuzahlung)
             Me.TextBoxGesZuzahlg.BackColor = Color.White
-            Call StaticText.RemoveHinweisText(100)
+            Call StaticText.RemoveHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
         End If
         ' A quantity is only carried over when its price is above 0. A position without a price
         ' leaves its factor and label fields untouched.

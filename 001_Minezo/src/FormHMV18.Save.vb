@@ -155,10 +155,10 @@ Partial Public Class FormHMV18
         Dim hmArray(0) As HMVSql.sHeilmittel
         Dim hmCounter As Integer = 0
         If SuperValidatorSave.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(0)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_DatenUnvollstaendig)
             Return False
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(0)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_DatenUnvollstaendig)
             ToolStripButtonBearbeitenAbbrechen1.Enabled = False
             If _NeueVerordnung = True Then
                 ToolStripButtonNeueVerordnung1.Enabled = True
@@ -354,18 +354,18 @@ Partial Public Class FormHMV18
         Dim iHasError As Integer = 0
 
         If SuperValidatorCheckPatient.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(1)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_PatientAuswaehlen)
             iHasError = iHasError + 1
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(1)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_PatientAuswaehlen)
             iHasError = iHasError - 1
         End If
 
         If SuperValidatorCheckArzt.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(2)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_ArztAuswaehlen)
             iHasError = iHasError + 1
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(2)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_ArztAuswaehlen)
             iHasError = iHasError - 1
         End If
 
@@ -391,10 +391,10 @@ Partial Public Class FormHMV18
         End If
 
         If SuperValidatorVerwAufwand.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(3)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_AnzahlVerwaltungskosten)
             Exit Sub
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(3)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_AnzahlVerwaltungskosten)
         End If
 
         Dim iVsatz As Integer
@@ -458,10 +458,10 @@ Partial Public Class FormHMV18
             Exit Sub
         End If
         If SuperValidatorCheckMengeHausbesuch2.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(5)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(5)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_AnzahlHausbesuche)
         End If
 
         Dim iVsatz As Integer
@@ -513,10 +513,10 @@ Partial Public Class FormHMV18
             Exit Sub
         End If
         If SuperValidatorCheckMengeHausbesuch.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(5)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(5)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_AnzahlHausbesuche)
         End If
 
         Dim iVsatz As Integer
@@ -568,10 +568,10 @@ Partial Public Class FormHMV18
             Exit Sub
         End If
         If SuperValidatorCheckHMMenge1.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(6)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_AnzahlPrimaereHM)
             Exit Sub
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(6)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_AnzahlPrimaereHM)
         End If
 
         Dim iVsatz As Integer
@@ -627,10 +627,10 @@ Partial Public Class FormHMV18
             Exit Sub
         End If
         If SuperValidatorCheckHMMenge2.Validate() = False Then
-            Call Global.Minezo.StaticText.SetHinweisText(7)
+            Call Global.Minezo.StaticText.SetHinweisText(Global.Minezo.StaticText.Idx_AnzahlSekundaereHM)
             Exit Sub
         Else
-            Call Global.Minezo.StaticText.RemoveHinweisText(7)
+            Call Global.Minezo.StaticText.RemoveHinweisText(Global.Minezo.StaticText.Idx_AnzahlSekundaereHM)
         End If
 
         Dim iVsatz As Integer

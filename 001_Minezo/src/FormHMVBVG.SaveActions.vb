@@ -19,10 +19,10 @@ Partial Public Class FormHMVBVG
         ' A failed validation returns before anything is written, so the edit flags and edit mode
         ' stay as they are and the user can correct the input.
         If Not SuperValidatorSave.Validate() Then
-            StaticText.SetHinweisText(0)
+            StaticText.SetHinweisText(StaticText.Idx_DatenUnvollstaendig)
             Return False
         Else
-            StaticText.RemoveHinweisText(0)
+            StaticText.RemoveHinweisText(StaticText.Idx_DatenUnvollstaendig)
         End If
 
         ToolStripButtonBearbeitenAbbrechen1.Enabled = False
@@ -219,18 +219,18 @@ Partial Public Class FormHMVBVG
         Dim norf As Boolean = False
 
         If Not SuperValidatorCheckPatient.Validate() Then
-            StaticText.SetHinweisText(1)
+            StaticText.SetHinweisText(StaticText.Idx_PatientAuswaehlen)
             patseth += 1
         Else
-            StaticText.RemoveHinweisText(1)
+            StaticText.RemoveHinweisText(StaticText.Idx_PatientAuswaehlen)
             patseth -= 1
         End If
 
         If Not SuperValidatorCheckArzt.Validate() Then
-            StaticText.SetHinweisText(2)
+            StaticText.SetHinweisText(StaticText.Idx_ArztAuswaehlen)
             patseth += 1
         Else
-            StaticText.RemoveHinweisText(2)
+            StaticText.RemoveHinweisText(StaticText.Idx_ArztAuswaehlen)
             patseth -= 1
         End If
 
@@ -251,10 +251,10 @@ Partial Public Class FormHMVBVG
         End If
 
         If Not SuperValidatorCheckMengeHausbesuch2.Validate() Then
-            StaticText.SetHinweisText(5)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
         End If
 
         Dim FormNeu As New FormSelectLeistungOnlyNeu
@@ -318,10 +318,10 @@ Partial Public Class FormHMVBVG
         ' The quantity is validated before the dialog opens, so the total can be calculated right
         ' after a service is picked.
         If Not SuperValidatorCheckMengeHausbesuch.Validate() Then
-            StaticText.SetHinweisText(5)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
         End If
 
 
@@ -375,10 +375,10 @@ Partial Public Class FormHMVBVG
         End If
 
         If Not SuperValidatorCheckHMMenge1.Validate() Then
-            StaticText.SetHinweisText(6)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlPrimaereHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(6)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlPrimaereHM)
         End If
 
 
@@ -436,10 +436,10 @@ Partial Public Class FormHMVBVG
         End If
 
         If Not SuperValidatorCheckHMMenge2.Validate() Then
-            StaticText.SetHinweisText(7)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlSekundaereHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(7)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlSekundaereHM)
         End If
 
         Dim FormNeu As New FormSelectLeistungOnlyNeu

@@ -12,10 +12,10 @@ Partial Public Class FormHMVBarverkauf
             ' The quantity must pass its validator before a service can be chosen. Hint 5 is shown
             ' on failure and removed on success.
             If (SuperValidatorCheckMengeHausbesuch2.Validate() = False) Then
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Exit Sub
             Else
-                StaticText.RemoveHinweisText(5)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
             End If
 
             Dim frmS115 = New FormSelectLeistungOnlyNeu
@@ -71,10 +71,10 @@ Partial Public Class FormHMVBarverkauf
         If (CheckDataForHeilmittel()) Then
 
             If (SuperValidatorCheckMengeHausbesuch.Validate() = False) Then
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Exit Sub
             Else
-                StaticText.RemoveHinweisText(5)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
             End If
 
             Dim frmS115 = New FormSelectLeistungOnlyNeu
@@ -123,10 +123,10 @@ Partial Public Class FormHMVBarverkauf
             ' This line reports validation through hint 6, the second line through hint 7 and both
             ' house-visit lines through hint 5.
             If (SuperValidatorCheckHMMenge1.Validate() = False) Then
-                StaticText.SetHinweisText(6)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlPrimaereHM)
                 Exit Sub
             Else
-                StaticText.RemoveHinweisText(6)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlPrimaereHM)
             End If
 
             Dim frmS115 = New FormSelectLeistungOnlyNeu
@@ -178,10 +178,10 @@ Partial Public Class FormHMVBarverkauf
         If (CheckDataForHeilmittel()) Then
 
             If (SuperValidatorCheckHMMenge2.Validate() = False) Then
-                StaticText.SetHinweisText(7)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlSekundaereHM)
                 Exit Sub
             Else
-                StaticText.RemoveHinweisText(7)
+                StaticText.RemoveHinweisText(StaticText.Idx_AnzahlSekundaereHM)
             End If
 
 

@@ -315,10 +315,10 @@ Partial Public Class FormHMVBarverkauf
 
         ' 1 Datenprüfung insgesamt
         If SuperValidatorSave.Validate = False Then
-            SetHinweisText(0)
+            SetHinweisText(Idx_DatenUnvollstaendig)
             Exit Sub
         End If
-        RemoveHinweisText(0)
+        RemoveHinweisText(Idx_DatenUnvollstaendig)
 
 
         ToolStripButtonBearbeitenAbbrechen1.Enabled = False
@@ -511,17 +511,17 @@ Partial Public Class FormHMVBarverkauf
         Dim ret As Boolean = False
         Dim Fehleranzahl As Integer = 0
         If Me.SuperValidatorCheckPatient.Validate = False Then
-            SetHinweisText(1)
+            SetHinweisText(Idx_PatientAuswaehlen)
             Fehleranzahl += 1
         Else
-            RemoveHinweisText(1)
+            RemoveHinweisText(Idx_PatientAuswaehlen)
             Fehleranzahl -= 1
         End If
         If Me.SuperValidatorCheckArzt.Validate = False Then
-            SetHinweisText(2)
+            SetHinweisText(Idx_ArztAuswaehlen)
             Fehleranzahl += 1
         Else
-            RemoveHinweisText(2)
+            RemoveHinweisText(Idx_ArztAuswaehlen)
             Fehleranzahl -= 1
         End If
         If Fehleranzahl >= 0 Then
@@ -537,10 +537,10 @@ Partial Public Class FormHMVBarverkauf
         'Auswahl der Leistung
         If CheckDataForHeilmittel() = True Then
             If Me.SuperValidatorVerwAufwand.Validate = False Then
-                SetHinweisText(3)
+                SetHinweisText(Idx_AnzahlVerwaltungskosten)
                 Exit Sub
             End If
-            RemoveHinweisText(3)
+            RemoveHinweisText(Idx_AnzahlVerwaltungskosten)
 
             With Me
                 Using auswahl As FormSelectLeistungOnlyNeu = New FormSelectLeistungOnlyNeu

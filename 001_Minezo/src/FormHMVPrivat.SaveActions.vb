@@ -25,10 +25,10 @@ Partial Public Class FormHMVPrivat
         If Not SuperValidatorSave.Validate() Then
             ' Leaving here keeps the edit mode, the flags and the cancel button as they are, so
             ' the input can be corrected and saved again.
-            StaticText.SetHinweisText(0)
+            StaticText.SetHinweisText(StaticText.Idx_DatenUnvollstaendig)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(0)
+            StaticText.RemoveHinweisText(StaticText.Idx_DatenUnvollstaendig)
         End If
 
         ToolStripButtonBearbeitenAbbrechen1.Enabled = False
@@ -273,18 +273,18 @@ Partial Public Class FormHMVPrivat
         ' Both validators always run, so each hint text is set or cleared even when the other
         ' check fails.
         If Not SuperValidatorCheckPatient.Validate() Then
-            StaticText.SetHinweisText(1)
+            StaticText.SetHinweisText(StaticText.Idx_PatientAuswaehlen)
             errcnt += 1
         Else
-            StaticText.RemoveHinweisText(1)
+            StaticText.RemoveHinweisText(StaticText.Idx_PatientAuswaehlen)
             errcnt -= 1
         End If
 
         If Not SuperValidatorCheckArzt.Validate() Then
-            StaticText.SetHinweisText(2)
+            StaticText.SetHinweisText(StaticText.Idx_ArztAuswaehlen)
             errcnt += 1
         Else
-            StaticText.RemoveHinweisText(2)
+            StaticText.RemoveHinweisText(StaticText.Idx_ArztAuswaehlen)
             errcnt -= 1
         End If
 
@@ -305,11 +305,11 @@ Partial Public Class FormHMVPrivat
         If CheckDataForHeilmittel() = True Then
 
             If Not SuperValidatorVerwAufwand.Validate() Then
-                StaticText.SetHinweisText(3)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
                 Exit Sub
             End If
 
-            StaticText.RemoveHinweisText(3)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlVerwaltungskosten)
 
             Dim form As New FormSelectLeistungOnlyNeu
 
@@ -374,11 +374,11 @@ Partial Public Class FormHMVPrivat
         If CheckDataForHeilmittel() = True Then
 
             If Not SuperValidatorCheckMengeHausbesuch2.Validate() Then
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Exit Sub
             End If
 
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
 
             Dim form As New FormSelectLeistungOnlyNeu
 
@@ -435,11 +435,11 @@ Partial Public Class FormHMVPrivat
 
             If Not SuperValidatorCheckMengeHausbesuch.Validate() Then
                 ' Both home visit rows use hint 5.
-                StaticText.SetHinweisText(5)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlHausbesuche)
                 Exit Sub
             End If
 
-            StaticText.RemoveHinweisText(5)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlHausbesuche)
 
             Dim form As New FormSelectLeistungOnlyNeu
 
@@ -495,11 +495,11 @@ Partial Public Class FormHMVPrivat
         If CheckDataForHeilmittel() = True Then
 
             If Not SuperValidatorCheckHMMenge1.Validate() Then
-                StaticText.SetHinweisText(6)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlPrimaereHM)
                 Exit Sub
             End If
 
-            StaticText.RemoveHinweisText(6)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlPrimaereHM)
 
             Dim form As New FormSelectLeistungOnlyNeu
 
@@ -557,11 +557,11 @@ Partial Public Class FormHMVPrivat
         If CheckDataForHeilmittel() = True Then
 
             If Not SuperValidatorCheckHMMenge2.Validate() Then
-                StaticText.SetHinweisText(7)
+                StaticText.SetHinweisText(StaticText.Idx_AnzahlSekundaereHM)
                 Exit Sub
             End If
 
-            StaticText.RemoveHinweisText(7)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlSekundaereHM)
 
             Dim form As New FormSelectLeistungOnlyNeu
 

@@ -258,7 +258,7 @@ Public Class FormRezeptListe
                         setCellContent(SuperGridControl1, x, "Zuzahlung", ReformatDoubleDE(bz))
                         setCellTag(SuperGridControl1, x, "Zuzahlung", ReformatDoubleDE(bz))
                         setCellColor(SuperGridControl1, x, "Zuzahlung", Color.White)
-                        StaticText.RemoveHinweisText(100)
+                        StaticText.RemoveHinweisText(StaticText.enumHinweise.PatientAbrechenbarUeberschritten)
                     Else
                         setCellContent(SuperGridControl1, x, "Zuzahlung", ReformatDoubleDE(bz))
                         setCellTag(SuperGridControl1, x, "Zuzahlung", ReformatDoubleDE(bz))

@@ -993,11 +993,11 @@ Public Class JalnevanProperties
         ' Hints 101 and 102 exclude each other. The other one is removed first, so exactly one of
         ' them is shown for each mode.
         If ZuzahlungTermingenau = True Then
-            StaticText.RemoveHinweisText(102)
-            StaticText.SetHinweisText(101)
+            StaticText.RemoveHinweisText(StaticText.Idx_ZuzahlungsberechnungNachAnlage)
+            StaticText.SetHinweisText(StaticText.Idx_ZuzahlungsberechnungTermingenau)
         Else
-            StaticText.RemoveHinweisText(101)
-            StaticText.SetHinweisText(102)
+            StaticText.RemoveHinweisText(StaticText.Idx_ZuzahlungsberechnungTermingenau)
+            StaticText.SetHinweisText(StaticText.Idx_ZuzahlungsberechnungNachAnlage)
         End If
 
 
@@ -1038,58 +1038,58 @@ Public Class JalnevanProperties
         ' A path that is Nothing also counts as empty here, because Visual Basic's string = treats
         ' Nothing as "".
         If Jalnevan.Genehmigung_Path = "" Then
-            StaticText.SetHinweisText(57)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Genehmigungen_Path)
         Else
-            StaticText.RemoveHinweisText(57)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Genehmigungen_Path)
         End If
 
         If Jalnevan.DTA_Path = "" Then
-            StaticText.SetHinweisText(52)
+            StaticText.SetHinweisText(StaticText.Idx_Config_DTA_Path)
         Else
-            StaticText.RemoveHinweisText(52)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_DTA_Path)
         End If
 
         If Jalnevan.Therapiebericht_Path = "" Then
-            StaticText.SetHinweisText(51)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Berichte_Path)
         Else
-            StaticText.RemoveHinweisText(51)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Berichte_Path)
         End If
 
 
         If Jalnevan.ScannVerordnung_Path = "" Then
-            StaticText.SetHinweisText(54)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Verordnungen_Path)
         Else
-            StaticText.RemoveHinweisText(54)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Verordnungen_Path)
         End If
 
         If Jalnevan.Ausfallrechnungen_Path = "" Then
-            StaticText.SetHinweisText(50)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Ausfallrechnung_Path)
         Else
-            StaticText.RemoveHinweisText(50)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Ausfallrechnung_Path)
         End If
 
         If Jalnevan.PrivRg_Path = "" Then
-            StaticText.SetHinweisText(53)
+            StaticText.SetHinweisText(StaticText.Idx_Config_PrivRechng_Path)
         Else
-            StaticText.RemoveHinweisText(53)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_PrivRechng_Path)
         End If
 
         If Jalnevan.ZuzahlRg_Path = "" Then
-            StaticText.SetHinweisText(55)
+            StaticText.SetHinweisText(StaticText.Idx_Config_ZuzahlRg_Path)
         Else
-            StaticText.RemoveHinweisText(55)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_ZuzahlRg_Path)
         End If
 
         If Jalnevan.Template_Path = "" Then
-            StaticText.SetHinweisText(58)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Template_Path)
         Else
-            StaticText.RemoveHinweisText(58)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Template_Path)
         End If
 
         If My.Settings.KeystorePath = "" Then
-            StaticText.SetHinweisText(56)
+            StaticText.SetHinweisText(StaticText.Idx_Config_Keystore_Path)
         Else
-            StaticText.RemoveHinweisText(56)
+            StaticText.RemoveHinweisText(StaticText.Idx_Config_Keystore_Path)
         End If
 
     End Sub
