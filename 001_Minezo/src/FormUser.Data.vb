@@ -255,15 +255,15 @@ Partial Public Class FormUser
                 skonto = ""
             End Try
 
-            CheckBoxXCanChangeUser.Checked = checkRights.ac(berecht, 1L)
-            CheckBoxXCanChangeStammdat.Checked = checkRights.ac(berecht, 2L)
-            CheckBoxXCanChangeVerordnung.Checked = checkRights.ac(berecht, 4L)
-            CheckBoxXCanChangeAppSettings.Checked = checkRights.ac(berecht, 8L)
+            CheckBoxXCanChangeUser.Checked = checkRights.ac(berecht, checkRights.CanChangeUser)
+            CheckBoxXCanChangeStammdat.Checked = checkRights.ac(berecht, checkRights.CanChangeStammDat)
+            CheckBoxXCanChangeVerordnung.Checked = checkRights.ac(berecht, checkRights.CanChangeVerordnungen)
+            CheckBoxXCanChangeAppSettings.Checked = checkRights.ac(berecht, checkRights.CanChangeAppSettings)
 
-            CheckBoxCanViewUser.Checked = checkRights.ac(berecht, 16L)
-            CheckBoxXCanViewStammdat.Checked = checkRights.ac(berecht, 32L)
-            CheckBoxCanViewVerordnungen.Checked = checkRights.ac(berecht, 64L)
-            CheckBoxCanCangeOtherTermine.Checked = checkRights.ac(berecht, 128L)
+            CheckBoxCanViewUser.Checked = checkRights.ac(berecht, checkRights.CanViewUser)
+            CheckBoxXCanViewStammdat.Checked = checkRights.ac(berecht, checkRights.CanViewStammDat)
+            CheckBoxCanViewVerordnungen.Checked = checkRights.ac(berecht, checkRights.CanViewVerordnungen)
+            CheckBoxCanCangeOtherTermine.Checked = checkRights.ac(berecht, checkRights.CanChangeOtherTermine)
 
             loadSkontoTabelle(skonto)
 
