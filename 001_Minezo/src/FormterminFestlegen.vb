@@ -85,13 +85,13 @@ Public Class FormterminFestlegen
             Select Case ComboBoxExKategorie.SelectedIndex
                 Case 0 'wahrgenommen
                     Result.Kategorie = 2
-                    Result.Klasse = 2
+                    Result.Klasse = eKlasse.wahrgenommen
                 Case 1 'nicht wahrgenommen
                     Result.Kategorie = 2
-                    Result.Klasse = 1
+                    Result.Klasse = eKlasse.versaumt
                 Case 2 'Ausarbeitung 
                     Result.Kategorie = 2
-                    Result.Klasse = 6
+                    Result.Klasse = eKlasse.stehtAus
             End Select
 
             ' Sorts ascending because removals leave the array in descending order.

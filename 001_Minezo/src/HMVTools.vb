@@ -52,11 +52,11 @@ Module HMVTools
             ' Klasse 2 marks the time green, 1 marks it red and 6 resets the marker. Any other
             ' class keeps the default marker.
             Select Case Klasse
-                Case 2
-                    app.TimeMarkedAs = "#FF00FF00"
-                Case 1
-                    app.TimeMarkedAs = "#FFFF0000"
-                Case 6
+                Case FormterminFestlegen.eKlasse.wahrgenommen
+                    app.TimeMarkedAs = _Kalender.TimeMarkerWahrgenommen
+                Case FormterminFestlegen.eKlasse.versaumt
+                    app.TimeMarkedAs = _Kalender.TimeMarkerNichtWahrgenommen
+                Case FormterminFestlegen.eKlasse.stehtAus
                     app.TimeMarkedAs = _Kalender.TimeMarkerReset
             End Select
 
@@ -147,9 +147,9 @@ Module HMVTools
             Select Case Klasse
                 ' The grid status follows the same Klasse codes as the calendar colours in
                 ' UpdateTermin.
-                Case 2 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "wahrgenommen") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row, "Status", Color.Green)
-                Case 1 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "versäumt") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row, "Status", Color.Red)
-                Case 6 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "---")
+                Case FormterminFestlegen.eKlasse.wahrgenommen : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "wahrgenommen") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row, "Status", Color.Green)
+                Case FormterminFestlegen.eKlasse.versaumt : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "versäumt") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row, "Status", Color.Red)
+                Case FormterminFestlegen.eKlasse.stehtAus : tools.SuperGrid.setCellContent(SuperGridControlTermine, row, "Status", "---")
             End Select
             UpdateTermin(IdxHMV, idxUser, username, neuerTerminStart, neuerTerminEnde, Kategorie, Klasse, HMVTyp)
 
@@ -173,9 +173,9 @@ Module HMVTools
                         neuerTerminEnde = neuerTerminStart + dauer
                         UpdateTermin(IdxHMV, idxUser, username, neuerTerminStart, neuerTerminEnde, Kategorie, Klasse, HMVTyp)
                         Select Case Klasse
-                            Case 2 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "wahrgenommen") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row + 1 + i, "Status", Color.Green)
-                            Case 1 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "versäumt") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row + 1 + i, "Status", Color.Red)
-                            Case 6 : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "---")
+                            Case FormterminFestlegen.eKlasse.wahrgenommen : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "wahrgenommen") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row + 1 + i, "Status", Color.Green)
+                            Case FormterminFestlegen.eKlasse.versaumt : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "versäumt") : tools.SuperGrid.setCellForeColor(SuperGridControlTermine, row + 1 + i, "Status", Color.Red)
+                            Case FormterminFestlegen.eKlasse.stehtAus : tools.SuperGrid.setCellContent(SuperGridControlTermine, row + 1 + i, "Status", "---")
                         End Select
 
                     Else
