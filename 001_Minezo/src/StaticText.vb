@@ -140,76 +140,76 @@ Public Module StaticText
                 ' The second argument to AddError is 0 for input and configuration errors, 1 for
                 ' notes and warnings, and 2 for the co-payment calculation mode. The last argument
                 ' is always 0.
-                Call errorProvider.AddError(idx, 1, "Hinweis", Header_TextZuzahlungNichtZuverlaessig, Content_TextZuzahlungNichtZuverlaessig, 0)
+                Call errorProvider.AddError(idx, errorProvider._WARNING, "Hinweis", Header_TextZuzahlungNichtZuverlaessig, Content_TextZuzahlungNichtZuverlaessig, 0)
 
             Case Idx_ZuzahlungsberechnungTermingenau
                 ' 101 and 102 share the same category text and group 2. Setting one does not
                 ' remove the other.
-                Call errorProvider.AddError(idx, 2, "Berechnung der Zuzahlung: ", Header_ZuzahlungsberechnungTermingenau, Content_ZuzahlungsberechnungTermingenau, 0)
+                Call errorProvider.AddError(idx, errorProvider._Info, "Berechnung der Zuzahlung: ", Header_ZuzahlungsberechnungTermingenau, Content_ZuzahlungsberechnungTermingenau, 0)
 
             Case Idx_ZuzahlungsberechnungNachAnlage
-                Call errorProvider.AddError(idx, 2, "Berechnung der Zuzahlung: ", Header_ZuzahlungsberechnungNachAnlage, Content_ZuzahlungsberechnungNachAnlage, 0)
+                Call errorProvider.AddError(idx, errorProvider._Info, "Berechnung der Zuzahlung: ", Header_ZuzahlungsberechnungNachAnlage, Content_ZuzahlungsberechnungNachAnlage, 0)
 
             Case Idx_ZuzahlungsstatusGeaendert
-                Call errorProvider.AddError(idx, 1, "Warnung", Header_ZuzahlungsstatusGeaendert, Content_ZuzahlungsstatusGeaendert, 0)
+                Call errorProvider.AddError(idx, errorProvider._WARNING, "Warnung", Header_ZuzahlungsstatusGeaendert, Content_ZuzahlungsstatusGeaendert, 0)
 
             Case Idx_DefaultPositionsUsed
-                Call errorProvider.AddError(idx, 1, "Warnung", Header_DefaultPositionsUsed, Content_DefaultPositionsUsed, 0)
+                Call errorProvider.AddError(idx, errorProvider._WARNING, "Warnung", Header_DefaultPositionsUsed, Content_DefaultPositionsUsed, 0)
 
             Case Idx_DatenUnvollstaendig
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_DatenUnvollstaendig, Content_DatenUnvollstaendig, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_DatenUnvollstaendig, Content_DatenUnvollstaendig, 0)
 
             Case Idx_PatientAuswaehlen
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_PatientAuswaehlen, Content_PatientAuswaehlen, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_PatientAuswaehlen, Content_PatientAuswaehlen, 0)
 
             Case Idx_ArztAuswaehlen
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_ArztAuswaehlen, Content_ArztAuswaehlen, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_ArztAuswaehlen, Content_ArztAuswaehlen, 0)
 
             Case Idx_AnzahlVerwaltungskosten
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlVerwaltungskosten, Content_AnzahlVerwaltungskosten, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlVerwaltungskosten, Content_AnzahlVerwaltungskosten, 0)
 
             Case Idx_AnzahlHausbesuchePauschal
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlHausbesuchePauschal, Content_AnzahlHausbesuchePauschal, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlHausbesuchePauschal, Content_AnzahlHausbesuchePauschal, 0)
 
             Case Idx_AnzahlHausbesuche
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlHausbesuche, Content_AnzahlHausbesuche, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlHausbesuche, Content_AnzahlHausbesuche, 0)
 
             Case Idx_AnzahlPrimaereHM
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlPrimaereHM, Content_AnzahlPrimaereHM, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlPrimaereHM, Content_AnzahlPrimaereHM, 0)
 
             Case Idx_AnzahlSekundaereHM
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlSekundaereHM, Content_AnzahlSekundaereHM, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlSekundaereHM, Content_AnzahlSekundaereHM, 0)
 
             Case Idx_AnzahlErgaenzendeHM
-                Call errorProvider.AddError(idx, 0, "Eingabefehler", Header_AnzahlErgaenzendeHM, Content_AnzahlErgaenzendeHM, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Eingabefehler", Header_AnzahlErgaenzendeHM, Content_AnzahlErgaenzendeHM, 0)
 
 
             Case Idx_Config_Ausfallrechnung_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Ausfallrechnung_Path, Content_Config_Ausfallrechnung_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Ausfallrechnung_Path, Content_Config_Ausfallrechnung_Path, 0)
 
             Case Idx_Config_Berichte_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Berichte_Path, Content_Config_Berichte_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Berichte_Path, Content_Config_Berichte_Path, 0)
 
             Case Idx_Config_DTA_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_DTA_Path, Content_Config_DTA_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_DTA_Path, Content_Config_DTA_Path, 0)
 
             Case Idx_Config_PrivRechng_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_PrivRechng_Path, Content_Config_PrivRechng_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_PrivRechng_Path, Content_Config_PrivRechng_Path, 0)
 
             Case Idx_Config_Verordnungen_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Verordnungen_Path, Content_Config_Verordnungen_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Verordnungen_Path, Content_Config_Verordnungen_Path, 0)
 
             Case Idx_Config_ZuzahlRg_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_ZuzahlRg_Path, Content_Config_ZuzahlRg_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_ZuzahlRg_Path, Content_Config_ZuzahlRg_Path, 0)
 
             Case Idx_Config_Keystore_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Keystore_Path, Content_Config_Keystore_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Keystore_Path, Content_Config_Keystore_Path, 0)
 
             Case Idx_Config_Genehmigungen_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Genehmigungen_Path, Content_Config_Genehmigungen_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Genehmigungen_Path, Content_Config_Genehmigungen_Path, 0)
 
             Case Idx_Config_Template_Path
-                Call errorProvider.AddError(idx, 0, "Konfigurationsfehler", Header_Config_Template_Path, Content_Config_Template_Path, 0)
+                Call errorProvider.AddError(idx, errorProvider._ERROR, "Konfigurationsfehler", Header_Config_Template_Path, Content_Config_Template_Path, 0)
 
         End Select
 
