@@ -95,22 +95,18 @@ Public Class FormDBUpdate
         Dim exit_code As Integer = 0
 
         ' Try to start the SQLCMD utility
-        Try
-            ParseIT.Start()
+        ParseIT.Start()
 
-            ' Standard error is read alongside, so a full error pipe cannot stall sqlcmd while
-            ' standard output is read.
-            Dim errorTask As System.Threading.Tasks.Task(Of String) = ParseIT.StandardError.ReadToEndAsync()
-            ' Read the output stream first and then wait.
-            program_output = ParseIT.StandardOutput.ReadToEnd()
-            program_output += errorTask.Result
+        ' Standard error is read alongside, so a full error pipe cannot stall sqlcmd while
+        ' standard output is read.
+        Dim errorTask As System.Threading.Tasks.Task(Of String) = ParseIT.StandardError.ReadToEndAsync()
+        ' Read the output stream first and then wait.
+        program_output = ParseIT.StandardOutput.ReadToEnd()
+        program_output += errorTask.Result
 
-            ParseIT.WaitForExit()
-            exit_code = ParseIT.ExitCode
-            ParseIT.Close()
-        Catch ex As Exception
-            Throw
-        End Try
+        ParseIT.WaitForExit()
+        exit_code = ParseIT.ExitCode
+        ParseIT.Close()
 
         ' If sqlcmd.exe cannot be started or ends with an error code, an exception is thrown.
         If exit_code <> 0 Then
