@@ -217,8 +217,7 @@ Partial Public Class FormPKartei
         Dim y As Integer = CType(e, MouseEventArgs).Y
 
         If dgv IsNot Nothing Then
-            Dim where = New Point(x, y)
-            Dim element As GridElement = dgv.GetElementAt(where.X, where.Y)
+            Dim element As GridElement = dgv.GetElementAt(x, y)
 
             If TypeOf element Is GridPanel Then
 
