@@ -102,7 +102,7 @@ Public Class FormChat
         sqlText = sqlText & " (Absender,Message,AbsenderName) "
         sqlText = sqlText & "VALUES (" & werte & " )"
 
-        Dim ds As Integer = sql.SQL.runUpdateAtomicSqlGetIDentity("Minezo", sqlText)
+        sql.SQL.runUpdateAtomicSqlGetIDentity("Minezo", sqlText)
 
         flp.Controls.Remove(b)
         b.Dispose()
