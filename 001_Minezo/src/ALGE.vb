@@ -89,7 +89,7 @@ Public Class DBUpdateHandlerPKartei
                     ' Only this HResult leads to the delete notice and Refresh. Any other
                     ' exception while building or showing the dialog is reported and ends in
                     ' Failed.
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine &
                                     "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine &
                                     "bearbeitet" & vbNewLine &
@@ -223,7 +223,7 @@ Public Class DBUpdateHandlerResourcen
                     DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine &
                                     "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine &
                                     "bearbeitet" & vbNewLine &
@@ -346,7 +346,7 @@ Public Class DBUpdateHandlerSMTP
                     DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine &
                                     "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine &
                                     "bearbeitet" & vbNewLine &
@@ -469,7 +469,7 @@ Public Class DBUpdateHandlerStandorte
                     DialogUpdateHandler.Dispose()
                     Return ProcessDialogResult(Response)
                 Catch ex2 As Exception
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine &
                                     "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine &
                                     "bearbeitet" & vbNewLine &

@@ -96,7 +96,7 @@ Public Class DBUpdateHandlerDatenstellen
 
                     ' Treated as a delete that could not be saved. The message tells the user the
                     ' records will be reloaded, and Refresh is returned.
-                    If (exceptDialog.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible) Then
+                    If (exceptDialog.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible) Then
 
 
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine & "bearbeitet" &

@@ -76,7 +76,7 @@ Public Class DBUpdateHandlerFormulare
                     Return ProcessDialogResult(response)
                 Catch ex2 As Exception
                     ' Only this one HResult gets the reload message and the Refresh result.
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbCrLf & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbCrLf & "bearbeitet" & vbCrLf & "Wenn Sie diesen Hinweis schliessen werden die Datensätze aktualisiert." & vbCrLf & "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     Else
@@ -184,7 +184,7 @@ Public Class DBUpdateHandlerProperty
                     fdb.Dispose()
                     Return ProcessDialogResult(response)
                 Catch ex2 As Exception
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbCrLf & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbCrLf & "bearbeitet" & vbCrLf & "Wenn Sie diesen Hinweis schliessen werden die Datensätze aktualisiert." & vbCrLf & "Sie können dann versuchen den Datensatz erneut zu löschen.", "Datensatz kann nicht gelöscht werden")
                         Return eUpdateResult.Refresh
                     Else

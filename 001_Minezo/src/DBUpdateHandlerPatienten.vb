@@ -112,7 +112,7 @@ Public Class DBUpdateHandlerPatienten
 
                     ' Treated as a delete that could not be saved. Refresh is returned after the
                     ' user has been told the records will be reloaded.
-                    If (exceptDialog.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible) Then
+                    If (exceptDialog.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible) Then
 
 
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" & vbNewLine & "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" & vbNewLine & "bearbeitet" &

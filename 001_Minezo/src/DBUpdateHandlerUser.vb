@@ -90,7 +90,7 @@ Public Class DBUpdateHandlerUser
                     Return (ProcessDialogResult(dlr))
 
                 Catch ex2 As Exception
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" + vbCrLf +
                                         "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" + vbCrLf +
                                         "bearbeitet" + vbCrLf +

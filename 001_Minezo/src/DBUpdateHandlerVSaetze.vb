@@ -92,7 +92,7 @@ Public Class DBUpdateHandlerVSaetze
                 Catch ex2 As Exception
                     ' Only this error code gets the message and Refresh. Any other failure here
                     ' is reported as a database error.
-                    If ex2.HResult = errorCodes.g.COR_E_DataDeletedRowInaccessible Then
+                    If ex2.HResult = errorCodes.eHResult.COR_E_DataDeletedRowInaccessible Then
                         UserMessage("Der Datensatz konnte nicht gelöscht werden!" + vbCrLf +
                                         "Möglicherweise wird oder wurde der Datensatz von einem anderen Benutzer" + vbCrLf +
                                         "bearbeitet" + vbCrLf +

@@ -6,7 +6,7 @@ Module errorCodes
         Return If(exception.TargetSite Is Nothing, String.Empty, exception.TargetSite.ToString())
     End Function
 
-    Enum g
+    Enum eHResult
         COR_E_DataDeletedRowInaccessible = -2146232031
 
     End Enum
