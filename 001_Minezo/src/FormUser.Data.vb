@@ -255,15 +255,15 @@ Partial Public Class FormUser
                 skonto = ""
             End Try
 
-            CheckBoxXCanChangeUser.Checked = checkRights.ac(berecht, checkRights.CanChangeUser)
-            CheckBoxXCanChangeStammdat.Checked = checkRights.ac(berecht, checkRights.CanChangeStammDat)
-            CheckBoxXCanChangeVerordnung.Checked = checkRights.ac(berecht, checkRights.CanChangeVerordnungen)
-            CheckBoxXCanChangeAppSettings.Checked = checkRights.ac(berecht, checkRights.CanChangeAppSettings)
+            CheckBoxXCanChangeUser.Checked = checkRights.hasRight(berecht, checkRights.CanChangeUser)
+            CheckBoxXCanChangeStammdat.Checked = checkRights.hasRight(berecht, checkRights.CanChangeStammDat)
+            CheckBoxXCanChangeVerordnung.Checked = checkRights.hasRight(berecht, checkRights.CanChangeVerordnungen)
+            CheckBoxXCanChangeAppSettings.Checked = checkRights.hasRight(berecht, checkRights.CanChangeAppSettings)
 
-            CheckBoxCanViewUser.Checked = checkRights.ac(berecht, checkRights.CanViewUser)
-            CheckBoxXCanViewStammdat.Checked = checkRights.ac(berecht, checkRights.CanViewStammDat)
-            CheckBoxCanViewVerordnungen.Checked = checkRights.ac(berecht, checkRights.CanViewVerordnungen)
-            CheckBoxCanCangeOtherTermine.Checked = checkRights.ac(berecht, checkRights.CanChangeOtherTermine)
+            CheckBoxCanViewUser.Checked = checkRights.hasRight(berecht, checkRights.CanViewUser)
+            CheckBoxXCanViewStammdat.Checked = checkRights.hasRight(berecht, checkRights.CanViewStammDat)
+            CheckBoxCanViewVerordnungen.Checked = checkRights.hasRight(berecht, checkRights.CanViewVerordnungen)
+            CheckBoxCanCangeOtherTermine.Checked = checkRights.hasRight(berecht, checkRights.CanChangeOtherTermine)
 
             loadSkontoTabelle(skonto)
 

@@ -749,7 +749,7 @@ Partial Module _Kalender
         ub = sql.user.LoadDataForUser(user)
 
         If currentUser.UserName <> user Then
-            If Not ac(CanChangeOtherTermine) Then
+            If Not hasRight(CanChangeOtherTermine) Then
                 ShowNoAccesMessage()
                 Return False
             End If

@@ -15,7 +15,7 @@ Public Module checkRights
         Return i
     End Function
 
-    Public Function ac(ByRef r As Int64) As Boolean
+    Public Function hasRight(ByRef r As Int64) As Boolean
         Dim cR As Int64
         cR = getCurrentUserRights(currentUser.Rights)
         Dim t As Int64
@@ -27,7 +27,7 @@ Public Module checkRights
         End If
     End Function
 
-    Public Function ac(currStr As String, ByRef r As Int64) As Boolean
+    Public Function hasRight(currStr As String, ByRef r As Int64) As Boolean
         Dim cR As Int64
         cR = getCurrentUserRights(currStr)
         Dim t As Int64

@@ -244,87 +244,87 @@ Partial Public Class mainForm
         ' Without right 32 the screen does not open at all. With right 32 but not right 2 it opens
         ' with its binding navigator disabled. The navigator can only be disabled after
         ' openMdiChildForm has run.
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormAerzte)
 
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormAerzte.AerzteverzeichnisBindingNavigator.Enabled = False
         End If
     End Sub
 
     Private Sub ButtonItemPatienten_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemPatienten.Click
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
         openMdiChildForm(FormPatienten)
 
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormPatienten.PatientenBindingNavigator.Enabled = False
         End If
 
     End Sub
 
     Private Sub ButtonItemVergSaetze_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemVergSaetze.Click
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormVerguetungssaetze)
 
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormVerguetungssaetze.Verguetungssaetze_NeuBindingNavigator.Enabled = False
         End If
 
     End Sub
 
     Private Sub ButtonItemDatenAnnahme_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemDatenAnnahme.Click
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormDatenannahmestellen)
 
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormDatenannahmestellen.DatenannahmestellenBindingNavigator.Enabled = False
         End If
 
     End Sub
 
     Private Sub ButtonItemKK_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemKK.Click
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormKrankenkassen)
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormKrankenkassen.KrankenkassenBindingNavigator.Enabled = False
         End If
 
     End Sub
 
     Private Sub ButtonItemForm_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItemForm.Click
-        If Not checkRights.ac(checkRights.CanViewStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanViewStammDat) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormFormulare)
-        If Not checkRights.ac(checkRights.CanChangeStammDat) Then
+        If Not checkRights.hasRight(checkRights.CanChangeStammDat) Then
             FormFormulare.FormulareBindingNavigator.Enabled = False
         End If
     End Sub
 
     Private Sub ButtonItem3_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem3.Click
         ' The settings dialog requires right 8.
-        If Not checkRights.ac(checkRights.CanChangeAppSettings) Then
+        If Not checkRights.hasRight(checkRights.CanChangeAppSettings) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
@@ -346,14 +346,14 @@ Partial Public Class mainForm
     Private Sub ButtonItem4_Click(sender As System.Object, e As System.EventArgs) Handles ButtonItem4.Click
         ' Same pattern as the master data screens, with rights 16 to open and 1 to keep the
         ' navigator enabled.
-        If Not checkRights.ac(checkRights.CanViewUser) Then
+        If Not checkRights.hasRight(checkRights.CanViewUser) Then
             Call checkRights.ShowNoAccesMessage()
             Exit Sub
         End If
 
         openMdiChildForm(FormUser)
 
-        If Not checkRights.ac(checkRights.CanChangeUser) Then
+        If Not checkRights.hasRight(checkRights.CanChangeUser) Then
             FormUser.BenutzerBindingNavigator.Enabled = False
         End If
     End Sub
