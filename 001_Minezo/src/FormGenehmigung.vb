@@ -126,13 +126,13 @@ Public Class FormGenehmigung
         ' to today.
         Me.DataSetGenehmigung.Genehmigung.AddGenehmigungRow(__VerordngIDX, 1, genDatum, 1, 1, 1, 1)
         Me.ToolStripButton1.Enabled = False
-        Dim fileName As String = genehmigungStart.z(__VerordngIDX, Jalnevan.Genehmigung_Path + "\Genehmigung.rtf", True)
+        Dim fileName As String = genehmigungStart.fillLetter(__VerordngIDX, Jalnevan.Genehmigung_Path + "\Genehmigung.rtf", True)
         Me.GenSchreibenFilePathTextBoxX.Text = fileName
         enableInput()
         showDataChangeStatus()
     End Sub
     Private Sub ButtonXGenCreate_Click(sender As System.Object, e As System.EventArgs) Handles ButtonXGenCreate.Click
-        Dim fileName As String = genehmigungStart.z(__VerordngIDX, Jalnevan.Genehmigung_Path + "\Genehmigung.rtf", True)
+        Dim fileName As String = genehmigungStart.fillLetter(__VerordngIDX, Jalnevan.Genehmigung_Path + "\Genehmigung.rtf", True)
         Me.GenSchreibenFilePathTextBoxX.Text = fileName
     End Sub
 

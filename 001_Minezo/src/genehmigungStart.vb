@@ -4,7 +4,7 @@
 ''' </summary>
 Public Module genehmigungStart
 
-    Public Function z(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
+    Public Function fillLetter(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
         Return rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Genehmigung_Path & "\Genehmigung_" & Verordnung_ID.ToString & ".rtf")
     End Function
 
