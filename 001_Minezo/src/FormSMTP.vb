@@ -65,17 +65,17 @@ Public Class FormSMTP
     ''' k holds id/name pairs. Returns the name of the first pair whose id equals id, or "keine
     ''' Benutzer!" if none matches.
     ''' </summary>
-    Private Function getK(ByVal k As String(,), ByVal id As String) As String
+    Private Function getUserName(ByVal k As String(,), ByVal id As String) As String
         Dim i As Integer = 0
 
         For i = 0 To sql.SQL.getAnzahlDatensaetze(k) - 1
             Dim feldInhalt = sql.SQL.getDatensatz(k, i)
             If feldInhalt(0) = id Then
-                getK = feldInhalt(1)
+                getUserName = feldInhalt(1)
                 Exit Function
             End If
         Next
-        getK = "keine Benutzer!"
+        getUserName = "keine Benutzer!"
     End Function
 
     ''' <summary>
@@ -88,7 +88,7 @@ Public Class FormSMTP
 
         For i = 0 To SuperGridControl1.PrimaryGrid.Rows.Count - 1
             Dim M As String = tools.SuperGrid.getCellContent(SuperGridControl1, i, "User_IDX")
-            Dim Zw As String = getK(Soll, M)
+            Dim Zw As String = getUserName(Soll, M)
             tools.SuperGrid.setCellContent(SuperGridControl1, i, "fuerBenutzer", Zw)
         Next
     End Sub

@@ -305,7 +305,7 @@ Partial Public Class FormVerguetungssaetze
     ''' matches, including when k is empty, it returns the text "keine Kategorie!" instead of
     ''' Nothing, so callers always get a string.
     ''' </summary>
-    Private Function getK(ByVal k As String(,), ByVal id As String) As String
+    Private Function getKategorieName(ByVal k As String(,), ByVal id As String) As String
         Dim i As Integer = 0
         For i = 0 To SQL.getAnzahlDatensaetze(k) - 1
             Dim d() As String = SQL.getDatensatz(k, i)

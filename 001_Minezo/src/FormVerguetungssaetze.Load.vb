@@ -65,7 +65,7 @@ Partial Public Class FormVerguetungssaetze
         ' Rows are addressed by index from 0 to Count - 1. An empty grid skips the loop.
         For i = 0 To SuperGridControl1.PrimaryGrid.Rows.Count - 1
             Dim KatIdx As String = CStr(tools.SuperGrid.getCellContent(SuperGridControl1, i, "Kategorie")) ' leider IDx, also key aus DB
-            Dim KatTxt As String = getK(List, KatIdx)
+            Dim KatTxt As String = getKategorieName(List, KatIdx)
             tools.SuperGrid.setCellContent(SuperGridControl1, i, "Kategorie_txt", KatTxt)
         Next
     End Sub
