@@ -549,9 +549,9 @@ Partial Public Class FormHMV13
         ' Hint 103 is shown while the patient's exemption flag differs from the one held for the
         ' prescription.
         If saveCastToBoolean(record(11)) <> __FreiVerordnung Then
-            StaticText.SetHinweisText(103)
+            StaticText.SetHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
         Else
-            StaticText.RemoveHinweisText(103)
+            StaticText.RemoveHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
         End If
         ' The return value is the patient's exemption flag, which the caller turns into the two
         ' co-payment check boxes.

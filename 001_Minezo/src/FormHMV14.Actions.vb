@@ -21,10 +21,10 @@ Partial Public Class FormHMV14
         ' Each service line has its own hint number, 7 here and 8 for the third line. It is
         ' removed once the quantity validates.
         If SuperValidatorCheckHMMenge2.Validate = False Then
-            StaticText.SetHinweisText(7)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlSekundaereHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(7)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlSekundaereHM)
         End If
 
 
@@ -92,10 +92,10 @@ Partial Public Class FormHMV14
 
         If SuperValidatorCheckHMMenge3.Validate = False Then
 
-            StaticText.SetHinweisText(8)
+            StaticText.SetHinweisText(StaticText.Idx_AnzahlErgaenzendeHM)
             Exit Sub
         Else
-            StaticText.RemoveHinweisText(8)
+            StaticText.RemoveHinweisText(StaticText.Idx_AnzahlErgaenzendeHM)
         End If
 
 

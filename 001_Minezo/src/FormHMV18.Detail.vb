@@ -501,9 +501,9 @@ Partial Public Class FormHMV18
         ' Hint 103 is shown while the patient's exemption differs from the prescription's
         ' (__FreiVerordnung), and removed once they match.
         If (tools.tools.saveCastToBoolean(Patient(11)) <> __FreiVerordnung) Then
-            StaticText.SetHinweisText(103)
+            StaticText.SetHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
         Else
-            StaticText.RemoveHinweisText(103)
+            StaticText.RemoveHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
         End If
 
 

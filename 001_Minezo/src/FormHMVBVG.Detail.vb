@@ -362,10 +362,10 @@ Partial Public Class FormHMVBVG
             ' prescription.
             If saveCastToBoolean(data(11)) <> __FreiVerordnung Then
 
-                StaticText.SetHinweisText(103)
+                StaticText.SetHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
 
             Else
-                StaticText.RemoveHinweisText(103)
+                StaticText.RemoveHinweisText(StaticText.Idx_ZuzahlungsstatusGeaendert)
             End If
             Return saveCastToBoolean(data(11))
         End If
