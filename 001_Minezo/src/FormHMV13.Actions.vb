@@ -20,7 +20,7 @@ Partial Public Class FormHMV13
     ''' 40 high at scale 2. An empty or Nothing ID leaves the previous image in the picture box,
     ''' while the label still gets the asterisks.
     ''' </summary>
-    Private Sub createBarcode39(ByVal Verordnung_ID As String)
+    Private Sub createBarcode128(ByVal Verordnung_ID As String)
         LabelVerordnungNr.Text = "*" & Verordnung_ID & "*"
         Dim drawobj As Code128BarcodeDraw
         drawobj = BarcodeDrawFactory.Code128WithChecksum

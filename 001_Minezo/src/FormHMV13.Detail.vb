@@ -136,7 +136,7 @@ Partial Public Class FormHMV13
         ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen"
 
         'Barcode löschen '
-        createBarcode39("")
+        createBarcode128("")
 
         SuperGrid.deleteAllRows(SuperGridControlTermine)
     End Sub

@@ -92,7 +92,7 @@ Partial Public Class FormHMV13
             LoadTermineIntoDetail(_aktVerordnung)
 
             ' The barcode encodes the prescription key as text.
-            createBarcode39(_aktVerordnung.ToString)
+            createBarcode128(_aktVerordnung.ToString)
 
         End If
 

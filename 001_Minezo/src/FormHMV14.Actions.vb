@@ -164,7 +164,7 @@ Partial Public Class FormHMV14
     End Sub
 
 
-    Private Sub createBarcode39(Verordnung_ID As String)
+    Private Sub createBarcode128(Verordnung_ID As String)
         ' The label wraps the ID in asterisks, the Code 39 start and stop characters, while the
         ' image below is drawn as Code 128 with checksum.
         LabelVerordnungNr.Text = "*" + Verordnung_ID + "*"

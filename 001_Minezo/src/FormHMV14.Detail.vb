@@ -159,7 +159,7 @@ Partial Public Class FormHMV14
         LabelArztbericht.Text = " Für diese Verordnung ist noch kein Therapiebericht vorhanden"
         ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen"
         ' An empty barcode and an empty appointment grid are part of the cleared state.
-        createBarcode39("")
+        createBarcode128("")
 
         SuperGrid.deleteAllRows(SuperGridControlTermine)
 

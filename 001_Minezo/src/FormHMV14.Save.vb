@@ -86,7 +86,7 @@ Partial Public Class FormHMV14
 
             'LSBarcode verordnung################################################
 
-            createBarcode39(VerordnungIDX.ToString())
+            createBarcode128(VerordnungIDX.ToString())
         End If
     End Sub
 

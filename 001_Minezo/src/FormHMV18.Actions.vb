@@ -27,7 +27,7 @@ Partial Public Class FormHMV18
         End If
     End Sub
 
-    Private Sub createBarcode39(Verordnung_ID As String)
+    Private Sub createBarcode128(Verordnung_ID As String)
 
         ' The label shows the ID framed by asterisks, while the image is drawn from the bare ID.
         LabelVerordnungNr.Text = "*" & Verordnung_ID & "*"
@@ -381,7 +381,7 @@ Partial Public Class FormHMV18
         values.Belegnummer = ""
 
         ' The barcode carries the prescription IDX, the same value drawn on screen by
-        ' createBarcode39.
+        ' createBarcode128.
         values.Code39 = __VerordnungIDX.ToString
 
         Dim d As New VerordnugVorlagen.hmv18

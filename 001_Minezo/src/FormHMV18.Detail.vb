@@ -103,7 +103,7 @@ Partial Public Class FormHMV18
         ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen"
 
 
-        createBarcode39("")
+        createBarcode128("")
         SuperGrid.deleteAllRows(SuperGridControlTermine)
 
         TextBoxBemerkung.Text = ""

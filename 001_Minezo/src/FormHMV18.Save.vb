@@ -85,7 +85,7 @@ Partial Public Class FormHMV18
             Call LoadHeilmittelDataIntoDetail(iHmKom)
             Call LoadTermineIntoDetail(iHmKom)
 
-            createBarcode39(iHmKom.ToString)
+            createBarcode128(iHmKom.ToString)
         End If
     End Sub
 

@@ -501,7 +501,7 @@ Partial Public Class FormHMVBVG
 
             LoadTermineIntoDetail(iVerordnungIDX)
 
-            createBarcode39(iVerordnungIDX.ToString())
+            createBarcode128(iVerordnungIDX.ToString())
 
 
         End If

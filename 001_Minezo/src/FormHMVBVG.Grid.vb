@@ -219,7 +219,7 @@ Partial Public Class FormHMVBVG
         LabelArztbericht.Text = " Für diese Verordnung ist noch kein Therapiebericht vorhanden"
         ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen"
         ' An empty barcode is drawn so the previous record's barcode does not stay visible.
-        createBarcode39("")
+        createBarcode128("")
 
         ' The appointment grid belongs to the selected prescription and is emptied with the other
         ' fields.

@@ -500,7 +500,7 @@ Partial Public Class FormHMVBVG
         End If
     End Sub
 
-    Private Sub createBarcode39(ByVal Verordnung_ID As String)
+    Private Sub createBarcode128(ByVal Verordnung_ID As String)
         ' The label always shows the ID between asterisks, even when the ID is empty. Only the
         ' picture depends on the check below.
         LabelVerordnungNr.Text = "*" & Verordnung_ID & "*"

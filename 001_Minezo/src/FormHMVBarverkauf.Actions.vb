@@ -244,7 +244,7 @@ Partial Public Class FormHMVBarverkauf
         End If
     End Sub
 
-    Private Sub createBarcode39(Verordnung_ID As String)
+    Private Sub createBarcode128(Verordnung_ID As String)
         ' The label shows the ID between asterisks, the Code 39 start/stop convention. The image
         ' itself is Code 128 with a checksum.
         Me.LabelVerordnungNr.Text = "*" & Verordnung_ID & "*"

@@ -357,7 +357,7 @@ Partial Public Class FormHMVBarverkauf
         LabelArztbericht.Text = " Für diese Verordnung ist noch kein Therapiebericht vorhanden"
         ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen"
 
-        createBarcode39("")
+        createBarcode128("")
 
         tools.SuperGrid.deleteAllRows(SuperGridControlTermine)
     End Sub

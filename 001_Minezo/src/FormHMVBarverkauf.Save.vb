@@ -248,7 +248,7 @@ Partial Public Class FormHMVBarverkauf
             ' column 0.
             LoadHeilmittelDataIntoDetail(HMIDX)
             LoadTermineIntoDetail(HMIDX)
-            createBarcode39(HMIDX.ToString)
+            createBarcode128(HMIDX.ToString)
 
         End If
 

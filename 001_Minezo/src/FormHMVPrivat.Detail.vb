@@ -469,7 +469,7 @@ Partial Public Class FormHMVPrivat
 
             LoadHeilmittelDataIntoDetail(IDX)
             LoadTermineIntoDetail(IDX)
-            createBarcode39(IDX.ToString())
+            createBarcode128(IDX.ToString())
 
 
         End If

@@ -478,7 +478,7 @@ Partial Public Class FormHMVPrivat
 
         ' Barcode
         ' Muss in diesem Form stehen, weil der Barcode bei der Anmeldung erstellt wird 
-        createBarcode39("")
+        createBarcode128("")
         ' Termine
         SuperGrid.deleteAllRows(Me.SuperGridControlTermine)
     End Sub

@@ -636,7 +636,7 @@ Partial Public Class FormHMVPrivat
         End If
     End Sub
 
-    Private Sub createBarcode39(ByVal Verordnung_ID As String)
+    Private Sub createBarcode128(ByVal Verordnung_ID As String)
 
         Dim myText As String
 
