@@ -460,18 +460,18 @@ Partial Public Class FormHMV13
 
                 ' Only the no-show, checked and dummy status codes set a status text; any other
                 ' code leaves the cell empty.
-                If record(1) = CInt(harzundLavendel.stNoShow).ToString Then
+                If record(1) = CInt(eTerminStatus.stNoShow).ToString Then
 
                     SuperGrid.setCellContent(SuperGridControlTermine, i, "Status", "versäumt")
                     SuperGrid.setCellForeColor(SuperGridControlTermine, i, "Status", Color.Red)
                 End If
 
-                If record(1) = CInt(harzundLavendel.stChecked).ToString Then
+                If record(1) = CInt(eTerminStatus.stChecked).ToString Then
 
                     SuperGrid.setCellContent(SuperGridControlTermine, i, "Status", "wahrgenommen")
                     SuperGrid.setCellForeColor(SuperGridControlTermine, i, "Status", Color.Green)
                 End If
-                If record(1) = CInt(harzundLavendel.stdummy).ToString Then
+                If record(1) = CInt(eTerminStatus.stdummy).ToString Then
 
                     SuperGrid.setCellContent(SuperGridControlTermine, i, "Status", "---")
                 End If

@@ -222,7 +222,7 @@ Public Module HMVSql
 End Module
 
 ''' <summary>Termin.Kategorie codes of a prescription's appointments as its Termine grid shows them.</summary>
-Public Enum harzundLavendel
+Public Enum eTerminStatus
     stNoShow = 1
     stChecked = 2
     stdummy = 6
@@ -230,7 +230,7 @@ End Enum
 
 ''' <summary>The same codes for FormHMVBVG, which compares their text (ToString gives the number).</summary>
 Public NotInheritable Class SqlTerminStatus
-    Public Const TERMIN_MISSED As Integer = harzundLavendel.stNoShow
-    Public Const TERMIN_DONE As Integer = harzundLavendel.stChecked
-    Public Const TERMIN_ID_NONE As Integer = harzundLavendel.stdummy
+    Public Const TERMIN_MISSED As Integer = eTerminStatus.stNoShow
+    Public Const TERMIN_DONE As Integer = eTerminStatus.stChecked
+    Public Const TERMIN_ID_NONE As Integer = eTerminStatus.stdummy
 End Class
