@@ -705,7 +705,7 @@ Partial Public Class FormHMV13
             ' A new report is created from the template file. The returned text is stored both in
             ' the detail view and in grid column 7, so the report counts as existing when the row
             ' is reloaded.
-            Dim _berichtText As String = berichtStart.w(__VerordnungIDX, Therapiebericht_Path & "\Therapiebericht.rtf", True)
+            Dim _berichtText As String = berichtStart.fillReport(__VerordnungIDX, Therapiebericht_Path & "\Therapiebericht.rtf", True)
             TextBoxArztbericht.Text = _berichtText
             Dim activeRow As Integer = getActiveRowIdx(SuperGridControl1)
             setCellContent(SuperGridControl1, activeRow, 7, _berichtText)
@@ -714,7 +714,7 @@ Partial Public Class FormHMV13
         Else
 
             ' An existing report is opened using the stored text with surrounding spaces removed.
-            berichtStart.w(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
+            berichtStart.fillReport(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
         End If
     End Sub
 

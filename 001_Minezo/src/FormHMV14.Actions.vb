@@ -149,7 +149,7 @@ Partial Public Class FormHMV14
         ' exactly.
         If ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen" Then
             Dim Berichttext As String
-            Berichttext = berichtStart.w(__VerordnungIDX, Therapiebericht_Path + "\Therapiebericht.rtf", True)
+            Berichttext = berichtStart.fillReport(__VerordnungIDX, Therapiebericht_Path + "\Therapiebericht.rtf", True)
             TextBoxArztbericht.Text = Berichttext
             Dim ris As Integer = tools.SuperGrid.getActiveRowIdx(SuperGridControl1)
             ' Column 7 of the active grid row mirrors the report text so the grid shows it without
@@ -159,7 +159,7 @@ Partial Public Class FormHMV14
             ' After this, clicks take the save branch.
             ButtonArztberichtAnlegen.Text = "Therapiebericht ändern"
         Else
-            berichtStart.w(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
+            berichtStart.fillReport(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
         End If
     End Sub
 

@@ -11,7 +11,7 @@ Partial Public Class FormHMV18
         ' open that stored file name instead.
         If (ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen") Then
             Dim sFILE As String
-            sFILE = berichtStart.w(__VerordnungIDX, Jalnevan.Therapiebericht_Path & "\Therapiebericht.rtf", True)
+            sFILE = berichtStart.fillReport(__VerordnungIDX, Jalnevan.Therapiebericht_Path & "\Therapiebericht.rtf", True)
             TextBoxArztbericht.Text = sFILE
             Dim idx As Integer = tools.SuperGrid.getActiveRowIdx(SuperGridControl1)
             ' Column 7 of the active grid row holds the report file name, so the grid matches the
@@ -23,7 +23,7 @@ Partial Public Class FormHMV18
         Else
             ' Only spaces are trimmed; other whitespace around the stored name is passed on
             ' unchanged.
-            Call berichtStart.w(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
+            Call berichtStart.fillReport(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
         End If
     End Sub
 

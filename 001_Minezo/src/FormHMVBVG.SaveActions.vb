@@ -489,14 +489,14 @@ Partial Public Class FormHMVBVG
         ' in grid column 7, and renames the button. Later clicks call the same routine with the
         ' stored value and False.
         If ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen" Then
-            Dim bericht = berichtStart.w(VerordnungIDX, Jalnevan.Therapiebericht_Path & "\" & "Therapiebericht.rtf", True)
+            Dim bericht = berichtStart.fillReport(VerordnungIDX, Jalnevan.Therapiebericht_Path & "\" & "Therapiebericht.rtf", True)
             TextBoxArztbericht.Text = bericht
             Dim rowidx = tools.SuperGrid.getActiveRowIdx(SuperGridControl1)
             tools.SuperGrid.setCellContent(SuperGridControl1, rowidx, 7, bericht)
             LabelArztbericht.Text = " Für diese Verordnung ist bereits ein Therapiebericht vorhanden"
             ButtonArztberichtAnlegen.Text = "Therapiebericht ändern"
         Else
-            berichtStart.w(VerordnungIDX, TextBoxArztbericht.Text.Trim(" "), False)
+            berichtStart.fillReport(VerordnungIDX, TextBoxArztbericht.Text.Trim(" "), False)
         End If
     End Sub
 

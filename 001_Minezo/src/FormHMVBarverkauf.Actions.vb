@@ -230,7 +230,7 @@ Partial Public Class FormHMVBarverkauf
         If ButtonArztberichtAnlegen.Text = "Therapiebericht anlegen" Then
             ' The create path passes the template path and True. It gets back the report text,
             ' which is then shown and stored in column 7 of the active grid row.
-            Dim therapieberichtText As String = berichtStart.w(__VerordnungIDX, Jalnevan.Therapiebericht_Path & "\Therapiebericht.rtf", True)
+            Dim therapieberichtText As String = berichtStart.fillReport(__VerordnungIDX, Jalnevan.Therapiebericht_Path & "\Therapiebericht.rtf", True)
             TextBoxArztbericht.Text = therapieberichtText
 
             Dim actRowIdx = tools.SuperGrid.getActiveRowIdx(Me.SuperGridControl1)
@@ -240,7 +240,7 @@ Partial Public Class FormHMVBarverkauf
         Else
             ' The update path passes the edited text with False and changes neither the grid nor
             ' the caption.
-            berichtStart.w(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "), False)
+            berichtStart.fillReport(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "), False)
         End If
     End Sub
 

@@ -621,7 +621,7 @@ Partial Public Class FormHMVPrivat
 
             ' With True the template path is passed in. The returned value is stored in the text
             ' box and in grid column 7, and is later passed back to open the same report.
-            Dim myBericht As String = berichtStart.w(__VerordnungIDX, myTherapieberichtTemplate, True)
+            Dim myBericht As String = berichtStart.fillReport(__VerordnungIDX, myTherapieberichtTemplate, True)
 
             TextBoxArztbericht.Text = myBericht
             Dim myRow As Integer = tools.SuperGrid.getActiveRowIdx(SuperGridControl1)
@@ -630,9 +630,9 @@ Partial Public Class FormHMVPrivat
             LabelArztbericht.Text = " Für diese Verordnung ist bereits ein Therapiebericht vorhanden"
             ButtonArztberichtAnlegen.Text = "Therapiebericht ändern"
         Else
-            ' über berichtStart.w wird der vorhandene Therapiebericht
+            ' über berichtStart.fillReport wird der vorhandene Therapiebericht
             ' des Benutzers geöffnet!
-            berichtStart.w(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
+            berichtStart.fillReport(__VerordnungIDX, TextBoxArztbericht.Text.Trim(" "c), False)
         End If
     End Sub
 

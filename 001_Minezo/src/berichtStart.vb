@@ -6,10 +6,10 @@
 ''' </summary>
 Public Module berichtStart
 
-    Public Function w(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
-        w = rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
-        If replace AndAlso w <> "" Then Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().FileSave()
-        If replace Then sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET [Arztbericht_Link] = ? WHERE [IDX] = ?", w, Verordnung_ID)
+    Public Function fillReport(ByVal Verordnung_ID As Integer, ByVal load As String, ByVal replace As Boolean) As String
+        fillReport = rueckmeldungStart.aa(Verordnung_ID, load, "", replace, Therapiebericht_Path & "\Therapiebericht_" & Verordnung_ID.ToString & ".rtf")
+        If replace AndAlso fillReport <> "" Then Application.OpenForms.OfType(Of TX_Text_Control_Words_Express.FormMain)().Last().FileSave()
+        If replace Then sql.SQL.runUpdateAtomicSql(sql.SQL.DefaultConnection, "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET [Arztbericht_Link] = ? WHERE [IDX] = ?", fillReport, Verordnung_ID)
     End Function
 
     ''' <summary>Opens the editor with an empty document.</summary>
