@@ -588,7 +588,7 @@ Public Class HMKCheckvb
     ''' fehlertext holds only the error messages, one per line.
     ''' </summary>
     Private Sub ButtonXRueckmeldung_Click(sender As Object, e As EventArgs) Handles ButtonXRueckmeldung.Click
-        rueckmeldungStart.aa(data.HMVIdx, Jalnevan.Therapiebericht_Path & "\" & "Rueckmeldung.rtf", fehlertext, True)
+        rueckmeldungStart.fillTemplate(data.HMVIdx, Jalnevan.Therapiebericht_Path & "\" & "Rueckmeldung.rtf", fehlertext, True)
 
     End Sub
 

@@ -4,7 +4,7 @@ Module rueckmeldungStart
     ''' Returns the path the filled letter is stored under, or an empty string when the template
     ''' file does not exist. The path is returned even when replace is False.
     ''' </summary>
-    Public Function aa(Verordnung_ID As Integer, load As String, fehlerText As String, replace As Boolean, Optional storePath As String = Nothing) As String
+    Public Function fillTemplate(Verordnung_ID As Integer, load As String, fehlerText As String, replace As Boolean, Optional storePath As String = Nothing) As String
 
         ' Checked before any database access or window creation, so a wrong template setting
         ' leaves nothing half-built. Tested below the working folder: Mono's MONO_IOMAP maps the "\"
