@@ -97,7 +97,7 @@ Partial Public Class FormHMV13
                     ' The co-payment is 10 percent of the unit price per unit, then multiplied by
                     ' the quantity, as in the service selection: only for a service marked "J" and
                     ' a patient liable for it; otherwise it is 0.
-                    If SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                    If ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then
                         zpr = (pr * 10 / 100)
                         zpr *= x
                     End If
@@ -110,7 +110,7 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    If SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                    If ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then
                         zpr = (pr * 10 / 100)
                         zpr *= x
                     End If
@@ -123,7 +123,7 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                    If ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then
                         zpr = (pr * 10 / 100)
                         zpr *= x
                     End If
@@ -136,7 +136,7 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                    If ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then
                         zpr = (pr * 10 / 100)
                         zpr *= x
                     End If
@@ -149,7 +149,7 @@ Partial Public Class FormHMV13
                         Return
                     End Try
                     pu = x * pr
-                    If SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+                    If ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text, CheckBoxGebPflichtig.Checked) Then
                         zpr = (pr * 10 / 100)
                         zpr *= x
                     End If

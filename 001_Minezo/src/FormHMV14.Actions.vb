@@ -247,7 +247,7 @@ Partial Public Class FormHMV14
             gPreis_d = menge_i * ePreis_d
             ' This is the same 10 percent per unit as in the service selection, under the same
             ' conditions. For example, a unit price of 12.00 and a quantity of 3 give 36.00 and 3.60.
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else
@@ -262,7 +262,7 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else
@@ -277,7 +277,7 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistung3.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistung3.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else
@@ -292,7 +292,7 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else
@@ -307,7 +307,7 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else
@@ -322,7 +322,7 @@ Partial Public Class FormHMV14
                 Exit Sub
             End Try
             gPreis_d = menge_i * ePreis_d
-            If (SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J") And (CheckBoxGebPflichtig.Checked = True) Then
+            If ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text, CheckBoxGebPflichtig.Checked) Then
                 zuzahlg_d = ePreis_d * 10 / 100
                 zuzahlg_d = zuzahlg_d * menge_i
             Else

@@ -117,7 +117,7 @@ Partial Public Class FormHMV18
             ' patient (otherwise 0). Example: price 25.50, quantity 10 gives total 255.00 and
             ' co-payment 2.55 × 10 = 25.50.
             gp = m * ep
-            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+            If ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then
                 zz = ((ep * 10 / 100))
                 zz *= m
             End If
@@ -136,7 +136,7 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+            If ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then
                 zz = ((ep * 10 / 100))
                 zz *= m
             End If
@@ -155,7 +155,7 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then
                 zz = ((ep * 10 / 100))
                 zz *= m
             End If
@@ -174,7 +174,7 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then
                 zz = ((ep * 10 / 100))
                 zz *= m
             End If
@@ -193,7 +193,7 @@ Partial Public Class FormHMV18
             End Try
 
             gp = m * ep
-            If sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" And CheckBoxGebPflichtig.Checked = True Then
+            If ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text, CheckBoxGebPflichtig.Checked) Then
                 zz = ((ep * 10 / 100))
                 zz *= m
             End If

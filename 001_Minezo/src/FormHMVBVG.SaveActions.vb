@@ -587,7 +587,7 @@ Partial Public Class FormHMVBVG
                 Dim g As Double = anz * ep
 
                 Dim zu As Double = 0.0
-                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" ") = "J" Then
+                If ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then
                     zu = ep * 10 / 100
                 End If
                 zu = zu * anz
@@ -604,7 +604,7 @@ Partial Public Class FormHMVBVG
                 Dim g As Double = anz * ep
 
                 Dim zu As Double = 0.0
-                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" ") = "J" Then
+                If ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then
                     zu = ep * 10 / 100
                 End If
                 zu = zu * anz
@@ -623,7 +623,7 @@ Partial Public Class FormHMVBVG
                 Dim g As Double = anz * ep
 
                 Dim zu As Double = 0.0
-                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" ") = "J" Then
+                If ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then
                     zu = ep * 10 / 100
                 End If
                 zu = zu * anz
@@ -641,7 +641,7 @@ Partial Public Class FormHMVBVG
                 Dim g As Double = anz * ep
 
                 Dim zu As Double = 0.0
-                If CheckBoxGebPflichtig.Checked AndAlso sql.SQL.LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" ") = "J" Then
+                If ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then
                     zu = ep * 10 / 100
                 End If
                 zu = zu * anz

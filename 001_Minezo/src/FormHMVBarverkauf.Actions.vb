@@ -292,11 +292,6 @@ Partial Public Class FormHMVBarverkauf
         UpdateVerwaltungInfo("selbstzahler", Me.CheckBoxselbstzahler.Checked)
     End Sub
 
-    Private Function ZuzahlungPflichtig(leistung As String) As Boolean
-        Dim s As String = sql.SQL.LoadSelbstbeteiligung(leistung)
-        Return s IsNot Nothing AndAlso s.Trim(" ") = "J" AndAlso CheckBoxGebPflichtig.Checked = True
-    End Function
-
 
     ''' <summary>
     ''' One handler serves all five quantity boxes, and each box's Tag (0 to 4) picks the line to
@@ -334,7 +329,7 @@ Partial Public Class FormHMVBarverkauf
                 ' 12.40 gives a total of 37.20 and a co-payment of 3.72.
                 zuzahlg1 = ep1 * 10 / 100
                 zuzahlg1 = zuzahlg1 * i
-                If Not ZuzahlungPflichtig(TextBoxLeistung1.Text) Then zuzahlg1 = 0
+                If Not ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then zuzahlg1 = 0
                 TextBoxGPreis1.Text = tools.tools.ReformatDoubleDE(gp1)
                 TextBoxZuzahlg1.Text = tools.tools.ReformatDoubleDE(zuzahlg1)
             Case 1
@@ -349,7 +344,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahlg2 = ep2 * 10 / 100
                 zuzahlg2 = zuzahlg2 * i
-                If Not ZuzahlungPflichtig(TextBoxLeistung2.Text) Then zuzahlg2 = 0
+                If Not ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then zuzahlg2 = 0
                 TextBoxGPreis2.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlg2.Text = tools.tools.ReformatDoubleDE(zuzahlg2)
 
@@ -365,7 +360,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
-                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text) Then zuzahl = 0
+                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then zuzahl = 0
                 TextBoxGPreisHausbesuch.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlHausbesuch.Text = tools.tools.ReformatDoubleDE(zuzahl)
             Case 3
@@ -380,7 +375,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
-                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text) Then zuzahl = 0
+                If Not ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then zuzahl = 0
                 TextBoxGPreisHausbesuch2.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlHausbesuch2.Text = tools.tools.ReformatDoubleDE(zuzahl)
 
@@ -396,7 +391,7 @@ Partial Public Class FormHMVBarverkauf
                 gp2 = i * ep2
                 zuzahl = ep2 * 10 / 100
                 zuzahl = zuzahl * i
-                If Not ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text) Then zuzahl = 0
+                If Not ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text, CheckBoxGebPflichtig.Checked) Then zuzahl = 0
                 TextBoxGPreisVerwaltung.Text = tools.tools.ReformatDoubleDE(gp2)
                 TextBoxZuzahlgVerwaltung.Text = tools.tools.ReformatDoubleDE(zuzahl)
         End Select

@@ -741,7 +741,7 @@ Partial Public Class FormHMVPrivat
             ' Here the co-payment is 10 % of the unit price times the quantity, with the same
             ' check of the "J" flag and the liability box as in the lookup handlers. Example: 15.50
             ' × 4 gives a total of 62.00 and a co-payment of 6.20.
-            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistung1.Text).Trim(" "c) = "J" Then
+            If ZuzahlungPflichtig(TextBoxLeistung1.Text, CheckBoxGebPflichtig.Checked) Then
                 myZuzahlung = myEPreis1 * 10 / 100
                 myZuzahlung = myZuzahlung * val
             Else
@@ -763,7 +763,7 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreis2
-            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistung2.Text).Trim(" "c) = "J" Then
+            If ZuzahlungPflichtig(TextBoxLeistung2.Text, CheckBoxGebPflichtig.Checked) Then
                 myZuzahlung = myEPreis2 * 10 / 100
                 myZuzahlung = myZuzahlung * val
             Else
@@ -785,7 +785,7 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreisHB
-            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungHausbesuch.Text).Trim(" "c) = "J" Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch.Text, CheckBoxGebPflichtig.Checked) Then
                 myZuzahlung = myEPreisHB * 10 / 100
                 myZuzahlung = myZuzahlung * val
             Else
@@ -807,7 +807,7 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreisHB
-            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungHausbesuch2.Text).Trim(" "c) = "J" Then
+            If ZuzahlungPflichtig(TextBoxLeistungHausbesuch2.Text, CheckBoxGebPflichtig.Checked) Then
                 myZuzahlung = myEPreisHB * 10 / 100
                 myZuzahlung = myZuzahlung * val
             Else
@@ -829,7 +829,7 @@ Partial Public Class FormHMVPrivat
             End Try
 
             myGesamtpreis = val * myEPreis
-            If CheckBoxGebPflichtig.Checked AndAlso LoadSelbstbeteiligung(TextBoxLeistungVerwaltung.Text).Trim(" "c) = "J" Then
+            If ZuzahlungPflichtig(TextBoxLeistungVerwaltung.Text, CheckBoxGebPflichtig.Checked) Then
                 myZuzahlung = myEPreis * 10 / 100
                 myZuzahlung = myZuzahlung * val
             Else

@@ -6,6 +6,14 @@ Module HMVTools
     End Enum
 
     ''' <summary>
+    ''' A co-payment applies to a service line only when the service is marked "J" for Selbstbeteiligung
+    ''' and the patient is fee-liable.
+    ''' </summary>
+    Function ZuzahlungPflichtig(leistung As String, gebPflichtig As Boolean) As Boolean
+        Return gebPflichtig AndAlso sql.SQL.LoadSelbstbeteiligung(leistung).Trim(" "c) = "J"
+    End Function
+
+    ''' <summary>
     ''' Writes the appointment to the database, then replaces its calendar entry. The old view is
     ''' removed by its stored start, and a new one is added with the new times.
     ''' </summary>
