@@ -137,14 +137,13 @@ Public Class FormDateiExplorer
                                 ' last one returned by GetFiles wins. The number is the text
                                 ' between the first underscore and the first dot of the file name,
                                 ' e.g. "Rechnung_4711.pdf" gives "4711"; a matching name without
-                                ' an underscore throws at index 1, and the catches below do not
-                                ' handle that.
+                                ' an underscore gives "---".
                                 If sFilePDF.Contains("Rechnung") Then
                                     PathRechng = sFilePDF
                                     Dim s() As String = PathRechng.Split(IO.Path.DirectorySeparatorChar)
                                     FileName = s(s.Length - 1)
                                     'Rechnungsnummer aus Dateiname extrahieren
-                                    Nummer = FileName.Split("_")(1).Split(".")(0)
+                                    Nummer = If(FileName.Contains("_"), FileName.Split("_")(1).Split(".")(0), "---")
                                 End If
                             Next sFilePDF
                         Catch ex As UnauthorizedAccessException
@@ -278,7 +277,7 @@ Public Class FormDateiExplorer
                                     Dim s() As String = PathRechng.Split(IO.Path.DirectorySeparatorChar)
                                     FileName = s(s.Length - 1)
                                     'Rechnungsnummer aus Dateiname extrahieren
-                                    Nummer = FileName.Split("_")(1).Split(".")(0)
+                                    Nummer = If(FileName.Contains("_"), FileName.Split("_")(1).Split(".")(0), "---")
                                 End If
                             Next sFilePDF
                         Catch ex As UnauthorizedAccessException

@@ -62,6 +62,21 @@ Public Class BillingTests
         f.Close()
     End Sub
 
+    ''' <summary>An invoice file without an underscore in its name is listed in both tabs, its number shown as "---".</summary>
+    <Fact>
+    Public Sub FileExplorerListsAnInvoiceWhoseNameHasNoNumber()
+        Dim root As String = IO.Path.Combine(IO.Path.GetTempPath(), "privrg_" & Guid.NewGuid().ToString("N"))
+        Dim dir As String = IO.Path.Combine(root, "123456789", "20261214153000", "Krause_Kurt", "Krause+Kurt")
+        IO.Directory.CreateDirectory(dir)
+        IO.File.WriteAllText(IO.Path.Combine(dir, "Rechnung.rtf"), "{\rtf1 x}")
+        Dim f As New FormDateiExplorer With {.RootPathPrivRechng = root, .RootPath302 = root}
+        f.Show()
+        Assert.Equal("---", tools.SuperGrid.getCellContent(f.SuperGridControlPrivatrechng, 0, "Nummer"))
+        Assert.Equal("Rechnung.rtf", tools.SuperGrid.getCellContent(f.SuperGridControlPrivatrechng, 0, "Rechnung"))
+        Assert.Equal("---", tools.SuperGrid.getCellContent(f.SuperGridControl302, 0, "Nummer302"))
+        f.Close()
+    End Sub
+
     ''' <summary>Invoice list, open items and the check of private invoices read their tables; an open item added is saved.</summary>
     <Fact>
     Public Sub InvoiceListOpenItemsAndInvoiceCheckReadTheirRows()
