@@ -127,6 +127,11 @@ Public Class FormDBUpdate
         ' ----------------------------------------------------------------------------------
         For index = datenbank_version + 1 To programm_version
             Dim result As String
+            ' No patch is filled in for this step (6.1 and 6.2): the run stops here and the row keeps "-".
+            If patch(index).command Is Nothing Then
+                RichTextBoxExProtokoll.AppendText("Kein Patch vorhanden, Update abgebrochen." + vbCrLf)
+                Exit For
+            End If
             Try
                 result = Execute("-U sa -P <PASSWORD> -S sqlhost.example\JALNEVAN -H JALNEVAN -b -Q """ + patch(index).command + """")
             Catch ex As Exception

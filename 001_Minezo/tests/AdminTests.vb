@@ -57,6 +57,21 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ''' <summary>A database at 6.0: the steps to 6.1 and 6.2 have no patch, so the install stops there, says so
+    ''' and marks no row installed.</summary>
+    <Fact>
+    Public Sub SchemaUpdateMarksNoStepInstalledThatHasNoPatch()
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
+        Jalnevan.akuelle_Database = "6.0"
+        Dim f As New FormDBUpdate()
+        f.Show()
+        f.ButtonXInstall.PerformClick()
+        Assert.Equal("-", tools.SuperGrid.getCellContent(f.SuperGridControl1, 0, 1))
+        Assert.Equal("-", tools.SuperGrid.getCellContent(f.SuperGridControl1, 1, 1))
+        Assert.Contains("Kein Patch vorhanden", f.RichTextBoxExProtokoll.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>The update server is a folder here (setting UpdateServerPath): a newer build is found and
     ''' downloaded, a given build number is loaded, a text that is no number and a server that is not there give False.</summary>
     <Fact>
