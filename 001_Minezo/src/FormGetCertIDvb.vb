@@ -8,7 +8,7 @@ Public Class FormGetCertIDvb
 
     Private Function Execute(ByVal args As String) As String
         Dim proc As New Process()
-        proc.StartInfo.FileName = "C:gpgsm.exe"
+        proc.StartInfo.FileName = My.Settings.DTA_GPG_Path & "\gpgsm.exe"
         proc.StartInfo.Arguments = args
         ' Shell execution must be off, or the output streams cannot be redirected.
         proc.StartInfo.UseShellExecute = False

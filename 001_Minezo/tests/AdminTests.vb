@@ -72,6 +72,25 @@ Public Class AdminTests
         f.Close()
     End Sub
 
+    ''' <summary>With the GPG path of the settings, the certificate form runs gpgsm.exe from that folder and shows
+    ''' what it lists.</summary>
+    <Fact>
+    Public Sub CertificateFormRunsGpgsmFromTheGpgPath()
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "minezo_gpg_" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        File.WriteAllText(Path.Combine(dir, "gpgsm.exe"), "#!/bin/sh" & vbLf & "echo ID: 0x5A3C1F07" & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(dir, "gpgsm.exe")).WaitForExit()
+        Try
+            Global.Minezo.My.MySettings.Default.DTA_GPG_Path = dir
+            Dim f As New FormGetCertIDvb()
+            f.Show()
+            Assert.Contains("ID: 0x5A3C1F07", f.RichTextBox1.Text)
+            f.Close()
+        Finally
+            Global.Minezo.My.MySettings.Default.DTA_GPG_Path = ""
+        End Try
+    End Sub
+
     ''' <summary>The update server is a folder here (setting UpdateServerPath): a newer build is found and
     ''' downloaded, a given build number is loaded, a text that is no number and a server that is not there give False.</summary>
     <Fact>
