@@ -103,7 +103,7 @@ Module HMVTools
 
         startValues = Nothing
         ' If the Termin cell can't be read as a date, the current time is used. This value also
-        ' supplies the time of day for the additional dates below.
+        ' supplies the time of day for additional dates entered without a shared time below.
         startTermin = tools.tools.saveCastToDateTime(CStr(tools.SuperGrid.getCellContent(SuperGridControlTermine, row, "Termin")), DateTime.Now)
         startValues.datum = startTermin
         startValues.UserName = CStr(tools.SuperGrid.getCellContent(SuperGridControlTermine, row, "Mittarbeiter"))
@@ -172,9 +172,9 @@ Module HMVTools
 
                     IdxHMV = tools.SuperGrid.getCellContent(SuperGridControlTermine, row + 1 + i, "IDX")
 
-                    ' Hour and minute come from the Termin cell as read before the dialog, not
-                    ' from the newly chosen time.
-                    neuerTerminStart = frm.mDates(i) + (New TimeSpan(startTermin.Hour, startTermin.Minute, 0))
+                    ' With a shared time, hour and minute are the ones chosen in the dialog; without,
+                    ' they come from the Termin cell as read before the dialog.
+                    neuerTerminStart = frm.mDates(i) + If(frm.Result.UhrzeitFuerAlle, New TimeSpan(frm.Result.datum.Hour, frm.Result.datum.Minute, 0), New TimeSpan(startTermin.Hour, startTermin.Minute, 0))
                     If frm.Result.UhrzeitFuerAlle Then
                         ' Die gewählte Uhrzeit des ersten Termins wird geholt
                         ' und allen eingegebenen Termine zugeteilt

@@ -255,6 +255,31 @@ Public Class KalenderJobsTests
         End Sub)
     End Sub
 
+    ''' <summary>
+    ''' A prescription's first treatment fixed from its appointment list at a time chosen in the dialog, with one more
+    ''' date and "Uhrzeit für alle übernehmen": the further treatment gets the chosen time, not the one shown before.
+    ''' </summary>
+    <Fact>
+    Public Sub FurtherTreatmentDatesTakeTheTimeChosenForAll()
+        Dim f As FormKalender = Kalender
+        Dim hm As Integer
+        Dim vIdx As Integer = Verordnung(2, hm)
+        Dim h As New FormHMV13
+        h.Show()
+        Dim grid = h.SuperGridControl1
+        grid.PrimaryGrid.GetCell(Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).Single(Function(i) CStr(tools.SuperGrid.getCellContent(grid, i, 0)) = vIdx.ToString), 0).SetActive()
+        h.SuperGridControlTermine.PrimaryGrid.GetCell(0, 0).SetActive()
+        HelpCommunicationTests.Answering(Of FormterminFestlegen)(Sub(d)
+                                                                     d.DateTimeInput1.Value = #12/7/2026 7:15:00 AM#
+                                                                     d.ComboBoxMittarbeiter.SelectedItem = "Admin"
+                                                                     d.mDates = {#12/14/2026#}
+                                                                     d.ButtonXOK.PerformClick()
+                                                                 End Sub, Sub() German(Sub() HMVTools.termineFestlegen(h.SuperGridControlTermine, "13", "54102")))
+        h.Close()
+        Dim termine(,) As String = sql.SQL.GetTermineFromHeilmittelIDX(hm)
+        Assert.Equal({#12/7/2026 7:15:00 AM#, #12/14/2026 7:15:00 AM#}, {Date.Parse(termine(2, 0)), Date.Parse(termine(2, 1))})
+    End Sub
+
     ''' <summary>The appointment list shows every appointment row in its grid; a changed text is saved back.</summary>
     <Fact>
     Public Sub ListsAllAppointmentsAndSavesAChangedText()
