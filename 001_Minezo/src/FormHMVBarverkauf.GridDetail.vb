@@ -538,7 +538,9 @@ Partial Public Class FormHMVBarverkauf
 
         FormArtztSelectOnly.ShowDialog()
         Dim ArztID As Integer = FormArtztSelectOnly.GetResult()
-        LoadArztDataIntoDetail(ArztID)
+        If FormArtztSelectOnly.resultValid Then
+            LoadArztDataIntoDetail(ArztID)
+        End If
 
     End Sub
 
