@@ -235,10 +235,11 @@ Public Class FormTerminSuche
             If TerData(2) = "" Then
                 Exit For
             End If
+            TerData = Nothing
         Next
 
-        ' With no records TerData stays Nothing; the exception is caught and nothing is booked or
-        ' shown.
+        ' With no record left without a date TerData is Nothing; the exception is caught and nothing
+        ' is booked or shown.
         Try
             Dim TerminIDX As Integer = Convert.ToInt32(TerData(0))
             Dim VerordnungsIDX As Integer = Convert.ToInt32(TerData(1))

@@ -130,6 +130,35 @@ Public Class KalenderJobsTests
         v.Close()
     End Sub
 
+    ''' <summary>Two slots ticked for a prescription with one treatment: the first slot books it; for the second no undated
+    ''' treatment is left, so nothing more is booked and the booked treatment keeps its time.</summary>
+    <Fact>
+    Public Sub SlotsBeyondThePrescriptionsTreatmentsLeaveTheBookedOneAsIs()
+        Dim f As FormKalender = Kalender
+        Dim hm As Integer
+        Dim vIdx As Integer = Verordnung(1, hm)
+        Dim s As FormTerminSuche = Global.Minezo.My.MyProject.Forms.FormTerminSuche
+        s.Show()
+        s.TextBoxXPatient.Text = "Eva Berger"
+        s.ComboBoxMittarbeiter.SelectedItem = "Admin"
+        Dim node As New DevComponents.AdvTree.Node("01.12.2026")
+        node.Cells.Add(New DevComponents.AdvTree.Cell("Arthrose"))
+        node.Cells.Add(New DevComponents.AdvTree.Cell(""))
+        node.Cells.Add(New DevComponents.AdvTree.Cell(vIdx.ToString))
+        s.ComboTreeRezepte.Nodes.Add(node)
+        s.ComboTreeRezepte.SelectedNode = node
+        s.CheckBoxMo.Checked = True
+        s.IntegerInputDauer.Value = 45
+        s.TimeSelector1.SelectedTime = New TimeSpan(7, 0, 0)
+        German(Sub() s.ButtonSuchen.PerformClick())
+        Dim first As Date = CDate(tools.SuperGrid.getCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Datum))
+        tools.SuperGrid.setCellContent(s.SuperGridControl1, 0, FormTerminSuche.eGridCellDef.Uebernehmen, "True")
+        tools.SuperGrid.setCellContent(s.SuperGridControl1, 1, FormTerminSuche.eGridCellDef.Uebernehmen, "True")
+        s.ButtonEintragen.PerformClick()
+        s.Close()
+        Assert.Equal(first, Date.Parse(sql.SQL.GetTermineFromHeilmittelIDX(hm)(2, 0)))
+    End Sub
+
     ''' <summary>Editing an appointment from its menu shows and stores its own subject, not the shown one with the
     ''' factor; the remark typed in is stored.</summary>
     <Fact>
