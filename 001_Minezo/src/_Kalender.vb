@@ -1461,8 +1461,11 @@ Partial Module _Kalender
                         If termin(2) = "" Then
                             Exit For
                         End If
+                        termin = Nothing
                     Next
 
+                    ' With no undated row termin is Nothing: the exception ends the Try before
+                    ' anything is removed or booked.
                     Try
                         free_idx = Convert.ToInt32(termin(0))
                         sql.SQL.RemoveTermin(term_id)

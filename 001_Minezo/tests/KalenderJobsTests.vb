@@ -159,6 +159,31 @@ Public Class KalenderJobsTests
         Assert.Equal(first, Date.Parse(sql.SQL.GetTermineFromHeilmittelIDX(hm)(2, 0)))
     End Sub
 
+    ''' <summary>A phone appointment turned into a treatment of a prescription whose last undated treatment was booked
+    ''' elsewhere while the dialog was open: the booked treatment keeps its time and the phone appointment stays.</summary>
+    <Fact>
+    Public Sub PhoneAppointmentOntoAFullyBookedPrescriptionLeavesBothAsTheyWere()
+        Dim f As FormKalender = Kalender
+        Dim hm As Integer
+        Dim vIdx As Integer = Verordnung(1, hm)
+        ' the dialog lists prescriptions by their patient's name
+        Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "Frei"}, {"'Rückruf'", "'Rita'", "0"})
+        sql.SQL.runUpdateAtomicSql("Minezo", "UPDATE [DALDEMEX].[dbo].[Behandlungen_ERGO_64] SET Patient = ? WHERE IDX = ?", CInt(patient), vIdx)
+        Dim admin As Integer = CInt(sql.user.LoadIDForUser("Admin"))
+        Dim booked As Integer = CInt(sql.SQL.getDatensatz(sql.SQL.GetTermineFromHeilmittelIDX(hm), 0)(0))
+        Dim phone As Integer = sql.SQL.InsertTermin(admin, #12/17/2026 11:00:00 AM#, #12/17/2026 11:15:00 AM#, 0, "", "Rückruf", "", _Kalender.ClassTelefontermin, 0, 0)
+        _Kalender.reloadTermin(phone)
+        f.AppointmentContextMenu.Tag = New AppointmentView(f.CalendarView1.CalendarModel.Appointments.Single(Function(a) a.Id = phone))
+        HelpCommunicationTests.Answering(Of FormNeuerTermin)(Sub(dialog)
+                                                                 sql.SQL.UpdateTermin(booked, admin, #12/18/2026 9:00:00 AM#, #12/18/2026 9:45:00 AM#, 0, 0)
+                                                                 dialog.ComboBoxVerordnung.SelectedItem = dialog.ComboBoxVerordnung.Items.Cast(Of Object).First(Function(v) v.ToString.StartsWith(vIdx & " "))
+                                                                 dialog.CheckBoxZuordnen.Checked = True
+                                                                 dialog.ButtonOK.PerformClick()
+                                                             End Sub, AddressOf f.ButtonItemAendern.RaiseClick)
+        Assert.Equal(#12/18/2026 9:00:00 AM#, Date.Parse(sql.SQL.GetTerminFromIDX(booked)(2)))
+        Assert.Equal(phone.ToString, sql.SQL.GetTerminFromIDX(phone)(0))
+    End Sub
+
     ''' <summary>Editing an appointment from its menu shows and stores its own subject, not the shown one with the
     ''' factor; the remark typed in is stored.</summary>
     <Fact>
