@@ -551,14 +551,14 @@ Public Class JalnevanProperties
 
     ''' <summary>
     ''' Clears the exemption flag and its start date for every patient whose Frei is 1, in one
-    ''' statement, with no way to undo it from here. It returns False on any exception and True
-    ''' otherwise. The patient form is only reloaded if the update did not throw.
+    ''' statement, with no way to undo it from here. It returns False when the update fails or on
+    ''' any exception and True otherwise. The patient form is only reloaded once the update is done.
     ''' </summary>
     Private Function resetBefreiung() As Boolean
         Dim sqlCommand As String = "UPDATE [dbo].[Patienten] SET [Frei] = 0 ,[befreit_ab] = NULL WHERE [Frei] = 1"
         Dim bol = False
         Try
-            sql.SQL.runUpdateAtomicSql("Minezo", sqlCommand)
+            If Not sql.SQL.runUpdateAtomicSql("Minezo", sqlCommand) Then Return False
             ' The patient list is reloaded only while it is visible, so an open list does not keep
             ' showing the exemptions that were just changed.
             If FormPatienten.Visible Then FormPatienten.loadData()
@@ -587,7 +587,7 @@ Public Class JalnevanProperties
         Dim sqlcommand = "UPDATE [dbo].[Patienten] SET [befreit_ab] = CONVERT(DATETIME,'" + firstDay.ToString("yyyy-MM-dd") + "', 120) WHERE [Frei] = 1"
 
         Try
-            sql.SQL.runUpdateAtomicSql("Minezo", sqlcommand)
+            If Not sql.SQL.runUpdateAtomicSql("Minezo", sqlcommand) Then Return False
             If FormPatienten.Visible Then FormPatienten.loadData()
         Catch ex As Exception
 
