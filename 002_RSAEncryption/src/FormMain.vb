@@ -60,6 +60,8 @@ Public Class FormMain
             .RedirectStandardOutput = True
             .RedirectStandardError = True
             .CreateNoWindow = True
+            ' genrsa and req take the key password from here (env:KEY_PASSWORD), so it is on no command line.
+            .EnvironmentVariables("KEY_PASSWORD") = Me.TextBoxXPw1.Text
         End With
 
         myProcess.Start()
@@ -172,14 +174,14 @@ Public Class FormMain
         Dim args As String
         Dim Keyfile As String = GetKeyfile()
         Dim ConfigFile As String = GetConfigFile()
-        args = " genrsa -out " & QuotePath(Keyfile) & " " & Me.TextBoxXKeysize.Text
+        args = " genrsa -aes256 -passout env:KEY_PASSWORD -out " & QuotePath(Keyfile) & " " & Me.TextBoxXKeysize.Text
         Me.RichTextBoxProtokoll.AppendText("openssl.exe " & args)
         Me.RichTextBoxProtokoll.AppendText(Me.Execute(args))
 
         Dim P10File As String = GetCertRequestFile()
         ' With -batch, req does not prompt and takes each _default value from the config, which is
         ' why createConfigFile writes the form values as defaults.
-        args = " req -new -batch -config " & QuotePath(ConfigFile) & " -key " & QuotePath(Keyfile) & " -outform DER -sha256 -out " & QuotePath(P10File)
+        args = " req -new -batch -config " & QuotePath(ConfigFile) & " -key " & QuotePath(Keyfile) & " -passin env:KEY_PASSWORD -outform DER -sha256 -out " & QuotePath(P10File)
         Me.RichTextBoxProtokoll.AppendText("openssl.exe " & args)
         Me.RichTextBoxProtokoll.AppendText(Me.Execute(args))
 
