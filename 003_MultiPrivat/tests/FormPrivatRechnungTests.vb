@@ -57,4 +57,13 @@ Public Class FormPrivatRechnungTests
         Assert.Single(Directory.GetFiles(dir, "Abrechnungsfall.xml", SearchOption.AllDirectories))
     End Sub
 
+    <Fact>
+    Public Sub TemplateSelectionOffersTheFormTemplates()
+        DatabaseFixture.Insert("Formulare", {"Name"}, {"'Urbeleg Vorlage'"})
+        Using form As New FormFormularAuswahl
+            form.Show()
+            Assert.Contains("Urbeleg Vorlage", form.ComboBoxEx1.Items.Cast(Of String))
+        End Using
+    End Sub
+
 End Class
