@@ -544,10 +544,10 @@ Public Class FormPrivatRechnung
                                     vd.Faktor_2 = multiPrivat.rechng(i).leistung(z).Anzahl
                                 Case 2
                                     vd.Hausbesuch_1 = multiPrivat.rechng(i).leistung(z).Leistung
-                                    vd.Faktor_HB1 = multiPrivat.rechng(i).leistung(z).Leistung
+                                    vd.Faktor_HB1 = multiPrivat.rechng(i).leistung(z).Anzahl
                                 Case 3
                                     vd.Hausbesuch_2 = multiPrivat.rechng(i).leistung(z).Leistung
-                                    vd.Faktor_HB2 = multiPrivat.rechng(i).leistung(z).Leistung
+                                    vd.Faktor_HB2 = multiPrivat.rechng(i).leistung(z).Anzahl
                                 Case 4
                                     vd.HeilmittelPosNr_2 = multiPrivat.rechng(i).leistung(z).Leistung
                             End Select

@@ -66,4 +66,41 @@ Public Class FormPrivatRechnungTests
         End Using
     End Sub
 
+    ''' <summary>
+    ''' A loaded billing case with an HMV 18 prescription is printed onto the prescription (item "Verordnungen taxieren"),
+    ''' the prompt and the print dialog confirmed; the PDF printer (CUPS with cups-pdf, README) writes the page into ~/PDF.
+    ''' </summary>
+    <Fact>
+    Public Sub TaxationPrintsTheHomeVisitQuantity()
+        Dim r As New Einzel302.EDI.PrivRechng With {.Rechng_Nr = 4711, .Belegnummer = "815"}
+        r.verordnung.HMVType = "18"
+        r.leistung = {New Einzel302.EDI.Leistung With {.Typ = 2, .Leistung = "54901", .Anzahl = 6}}
+        multiPrivat.rechng = {r}
+        Dim start As Date = Date.Now.AddSeconds(-1)
+        Using form As New FormPrivatRechnung, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                       f.DialogResult = DialogResult.Yes
+                                   Next
+                               End Sub
+            t.Start()
+            form.VerordnungenTaxierenToolStripMenuItem.PerformClick()
+        End Using
+        Dim dir As String = Path.Combine(File.ReadLines("/etc/passwd").Select(Function(l) l.Split(":"c)).First(Function(u) u(0) = Environment.UserName)(5), "PDF")
+        Dim words() As String = {}
+        For i As Integer = 1 To 120
+            For Each pdf In If(Directory.Exists(dir), Directory.GetFiles(dir, "*.pdf"), {}).Where(Function(f) File.GetLastWriteTime(f) >= start)
+                Using p = Process.Start(New ProcessStartInfo("pdftotext", pdf & " -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                    Dim w() As String = p.StandardOutput.ReadToEnd().Split(DirectCast(Nothing, Char()), StringSplitOptions.RemoveEmptyEntries)
+                    If w.Contains("4711") AndAlso w.Contains("815") Then words = w
+                End Using
+            Next
+            If words.Length > 0 Then Exit For
+            Threading.Thread.Sleep(500)
+        Next
+        ' The home-visit position once, its quantity as the factor.
+        Assert.Equal(1, words.Count(Function(w) w = "54901"))
+        Assert.Contains("6", words)
+    End Sub
+
 End Class
