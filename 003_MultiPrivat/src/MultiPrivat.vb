@@ -408,12 +408,12 @@ Module multiPrivat
                 rechng(myIndex).leistung(myIdx).gesZuzahlung = myGesZuzahlung
                 rechng(myIndex).leistung(myIdx).Netto = sql.zuzahlung.RoundCorrect(myGesAnteil, 2) - sql.zuzahlung.RoundCorrect(myGesZuzahlung, 2)
             Next myIdx
-            rechng(myIndex).summen.Ges_Netto = sql.zuzahlung.RoundCorrect(ges_pauschZuzahlung, 2)
+            rechng(myIndex).summen.Ges_Netto = sql.zuzahlung.RoundCorrect(ges_Brutto, 2)
             If rechng(myIndex).Steuerindikator = " " Then
-                Dim brutto As Double = sql.zuzahlung.RoundCorrect(ges_pauschZuzahlung, 2) * 1.19
+                Dim brutto As Double = sql.zuzahlung.RoundCorrect(ges_Brutto, 2) * 1.19
                 rechng(myIndex).summen.Ges_Brutto = sql.zuzahlung.RoundCorrect(brutto, 2)
             Else
-                rechng(myIndex).summen.Ges_Brutto = sql.zuzahlung.RoundCorrect(ges_pauschZuzahlung, 2)
+                rechng(myIndex).summen.Ges_Brutto = sql.zuzahlung.RoundCorrect(ges_Brutto, 2)
             End If
 
             rechng(myIndex).gesNetto = rechng(myIndex).gesBrutto - rechng(myIndex).gesZuzahlg
@@ -451,8 +451,9 @@ Module multiPrivat
                 rechng(myIndex).leistung(myAnlzLeistung).Netto = rechng(myIndex).leistung(myAnlzLeistung).GPreis - rechng(myIndex).leistung(myAnlzLeistung).gesZuzahlung
                 myGesAnteil = myGesAnteil + rechng(myIndex).leistung(myAnlzLeistung).GPreis
                 ' The mileage amount goes into ges_Brutto here, before the VAT step below, so it
-                ' is taxed together with the services.
+                ' is taxed together with the services and counted in the net sum.
                 ges_Brutto = ges_Brutto + myGesAnteil
+                rechng(myIndex).summen.Ges_Netto = sql.zuzahlung.RoundCorrect(ges_Brutto, 2)
                 myGesZuzahlung = myGesZuzahlung + rechng(myIndex).leistung(myAnlzLeistung).gesZuzahlung
                 ges_prozZuzahlung = ges_prozZuzahlung + sql.zuzahlung.RoundCorrect(myGesZuzahlung, 2)
                 rechng(myIndex).leistung(myAnlzLeistung).gesZuzahlung = myGesZuzahlung
