@@ -494,8 +494,8 @@ Module multiPrivat
 
             rechng(myIndex).verordnung.Verordnungsdatum = myDatensatz(3)
             rechng(myIndex).verordnung.Indikationsschlüssel = myDatensatz(8) 'Indikation
-            rechng(myIndex).verordnung.Diagnoseschluessel = myDatensatz(10)
-            rechng(myIndex).verordnung.Diagnosetext = myDatensatz(11)
+            rechng(myIndex).verordnung.Diagnoseschluessel = myDatensatz(9)
+            rechng(myIndex).verordnung.Diagnosetext = myDatensatz(10)
 
             ' Every loaded record is marked as a collective invoice, whatever was there before.
             rechng(myIndex).empfaenger.EMail = "__Sammelrechnung__"
