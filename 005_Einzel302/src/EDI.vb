@@ -1579,7 +1579,7 @@ Public Module EDI
         If statuscode <> "1" And statuscode <> "3" And statuscode <> "5" Then
             statuscode = "99"
         Else
-            statuscode &= "1"
+            statuscode &= statuscode
         End If
         slga_ges(1) = _Fill_SLGA_GES(rechng, statuscode, slla_bes)
 

@@ -95,4 +95,17 @@ Public Class EDITests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TotalsASingleInvoiceUnderItsDoubledInsuredStatus()
+        Dim rechng As PrivRechng = NewInvoice(15, "Busch", "54102", 30.5)
+        rechng.Versichertenstatus = "30000"
+        rechng.skonto = {}
+        Dim verordnung As New sEDI
+
+        createEDIStruct(verordnung, rechng)
+
+        Dim slga As sUNH = CType(verordnung.Follower(0), sUNH)
+        Assert.Equal("33", CType(slga.Follower(4), sSLGA_GES).Summenstatus)
+    End Sub
+
 End Class
