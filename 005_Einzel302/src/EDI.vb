@@ -1311,7 +1311,8 @@ Public Module EDI
 
 
         ' UNT für SLGA-Nachricht
-        slga_unt = _Fill_UNT(anzahlSegmente, 1)
+        ' anzahlSegmente holds the segments between UNH and UNT; the count includes both.
+        slga_unt = _Fill_UNT(anzahlSegmente + 2, 1)
         ReDim Preserve edi.Follower(2)
         edi.Follower(2) = slga_unt
 
