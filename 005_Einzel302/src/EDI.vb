@@ -179,7 +179,8 @@ Public Module EDI
         ' list, so nothing is written for it itself.
         If Not isEDI Then
 
-            w.Write("+")
+            ' A segment whose elements are all empty (lastEntry -1) is written as its tag alone.
+            If lastEntry < 0 Then w.WriteLine("'") Else w.Write("+")
 
             ' Elements are joined with "+" and the segment ends with "'" and a line break. Values
             ' are written as they are. Composite values such as "code:tarif000" already contain

@@ -125,6 +125,13 @@ Public Class EDITests
     End Sub
 
     <Fact>
+    Public Sub EndsATaxSegmentWithoutTaxNumberBeforeTheNextSegment()
+        Dim edifact As String = WriteBatchOf(NewInvoice(16, "Roth", "54102", 30.5))
+
+        Assert.Matches("UST'\s*NAM\+Praxis Sonne'", edifact)
+    End Sub
+
+    <Fact>
     Public Sub TotalsASingleInvoiceUnderItsDoubledInsuredStatus()
         Dim rechng As PrivRechng = NewInvoice(15, "Busch", "54102", 30.5)
         rechng.Versichertenstatus = "30000"
