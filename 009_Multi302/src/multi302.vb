@@ -409,8 +409,8 @@ Public Module multi302
             rechng(i).verordnung.AzrtVorname = Arzt(3)
             rechng(i).verordnung.ArztName = Arzt(2)
             rechng(i).verordnung.Indikationsschlüssel = Rezeptdaten(8)
-            rechng(i).verordnung.Diagnoseschluessel = Rezeptdaten(10)
-            rechng(i).verordnung.Diagnosetext = Rezeptdaten(11)
+            rechng(i).verordnung.Diagnoseschluessel = Rezeptdaten(9)
+            rechng(i).verordnung.Diagnosetext = Rezeptdaten(10)
             'hier die Versicherungsdaten laden
 
             sqlQuery = "SELECT *  FROM [ALGE].[dbo].[Krankenkassen] where Kassennr =" & Convert.ToString(rechng(i).IK_Krankenkasse)
