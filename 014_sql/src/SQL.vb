@@ -569,7 +569,7 @@ Public Module SQL
 
         sqlcmd = "SELECT  [IDX], [Therapeut], [Datum], [Uhrzeit], [Behandlung_IDX], [Behandlung_2], [Bemerkung], [Zugeordnet], [Patient], [Subject], [Text], [Kategorie],[Standort]" & _
                  "FROM Termin WHERE alarm is NULL and Therapeut = " & Convert.ToString(userId) & " and Datum >= CONVERT(DATETIME,'" & sqlText(von) & "', 104) and Uhrzeit <= CONVERT(DATETIME,'" & sqlText(bis) & "', 104)"
-        s = runSelectMultiColSql("BEHANDLUNG_64", sqlcmd, 14)
+        s = runSelectMultiColSql("BEHANDLUNG_64", sqlcmd, 13)
 
         Return s
 

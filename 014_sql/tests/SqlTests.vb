@@ -63,6 +63,17 @@ Public Class SqlTests
     End Sub
 
     <Fact>
+    Public Sub LoadsEveryAppointmentOfATherapistWithoutAlarmInATimeSpan()
+        Dim first As Integer = SQL.InsertTermin(1, New DateTime(2026, 10, 5, 10, 0, 0), New DateTime(2026, 10, 5, 10, 45, 0), 0, "", "Ergotherapie", "",
+                                                KategTermin.dummy_Termin, 0, 0)
+        Dim second As Integer = SQL.InsertTermin(1, New DateTime(2026, 10, 6, 11, 0, 0), New DateTime(2026, 10, 6, 11, 45, 0), 0, "", "Ergotherapie", "",
+                                                 KategTermin.dummy_Termin, 0, 0)
+        Dim termine(,) As String = SQL.LoadTermineForUserTime(1, "05.10.2026", "07.10.2026")
+        Assert.Equal(2, SQL.getAnzahlDatensaetze(termine))
+        Assert.Equal({first.ToString, second.ToString}, {termine(0, 0), termine(0, 1)})
+    End Sub
+
+    <Fact>
     Public Sub NumbersThePrivateInvoicesOfEachOwner()
         Const owner As Integer = 7
         Assert.Equal(1, ausfallRechng.getNextPrivatRechnungNummer(owner))
