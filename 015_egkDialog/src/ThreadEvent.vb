@@ -63,12 +63,14 @@ Public Class ThreadEvent
 
             System.Threading.Thread.Sleep(_Intervall * 1000)
 
-        Loop Until _stopped = True
+        ' A thread left from before a restart ends here too, so only the newest one raises.
+        Loop Until _stopped = True Or ThreadReceive IsNot System.Threading.Thread.CurrentThread
 
     End Sub
 
     Public Sub start()
-        ' _stopped is not reset here, so a start after stopped raises one event and then ends.
+        ' Reset so that a start after stopped ticks again.
+        _stopped = False
         NewInitialize()
     End Sub
 

@@ -62,6 +62,24 @@ Public Class egkDialogTests
         Assert.Null(dialog.getEGK().cardType)
     End Sub
 
+    <Fact>
+    Public Sub TickerTicksAgainWhenStartedAfterAStop()
+        Dim ticker As New ThreadEvent With {.Intervall = 1}
+        Dim count As Integer = 0
+        AddHandler ticker.received, Sub(sender, e) Interlocked.Increment(count)
+        ticker.start()
+        Thread.Sleep(300)
+        ticker.stopped()
+        Dim before As Integer = Volatile.Read(count)
+
+        ticker.start()
+        Thread.Sleep(1500)
+        ticker.stopped()
+
+        ' one event at once and one after a second
+        Assert.Equal(2, Volatile.Read(count) - before)
+    End Sub
+
     ''' <summary>Shows the dialog, answers the message boxes it opens (their captions go to answered) as a user would,
     ''' and tells whether it closed by itself within ten seconds; if not, it is closed here.</summary>
     Private Function ShowUntilClosed(dialog As FormEGK, answered As Action(Of String)) As Boolean
