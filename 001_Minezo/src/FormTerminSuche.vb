@@ -65,6 +65,7 @@ Public Class FormTerminSuche
     Private Sub TextBoxXPatient_ButtonCustomClick(sender As System.Object, e As System.EventArgs) Handles TextBoxXPatient.ButtonCustomClick
         FormPatientSelectOnly.ShowDialog()
         Dim patient As Integer = FormPatientSelectOnly.GetResult
+        If Not FormPatientSelectOnly.resultValid Then Exit Sub
         _patient = patient
         ComboTreeRezepte.DropDownItems.Clear()
         ComboTreeRezepte.AdvTree.Nodes.Clear()

@@ -159,6 +159,19 @@ Public Class KalenderJobsTests
         Assert.Equal(first, Date.Parse(sql.SQL.GetTermineFromHeilmittelIDX(hm)(2, 0)))
     End Sub
 
+    ''' <summary>The patient picker of the appointment search closed without a choice keeps the patient and prescriptions.</summary>
+    <Fact>
+    Public Sub SearchKeepsItsPatientWhenThePickerClosesWithoutAChoice()
+        Dim s As FormTerminSuche = Global.Minezo.My.MyProject.Forms.FormTerminSuche
+        s.Show()
+        s.TextBoxXPatient.Text = "Eva Berger"
+        s.ComboTreeRezepte.Nodes.Add(New DevComponents.AdvTree.Node("01.12.2026"))
+        HelpCommunicationTests.Answering(Of FormPatientSelectOnly)(Sub(d) d.Close(), Sub() DirectCast(s.TextBoxXPatient.Controls(0), Button).PerformClick())
+        Assert.Equal("Eva Berger", s.TextBoxXPatient.Text)
+        Assert.Equal(1, s.ComboTreeRezepte.Nodes.Count)
+        s.Close()
+    End Sub
+
     ''' <summary>A phone appointment turned into a treatment of a prescription whose last undated treatment was booked
     ''' elsewhere while the dialog was open: the booked treatment keeps its time and the phone appointment stays.</summary>
     <Fact>
