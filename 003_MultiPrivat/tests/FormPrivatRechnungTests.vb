@@ -16,8 +16,8 @@ Public Class FormPrivatRechnungTests
         For Each p In {({"Berger", doctor}), ({"Krause", "9999"})}
             Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
                                            {"'" & p(0) & "'", "'Eva'", "CONVERT(DATETIME,'12.03.1950', 104)", "'Hauptstr. 1'", "'10115'", "'Berlin'", "0", "0"})
-            Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
-                                          {patient, p(1), "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "3", user, "0"})
+            Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "ICD", "Diagnose", "Anzahl", "Hausbesuch", "Entfernung", "Hausbesuch_Schl", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"},
+                                          {patient, p(1), "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "'F03'", "'Demenz'", "2", "1", "10", "'54901'", "1", "0", "0", "3", user, "0"})
             Dim remedy As String = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "61.00", "0"})
             For Each day In {"02.12.2026", "09.12.2026"}
                 DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum"}, {remedy, patient, "CONVERT(DATETIME,'" & day & "', 104)"})
@@ -43,6 +43,10 @@ Public Class FormPrivatRechnungTests
         Assert.Equal(multiPrivat.rechng(0).Rechng_Nr + 1, multiPrivat.rechng(1).Rechng_Nr)
         For Each r In multiPrivat.rechng
             Assert.True(r.verarbeitung.DTAgespeichert)
+            ' The diagnosis as stored; the net sum of 2 x 30.50 and two home visits of 10 km each at the mileage rate of 0.30.
+            Assert.Equal("F03", r.verordnung.Diagnoseschluessel)
+            Assert.Equal("Demenz", r.verordnung.Diagnosetext)
+            Assert.Equal(67.0, r.summen.Ges_Netto)
             Dim edifact As String = File.ReadAllText(r.Path & r.empfaenger.Dateiname)
             Assert.Contains("INV+", edifact)
             Assert.Contains("REC+" & r.Rechng_Nr & ":0", edifact)
@@ -103,42 +107,4 @@ Public Class FormPrivatRechnungTests
         Assert.Contains("6", words)
     End Sub
 
-    ''' <summary>
-    ''' Stores a released private prescription of a new practice user (first name as given) with the further columns given,
-    ''' one service of 2 x 30.50 and one appointment, and loads it as the form's "Liste erstellen" does.
-    ''' </summary>
-    Private Shared Function LoadedInvoice(name As String, ik As String, cols() As String, vals() As String) As Einzel302.EDI.PrivRechng
-        Dim user As String = DatabaseFixture.Insert("Benutzer", {"BerName1", "Vorname", "BerIK", "Zusatzoption"}, {"'Praxis " & name & "'", "'" & name & "'", "'" & ik & "'", "0"})
-        For Each template In {"Begleitschein ", "Privatrechnung "}
-            DatabaseFixture.Insert("Formulare", {"Name"}, {"'" & template & name & "'"})
-        Next
-        Dim patient As String = DatabaseFixture.Insert("Patienten", {"Nachname", "Vorname", "geboren", "Strasse", "PLZ", "Ort", "Frei", "Rg_Empf"},
-                                                       {"'Lorenz'", "'Ina'", "CONVERT(DATETIME,'12.03.1950', 104)", "'Hauptstr. 2'", "'10115'", "'Berlin'", "0", "0"})
-        Dim rezept As String = DatabaseFixture.Insert("Behandlungen_ERGO_64", {"Patient", "Arzt", "Rezept_Datum", "Indikationsschluessel", "freigegeben", "abgerechnet", "selbstzahler", "HMVTyp", "Eigentuemer", "Zuzahlungsbefreit"}.Concat(cols).ToArray(),
-                                                      {patient, "0", "CONVERT(DATETIME,'01.12.2026', 104)", "'EN1'", "1", "0", "0", "3", user, "0"}.Concat(vals).ToArray())
-        Dim remedy As String = DatabaseFixture.Insert("Heilmittel", {"Behandlung_IDX", "Anzahl", "Leistung", "Beschreibung", "EPreis", "GPreis", "HMType"}, {rezept, "2", "'54102'", "'Ergotherapie'", "30.50", "61.00", "0"})
-        DatabaseFixture.Insert("Termin", {"Behandlung_IDX", "Patient", "Datum"}, {remedy, patient, "CONVERT(DATETIME,'02.12.2026', 104)"})
-        Using form As New FormPrivatRechnung
-            form.Show()
-            form.ComboBox1.SelectedItem = name
-            form.ComboBoxVorlageBegleitschein.SelectedItem = "Begleitschein " & name
-            form.ComboBoxVorlageUrbeleg.SelectedItem = "Privatrechnung " & name
-            form.ToolStripButtonCreateList.PerformClick()
-        End Using
-        Return multiPrivat.rechng.Single()
-    End Function
-
-    <Fact>
-    Public Sub LoadedInvoiceCarriesTheNetSumOfItsServicesAndMileage()
-        ' Two home visits of 10 km each: 20 km at the mileage rate of 0.30.
-        Dim r = LoadedInvoice("Netz", "123456782", {"Anzahl", "Hausbesuch", "Entfernung", "Hausbesuch_Schl"}, {"2", "1", "10", "'54901'"})
-        Assert.Equal(67.0, r.summen.Ges_Netto)
-    End Sub
-
-    <Fact>
-    Public Sub LoadedInvoiceCarriesTheDiagnosisKeyAndText()
-        Dim r = LoadedInvoice("Diag", "123456783", {"ICD", "Diagnose"}, {"'F03'", "'Demenz'"})
-        Assert.Equal("F03", r.verordnung.Diagnoseschluessel)
-        Assert.Equal("Demenz", r.verordnung.Diagnosetext)
-    End Sub
 End Class

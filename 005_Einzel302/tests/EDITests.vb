@@ -53,6 +53,13 @@ Public Class EDITests
         Dim ref As String = Text.RegularExpressions.Regex.Match(edifact, "UNB\+(?:[^+']*\+){4}([^+']*)").Groups(1).Value
         Assert.Contains("UNZ+000002+" & ref & "'", edifact)
         Assert.Equal(2, edifact.Split({"INV+"}, StringSplitOptions.None).Length - 1)
+        ' UNT counts the segments of its message from UNH to UNT, both included
+        Dim segments As List(Of String) = edifact.Split("'"c).Select(Function(seg) seg.Trim()).ToList()
+        Dim unh As Integer = segments.FindIndex(Function(seg) seg.StartsWith("UNH+00001+"))
+        Dim unt As Integer = segments.FindIndex(Function(seg) seg.StartsWith("UNT+") AndAlso seg.EndsWith("+00001"))
+        Assert.Equal((unt - unh + 1).ToString("D6"), segments(unt).Split("+"c)(1))
+        ' the tax segment of a practice without tax number ends before the next segment
+        Assert.Matches("UST'\s*NAM\+Praxis Sonne'", edifact)
         Assert.Contains("54102", edifact)
         Assert.Contains("54104", edifact)
         Dim auf = adat.FormMain.readFile(folder & file & "AUF").ToDictionary(Function(f) f.Key, Function(f) f.Value)
@@ -93,42 +100,6 @@ Public Class EDITests
         Finally
             If Directory.Exists(dirName) Then Directory.Delete(dirName, True)
         End Try
-    End Sub
-
-    ''' <summary>Writes one invoice as a batch file for the practice, insurer and data office the first test also uses; returns the file's text.</summary>
-    Private Shared Function WriteBatchOf(r As PrivRechng) As String
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
-        sql.runUpdateAtomicSql("ERGO_32", "INSERT INTO [ALGE].[dbo].[Benutzer] ([BerName1],[BerIK],[Vorname],[Strasse],[PLZ],[Ort],[Zusatzoption]) VALUES (?,?,?,?,?,?,?)",
-                               "Sonne", "123456789", "Praxis Sonne", "Hauptstr. 1", "10115", "Berlin", 0)
-        sql.runUpdateAtomicSql("ERGO_32", "INSERT INTO [ALGE].[dbo].[Krankenkassen] ([Anrede],[Kassennr],[Kassenname],[Strasse],[Plz],[Ort]) VALUES (?,?,?,?,?,?)",
-                               "An die", "101234567", "Testkasse", "Kassenweg 2", "20095", "Hamburg")
-        sql.runUpdateAtomicSql("ERGO_32", "INSERT INTO [ALGE].[dbo].[Datenannahmestellen] ([Name_1],[IKDatenstelle],[Email]) VALUES (?,?,?)",
-                               "Datenstelle", "109876543", "dta@datenstelle.example")
-        Dim rechng() As PrivRechng = {r}
-        Dim dir As String = Path.Combine(Path.GetTempPath(), "edi_" & Guid.NewGuid().ToString("N")) & "/"
-        Dim ohneEmail As String = "", stamp As String = ""
-        Dim folder As String = createEDIFile(rechng, {0}, dir, ohneEmail, stamp)
-        Return IO.File.ReadAllText(folder & rechng(0).empfaenger.Dateiname)
-    End Function
-
-    <Fact>
-    Public Sub CountsTheSlgaMessagesHeaderAndTrailerInItsTrailer()
-        Dim r As PrivRechng = NewInvoice(14, "Vogel", "54102", 30.5)
-        r.Steuernummer = "12/345/67890"
-
-        Dim segments As List(Of String) = WriteBatchOf(r).Split("'"c).Select(Function(s) s.Trim()).ToList()
-
-        ' UNT counts the segments of its message from UNH to UNT, both included
-        Dim unh As Integer = segments.FindIndex(Function(s) s.StartsWith("UNH+00001+"))
-        Dim unt As Integer = segments.FindIndex(Function(s) s.StartsWith("UNT+") AndAlso s.EndsWith("+00001"))
-        Assert.Equal((unt - unh + 1).ToString("D6"), segments(unt).Split("+"c)(1))
-    End Sub
-
-    <Fact>
-    Public Sub EndsATaxSegmentWithoutTaxNumberBeforeTheNextSegment()
-        Dim edifact As String = WriteBatchOf(NewInvoice(16, "Roth", "54102", 30.5))
-
-        Assert.Matches("UST'\s*NAM\+Praxis Sonne'", edifact)
     End Sub
 
     <Fact>
