@@ -199,7 +199,11 @@ Public Class FormDateiExplorer
                 .StartInfo.FileName = rechnungsPath
                 .StartInfo.Verb = "print"
                 .StartInfo.WindowStyle = ProcessWindowStyle.Normal
-                .Start()
+                Try
+                    .Start()
+                Catch ex As Exception
+                    Jalnevan.UserErr("Datei konnte nicht gedruckt werden", "Dateifehler")
+                End Try
             End With
         Else
             Jalnevan.UserMessage("Belegdatei ist nicht vorhanden.", "Datei nicht gefunden")
@@ -331,7 +335,11 @@ Public Class FormDateiExplorer
                 .StartInfo.FileName = rechnungsPath
                 .StartInfo.Verb = "print"
                 .StartInfo.WindowStyle = ProcessWindowStyle.Normal
-                .Start()
+                Try
+                    .Start()
+                Catch ex As Exception
+                    Jalnevan.UserErr("Datei konnte nicht gedruckt werden", "Dateifehler")
+                End Try
             End With
         Else
             Jalnevan.UserMessage("Belegdatei ist nicht vorhanden.", "Datei nicht gefunden")

@@ -377,8 +377,10 @@ Public Class FormRezeptListe
             End If
         Next
 
-        ' An empty array counts nothing and so also yields 100.
-        If nixTermin = 0 Then
+        If terminArray.Length = 0 Then
+            pValue = 0
+            checkTermine = Wert
+        ElseIf nixTermin = 0 Then
             pValue = 100
             checkTermine = Wert
         Else

@@ -13,6 +13,8 @@ Public Class BillingTests
         f.Show()
         Dim grid = f.SuperGridControl1
         Dim row As Integer = Enumerable.Range(0, grid.PrimaryGrid.Rows.Count).First(Function(i) tools.SuperGrid.getCellContent(grid, i, "IDX").ToString = rezept.ToString)
+        ' no appointments yet: the treatment has not begun
+        Assert.Equal(0, CInt(tools.SuperGrid.getCellContent(grid, row, "termine")))
         tools.SuperGrid.setCellContent(grid, row, "abgerechnet", False)
         f.ToolStripButton1.PerformClick()
         f.Close()
@@ -59,6 +61,12 @@ Public Class BillingTests
         Assert.Equal("7", tools.SuperGrid.getCellContent(g, 0, "Nummer"))
         Assert.Equal("Rechnung_7.rtf", tools.SuperGrid.getCellContent(g, 0, "Rechnung"))
         Assert.Equal(New Date(2026, 12, 14, 15, 30, 0).ToString, tools.SuperGrid.getCellContent(g, 0, "Datum"))
+        ' "drucken" on a file that no program prints (Mono knows none) shows an error and leaves the window open
+        Application.DoEvents()
+        Dim view = g.Controls.OfType(Of DataGridView)().Single()
+        Dim print As Integer = view.Columns.Cast(Of DataGridViewColumn).Single(Function(c) c.HeaderText = "drucken").Index
+        Dim click As New DataGridViewCellMouseEventArgs(print, 0, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
+        Assert.Single(HelpCommunicationTests.DialogsOf(Sub() GetType(DataGridView).GetMethod("OnCellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(view, {click})))
         f.Close()
     End Sub
 
