@@ -263,19 +263,18 @@ Public Class JalnevanProperties
             ' My.Settings, through save.
             p_GlobalDataPath = value
 
-            ' The folder names are appended with no separator, so the value must end in a
-            ' backslash. For example, "D:\ALGE\" gives "D:\ALGE\DTA", while "D:\ALGE" gives
-            ' "D:\ALGEDTA".
-            GenehmigungPath = p_GlobalDataPath + "Genehmigungen"
+            ' The folder names are joined as subfolders, with or without a closing separator:
+            ' "D:\ALGE" gives "D:\ALGE\DTA".
+            GenehmigungPath = IO.Path.Combine(p_GlobalDataPath, "Genehmigungen")
             ' Each of these assignments goes through a setter that calls setValues, so one change
             ' here reapplies everything eight times. KeystorePath is overwritten as well.
-            DTAOutput = p_GlobalDataPath + "DTA"
-            PrivRechngOutput = p_GlobalDataPath + "Privatrechnungen"
-            BerichtOutput = p_GlobalDataPath + "Arztberichte"
-            ScannOutput = p_GlobalDataPath + "Verordnungen"
-            AusfallrechnungPath = p_GlobalDataPath + "Ausfallrechnungen"
-            ZuzahlRechngPath = p_GlobalDataPath + "Zuzahlungen"
-            KeystorePath = p_GlobalDataPath + "Keystore"
+            DTAOutput = IO.Path.Combine(p_GlobalDataPath, "DTA")
+            PrivRechngOutput = IO.Path.Combine(p_GlobalDataPath, "Privatrechnungen")
+            BerichtOutput = IO.Path.Combine(p_GlobalDataPath, "Arztberichte")
+            ScannOutput = IO.Path.Combine(p_GlobalDataPath, "Verordnungen")
+            AusfallrechnungPath = IO.Path.Combine(p_GlobalDataPath, "Ausfallrechnungen")
+            ZuzahlRechngPath = IO.Path.Combine(p_GlobalDataPath, "Zuzahlungen")
+            KeystorePath = IO.Path.Combine(p_GlobalDataPath, "Keystore")
         End Set
     End Property
     Private p_GlobalDataPath As String
@@ -889,6 +888,7 @@ Public Class JalnevanProperties
         ' -----------Update Manager --------
         Me.UpdateManagerServerPath = My.Settings.UpdateServerPath
         Me.UpdateManagerAuto = My.Settings.UpdateAuto
+        Me.DBConnectorStart = My.Settings.DBConnectorStart
         ' Runs last and only here. Each new instance overwrites the Shared offsets with the saved
         ' settings. save never writes them back.
         loadPrinterOffsets()
@@ -959,6 +959,7 @@ Public Class JalnevanProperties
         ' Update Manager
         My.Settings.UpdateServerPath = Me.UpdateManagerServerPath
         My.Settings.UpdateAuto = Me.UpdateManagerAuto
+        My.Settings.DBConnectorStart = Me.DBConnectorStart
         ' One Save persists all the values assigned above together. Until this runs, grid edits
         ' affect only the running program.
         My.Settings.Save()

@@ -87,6 +87,13 @@ Public Class SplashScreen
     End Sub
     Private Sub Startup()
 
+        ' The settings' "Verbindungsassistent beim nächsten Start ausführen": the wizard runs once, at this start.
+        If My.Settings.DBConnectorStart Then
+            My.Settings.DBConnectorStart = False
+            My.Settings.Save()
+            Dim f2 As New DBConnector.Form2()
+            f2.ShowDialog()
+        End If
         RichTextBox2.AppendText("Suche Datenbank..." + vbCrLf)
         Dim sqlVersion As String = ""
         Select Case CheckDBConnection(sqlVersion)

@@ -91,6 +91,30 @@ Public Class AdminTests
         End Try
     End Sub
 
+    ''' <summary>The settings window: a data folder chosen without a closing separator (as the folder dialog gives it)
+    ''' holds the derived folders; "run the connection wizard at the next start" is saved when the window closes and
+    ''' read back at the next start.</summary>
+    <Fact>
+    Public Sub SettingsDeriveTheDataFoldersAndKeepTheWizardOption()
+        Dim main As mainForm = Global.Minezo.My.MyProject.Forms.mainForm
+        main.mainProperties = New JalnevanProperties
+        Dim root As String = Path.Combine(Path.GetTempPath(), "alge")
+        main.mainProperties.GlobalDataPath = root
+        Assert.Equal(Path.Combine(root, "DTA"), Jalnevan.DTA_Path)
+        Assert.Equal(Path.Combine(root, "Privatrechnungen"), Jalnevan.PrivRg_Path)
+        ' the folders as the settings hold them again; only the wizard option changes
+        main.mainProperties = New JalnevanProperties With {.DBConnectorStart = True}
+        Try
+            Dim f As New FormMainSettings
+            f.Show()
+            f.Close()
+            Assert.True(New JalnevanProperties().DBConnectorStart)
+        Finally
+            Global.Minezo.My.MySettings.Default.DBConnectorStart = False
+            Global.Minezo.My.MySettings.Default.Save()
+        End Try
+    End Sub
+
     ''' <summary>The update server is a folder here (setting UpdateServerPath): a newer build is found and
     ''' downloaded, a given build number is loaded, a text that is no number and a server that is not there give False.</summary>
     <Fact>

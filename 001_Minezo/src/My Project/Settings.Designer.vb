@@ -1114,6 +1114,17 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("False")>
+        Public Property DBConnectorStart() As Boolean
+            Get
+                Return CType(Me("DBConnectorStart"), Boolean)
+            End Get
+            Set
+                Me("DBConnectorStart") = Value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),
          Global.System.Configuration.DefaultSettingValueAttribute("")>
         Public Property UpdateServerPath() As String
             Get
