@@ -1596,28 +1596,36 @@ Partial Module _Kalender
 
         If view Is Nothing Then Return
 
-        Select Case sql.SQL.GetTerminKategorie(view.Appointment.Id)
+        ' Each marked state goes back to its base state; other categories keep their value.
+        Dim newCategory As Integer = sql.SQL.GetTerminKategorie(view.Appointment.Id)
+        Select Case newCategory
             Case ClassZugeordnetNichtWahrgenommen
+                newCategory = ClassZugeordnet
             Case ClassZugeordnetWahrgenommen
+                newCategory = ClassZugeordnet
             Case ClassFreierTerminNichtWahrgenommen
+                newCategory = ClassFreierTermin
             Case ClassFreierTerminWahrgenommen
+                newCategory = ClassFreierTermin
             Case ClassMehrfachtermin
             Case ClassZugeordnet
             Case ClassTelefontermin
             Case ClassTelefonterminWahrgenommen
+                newCategory = ClassTelefontermin
             Case ClassTelefonterminNichtWahrgenommen
+                newCategory = ClassTelefontermin
             Case ClassFreierTermin
             Case ClassAbwesend
             Case ClassZugeordnetOhneZeitangabe
             Case ClassPatiententermin
             Case ClassPatiententerminWahrgenommen
+                newCategory = ClassPatiententermin
             Case ClassPatiententerminNichtWahrgenommen
+                newCategory = ClassPatiententermin
 
         End Select
 
-        ' TypeNothing + 6 is 6, ClassZugeordnet. Reset stores this value whatever the previous
-        ' category was.
-        sql.SQL.UpdateTerminKategorie(view.Appointment.Id, TypeNothing + 6)
+        sql.SQL.UpdateTerminKategorie(view.Appointment.Id, newCategory)
 
         view.Appointment.TimeMarkedAs = TimeMarkerReset
         FormKalender.CalendarView1.Refresh()

@@ -7,7 +7,8 @@ Public Class KalenderTests
 
     ''' <summary>
     ''' The calendar as the program starts it (FormKalender.init): a free appointment made for the user's own calendar,
-    ''' moved from the all-day panel to the work start, then marked attended from its context menu.
+    ''' moved from the all-day panel to the work start, then marked attended from its context menu; a second one marked
+    ''' and reset.
     ''' </summary>
     <Fact>
     Public Sub MakesMovesAndMarksAnAppointmentAttended()
@@ -35,6 +36,13 @@ Public Class KalenderTests
         FormKalender.ButtonItemWahrgenommen.RaiseClick()
         Assert.Equal(_Kalender.ClassZugeordnetWahrgenommen, sql.SQL.GetTerminKategorie(app.Id))
         Assert.Equal(_Kalender.TimeMarkerWahrgenommen, moved.TimeMarkedAs)
+        ' a free appointment marked attended and reset is a free one again, not a treatment
+        _Kalender.neuerFreierTermin("Telefon", "Frau Berger", admin, "Admin", tag.AddDays(1), tag.AddDays(2), 0, 0, False)
+        Dim free As Appointment = FormKalender.CalendarView1.CalendarModel.Appointments.Last()
+        FormKalender.AppointmentContextMenu.Tag = New AppointmentView(free)
+        FormKalender.ButtonItemWahrgenommen.RaiseClick()
+        FormKalender.ButtonItemTerminstatusReset.RaiseClick()
+        Assert.Equal(_Kalender.ClassFreierTermin, sql.SQL.GetTerminKategorie(free.Id))
     End Sub
 
     ''' <summary>
