@@ -401,7 +401,8 @@ Public Module EDI
 
         ges.Gesamt_Rechnungsbetrag = NetPayment.ToString
         ges.Gesamt_Bruttobetrag = bes.Gesamtbetrag_Brutto
-        ges.Gesamt_Zuzahlung = (Convert.ToDouble(bes.Gesamtbetrag_gesetzliche_Zuzahlung) + Convert.ToDouble(bes.Pauschale_Zuzahlung)).ToString
+        ' The statutory co-payment already holds the flat one (Fill_SLLA_BES).
+        ges.Gesamt_Zuzahlung = bes.Gesamtbetrag_gesetzliche_Zuzahlung
         Return ges
     End Function
     Public Function Fill_SLGA_NAM() As sSLGA_NAM
@@ -602,7 +603,8 @@ Public Module EDI
 
         ges.Gesamt_Rechnungsbetrag = tools.tools.ReformatDoubleDE(NetPayment)
         ges.Gesamt_Bruttobetrag = tools.tools.ReformatDoubleDE(bes.Gesamtbetrag_Brutto)
-        Dim Zuzahlung As Double = Convert.ToDouble(bes.Gesamtbetrag_gesetzliche_Zuzahlung) + Convert.ToDouble(bes.Pauschale_Zuzahlung)
+        ' The statutory co-payment already holds the flat one (summen.Ges_gesZuzahlung).
+        Dim Zuzahlung As Double = Convert.ToDouble(bes.Gesamtbetrag_gesetzliche_Zuzahlung)
         ges.Gesamt_Zuzahlung = tools.tools.ReformatDoubleDE(Zuzahlung)
         Return ges
     End Function
@@ -1188,7 +1190,7 @@ Public Module EDI
         auf.Empfaenger_Nutzer = adatForm.reformatIK(rechng.empfaenger.DateiEmpfaenger)    '*
         auf.Empfaenger_Physikalisch = adatForm.reformatIK(rechng.empfaenger.DateiEmpfaenger)        '*
         auf.Dateiname = adat.FormMain.adat.Verfahren_Kennung & auf.Transfer_Nummer & "AUF"          '*
-        rechng.PathAuftragsdatei = path & auf.Dateiname               '*
+        rechng.PathAuftragsdatei = path & file & "AUF"               '*
         Dim now As Date
         now = Date.Now
         auf.Datum_Erstellung = tools.tools.toDateString(now)           '*

@@ -63,6 +63,7 @@ Public Class EDITests
         Assert.Contains("54102", edifact)
         Assert.Contains("54104", edifact)
         Dim auf = adat.FormMain.readFile(folder & file & "AUF").ToDictionary(Function(f) f.Key, Function(f) f.Value)
+        Assert.Equal(folder & file & "AUF", rechng(0).PathAuftragsdatei)
         Assert.Equal(New FileInfo(folder & file).Length, CLng(auf("Dateigroesse_Nutzdaten")))
         Assert.Contains("109876543", auf("Empfaenger_Nutzer"))
         Assert.Equal(rechng(0).Rechng_Nr.ToString, sql.runSelectAtomicSql("ERGO_32", "SELECT [Rechnungsnummer] FROM [ALGE].[dbo].[Begleitschein] WHERE [DTAFile] = ?", file))
@@ -104,8 +105,11 @@ Public Class EDITests
 
     <Fact>
     Public Sub TotalsASingleInvoiceUnderItsDoubledInsuredStatus()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
         Dim rechng As PrivRechng = NewInvoice(15, "Busch", "54102", 30.5)
         rechng.Versichertenstatus = "30000"
+        ' a statutory co-payment of 6.10 and the flat 10, which it holds
+        rechng.summen.Ges_gesZuzahlung = 16.1 : rechng.summen.Ges_pauschZuzahlung = 10
         rechng.skonto = {}
         Dim verordnung As New sEDI
 
@@ -113,6 +117,7 @@ Public Class EDITests
 
         Dim slga As sUNH = CType(verordnung.Follower(0), sUNH)
         Assert.Equal("33", CType(slga.Follower(4), sSLGA_GES).Summenstatus)
+        Assert.Equal("16,10", CType(slga.Follower(4), sSLGA_GES).Gesamt_Zuzahlung)
     End Sub
 
 End Class
