@@ -84,7 +84,7 @@ Public Class ThreadEvent
 
     Private Sub NewInitialize()
 
-        Me.ThreadReceive = New Threading.Thread(AddressOf ReceiveMessages)
+        Me.ThreadReceive = New Threading.Thread(AddressOf ReceiveMessages) With {.IsBackground = True}
         Me.ThreadReceive.Start()
 
     End Sub

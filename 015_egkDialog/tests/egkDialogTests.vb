@@ -65,8 +65,11 @@ Public Class egkDialogTests
     <Fact>
     Public Sub TickerTicksAgainWhenStartedAfterAStop()
         Dim ticker As New ThreadEvent With {.Intervall = 1}
-        Dim count As Integer = 0
-        AddHandler ticker.received, Sub(sender, e) Interlocked.Increment(count)
+        Dim count As Integer = 0, background As Boolean = False
+        AddHandler ticker.received, Sub(sender, e)
+                                        background = Thread.CurrentThread.IsBackground
+                                        Interlocked.Increment(count)
+                                    End Sub
         ticker.start()
         Thread.Sleep(300)
         ticker.stopped()
@@ -78,6 +81,8 @@ Public Class egkDialogTests
 
         ' one event at once and one after a second
         Assert.Equal(2, Volatile.Read(count) - before)
+        ' a dialog closed before its read leaves no thread that keeps the program alive
+        Assert.True(background)
     End Sub
 
     ''' <summary>Shows the dialog, answers the message boxes it opens (their captions go to answered) as a user would,
