@@ -1203,7 +1203,7 @@ Public Module EDI
         auf.Dateigroesse_Uebertragung = adatForm.reformatDateigroesse(sz)
         auf.EMail_Absender = adatForm.reformatAbsender("")              '*
         ' The transfer order is written next to the EDI file, named after it with "AUF" appended.
-        adatForm.writeFile(auf, path & file & "AUF")
+        adatForm.writeFile(auf, rechng.PathAuftragsdatei)
 
     End Sub
     Public Function createEDIFile(ByRef rechng() As PrivRechng, ByVal indexes() As Integer, ByVal path As String, _
